@@ -1,0 +1,4 @@
+Partial Class MainFormEx
+    Inherits System.Windows.Forms.Form
+
+End Class

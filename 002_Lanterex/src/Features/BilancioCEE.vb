@@ -1,0 +1,61 @@
+Imports Lanterex.Extensions
+Imports Lanterex.Data
+Imports Lanterex.vb.Tools
+Imports Lanterex.vb.Core
+
+Namespace Features
+''' <summary>
+''' EEC balance-sheet feature, with no editing, adding, deleting, search or filters.
+''' </summary>
+Friend Class BilancioCEE
+    Inherits Feature
+
+    Public Sub New()
+        Me(Commands.SupportedCommands.Editing) = False
+        Me(Commands.SupportedCommands.AddNew) = False
+        Me(Commands.SupportedCommands.Delete) = False
+        Me(Commands.SupportedCommands.GridAddNew) = False
+        Me(Commands.SupportedCommands.GridDelete) = False
+        Me(Commands.SupportedCommands.Find) = False
+        Me(Commands.SupportedCommands.Filters) = False
+    End Sub
+
+    Public Overrides ReadOnly Property DataKey() As DataProvider.DataKeys
+        Get
+            Return DataProvider.DataKeys.BilancioCEE
+        End Get
+    End Property
+
+    Public Overrides ReadOnly Property Name() As String
+        Get
+            Return "Bilancio CEE"
+        End Get
+    End Property
+
+    Public Overrides ReadOnly Property Tag As ExtendedList
+        Get
+            Return ExtendedList.TAG_BilancioCEE
+        End Get
+    End Property
+
+    Public Overrides ReadOnly Property ApplicationFolder As ApplicationFolders
+        Get
+            Return ApplicationFolders.Contabilità
+        End Get
+    End Property
+
+    Public Overrides ReadOnly Property EditControl() As Forms.DataControls.DataControl
+        Get
+            ' Always Nothing: this feature has no edit control.
+            Return Nothing
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Empty: editing a row does nothing.
+    ''' </summary>
+    Public Overrides Sub Edit(ByVal row As System.Data.DataRowView, Optional ByVal templateMode As TemplateEditMode = TemplateEditMode.None, Optional ByVal AllowAddNew As Boolean = True, Optional ByVal AllowDelete As Boolean = True)
+    End Sub
+
+End Class
+End Namespace

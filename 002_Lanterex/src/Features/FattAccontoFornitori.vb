@@ -1,0 +1,62 @@
+Imports Lanterex.Data.DataProvider
+
+Namespace Features
+	''' <summary>
+	''' Supplier down-payment invoices. They are listed under Acquisti and share DocumentiFornitori
+	''' with the other supplier documents.
+	''' </summary>
+	Friend Class FattAccontoFornitori : Inherits Documenti
+
+		Public Sub New()
+			MyBase.New()
+			Me(SupportedCommands.Templates) = True
+		End Sub
+
+		Public Overrides ReadOnly Property Image() As System.Drawing.Image
+			Get
+				Return My.Resources.FatturaAccontoFornitori
+			End Get
+		End Property
+
+		Public Overrides ReadOnly Property DataKey() As Lanterex.Data.DataProvider.DataKeys
+			Get
+				Return DataKeys.DocumentiFornitori
+			End Get
+		End Property
+
+		Public Overrides ReadOnly Property Name() As String
+			Get
+				Return "Fatture acconto fornitori"
+			End Get
+		End Property
+
+		Public Overrides ReadOnly Property Tag() As Lanterex.ExtendedList
+			Get
+				Return ExtendedList.FattureAccontoFornitori
+			End Get
+		End Property
+
+		Public Overrides ReadOnly Property ApplicationFolder() As Lanterex.ApplicationFolders
+			Get
+				Return ApplicationFolders.Acquisti
+			End Get
+    End Property
+
+    Public Overrides ReadOnly Property RowFilter() As String
+      Get
+				' Only rows with a null or '0' IdModello. The enum concatenates as its number.
+				Return "Isnull(IdModello,'0') = '0' AND IdTipoDocumento =" & Enums.Documenti.Tipo.FatturaAccontoFornitori
+      End Get
+    End Property
+
+    Public Overrides Function NewRow() As System.Data.DataRowView
+      Dim row As DataRowView = MyBase.NewRowCreate
+      ' Must equal the RowFilter type so the saved invoice appears here.
+      row("IdTipoDocumento") = Enums.Documenti.Tipo.FatturaAccontoFornitori
+      row("Classe") = Enums.Documenti.Classe.FatturaDifferita
+      Return MyBase.NewRowEndEdit(row)
+    End Function
+
+  End Class
+
+End Namespace

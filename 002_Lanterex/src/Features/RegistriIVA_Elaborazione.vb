@@ -1,0 +1,64 @@
+Imports Lanterex.Extensions
+Imports Lanterex.Data
+Imports Lanterex.vb.Tools
+Imports Lanterex.vb.Core
+
+Namespace Features
+''' <summary>
+''' VAT register processing feature. Filters, search, editing, grid and list printing are all turned
+''' off.
+''' </summary>
+Friend Class RegistriIVA_Elaborazione
+    Inherits Feature
+
+
+    Public Sub New()
+        Me(Commands.SupportedCommands.Filters) = False
+        Me(Commands.SupportedCommands.Find) = False
+        Me(Commands.SupportedCommands.Editing) = False
+        Me(Commands.SupportedCommands.GridArea) = False
+        Me(Commands.SupportedCommands.PrintList) = False
+    End Sub
+
+    Public Overrides ReadOnly Property DataKey() As DataProvider.DataKeys
+        Get
+            Return DataProvider.DataKeys.RegistriIVA_Elaborazione
+        End Get
+    End Property
+
+    Public Overrides ReadOnly Property Name() As String
+        Get
+            Return "Registri IVA (elaborazione)"
+        End Get
+    End Property
+
+    Public Overrides ReadOnly Property Tag As ExtendedList
+        Get
+            Return ExtendedList.TAG_RegistriIVA_Elaborazione
+        End Get
+    End Property
+
+    Public Overrides ReadOnly Property ApplicationFolder As ApplicationFolders
+        Get
+            Return ApplicationFolders.Contabilità
+        End Get
+    End Property
+
+    Public Overrides ReadOnly Property EditControl() As Forms.DataControls.DataControl
+        Get
+            If MyBase.EditControl Is Nothing Then
+                ' The control is created only when the base holds none yet.
+                DataControl = New Forms.DataControls.RegistroIvaElaborazioneDataControl
+            End If
+            Return MyBase.EditControl
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Empty: editing a row does nothing, and the base Edit is never called.
+    ''' </summary>
+    Public Overrides Sub Edit(ByVal row As System.Data.DataRowView, Optional ByVal templateMode As TemplateEditMode = TemplateEditMode.None, Optional ByVal AllowAddNew As Boolean = True, Optional ByVal AllowDelete As Boolean = True)
+    End Sub
+
+End Class
+End Namespace

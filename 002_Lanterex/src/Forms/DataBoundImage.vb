@@ -1,0 +1,95 @@
+Imports System.IO
+Imports System.ComponentModel
+
+Namespace Forms
+Class DataBoundImage
+
+
+    ''' <summary>
+    ''' WithEvents lets the Format and Parse handlers follow whichever binding SetDataBinding
+    ''' created last.
+    ''' </summary>
+    Private WithEvents m_PictureBinding As Binding
+    Private m_currentImageFile As String
+
+    Public Property [ReadOnly]() As Boolean
+        Get
+            Return mReadOnly
+        End Get
+        Set(ByVal Value As Boolean)
+            mReadOnly = Value
+        End Set
+    End Property
+    Private mReadOnly As Boolean = False
+
+
+    Public Sub SetDataBinding(ByVal dataSource As Object, _
+                              ByVal dataMember As String)
+
+        ' A null source or empty member leaves any existing binding in place.
+        If dataSource Is Nothing OrElse _
+           String.IsNullOrEmpty(dataMember) Then Exit Sub
+
+        m_PictureBinding = New Binding("Image", dataSource, dataMember)
+
+        ' Cleared first because only one binding may target the Image property.
+        picImage.DataBindings.Clear()
+        picImage.DataBindings.Add(m_PictureBinding)
+
+    End Sub
+
+
+    Private Sub btnSelectPhoto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSelectPhoto.Click
+        If Me.mReadOnly Then Exit Sub
+        With OpenFileDialog
+            .Filter = "Tutti i files|*.*|" & "file di immagine (*.bmp, *.gif, .jpg, *.jpeg, *.png, *.wmf)|*.bmp;*.gif;*.jpg;*.jpeg;*.png;*.wmf"
+            .FilterIndex = 3
+            If .ShowDialog = Windows.Forms.DialogResult.OK Then
+                picImage.Image = Image.FromFile(.FileName)
+                ' Set after the load, so a file that fails to load keeps the previous path.
+                m_currentImageFile = .FileName
+            End If
+        End With
+
+    End Sub
+
+    Private Sub btnClearPhoto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClearPhoto.Click
+        If Me.mReadOnly Then Exit Sub
+        picImage.Image = Nothing
+        m_currentImageFile = ""
+    End Sub
+
+    Private Function EmptyBitmap() As Bitmap
+        Return New Bitmap(picImage.Width, picImage.Height, Imaging.PixelFormat.Format16bppArgb1555)
+    End Function
+
+
+    ''' <summary>
+    ''' The field holds a file path; an empty or missing path shows a blank bitmap sized to the
+    ''' picture box and resets the current path.
+    ''' </summary>
+    Private Sub m_PictureBinding_Format(ByVal sender As Object, ByVal e As System.Windows.Forms.ConvertEventArgs) Handles m_PictureBinding.Format
+        If Not String.IsNullOrEmpty(e.Value.ToString) Then
+            If File.Exists(e.Value.ToString) Then
+                m_currentImageFile = e.Value.ToString
+                e.Value = Image.FromFile(m_currentImageFile)
+            Else
+                m_currentImageFile = ""
+                e.Value = EmptyBitmap()
+            End If
+        Else
+            m_currentImageFile = ""
+            e.Value = EmptyBitmap()
+        End If
+    End Sub
+    ''' <summary>
+    ''' Writes back the path, never the image.
+    ''' </summary>
+    Private Sub m_PictureBinding_Parse(ByVal sender As Object, ByVal e As System.Windows.Forms.ConvertEventArgs) Handles m_PictureBinding.Parse
+        e.Value = m_currentImageFile
+    End Sub
+
+
+
+End Class
+End Namespace

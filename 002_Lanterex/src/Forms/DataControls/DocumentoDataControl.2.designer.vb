@@ -1,0 +1,72 @@
+Namespace Forms.DataControls
+Partial Class DocumentoDataControl
+    Inherits DataControl
+
+    Friend WithEvents lblAlert As System.Windows.Forms.Label
+    Friend WithEvents editTotaleSpese As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents editSpeseNonEsenti As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents editSpeseEsenti As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents editNettoPagare As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents editTotaleEnasarco As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents editTotaleRitenuta As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents editTotaleFattura As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents editAbbuoni As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents editTotaleIVA As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents editEsenteIVA As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents editImponibile As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents editMerceScontata As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents editMerce As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents editIVA1ImponibileLordo As Janus.Windows.GridEX.EditControls.NumericEditBox
+    Friend WithEvents gbGenerale As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents gbValidità As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents cboValidità As Janus.Windows.CalendarCombo.CalendarCombo
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents cboPrestazione As MultiColumnDataBoundCombo
+    Friend WithEvents cboArticolo As MultiColumnDataBoundCombo
+    Friend WithEvents cboLotto As MultiColumnDataBoundCombo
+    Friend WithEvents cboColore As MultiColumnDataBoundCombo
+    Friend WithEvents UiGroupBox5 As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents cboAgente As MultiColumnDataBoundCombo
+    Friend WithEvents cboPagamento As MultiColumnDataBoundCombo
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents cboIva As Janus.Windows.EditControls.UIComboBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents cboContatto As Janus.Windows.EditControls.UIComboBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents cboInizioScadenze As Janus.Windows.CalendarCombo.CalendarCombo
+    Friend WithEvents lblInizioScadenze As System.Windows.Forms.Label
+    Friend WithEvents UiGroupBox4 As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents cboStato As Janus.Windows.EditControls.UIComboBox
+    Friend WithEvents cboTipo As Janus.Windows.EditControls.UIComboBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents gbBanca As Janus.Windows.EditControls.UIGroupBox
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents editCIN_Paese As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents editCIN_EUR As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents editCIN As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents editCC As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents editCAB As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents editABI As Janus.Windows.GridEX.EditControls.EditBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+End Class
+End Namespace

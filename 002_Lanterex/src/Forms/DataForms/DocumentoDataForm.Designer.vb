@@ -1,0 +1,171 @@
+Namespace Forms.DataForms
+Partial Class DocumentoDataForm
+    Inherits DataForm
+    
+    'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+    
+    Friend WithEvents myDataControl As Lanterex.Forms.DataControls.DocumentoDataControl
+    Friend WithEvents TabControlWithAutoFocus1 As Lanterex.Forms.TabControlWithAutoFocus
+    Friend WithEvents UiTabPage1 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents UiTabPage2 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents UiTabPage3 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents UiTabPage4 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents UiTabPage5 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents UiTabPage6 As Janus.Windows.UI.Tab.UITabPage
+    Friend WithEvents UiTabPage7 As Janus.Windows.UI.Tab.UITabPage
+    
+    'Richiesto da Progettazione Windows Form
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
+    'Può essere modificata in Progettazione Windows Form.  
+    'Non modificarla nell'editor del codice.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.myDataControl = New Lanterex.Forms.DataControls.DocumentoDataControl()
+        Me.TabControlWithAutoFocus1 = New Lanterex.Forms.TabControlWithAutoFocus(Me.components)
+        Me.UiTabPage1 = New Janus.Windows.UI.Tab.UITabPage()
+        Me.UiTabPage2 = New Janus.Windows.UI.Tab.UITabPage()
+        Me.UiTabPage3 = New Janus.Windows.UI.Tab.UITabPage()
+        Me.UiTabPage4 = New Janus.Windows.UI.Tab.UITabPage()
+        Me.UiTabPage5 = New Janus.Windows.UI.Tab.UITabPage()
+        Me.UiTabPage6 = New Janus.Windows.UI.Tab.UITabPage()
+        Me.UiTabPage7 = New Janus.Windows.UI.Tab.UITabPage()
+        CType(Me.uiBackground, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.myDataControl.SuspendLayout()
+        CType(Me.TabControlWithAutoFocus1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabControlWithAutoFocus1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'uiBackground
+        '
+        Me.uiBackground.Name = "uiBackground"
+        Me.uiBackground.Size = New System.Drawing.Size(632, 372)
+        '
+        'myDataControl
+        '
+        Me.myDataControl.AllowEdit = True
+        Me.myDataControl.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.myDataControl.Controls.Add(Me.TabControlWithAutoFocus1)
+        Me.myDataControl.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.myDataControl.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.myDataControl.IsAddNew = False
+        Me.myDataControl.Location = New System.Drawing.Point(0, 26)
+        Me.myDataControl.Name = "myDataControl"
+        Me.myDataControl.Size = New System.Drawing.Size(632, 372)
+        Me.myDataControl.TabIndex = 3
+        Me.myDataControl.UseTabBackground = False
+        '
+        'TabControlWithAutoFocus1
+        '
+        Me.TabControlWithAutoFocus1.Controls.Add(Me.UiTabPage1)
+        Me.TabControlWithAutoFocus1.Controls.Add(Me.UiTabPage2)
+        Me.TabControlWithAutoFocus1.Controls.Add(Me.UiTabPage3)
+        Me.TabControlWithAutoFocus1.Controls.Add(Me.UiTabPage4)
+        Me.TabControlWithAutoFocus1.Controls.Add(Me.UiTabPage5)
+        Me.TabControlWithAutoFocus1.Controls.Add(Me.UiTabPage6)
+        Me.TabControlWithAutoFocus1.Controls.Add(Me.UiTabPage7)
+        Me.TabControlWithAutoFocus1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TabControlWithAutoFocus1.Location = New System.Drawing.Point(0, 0)
+        Me.TabControlWithAutoFocus1.MultiLine = True
+        Me.TabControlWithAutoFocus1.Name = "TabControlWithAutoFocus1"
+        Me.TabControlWithAutoFocus1.Size = New System.Drawing.Size(632, 372)
+        Me.TabControlWithAutoFocus1.TabIndex = 5
+        Me.TabControlWithAutoFocus1.TabPages.AddRange(New Janus.Windows.UI.Tab.UITabPage() {Me.UiTabPage1, Me.UiTabPage2, Me.UiTabPage3, Me.UiTabPage4, Me.UiTabPage5, Me.UiTabPage6, Me.UiTabPage7})
+        Me.TabControlWithAutoFocus1.TabStop = False
+        Me.TabControlWithAutoFocus1.VisualStyle = Janus.Windows.UI.Tab.TabVisualStyle.Office2003
+        '
+        'UiTabPage1
+        '
+        Me.UiTabPage1.Key = "Generale"
+        Me.UiTabPage1.Location = New System.Drawing.Point(1, 22)
+        Me.UiTabPage1.Name = "UiTabPage1"
+        Me.UiTabPage1.Size = New System.Drawing.Size(630, 349)
+        Me.UiTabPage1.TabIndex = 0
+        Me.UiTabPage1.Text = "&Generale"
+        '
+        'UiTabPage2
+        '
+        Me.UiTabPage2.Key = "Dettagli"
+        Me.UiTabPage2.Location = New System.Drawing.Point(1, 22)
+        Me.UiTabPage2.Name = "UiTabPage2"
+        Me.UiTabPage2.Size = New System.Drawing.Size(622, 325)
+        Me.UiTabPage2.TabIndex = 5
+        Me.UiTabPage2.Text = "&Dettagli"
+        Me.UiTabPage2.Visible = False
+        '
+        'UiTabPage3
+        '
+        Me.UiTabPage3.Key = "Spese"
+        Me.UiTabPage3.Location = New System.Drawing.Point(1, 22)
+        Me.UiTabPage3.Name = "UiTabPage3"
+        Me.UiTabPage3.Size = New System.Drawing.Size(622, 345)
+        Me.UiTabPage3.TabIndex = 4
+        Me.UiTabPage3.Text = "&Spese e Sconti"
+        Me.UiTabPage3.Visible = False
+        '
+        'UiTabPage4
+        '
+        Me.UiTabPage4.Key = "Ritenuta"
+        Me.UiTabPage4.Location = New System.Drawing.Point(1, 22)
+        Me.UiTabPage4.Name = "UiTabPage4"
+        Me.UiTabPage4.Size = New System.Drawing.Size(622, 345)
+        Me.UiTabPage4.TabIndex = 2
+        Me.UiTabPage4.Text = "&Ritenuta/Enasarco"
+        Me.UiTabPage4.Visible = False
+        '
+        'UiTabPage5
+        '
+        Me.UiTabPage5.Key = "Totali"
+        Me.UiTabPage5.Location = New System.Drawing.Point(1, 22)
+        Me.UiTabPage5.Name = "UiTabPage5"
+        Me.UiTabPage5.Size = New System.Drawing.Size(622, 345)
+        Me.UiTabPage5.TabIndex = 6
+        Me.UiTabPage5.Text = "&Totali"
+        Me.UiTabPage5.Visible = False
+        '
+        'UiTabPage6
+        '
+        Me.UiTabPage6.Key = "Spedizione"
+        Me.UiTabPage6.Location = New System.Drawing.Point(1, 22)
+        Me.UiTabPage6.Name = "UiTabPage6"
+        Me.UiTabPage6.Size = New System.Drawing.Size(622, 345)
+        Me.UiTabPage6.TabIndex = 1
+        Me.UiTabPage6.Text = "Spedi&zione"
+        Me.UiTabPage6.Visible = False
+        '
+        'UiTabPage7
+        '
+        Me.UiTabPage7.Key = "Note"
+        Me.UiTabPage7.Location = New System.Drawing.Point(1, 22)
+        Me.UiTabPage7.Name = "UiTabPage7"
+        Me.UiTabPage7.Size = New System.Drawing.Size(622, 345)
+        Me.UiTabPage7.TabIndex = 3
+        Me.UiTabPage7.Text = "&Note"
+        Me.UiTabPage7.Visible = False
+        '
+        'DocumentoDataForm
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.ClientSize = New System.Drawing.Size(632, 398)
+        Me.Controls.Add(Me.myDataControl)
+        Me.Name = "DocumentoDataForm"
+        Me.Controls.SetChildIndex(Me.uiBackground, 0)
+        Me.Controls.SetChildIndex(Me.myDataControl, 0)
+        CType(Me.uiBackground, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.myDataControl.ResumeLayout(False)
+        CType(Me.TabControlWithAutoFocus1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TabControlWithAutoFocus1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+End Class
+End Namespace

@@ -1,0 +1,7 @@
+Namespace Forms.DataForms
+''' <summary>
+''' No overrides, so editing behaviour is inherited unchanged from DataForm.
+''' </summary>
+Public Class PagamentoDataForm
+End Class
+End Namespace

@@ -1,0 +1,59 @@
+Namespace Forms.DataForms
+Partial Class TagliaDataForm
+    Inherits DataForm
+
+    'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Richiesto da Progettazione Windows Form
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents myDataControl As Lanterex.Forms.DataControls.TagliaDataControl
+
+    'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
+    'Può mmodificare l'oggetto utilizzando Progettazione Windows Form.  
+    'Non modificare con l'editor del codice.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+		Me.myDataControl = New Lanterex.Forms.DataControls.TagliaDataControl
+		CType(Me.uiBackground, System.ComponentModel.ISupportInitialize).BeginInit()
+		Me.SuspendLayout()
+		'
+		'uiBackground
+		'
+		Me.uiBackground.Location = New System.Drawing.Point(0, 26)
+		Me.uiBackground.Name = "uiBackground"
+		Me.uiBackground.Size = New System.Drawing.Size(530, 142)
+		'
+		'myDataControl
+		'
+		Me.myDataControl.AllowEdit = True
+		Me.myDataControl.BackColor = System.Drawing.SystemColors.ControlLight
+		Me.myDataControl.Dock = System.Windows.Forms.DockStyle.Fill
+		Me.myDataControl.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.myDataControl.IsAddNew = False
+		Me.myDataControl.Location = New System.Drawing.Point(0, 26)
+		Me.myDataControl.Name = "myDataControl"
+		Me.myDataControl.Size = New System.Drawing.Size(530, 142)
+		Me.myDataControl.TabIndex = 3
+		Me.myDataControl.UseTabBackground = False
+		'
+		'TagliaDataForm
+		'
+		Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+		Me.ClientSize = New System.Drawing.Size(530, 168)
+		Me.Controls.Add(Me.myDataControl)
+		Me.Name = "TagliaDataForm"
+		Me.Controls.SetChildIndex(Me.uiBackground, 0)
+		Me.Controls.SetChildIndex(Me.myDataControl, 0)
+		CType(Me.uiBackground, System.ComponentModel.ISupportInitialize).EndInit()
+		Me.ResumeLayout(False)
+
+    End Sub
+End Class
+End Namespace

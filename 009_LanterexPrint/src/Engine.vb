@@ -1,0 +1,51 @@
+Imports System.ComponentModel
+
+''' <summary>
+''' Members take implicit values from zero in declaration order, so inserting or reordering them
+''' changes any number that is stored or cast.
+''' </summary>
+Public Enum PrintMode
+    ''' <summary>
+    ''' Druckt eine neue Liste direkt auf defaultprinter
+    ''' </summary>
+    Direct
+    ''' <summary>
+    ''' Macht eine Druckvorschau und zeigt diese
+    ''' </summary>
+    Preview
+    ''' <summary>
+    ''' zeigt die Drucken dialogbox an und druckt auf this. Printer raus
+    ''' </summary>
+    <EditorBrowsable(EditorBrowsableState.Never)>
+    PrintDialog
+    ''' <summary>
+    ''' erstellt das Pdf, welches danach verarbeitet oder auch nicht werden kann.
+    ''' </summary>
+    PDF
+    ''' <summary>
+    ''' erzeugt ein Excel oder ein mapi Objekt. Hiermit können Emails direkt versendet werden oder der Inhalt der Liste in Excel visiert werden
+    ''' </summary>
+    Mapi
+    Create
+    Designer
+End Enum
+
+Public Enum PrintStyle
+    [Default]
+    Horizontal
+    Vertical
+    Form
+
+End Enum
+
+Public Enum PrintDocumentType
+    ''' <summary>
+    ''' Being zero, this is the value of an unset field or parameter of this type.
+    ''' </summary>
+    NoDocument
+    Rechnung
+    Lieferschein
+    Label
+    Inventur
+    Auswertung
+End Enum
