@@ -4,7 +4,7 @@ Imports System
 ''' Only these targets compile; properties are excluded. Defaults allow one instance per target.
 ''' </summary>
 <AttributeUsage(AttributeTargets.Class Or AttributeTargets.Method Or AttributeTargets.Field Or AttributeTargets.Parameter)>
-Friend Class DoNotObfuscateAttribute
+Public Class DoNotObfuscateAttribute
     Inherits Attribute
 
 End Class

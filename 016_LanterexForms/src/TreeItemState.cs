@@ -54,7 +54,8 @@ namespace Lanterex.Forms
         // The node must belong to a tree view, since _node.TreeView is dereferenced here and
         // below.
         _node.NodeFont = new Font(_node.TreeView.Font, value ? FontStyle.Bold : FontStyle.Regular);
-        SendMessage(_node.TreeView.Handle, TVM_SETITEM, IntPtr.Zero, ref item);
+        if (Environment.OSVersion.Platform == PlatformID.Win32NT)
+          SendMessage(_node.TreeView.Handle, TVM_SETITEM, IntPtr.Zero, ref item);
 
       }
 

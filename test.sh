@@ -1,0 +1,24 @@
+#!/usr/bin/env bash
+# Builds the solution and runs every test project under Mono and Xvfb; ends with "N passed, N failed".
+set -uo pipefail
+cd "$(dirname "$0")"
+export MONO_IOMAP=all
+dotnet build Lanterex.sln -nologo -v q 2>&1 | grep -E "error|rror\(s\)" | sort -u
+[ "${PIPESTATUS[0]}" -eq 0 ] || { echo "build failed"; echo "0 passed, 1 failed"; exit 1; }
+
+runner="$(find ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48 -name xunit.console.exe | head -1)"
+mapfile -t dlls < <(dotnet sln Lanterex.sln list | grep -E "^tests/.*\.Tests\.vbproj$" | sed -E "s#^(tests/[^/]+)/([^/]+)\.vbproj#\1/bin/\2.dll#")
+rm -f /tmp/lanterex-tests.xml
+timeout 3000 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "${dlls[@]}" -noshadow -parallel none -xml /tmp/lanterex-tests.xml
+python3 - <<'PY'
+import sys, xml.etree.ElementTree as ET
+try:
+    root = ET.parse('/tmp/lanterex-tests.xml').getroot()
+except Exception:
+    print("0 passed, 1 failed"); sys.exit(1)
+p = f = s = 0
+for a in root.iter('assembly'):
+    p += int(a.get('passed', 0)); f += int(a.get('failed', 0)) + int(a.get('errors', 0) or 0); s += int(a.get('skipped', 0))
+print(f"{p} passed, {f} failed" + (f", {s} skipped" if s else ""))
+sys.exit(1 if f or p == 0 else 0)
+PY
