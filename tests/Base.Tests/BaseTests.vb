@@ -45,4 +45,29 @@ Public Class BaseTests
             Assert.Null(client.GetUpdateInfo("Altro"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AgentReportsAnUpdateFromTheLocalServerAndOfflineWhenItIsDown()
+        Dim folder = Path.Combine(Path.GetTempPath(), "agent" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(Path.Combine(folder, "Lanterex2007.xml"),
+            "<PatchInfo><UpdateName>Lanterex 99</UpdateName><Message>Novità</Message>" &
+            "<Version><Major>99</Major><Minor>0</Minor><Build>0</Build><Revision>0</Revision></Version><Enabled>true</Enabled></PatchInfo>")
+        Dim changes = 0
+        Dim handler As BrameVan.UpdateService.Agent.NeworkStatusChangedEventHandler = Sub() changes += 1
+        AddHandler BrameVan.UpdateService.Agent.NeworkStatusChanged, handler
+        Try
+            Using server As New UpdateServer.UpdateServer("http://127.0.0.1:8731/", folder)
+                server.Start()
+                BrameVan.UpdateService.Agent.ShowNotifications("Lanterex2007")
+                Assert.Equal(BrameVan.UpdateService.Agent.AgentNetworkStatus.Online, BrameVan.UpdateService.Agent.NetworkStatus)
+                Assert.Contains("Lanterex 99 (99.0.0.0)", BrameVan.UpdateService.Agent.NetworkStatusMessage)
+            End Using
+            Assert.ThrowsAny(Of Exception)(Sub() BrameVan.UpdateService.Agent.ShowNotifications("Lanterex2007"))
+            Assert.Equal(BrameVan.UpdateService.Agent.AgentNetworkStatus.Offline, BrameVan.UpdateService.Agent.NetworkStatus)
+            Assert.Equal(2, changes)
+        Finally
+            RemoveHandler BrameVan.UpdateService.Agent.NeworkStatusChanged, handler
+        End Try
+    End Sub
 End Class
