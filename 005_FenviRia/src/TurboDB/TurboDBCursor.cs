@@ -378,10 +378,8 @@ namespace FenviRia.TurboDB {
 				retval = 0;
 				wasNull = true;
 			} else if (buffer == null){ // Interested in length of bytea.
-				// For a null buffer this reports the blob length plus 2, so a 10-byte blob reports
-				// 12. A caller that sizes its buffer from this gets the 10 data bytes and 2
-				// trailing zero bytes, because the copy below is clipped to the stored length.
-				retval = ((byte[])blobs[i]).Length + 2; // Add size of 2-byte length information, to be compliant with TdbReadByteBlob... in theory.
+				// For a null buffer this reports the blob length, so a 10-byte blob reports 10.
+				retval = ((byte[])blobs[i]).Length;
 				wasNull = false;
 			} else {
 				retval = length;
@@ -640,8 +638,7 @@ namespace FenviRia.TurboDB {
 				case (int)TurboDBEngine.DBFType.ftp_bits:
 					retval = GetInt32(i); break;
 				case (int)TurboDBEngine.DBFType.ftp_baseref:
-					// The first call gets the size and the second fills the buffer; see GetBytes
-					// for the 2 extra bytes.
+					// The first call gets the size and the second fills the buffer.
 					int size = (int)GetBytes(i, 0, null, 0, 0);
 					byte[] buffer = new byte[size];
 					retval = buffer;
