@@ -661,7 +661,7 @@ Public Class DataProvider
         "CausaliMagazzino", "GruppiMerceologici", "CategorieMerceologiche", _
         "CausaliContabili", "CausaliIVA", "CausaliDocumenti", "Nazioni", _
         "ModalitàPagamento", "AreeGeografiche", "Spese", "ModelliF24", _
-        "CategorieAnagrafiche", "Valute", "Taglie", "BilancioCee", "Accessi", _
+        "CategorieAnagrafiche", "Valute", "Taglie", "BilancioCEE", "Accessi", _
         "TipiDocumento", "RegistriIVA", "Tributi", "Anagrafiche", "Indirizzi", _
         "Banche", "Reparti", "ModelliContabili", "DistinteRiBa", "Produttori", _
         "Marche", "Articoli", "Componenti", "Listini", "Assegni", "Colori", _

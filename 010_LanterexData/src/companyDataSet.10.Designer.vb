@@ -550,7 +550,7 @@ Partial Public Class companyDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub AddCastellettoIVARow(ByVal row As CastellettoIVARow)
+        Public Overloads Sub AddCastellettoIVARow(ByVal row As CastellettoIVARow)
             Me.Rows.Add(row)
         End Sub
         

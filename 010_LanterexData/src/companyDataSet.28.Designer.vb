@@ -7,8 +7,6 @@ Partial Public Class companyDataSet
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    <Global.System.Serializable(),  _
-     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class ModelliCOntabiliDettagliDataTable
         Inherits Global.System.Data.TypedTableBase(Of ModelliCOntabiliDettagliRow)
         

@@ -461,7 +461,7 @@ Partial Public Class companyDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub AddBilancioCEERow(ByVal row As BilancioCEERow)
+        Public Overloads Sub AddBilancioCEERow(ByVal row As BilancioCEERow)
             Me.Rows.Add(row)
         End Sub
         

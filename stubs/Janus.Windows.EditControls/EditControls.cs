@@ -151,11 +151,15 @@ namespace Janus.Windows.EditControls
     }
 
     /// <summary>A group box; with FrameStyle None it is a plain background panel without frame or caption.</summary>
-    public class UIGroupBox : GroupBox
+    public class UIGroupBox : GroupBox, ISupportInitialize
     {
         private FrameStyle mFrameStyle = FrameStyle.Group;
 
         public UIGroupBox() { }
+
+        // Designer code brackets its settings with BeginInit/EndInit; nothing is deferred here.
+        public void BeginInit() { }
+        public void EndInit() { }
 
         public FrameStyle FrameStyle
         {
