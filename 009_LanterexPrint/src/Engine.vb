@@ -28,6 +28,11 @@ Public Enum PrintMode
     Mapi
     Create
     Designer
+    ' The print types a print's Tipo column stores: 1 Scheda, 2 Elenco, 3 Etichette, 4 Unione.
+    Forms = 1
+    List = 2
+    Labels = 3
+    Merge = 4
 End Enum
 
 Public Enum PrintStyle

@@ -1266,7 +1266,7 @@ Public Class PrintEngine
 
             ' A DataSource requires DP to be set too. Company data is declared from the first
             ' configuration row, or from a temporary row that is removed afterwards.
-            Dim dataView As DataProvider.ADataView = mDP.GetData(DataProvider.DataKeys.Configuration_Company)
+            Dim dataView As DataProvider.ADataView = mDP.GetData(DataProvider.DataKeys.Preferenze)
 
             If dataView.Count > 0 Then
 

@@ -1,0 +1,86 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports combit.ListLabel22
+Imports Lanterex.Print
+
+''' <summary>
+''' The print job: a report of a company's list previewed and exported to PDF through the engine
+''' and the renderer stand-in, and a mail merge through the Word stand-in.
+''' </summary>
+<Collection("Company")>
+Public Class PrintEngineTests
+
+    Private ReadOnly mCompany As Company
+
+    Public Sub New(company As Company)
+        mCompany = company
+    End Sub
+
+    Private Shared Function Clienti() As DataTable
+        Dim table As New DataTable("Clienti")
+        table.Columns.Add("Id", GetType(Integer))
+        table.Columns.Add("Nome", GetType(String))
+        table.Columns.Add("Città", GetType(String))
+        table.Rows.Add(1, "Bianchi Mario", "Forlì")
+        table.Rows.Add(2, "Verdi Anna", "Cesena")
+        Return table
+    End Function
+
+    Private Function NewEngine(projectFile As String, mode As PrintMode, form As Form) As PrintEngine
+        Return New PrintEngine With {.DP = mCompany.Provider(), .DataSource = Clienti().DefaultView,
+                                     .ProjectFile = projectFile, .PrintMode = mode, .Form = form}
+    End Function
+
+    <Fact>
+    Public Sub ReportIsPreviewedAndExportedToPdfWithBothRows()
+        File.WriteAllText(Path.Combine(mCompany.ProjectsFolder, "1.lst"), "Elenco clienti")
+        Using form As New Form, preview As New ListLabelPreviewControl
+            Dim list = NewEngine("1.lst", PrintMode.List, form)
+            list.PreviewControl = preview
+            list.Preview()
+
+            Dim previewText = File.ReadAllText(preview.FileName)
+            Assert.Contains("Clienti.Nome | Clienti.Città", previewText)
+            Assert.Contains("Bianchi Mario | Forlì", previewText)
+            Assert.Contains("Verdi Anna | Cesena", previewText)
+
+            Dim exportFolder = Path.Combine(mCompany.Folder, "pdf")
+            Dim sheet = NewEngine("1.lst", PrintMode.Forms, form)
+            sheet.PdfExportPath = exportFolder
+            sheet.PdfFileName = "clienti.pdf"
+            sheet.Print(pdfExport:=True)
+
+            Dim pdf = File.ReadAllText(Path.Combine(exportFolder, "clienti.pdf"))
+            Assert.StartsWith("%PDF-1.4", pdf)
+            Assert.Contains("(Preferenze.RagioneSociale1: Rossi Forniture Srl)", pdf)
+            Assert.Contains("(Clienti.Nome: Bianchi Mario)", pdf)
+            Assert.Contains("(Clienti.Nome: Verdi Anna)", pdf)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MissingProjectFileStopsThePrint()
+        Using form As New Form
+            Dim engine = NewEngine("99.lst", PrintMode.List, form)
+            Dim ex = Assert.Throws(Of NoProjectFileException)(Sub() engine.Preview())
+            Assert.Equal("Il file di progetto della stampa non è impostato o non esiste.", ex.Message)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MailMergeFillsOneLetterPerRecord()
+        File.WriteAllText(Path.Combine(mCompany.ProjectsFolder, "2.doc"),
+                          "Gentile {MERGEFIELD Nome}," & vbLf & "la aspettiamo a {MERGEFIELD Città}." & vbLf)
+        Using form As New Form
+            Dim engine = NewEngine("2.doc", PrintMode.Merge, form)
+            engine.Preview(Clienti().Select())
+
+            Dim word = Application.OpenForms.Cast(Of Form)().Single(Function(f) f.Text.StartsWith("Lettere"))
+            Dim letters = word.Controls.OfType(Of TextBox)().Single().Text.Replace(vbCrLf, vbLf)
+            word.Close()
+            Assert.Equal("Gentile Bianchi Mario," & vbLf & "la aspettiamo a Forlì." & vbLf & "\f" & vbLf &
+                         "Gentile Verdi Anna," & vbLf & "la aspettiamo a Cesena." & vbLf, letters)
+        End Using
+    End Sub
+
+End Class
