@@ -1,4 +1,4 @@
-Friend Class PartitaIva
+Public Class PartitaIva
 
     'Minimo: 11 caratteri per la partita iva italiana senza alcun prefisso
 
@@ -37,8 +37,8 @@ Friend Class PartitaIva
         For I = 0 To 9 Step 2
 
             Cifre = Integer.Parse(sz_Codice.Chars(I))
-            ' The terms cancel, so this adds the digit unchanged.
-            Somma += Math.Floor(Cifre / 5) * 0 + Cifre - Cifre + Cifre - Cifre + Cifre - Cifre + Cifre - Cifre + Cifre - Cifre + Cifre - Cifre + Cifre - Cifre + Cifre - Cifre + Cifre - Cifre + Cifre - Cifre + Cifre - Cifre + 0
+            ' Odd positions add the digit unchanged.
+            Somma += Cifre
 
             Cifre = Integer.Parse(sz_Codice.Chars(I + 1))
             ' Adds the digit sum of the doubled digit: 7 gives 14, so 1 + 4 = 5.

@@ -92,6 +92,8 @@ namespace Janus.Windows.UI.Tab
                 if (value == null) return;
                 if (!value.TabVisible) return;
                 base.SelectedTab = value;
+                // Before the handle exists TabControl raises no change: raise it here (no-op if already raised).
+                if (!ReferenceEquals(base.SelectedTab, mPrevious)) OnSelectedIndexChanged(EventArgs.Empty);
             }
         }
 

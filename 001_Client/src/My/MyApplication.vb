@@ -199,7 +199,7 @@ Namespace My
                                           License.StatusMessage, My.Application.Info.ProductName & " - " & _
                                           My.Resources.LicenseVerification, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         OrderOnline()
-                    ElseIf License.State = License.LicenseStates.NeedsModuleSubscription Then
+                    ElseIf License.State = License.LicenseStates.ModuleSubscriptionNeeded Then
                         ' Modulo LanterexWeb
                         If MessageBox.Show(SplashScreen, My.Resources.LicenseModuleSubscriptionNeededWarning, My.Application.Info.ProductName & " - " & My.Resources.LicenseVerification, MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.Yes Then
                             License.ShowStatusDialog(SplashScreen)
@@ -251,7 +251,7 @@ Namespace My
 
                         ' Here the licence must become active in the dialog; otherwise the
                         ' no-licence order message is offered and start-up stops.
-                        Case License.LicenseStates.NotActivated
+                        Case License.LicenseStates.NotActive
                             ' Titolare non specificato (chiavetta non autorizzata)
                             License.ShowRegistrationDialog(SplashScreen)
                             If License.Active Then
@@ -300,7 +300,7 @@ Namespace My
                                           License.StatusMessage, My.Application.Info.ProductName & " - " & _
                                           My.Resources.LicenseVerification, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         OrderOnline()
-                    ElseIf License.State = License.LicenseStates.NeedsModuleSubscription Then
+                    ElseIf License.State = License.LicenseStates.ModuleSubscriptionNeeded Then
                         ' Modulo LanterexWeb
                         If MessageBox.Show(SplashScreen, My.Resources.LicenseModuleSubscriptionNeededWarning, My.Application.Info.ProductName & " - " & My.Resources.LicenseVerification, MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.Yes Then
                             License.ShowStatusDialog(SplashScreen)

@@ -922,7 +922,7 @@ Namespace Licensing
             End Get
         End Property
 
-        Public Property Item(ByVal Key As ApplicationModulesList) As ApplicationModule
+        Default Public Property Item(ByVal Key As ApplicationModulesList) As ApplicationModule
             Get
                 ' The underlying Hashtable returns Nothing for a missing key, so this yields
                 ' Nothing rather than throwing.

@@ -16,6 +16,26 @@ Public Enum ApplicationModulesList
     RinnovoBiennale
     ImportazioneDati
     mini
+    ' Added for part 002 (additive): the names its files test, as the modules above that grant them.
+    Contabilita = Contabilità
+    ContabilitaLight = Contabilità
+    ContabilitàSemplificata = Contabilità
+    CapoConto = Contabilità
+    Scadenzario = Contabilità
+    MiniLanterex = mini
+    Logistica = Magazzino
+    Produzione = Magazzino
+    RegistratoreCassa = Fatturazione
+    PanoramaFatture = Fatturazione
+    TrasmissioneFatture = Fatturazione
+    Commercio = PiccolaImpresa
+    CRM = ImpresaPlus
+    Ipertese = Professional
+    Francigena = Professional
+    Feudo = Professional
+    Merceria = Professional
+    CienteQuavaBex_gestionale = SDK
+    CienteLanvarel_Fisconline = SDK
 End Enum
 
 End Namespace

@@ -651,6 +651,9 @@ Namespace Licensing
             NoInstalledModules
             RecentlyExpired
             DemoExpired
+            IrremovableLicense
+            NeedsRegistration
+            InvalidInstallationSerial
         End Enum
 
         Public Shared ReadOnly Property State() As LicenseStates
@@ -825,8 +828,8 @@ Namespace Licensing
         ''' <exclude/>
         Public Shared ReadOnly Property Supports(ByVal feature As Features.ExtendedList) As Boolean
             Get
-                ' Delegates to the module collection's indexer for that feature.
-                Return Modules(feature)
+                ' Delegates to the module collection's Supports for that feature.
+                Return Modules.Supports(feature)
             End Get
         End Property
 

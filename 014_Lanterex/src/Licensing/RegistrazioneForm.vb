@@ -594,7 +594,7 @@ Public Class RegistrazioneForm
             ' Without a serial the cell stays DBNull.
             If module1.InstallationSerial IsNot Nothing Then row("InstallationSerial") = module1.InstallationSerial.ToUpper
             Select Case module1.State
-                Case Lanterex.Licensing.ModuleState.TempLicenseActive, Lanterex.Licensing.ModuleState.TempLicenseExpired, Lanterex.Licensing.ModuleState.LicenseActive, Lanterex.Licensing.ModuleState.LicenseExpired, Lanterex.Licensing.ModuleState.DemoActive, Lanterex.Licensing.ModuleState.DemoExpired, Lanterex.Licensing.ModuleState.DemoNoInternet
+                Case Lanterex.Licensing.ModuleState.TempLicenseActive, Lanterex.Licensing.ModuleState.TempLicenseExpired, Lanterex.Licensing.ModuleState.LicenseActive, Lanterex.Licensing.ModuleState.LicenseExpired, Lanterex.Licensing.ModuleState.DemoVersion, Lanterex.Licensing.ModuleState.DemoExpired, Lanterex.Licensing.ModuleState.DemoNoInternet
                     row("Licenza") = module1.StateDescription
                     row("ExpirationDate") = module1.ExpirationDate
                 Case Else
