@@ -4,5 +4,6 @@ Friend NotInheritable Class EntryPoint
     ''' </summary>
     <STAThread()> _
     Public Shared Sub Main()
+        Application.Run(New frmMain())
     End Sub
 End Class

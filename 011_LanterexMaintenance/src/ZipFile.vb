@@ -23,10 +23,10 @@ Public Class ZipFile
         thisWriter.Method = method
         thisWriter.WriteSuperHeader(CShort(0), method)
 
-        ' The name needs a backslash before its last dot or Substring throws; "C:\dati\a.bsz"
-        ' yields "\a", backslash included.
+        ' The name needs a folder separator before its last dot or Substring throws; "C:\dati\a.bsz"
+        ' yields "\a", separator included.
         Dim Stop1 As Integer = zipName.LastIndexOf(".")
-        Dim Start1 As Integer = zipName.LastIndexOf("\")
+        Dim Start1 As Integer = zipName.LastIndexOfAny("\/".ToCharArray())
         thisReader = New ZipReader(baseStream, zipName.Substring(Start1, Stop1 - Start1))
         zipEntries = thisReader.GetAllEntries()
     End Sub
@@ -37,7 +37,7 @@ Public Class ZipFile
         thisWriter = New ZipWriter(baseStream)
 
         Dim Stop1 As Integer = zipName.LastIndexOf(".")
-        Dim Start1 As Integer = zipName.LastIndexOf("\")
+        Dim Start1 As Integer = zipName.LastIndexOfAny("\/".ToCharArray())
         thisReader = New ZipReader(baseStream, zipName.Substring(Start1, Stop1 - Start1))
 
         zipEntries = thisReader.GetAllEntries()

@@ -210,7 +210,7 @@ Partial Public Class frmMain
       ' the second line is missing, major and minor stay 0 and no prompt is shown.
       Try
         Dim st As System.IO.StreamReader
-        st = New System.IO.StreamReader(Path.Combine(My.Application.Info.DirectoryPath, "temp\azienda.txt"))
+        st = New System.IO.StreamReader(Path.Combine(My.Application.Info.DirectoryPath, "Temp\Azienda.txt"))
         st.ReadLine()
         line = st.ReadLine()
         Dim major, minor As Integer
@@ -273,7 +273,7 @@ Partial Public Class frmMain
     If cboRipristino.SelectedValue = TipoRipristino.Nuova Then
 
       Dim nom As String
-      sw = New StreamReader(Path.Combine(My.Application.Info.DirectoryPath, "temp\azienda.txt"))
+      sw = New StreamReader(Path.Combine(My.Application.Info.DirectoryPath, "Temp\Azienda.txt"))
       nom = "[Nuova] " & sw.ReadLine()
       ' The 60-character limit includes the 8-character "[Nuova] " prefix.
       If nom.Length > 60 Then
@@ -340,7 +340,7 @@ Partial Public Class frmMain
 
     ' The restored company is maintained only after all files are in place.
     DataProvider.DoMaintenanceComplete(idazien, False)
-    tabAziende = DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.TabAziende)
+    tabAziende = DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Utenti)
     For Each row As DataRowView In tabAziende
       ' Rows with DBNull in isricordaazienda are left unchanged.
       If row("isricordaazienda") IsNot System.DBNull.Value Then
@@ -350,7 +350,7 @@ Partial Public Class frmMain
       End If
     Next
     ' Without UpdateConfig the cleared flags are not persisted.
-    DataProvider.UpdateConfig(Lanterex.Data.DataProvider.DataKeys.TabAziende)
+    DataProvider.UpdateConfig(Lanterex.Data.DataProvider.DataKeys.Utenti)
 
   End Sub
 

@@ -126,26 +126,18 @@ Partial Public Class frmMain
                             ' The To ranges depend on the numeric order of Enums.Documenti.Tipo.
                             ' Reordering that enum changes which types count as customer invoices.
                             ' Continue For skips the supplier update below.
-                            Case Enums.Documenti.Tipo.autofatture To Enums.Documenti.Tipo.fornitura, _
-                             Enums.Documenti.Tipo.ricevutafiscale, Enums.Documenti.Tipo.fatturasemplificata, _
-                             Enums.Documenti.Tipo.fattureacquisto, Enums.Documenti.Tipo.fatturaaccompagnatoria, _
-                             Enums.Documenti.Tipo.fatturaimmediata, Enums.Documenti.Tipo.notacredito, _
-                             Enums.Documenti.Tipo.acqVMI, Enums.Documenti.Tipo.proformapassivo, _
-                             Enums.Documenti.Tipo.Bolla To Enums.Documenti.Tipo.notacreditopassivo
+                            Case Enums.Documenti.Tipo.IntegrazioneFatturaReverseChargeInterno To Enums.Documenti.Tipo.FatturaAutoconsumoOCessioniGratuite, _
+                             Enums.Documenti.Tipo.ricevutafiscale, Enums.Documenti.Tipo.fatturaaccompagnatoria, _
+                             Enums.Documenti.Tipo.notacredito, Enums.Documenti.Tipo.FatturaAccompagnatoria To Enums.Documenti.Tipo.NotaDebito
                                 'Fatture clienti
                                 AggiornaFatturati(schedeclienti, tipo_documento, doc)
                                 Continue For
                             ' These types have an empty body and fall through past End Select into
                             ' the supplier update.
-                            Case Enums.Documenti.Tipo.ricevutaquarsimonio, Enums.Documenti.Tipo.OrdineDaCliente, _
-                             Enums.Documenti.Tipo.OrdineAlDeposito, Enums.Documenti.Tipo.OrdineAFornitore, _
+                            Case Enums.Documenti.Tipo.FatturaAccompagnatoriaFornitore To Enums.Documenti.Tipo.NotaDebitoFornitore, _
                              Enums.Documenti.Tipo.OrdineCliente, Enums.Documenti.Tipo.OrdineFornitore, _
-                             Enums.Documenti.Tipo.POS, Enums.Documenti.Tipo.corrispettivo, _
-                             Enums.Documenti.Tipo.PrimaNota, Enums.Documenti.Tipo.SaldoMastrino, _
-                             Enums.Documenti.Tipo.FattureVendita, Enums.Documenti.Tipo.AcconciatoPerConto, _
-                             Enums.Documenti.Tipo.GiacenzaInizialeTintura, Enums.Documenti.Tipo.FCAvere, _
-                             Enums.Documenti.Tipo.FCDare, Enums.Documenti.Tipo.movimento_contabile, _
-                             Enums.Documenti.Tipo.rettifica_iva
+                             Enums.Documenti.Tipo.FatturaAccontoFornitore, _
+                             Enums.Documenti.Tipo.IntegrazioneFatturaReverseChargeInternoFornitore To Enums.Documenti.Tipo.AcquistoDaSanMarinoConIva
                                     'DDT, Ordini, DoveSiamo
                             Case Else
                                 ' Any other type is only printed and counted nowhere.
@@ -183,7 +175,7 @@ Partial Public Class frmMain
     Private Sub AggiornaFatturati(ByVal sc As DataView, ByVal td As Enums.Documenti.Tipo, ByVal doc As DataRowView)
         If sc.Count > 0 Then
             Dim sign As Short
-            If td = Enums.Documenti.Tipo.notacredito OrElse td = Enums.Documenti.Tipo.rettifica_iva Then
+            If td = Enums.Documenti.Tipo.notacredito OrElse td = Enums.Documenti.Tipo.NotaCreditoFornitore Then
                 sign = -1 'Storno merce dal fatturato
             Else
                 sign = 1  'Aggiunta merce a fatturato
@@ -211,7 +203,7 @@ Partial Public Class frmMain
     Private Function DoConversion() As Boolean
         Try
 
-            Dim CA As DataView = DataProvider.GetData(DataProvider.DataKeys.CastelettoIVA)
+            Dim CA As DataView = DataProvider.GetData(DataProvider.DataKeys.CastellettoIVA)
             pbUtility.Minimum = 0
             pbUtility.Maximum = CA.Count
             pbUtility.Visible = True
@@ -236,7 +228,7 @@ Partial Public Class frmMain
                 pbUtility.Value += 1
             Next
 
-            Dim registrazioni As DataView = DataProvider.GetData(DataProvider.DataKeys.RegistrazioniDettagli)
+            Dim registrazioni As DataView = DataProvider.GetData(DataProvider.DataKeys.RegistrazioniContabiliDettagli)
 
             ' The bar is reset and rescaled for the second pass over ledger details.
             pbUtility.Value = 0
@@ -263,8 +255,8 @@ Partial Public Class frmMain
 
             ' Both views are saved only after both loops finish. An exception earlier in the
             ' method leaves nothing written, and only the error message is shown.
-            DataProvider.UpdateCompany(DataProvider.DataKeys.CastelettoIVA, False)
-            DataProvider.UpdateCompany(DataProvider.DataKeys.RegistrazioniDettagli, False)
+            DataProvider.UpdateCompany(DataProvider.DataKeys.CastellettoIVA, False)
+            DataProvider.UpdateCompany(DataProvider.DataKeys.RegistrazioniContabiliDettagli, False)
 
             MessageBox.Show("Aggiornamento archivi concluso con successo", "Aggiornamento dati", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception

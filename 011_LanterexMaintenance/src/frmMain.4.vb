@@ -71,7 +71,7 @@ Partial Public Class frmMain
                         ' Only these account types are checked against a master table. Other types
                         ' are not looked up.
                         Select Case DetRow.TipoConto
-                            Case PianoDeiConti.TipoConto.Patrimoniale, PianoDeiConti.TipoConto.Costi
+                            Case PianoDeiConti.TipoConto.Contabile
                                 If DataProvider.CompanyDataSet.Conti.Select(String.Format("Conto = '{0}'", DetRow.Conto)).Length = 0 Then
                                     s.AppendLine(String.Format("n° {0} del {1} riga {3}: conto {2} non presente in Piano deiConti", RegRow.NumeroRegistrazione, RegRow.Data.ToShortDateString, DetRow.CodiceConto, DettIndex))
                                 End If

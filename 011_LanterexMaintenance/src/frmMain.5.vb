@@ -335,10 +335,10 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub cboAzienda_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cboAzienda.SelectedIndexChanged
-        ' The labels are set from the year selection current at this moment, before the year list
-        ' is reloaded for the new company.
-        SetArchiviaLabelsText()
+        ' The year list is reloaded for the new company first, so the labels (and the name of the
+        ' copy made before archiving) use its selected year.
         LoadComboAnni()
+        SetArchiviaLabelsText()
     End Sub
 
     Private Sub SetArchiviaLabelsText()
