@@ -40,8 +40,8 @@ Friend Class Filters
         ' When binding left no column selected, start on the grid's DefaultSearchField if it is
         ' set, otherwise on the first column.
         If Not TypeOf cboColumn.SelectedValue Is GridEXColumn Then
-            If TypeOf mTable.GridEX Is Forms.GridEX Then
-                Dim sDefaultSearchField As String = CType(mTable.GridEX, Forms.GridEX).DefaultSearchField
+            If TypeOf mTable.GridEX Is Janus.Windows.GridEX.GridEX Then
+                Dim sDefaultSearchField As String = CType(mTable.GridEX, Janus.Windows.GridEX.GridEX).DefaultSearchField
                 If Not String.IsNullOrEmpty(sDefaultSearchField) Then
                     cboColumn.SelectedValue = mTable.Columns(sDefaultSearchField)
                 Else

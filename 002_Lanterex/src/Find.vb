@@ -67,8 +67,8 @@ Friend Class Find
         Me.cboColumn.DisplayMember = "Caption"
         Me.cboColumn.Items.Sort()
 
-        If TypeOf (Me.mTable.GridEX) Is Forms.GridEX Then ' preleva il default dalla collezione
-            Dim DefaultSearchField As String = CType(Me.mTable.GridEX, Forms.GridEX).DefaultSearchField
+        If TypeOf (Me.mTable.GridEX) Is Janus.Windows.GridEX.GridEX Then ' preleva il default dalla collezione
+            Dim DefaultSearchField As String = CType(Me.mTable.GridEX, Janus.Windows.GridEX.GridEX).DefaultSearchField
 
             If Not String.IsNullOrEmpty(DefaultSearchField) Then ' seleziona quella specificata
                 Me.cboColumn.SelectedValue = Me.mTable.Columns(DefaultSearchField)

@@ -61,7 +61,7 @@ Friend Module GridEXLayouts
 
         Dim ddnCausale As GridEXDropDown = Grid.DropDowns.Add
         With ddnCausale
-            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.CausaleMagazzino), "")
+            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.CausaliMagazzino), "")
             .ValueMember = "Id"
             .DisplayMember = "Codice"
             .GridLines = GridLines.Horizontal
@@ -116,28 +116,28 @@ Friend Module GridEXLayouts
                 item = New GridEXValueListItem
                 With item
                     .Text = "Cliente"
-                    .Value = ContoPiano.TipoConto.Cliente
+                    .Value = Enums.PianoDeiConti.TipoConto.Cliente
                 End With
                 .Add(item)
 
                 item = New GridEXValueListItem
                 With item
                     .Text = "Fornitore"
-                    .Value = ContoPiano.TipoConto.Fornitore
+                    .Value = Enums.PianoDeiConti.TipoConto.Fornitore
                 End With
                 .Add(item)
 
                 item = New GridEXValueListItem
                 With item
                     .Text = "Contabile"
-                    .Value = ContoPiano.TipoConto.Contabile
+                    .Value = Enums.PianoDeiConti.TipoConto.Contabile
                 End With
                 .Add(item)
 
                 item = New GridEXValueListItem
                 With item
                     .Text = "Bancario"
-                    .Value = ContoPiano.TipoConto.Bancario
+                    .Value = Enums.PianoDeiConti.TipoConto.Bancario
                 End With
                 .Add(item)
 
@@ -768,7 +768,7 @@ Friend Module GridEXLayouts
 
         Dim ddnCausale As GridEXDropDown = Grid.DropDowns.Add
         With ddnCausale
-            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.CausaleContabile), "")
+            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.CausaliContabili), "")
             .ValueMember = "Id"
             .DisplayMember = "Codice"
             .GridLines = GridLines.Horizontal
@@ -808,7 +808,7 @@ Friend Module GridEXLayouts
 
         Dim ddnConto As GridEXDropDown = Grid.DropDowns.Add
         With ddnConto
-            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Conto), "")
+            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Conti), "")
             .ValueMember = "Conto"
             .DisplayMember = "ContoEsteso"
             .GridLines = GridLines.Horizontal
@@ -1090,7 +1090,7 @@ Friend Module GridEXLayouts
 
         Dim ddnArticolo As GridEXDropDown = Grid.DropDowns.Add
         With ddnArticolo
-            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Articolo), "")
+            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Articoli), "")
             .ValueMember = "Id"
             .DisplayMember = "Codice"
         End With
@@ -1132,7 +1132,7 @@ Friend Module GridEXLayouts
 
         Dim ddnEmissione As GridEXDropDown = Grid.DropDowns.Add
         With ddnEmissione
-            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Documento), "")
+            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Documenti), "")
             .ValueMember = "Id"
             .DisplayMember = "NumeroRegistrazione"
         End With
@@ -1170,7 +1170,7 @@ Friend Module GridEXLayouts
         Dim ddnAnagrafica As GridEXDropDown = Grid.DropDowns.Add
 
         With ddnAnagrafica
-            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Anagrafica), "")
+            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Anagrafiche), "")
             .ValueMember = "Id"
             .DisplayMember = "RagioneSociale1"
         End With
@@ -1207,7 +1207,7 @@ Friend Module GridEXLayouts
 
         Dim ddnComponente As GridEXDropDown = Grid.DropDowns.Add
         With ddnComponente
-            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Articolo), "")
+            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Articoli), "")
             .ValueMember = "Id"
             .DisplayMember = "Codice"
         End With
@@ -1247,7 +1247,7 @@ Friend Module GridEXLayouts
 
         Dim ddnPrestazione As GridEXDropDown = Grid.DropDowns.Add
         With ddnPrestazione
-            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.TipoPrestazione), "")
+            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Prestazioni), "")
             .ValueMember = "Id"
             .DisplayMember = "Codice"
         End With
@@ -1290,7 +1290,7 @@ Friend Module GridEXLayouts
         Dim ddnAnagrafica As GridEXDropDown = Grid.DropDowns.Add
 
         With ddnAnagrafica
-            Dim DvAnagCapoArea As DataView = Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Anagrafica)
+            Dim DvAnagCapoArea As DataView = Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Anagrafiche)
             ' Only registry rows with IsCapoArea set are offered. The filter is applied to the
             ' view before it is bound.
             DvAnagCapoArea.RowFilter = "IsCapoArea = 'True'"
@@ -1330,7 +1330,7 @@ Friend Module GridEXLayouts
         Dim ddnAnagrafica As GridEXDropDown = Grid.DropDowns.Add
 
         With ddnAnagrafica
-            Dim DvAnagVettore As DataView = Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Anagrafica)
+            Dim DvAnagVettore As DataView = Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Anagrafiche)
             ' Only registry rows with IsVettore set are offered as carriers.
             DvAnagVettore.RowFilter = "IsVettore = 'True'"
             .SetDataBinding(DvAnagVettore, "")
@@ -1369,7 +1369,7 @@ Friend Module GridEXLayouts
         Dim ddnAnagrafica As GridEXDropDown = Grid.DropDowns.Add
 
         With ddnAnagrafica
-            Dim DvAnagAgente As DataView = Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Anagrafica)
+            Dim DvAnagAgente As DataView = Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Anagrafiche)
             ' Only registry rows with IsAgente set are offered as agents.
             DvAnagAgente.RowFilter = "IsAgente = 'True'"
             .SetDataBinding(DvAnagAgente, "")
@@ -1408,7 +1408,7 @@ Friend Module GridEXLayouts
         Dim ddnPagamenti As GridEXDropDown = Grid.DropDowns.Add
 
         With ddnPagamenti
-            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Pagamento), "")
+            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Pagamenti), "")
             .ValueMember = "Id"
             .DisplayMember = "Nome"
             .GridLines = GridLines.Horizontal
@@ -1444,7 +1444,7 @@ Friend Module GridEXLayouts
         Dim ddnListino As GridEXDropDown = Grid.DropDowns.Add
 
         With ddnListino
-            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Listino), "")
+            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Listini), "")
             .ValueMember = "Id"
             .DisplayMember = "Nome"
             .GridLines = GridLines.Horizontal
@@ -1479,7 +1479,7 @@ Friend Module GridEXLayouts
         Dim ddnValuta As GridEXDropDown = Grid.DropDowns.Add
 
         With ddnValuta
-            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Valuta), "")
+            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Valute), "")
             .ValueMember = "Id"
             .DisplayMember = "Nome"
             .GridLines = GridLines.Horizontal
@@ -1520,7 +1520,7 @@ Friend Module GridEXLayouts
         Dim ddnMagazzino As GridEXDropDown = Grid.DropDowns.Add
 
         With ddnMagazzino
-            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Magazzino), "")
+            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Magazzini), "")
             .ValueMember = "Id"
             .DisplayMember = "Nome"
             .GridLines = GridLines.Horizontal
@@ -1556,7 +1556,7 @@ Friend Module GridEXLayouts
         Dim ddnTaglia As GridEXDropDown = Grid.DropDowns.Add
 
         With ddnTaglia
-            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Taglia), "")
+            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Taglie), "")
             .ValueMember = "Id"
             .DisplayMember = "Nome"
             .GridLines = GridLines.Horizontal
@@ -1584,7 +1584,7 @@ Friend Module GridEXLayouts
     Public Sub colCategorieArticoli(ByVal col As GridEXColumn, ByVal Grid As GridEX)
         col.Caption = "Categoria"
 
-        colGenerica(col, Lanterex.Data.DataProvider.DataKeys.Categoria, Grid)
+        colGenerica(col, Lanterex.Data.DataProvider.DataKeys.CategorieMerceologiche, Grid)
 
     End Sub
 
@@ -1602,7 +1602,7 @@ Friend Module GridEXLayouts
 
         Dim ddnReparti As GridEXDropDown = Grid.DropDowns.Add
         With ddnReparti
-            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Reparto), "")
+            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Reparti), "")
             .ValueMember = "Id"
             .DisplayMember = "Numero"
             .GridLines = GridLines.Horizontal
@@ -1635,7 +1635,7 @@ Friend Module GridEXLayouts
 
         Dim ddnScadenza As GridEXDropDown = Grid.DropDowns.Add
         With ddnScadenza
-            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.ScadenzaPagamento), "")
+            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Scadenze), "")
             .ValueMember = "Id"
             .DisplayMember = "Collegamento"
             .GridLines = GridLines.Horizontal
@@ -1670,7 +1670,7 @@ Friend Module GridEXLayouts
 
         Dim ddnSpesa As GridEXDropDown = Grid.DropDowns.Add
         With ddnSpesa
-            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Spesa), "")
+            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Spese), "")
             .ValueMember = "Id"
             .DisplayMember = "Nome"
             .GridLines = GridLines.Horizontal
@@ -1706,7 +1706,7 @@ Friend Module GridEXLayouts
         Dim ddnRisorsa As GridEXDropDown = Grid.DropDowns.Add
 
         With ddnRisorsa
-            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Risorsa), "")
+            .SetDataBinding(Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Banche), "")
             .ValueMember = "Id"
             .DisplayMember = "Nome"
             .GridLines = GridLines.Horizontal
@@ -1730,7 +1730,7 @@ Friend Module GridEXLayouts
     Public Sub colGruppoArticoli(ByVal col As GridEXColumn, ByVal Grid As GridEX)
         col.Caption = "Gruppo"
 
-        colGenerica(col, Lanterex.Data.DataProvider.DataKeys.GruppoArticolo, Grid)
+        colGenerica(col, Lanterex.Data.DataProvider.DataKeys.GruppiMerceologici, Grid)
 
     End Sub
 
@@ -1744,7 +1744,7 @@ Friend Module GridEXLayouts
     Public Sub colAreaGeografica(ByVal col As GridEXColumn, ByVal Grid As GridEX)
         col.Caption = "Area"
 
-        colGenerica(col, Lanterex.Data.DataProvider.DataKeys.Area, Grid)
+        colGenerica(col, Lanterex.Data.DataProvider.DataKeys.AreeGeografiche, Grid)
 
     End Sub
 
@@ -1754,7 +1754,7 @@ Friend Module GridEXLayouts
     Public Sub colCategoriaAnagrafiche(ByVal col As GridEXColumn, ByVal Grid As GridEX)
         col.Caption = "Categoria"
 
-        colGenerica(col, Lanterex.Data.DataProvider.DataKeys.CategoriaAnagrafica, Grid)
+        colGenerica(col, Lanterex.Data.DataProvider.DataKeys.CategorieAnagrafiche, Grid)
 
     End Sub
 
@@ -1765,7 +1765,7 @@ Friend Module GridEXLayouts
     Public Sub colNazione(ByVal col As GridEXColumn, ByVal Grid As GridEX)
         col.Caption = "Paese"
 
-        colGenerica(col, Lanterex.Data.DataProvider.DataKeys.Nazione, Grid)
+        colGenerica(col, Lanterex.Data.DataProvider.DataKeys.Nazioni, Grid)
     End Sub
 
     ''' <summary>
@@ -1774,7 +1774,7 @@ Friend Module GridEXLayouts
     Public Sub colProduttore(ByVal col As GridEXColumn, ByVal Grid As GridEX)
         col.Caption = "Produttore"
 
-        colGenerica(col, Lanterex.Data.DataProvider.DataKeys.Produttore, Grid)
+        colGenerica(col, Lanterex.Data.DataProvider.DataKeys.Produttori, Grid)
 
 
     End Sub
@@ -1787,7 +1787,7 @@ Friend Module GridEXLayouts
     Public Sub colModalitàPagamento(ByVal col As GridEXColumn, ByVal Grid As GridEX)
         col.Caption = "Modalità Pagamento"
 
-        colGenerica(col, Lanterex.Data.DataProvider.DataKeys.ModalitaPagamento, Grid)
+        colGenerica(col, Lanterex.Data.DataProvider.DataKeys.ModalitàPagamento, Grid)
 
 
     End Sub
@@ -1802,7 +1802,7 @@ Friend Module GridEXLayouts
     ''' </summary>
     Public Sub colCausaleDocumento(ByVal col As GridEXColumn, ByVal Grid As GridEX)
         col.Caption = "Causale"
-        colGenerica(col, Lanterex.Data.DataProvider.DataKeys.CausaliDocumento, Grid)
+        colGenerica(col, Lanterex.Data.DataProvider.DataKeys.CausaliDocumenti, Grid)
     End Sub
 
 #End Region
@@ -1813,7 +1813,7 @@ Friend Module GridEXLayouts
     ''' </summary>
     Public Sub colMarca(ByVal col As GridEXColumn, ByVal Grid As GridEX)
         col.Caption = "Marca"
-        colGenerica(col, Lanterex.Data.DataProvider.DataKeys.Marca, Grid)
+        colGenerica(col, Lanterex.Data.DataProvider.DataKeys.Marche, Grid)
 
 
     End Sub

@@ -119,13 +119,13 @@ Public Class MacroListini
 
         Select Case tipo
             Case Aggiungi.Categoria
-                Dati = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Categorie)
+                Dati = GenericTools.DataProvider.GetData(DataProvider.DataKeys.CategorieMerceologiche)
                 Dati.Sort = "Nome"
                 cboTipologia.DataSource = Dati
                 cboTipologia.ValueMember = "Id"
                 cboTipologia.DisplayMember = "Nome"
             Case Aggiungi.Gruppo
-                Dati = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Gruppi)
+                Dati = GenericTools.DataProvider.GetData(DataProvider.DataKeys.GruppiMerceologici)
                 Dati.Sort = "Nome"
                 cboTipologia.DataSource = Dati
                 cboTipologia.ValueMember = "Id"
@@ -147,14 +147,14 @@ Public Class MacroListini
                 Dati = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Listini)
                 ' Keeps only supplier price lists. The Clienti branch below keeps only customer
                 ' ones.
-                Dati.RowFilter = "TipoListino = " & AnagraficheTools.TipoListino.Fornitori
+                Dati.RowFilter = "TipoListino = " & Enums.Listini.Tipo.Acquisti
                 Dati.Sort = "Nome"
                 cboTipologia.DataSource = Dati
                 cboTipologia.ValueMember = "Id"
                 cboTipologia.DisplayMember = "Nome"
             Case Aggiungi.Clienti
                 Dati = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Listini)
-                Dati.RowFilter = "TipoListino = " & AnagraficheTools.TipoListino.Clienti
+                Dati.RowFilter = "TipoListino = " & Enums.Listini.Tipo.Vendite
                 Dati.Sort = "Nome"
                 cboTipologia.DataSource = Dati
                 cboTipologia.ValueMember = "Id"

@@ -24,7 +24,7 @@ Partial Class SottoscortaForm
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SottoscortaForm))
         Me.gbBackground = New Janus.Windows.EditControls.UIGroupBox()
-        Me.grdArticoli = New Lanterex.Forms.GridEX()
+        Me.grdArticoli = New Janus.Windows.GridEX.GridEX()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.btnAnnulla = New Janus.Windows.EditControls.UIButton()
         CType(Me.gbBackground, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -117,5 +117,5 @@ Partial Class SottoscortaForm
     Friend WithEvents gbBackground As Janus.Windows.EditControls.UIGroupBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Public WithEvents btnAnnulla As Janus.Windows.EditControls.UIButton
-    Public WithEvents grdArticoli As Lanterex.Forms.GridEX
+    Public WithEvents grdArticoli As Janus.Windows.GridEX.GridEX
 End Class

@@ -33,6 +33,19 @@ Public Enum PrintMode
     List = 2
     Labels = 3
     Merge = 4
+    ' Added for part 002 (additive): the names its print code and 001's menus use for these types.
+    Document = Forms
+    SingleSheet = Forms
+    Scheda = Forms
+    Report = Forms
+    Elenco = List
+    Label = Labels
+    Etichette = Labels
+    Etichetta = Labels
+    Unione = Merge
+    Modello = Merge
+    Word = Merge
+    MergedDocument = Merge
 End Enum
 
 Public Enum PrintStyle

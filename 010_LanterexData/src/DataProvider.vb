@@ -1775,6 +1775,12 @@ Public Class DataProvider
     Public Enum DuplicateId
         Consider = 0
         Ignore = 1
+        ' Added for part 002 (additive): the names its files use for these values.
+        Include = Consider
+        Current = Consider
+        Skip = Ignore
+        Exclude = Ignore
+        Other = Ignore
     End Enum
 
     ''' <summary>

@@ -7,7 +7,7 @@ Public Class DataBinding1
     Sub New()
         InitializeComponent()
         'la linea di codice che segue assegna una View all'oggetto DataGridView:
-        Me.DataGridView1.DataSource = MainForm.DataProvider.GetData(DataProvider.DataKeys.Customers)
+        Me.DataGridView1.DataSource = Tools.GenericTools.DataProvider.GetData(DataProvider.DataKeys.Anagrafiche)
     End Sub
 
 #End Region

@@ -44,7 +44,7 @@ Public Class DataBinding2
 
             'leggo la tabella selezionata e la salvo nel campo:
             m_Tag = CInt(Me.listTabelle.SelectedItems(0).Tag)
-            Dim dv As DataView = MainForm.DataProvider.GetData(m_Tag)
+            Dim dv As DataView = Tools.GenericTools.DataProvider.GetData(m_Tag)
             Me.DataGridView1.DataSource = dv
 
             Cursor.Current = Cursors.Default
@@ -59,10 +59,10 @@ Public Class DataBinding2
         Try
             ' Changes are saved for the table picked in the list, then Refetch reloads them into
             ' memory.
-            MainForm.DataProvider.UpdateCompany(m_Tag, False)
+            Tools.GenericTools.DataProvider.UpdateCompany(m_Tag, False)
 
             'Ricarico in memoria i dati appena aggiornati:
-            MainForm.DataProvider.Refetch()
+            Tools.GenericTools.DataProvider.Refetch()
 
         Catch ex As DataProvider.DataUpdateException
             ' Only DataUpdateException is shown to the user; any other exception is rethrown.
@@ -76,7 +76,7 @@ Public Class DataBinding2
     End Sub
 
     Private Sub btnRefetch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefetch.Click
-        MainForm.DataProvider.Refetch()
+        Tools.GenericTools.DataProvider.Refetch()
     End Sub
 
 #End Region

@@ -255,7 +255,7 @@ Public Class ImportEngine
     ''' path never writes and returns False, even after opening the purchase page.
     ''' </summary>
     Friend Shared Function UpdateChanges(wizard As ImportWizard) As Boolean
-        If License.Modules(ApplicationModulesList.LanterexImporta).Active Then
+        If License.Modules(ApplicationModulesList.ImportazioneDati).Active Then
             If MessageBox.Show("Confermi salvataggio in Lanterex dei dati importati?", "Conferma salvataggio",
                                MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 Cursor.Current = Cursors.WaitCursor
@@ -263,17 +263,17 @@ Public Class ImportEngine
                 wizard.lblSaveUndo.Refresh()
 
                 ' Writes only the tables this source type changes. Price-list and article sources
-                ' write Valute, then Articoli, then Listino.
+                ' write Valute, then Articoli, then Listini.
                 Select Case Settings.SourceType
                     Case ImportSettings.SourceTypes.Clienti,
                          ImportSettings.SourceTypes.Fornitori
-                        DataProvider.UpdateCompany(DataProvider.DataKeys.Anagrafica, False)
+                        DataProvider.UpdateCompany(DataProvider.DataKeys.Anagrafiche, False)
                     Case ImportSettings.SourceTypes.Articoli,
                          ImportSettings.SourceTypes.ListinoClienti,
                          ImportSettings.SourceTypes.ListinoFornitori
                         DataProvider.UpdateCompany(DataProvider.DataKeys.Valute, False)
                         DataProvider.UpdateCompany(DataProvider.DataKeys.Articoli, False)
-                        DataProvider.UpdateCompany(DataProvider.DataKeys.Listino, False)
+                        DataProvider.UpdateCompany(DataProvider.DataKeys.Listini, False)
                 End Select
 
                 Cursor.Current = Cursors.Default

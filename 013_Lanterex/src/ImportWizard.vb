@@ -257,10 +257,10 @@ Partial Class ImportWizard
     Private Sub Wizard_DriverDownload()
         ' This step only appears when moving forward. If the provider is already installed, it
         ' behaves like pressing Next. When moving back it is always skipped, so Back from
-        ' ExcelOptions lands on ListinoOptions or an earlier page. The check does not depend on
-        ' the chosen file format.
+        ' ExcelOptions lands on ListinoOptions or an earlier page. Only the Excel formats read
+        ' through the provider, so delimited text and METEL go on without it.
         If m_direction = 1 Then
-            If ImportEngine.IsProviderInstalled Then
+            If ImportEngine.IsProviderInstalled OrElse Not (optXls.Checked OrElse optXlsx.Checked) Then
                 btnNext_Click(Nothing, Nothing)
             Else
                 lblTitle.Text = "Installazione degli Strumenti Accessori"
@@ -784,6 +784,10 @@ Partial Class ImportWizard
             gridPreview.AutoSize = True
             gridPreview.AutoGenerateColumns = True
             BindingSource.DataSource = m_sourceTable
+            ' Under Mono the grid makes its columns only when its own DataSource is set, not when
+            ' the binding source's list changes, so it is bound again.
+            gridPreview.DataSource = Nothing
+            gridPreview.DataSource = BindingSource
             '--- Imposta tutte le colonne in sola lettura
             For Each cColumn As DataGridViewColumn In gridPreview.Columns
                 ' Column 0 stays editable and is also excluded as a drag source in
@@ -852,7 +856,7 @@ Partial Class ImportWizard
 
         SettingsSetup()
 
-        If License.Modules(ApplicationModulesList.ImportExport).Active Then
+        If License.Modules(ApplicationModulesList.ImportazioneDati).Active Then
             lblCompany.Text = "© Software Example"
             lblAcquista.Visible = False
         Else

@@ -17,7 +17,7 @@ namespace Janus.Windows.EditControls
         Default = 0, None, Panel, PanelInherit, PanelContainer, PanelGradient, PanelInactive, PanelInner, PanelInnerTab,
         Control, ControlContainer, ControlGroupBoxFill, ControlItem, ControlsPanelLayout, Button, ButtonFace, HoverButton,
         ExplorerBarBackground, Group, Group2010, GroupBoxTab, Office2007, Office2007ButtonBar, PageBackground, PlainParent,
-        Tab, TabBackground, TabPage, TaskPanelGradient, TextBox, ToolWindow, WindowsVista, WindowsXPTab
+        Tab, TabBackground, TabPage, TaskPanelGradient, TextBox, ToolWindow, WindowsVista, WindowsXPTab, TopLeftToBottomRight
     }
     public enum ButtonStyle { Button = 0, PushButton = 1, Check = 2, DropDown = 3, DropDownButton = 4, SplitButton = 5 }
     public enum ComboStyle { Combo = 0, DropDown = 1, DropDownList = 2 }

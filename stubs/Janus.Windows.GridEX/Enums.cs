@@ -16,7 +16,7 @@ namespace Janus.Windows.GridEX
     public enum NumericEditNullBehavior { ZeroValue, AllowDBNull, ConvertEmptyToNull, AllowNothing }
     public enum UpdateMode { CellUpdate, RowUpdate }
     public enum NewRowPosition { TopRow, BottomRow }
-    public enum EnterKeyBehavior { None, NextCell, NextRow, SameCellOrMoveToNextRecord }
+    public enum EnterKeyBehavior { None, NextCell, NextRow, SameCellOrMoveToNextRecord, ColumnOrRowEdit }
     public enum TabKeyBehavior { ControlNavigation, ColumnNavigation, NextCell, ControlNextControl }
     public enum CellToolTip { Default, None, AllCells, TruncatedText, UseRowToolTip, ColumnHeaderAndInnerCell, Data, Errors, Key, ShowVisibleColumnsOnly, CellToolTip, CellHeaderDataTooltip, ShowAlways }
     public enum ColumnAutoSizeMode { Default, None, AllCells, DataBoundWidths, DataCellsWithHeaders, DisplayedDataAndHeader, DisplayedCellsAndHeader, ColumnHeader }

@@ -1385,6 +1385,78 @@ namespace Janus.Windows.GridEX
         public event GroupsChangedEventHandler GroupsChanged;
         public event GetNewRowEventHandler GetNewRow;
         #endregion
+
+        // Added for part 002 (additive): members its grids call.
+        /// <summary>Raised when the user asks to insert a row (the Insert key).</summary>
+        public event EventHandler InsertRequested;
+
+        protected override bool ProcessCmdKey(ref Message msg, Keys keyData)
+        {
+            if (keyData == Keys.Insert && InsertRequested != null) { InsertRequested(this, EventArgs.Empty); return true; }
+            return base.ProcessCmdKey(ref msg, keyData);
+        }
+
+        /// <summary>Writes the rows the grid shows to ExportFile as a tab-separated sheet Excel opens.</summary>
+        public void ExportToExcel(bool includeHeaders, bool visibleColumnsOnly)
+        {
+            if (rootTable == null || string.IsNullOrEmpty(ExportFile)) return;
+            var cols = new System.Collections.Generic.List<GridEXColumn>();
+            foreach (GridEXColumn c in rootTable.Columns) if (!visibleColumnsOnly || c.Visible) cols.Add(c);
+            using (var w = new System.IO.StreamWriter(ExportFile, false, new System.Text.UTF8Encoding(true)))
+            {
+                if (includeHeaders) w.WriteLine(string.Join("\t", cols.ConvertAll(c => Clean(c.Caption)).ToArray()));
+                foreach (GridEXRow r in GetRows())
+                {
+                    if (r.RowType != RowType.Record) continue;
+                    var drv = r.DataRow as System.Data.DataRowView;
+                    w.WriteLine(string.Join("\t", cols.ConvertAll(c => Clean(drv != null && !string.IsNullOrEmpty(c.DataMember) && drv.Row.Table.Columns.Contains(c.DataMember) ? Convert.ToString(drv[c.DataMember]) : "")).ToArray()));
+                }
+            }
+        }
+
+        private string Prompt(string title, string label, string value)
+        {
+            using (var f = new Form { Text = title, FormBorderStyle = FormBorderStyle.FixedDialog, StartPosition = FormStartPosition.CenterParent, ClientSize = new System.Drawing.Size(360, 90), MinimizeBox = false, MaximizeBox = false })
+            {
+                var l = new Label { Text = label, Left = 8, Top = 8, Width = 340 };
+                var t = new TextBox { Text = value ?? "", Left = 8, Top = 28, Width = 340 };
+                var ok = new Button { Text = "OK", DialogResult = DialogResult.OK, Left = 192, Top = 58 };
+                var cancel = new Button { Text = "Annulla", DialogResult = DialogResult.Cancel, Left = 274, Top = 58 };
+                f.Controls.AddRange(new Control[] { l, t, ok, cancel });
+                f.AcceptButton = ok; f.CancelButton = cancel;
+                return f.ShowDialog(FindForm()) == DialogResult.OK ? t.Text : null;
+            }
+        }
+
+        private static string Clean(string v) { return (v ?? "").Replace("\t", " ").Replace("\r", " ").Replace("\n", " "); }
+
+        /// <summary>Asks for a text and moves to the first row that holds it in a visible column.</summary>
+        public void ShowFindDialog()
+        {
+            string text = Prompt("Trova", "Testo da cercare:", "");
+            if (string.IsNullOrEmpty(text) || rootTable == null) return;
+            foreach (GridEXRow r in GetRows())
+            {
+                var drv = r.DataRow as System.Data.DataRowView;
+                if (drv == null) continue;
+                foreach (GridEXColumn c in rootTable.Columns)
+                    if (c.Visible && !string.IsNullOrEmpty(c.DataMember) && drv.Row.Table.Columns.Contains(c.DataMember)
+                        && Convert.ToString(drv[c.DataMember]).IndexOf(text, StringComparison.CurrentCultureIgnoreCase) >= 0)
+                    { MoveTo(r); return; }
+            }
+        }
+
+        /// <summary>Asks for a row filter of the data view shown (DataView.RowFilter syntax); OK applies it.</summary>
+        public DialogResult ShowFiltersDialog()
+        {
+            var dv = DataSource as System.Data.DataView;
+            if (dv == null) return DialogResult.Cancel;
+            string filter = Prompt("Filtri", "Filtro (es. Nome LIKE 'A*'):", dv.RowFilter);
+            if (filter == null) return DialogResult.Cancel;
+            if (filter == dv.RowFilter) return DialogResult.Cancel;
+            dv.RowFilter = filter;
+            return DialogResult.OK;
+        }
     }
 
     /// <summary>Settings of the picture drawn behind the rows (held).</summary>

@@ -80,9 +80,8 @@ namespace Janus.Windows.GridEX
                         else
                         {
                             var elem = pd.PropertyType.IsGenericType ? pd.PropertyType.GetGenericArguments()[0] : (pd.PropertyType.IsArray ? pd.PropertyType.GetElementType() : null);
-                            if (elem != null)
-                                foreach (System.ComponentModel.PropertyDescriptor cp in System.ComponentModel.TypeDescriptor.GetProperties(elem))
-                                    child.Columns.Add(new GridEXColumn(cp.Name) { Type = cp.PropertyType, ColumnType = cp.PropertyType == typeof(bool) ? ColumnType.CheckBox : ColumnType.Text });
+                            // an empty list: the structure (columns and nested child tables) comes from the element type
+                            if (elem != null) child.BuildColumns(Array.CreateInstance(elem, 0));
                         }
                     }
                     continue;

@@ -518,6 +518,16 @@ namespace Janus.Windows.UI.Dock
         public void AddFloatingPanelInfo(Guid id, PanelGroupStyle style, bool visible, Point location, Size size, bool autoSize) { }
         public void AddFloatingPanelInfo(Guid id, PanelGroupStyle style, bool staticGroup, bool visible, Point location, Size size, bool autoSize) { }
         public void AddFloatingPanelInfo(Guid id, Point location, Size size, bool autoSize) { }
+        // Added for part 002 (additive): the overloads its designers call.
+        public void AddDockPanelInfo(Guid id, PanelDockStyle dock, Size size, bool visible)
+        {
+            AddDockPanelInfo(id, dock, size);
+        }
+
+        public void AddFloatingPanelInfo(Guid id, Guid parentId, int extent, bool visible)
+        {
+            mInfo[id] = new DockInfo { Id = id, Parent = parentId, Extent = extent };
+        }
 
         /// <summary>Docks the top-level panels in the container as the dock information says.</summary>
         public void EndPanelInfo()

@@ -13,9 +13,9 @@ Namespace Features
     Public Sub New()
       MyBase.New()
       '
-      Me.Item(SupportedCommands.Templates) = True
-      Me.Item(SupportedCommands.PrintLabels) = True
-      Me.Item(SupportedCommands.PrintMerge) = True
+      Me.SupportedCommand(SupportedCommands.Templates) = True
+      Me.SupportedCommand(SupportedCommands.PrintLabels) = True
+      Me.SupportedCommand(SupportedCommands.PrintMerge) = True
 
       DataControl = New Forms.DataControls.AnagraficaDataControl
       DataForm = New Forms.DataForms.AnagraficaDataForm

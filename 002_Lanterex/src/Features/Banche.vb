@@ -30,13 +30,13 @@ Namespace Features
       End Get
     End Property
 
-    Public Overrides ReadOnly Property Tag() As Lanterex.ExtendedList
+    Public Overrides ReadOnly Property Tag() As Lanterex.Features.ExtendedList
       Get
         Return ExtendedList.Banche
       End Get
     End Property
 
-		Public Overrides ReadOnly Property ApplicationFolder() As Lanterex.ApplicationFolders
+		Public Overrides ReadOnly Property ApplicationFolder() As ApplicationFolders
 			Get
 				Return ApplicationFolders.Contabilità
 			End Get
@@ -52,7 +52,7 @@ Namespace Features
       End Get
     End Property
 
-		Public Overloads Overrides Sub Edit(ByVal row As System.Data.DataRowView, Optional ByVal templateMode As Lanterex.Features.Feature.TemplateEditMode = TemplateEditMode.None, Optional ByVal AllowAddNew As Boolean = True, Optional ByVal AllowDelete As Boolean = True)
+		Public Overloads Overrides Sub Edit(ByVal row As System.Data.DataRowView, Optional ByVal templateMode As TemplateEditMode = TemplateEditMode.None, Optional ByVal AllowAddNew As Boolean = True, Optional ByVal AllowDelete As Boolean = True)
 			If DataForm Is Nothing Then
 				' Created once, before MyBase.Edit needs it.
 				DataForm = New Forms.DataForms.BancaDataForm

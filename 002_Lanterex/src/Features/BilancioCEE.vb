@@ -11,13 +11,13 @@ Friend Class BilancioCEE
     Inherits Feature
 
     Public Sub New()
-        Me(Commands.SupportedCommands.Editing) = False
-        Me(Commands.SupportedCommands.AddNew) = False
-        Me(Commands.SupportedCommands.Delete) = False
-        Me(Commands.SupportedCommands.GridAddNew) = False
-        Me(Commands.SupportedCommands.GridDelete) = False
-        Me(Commands.SupportedCommands.Find) = False
-        Me(Commands.SupportedCommands.Filters) = False
+        Me(SupportedCommands.Editing) = False
+        Me(SupportedCommands.AddNew) = False
+        Me(SupportedCommands.Delete) = False
+        Me(SupportedCommands.GridAddNew) = False
+        Me(SupportedCommands.GridDelete) = False
+        Me(SupportedCommands.Find) = False
+        Me(SupportedCommands.Filters) = False
     End Sub
 
     Public Overrides ReadOnly Property DataKey() As DataProvider.DataKeys

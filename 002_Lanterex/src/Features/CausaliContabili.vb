@@ -13,7 +13,7 @@ Friend Class CausaliContabili
     Public Sub New()
         ' Base construction runs first, then single-item printing is turned off.
         MyBase.New()
-        Me(Commands.SupportedCommands.PrintItem) = False
+        Me(SupportedCommands.PrintItem) = False
     End Sub
 
     Public Overrides ReadOnly Property DataKey() As DataProvider.DataKeys

@@ -12,17 +12,17 @@ Friend Class ChiusuraIVA
 
 
     Public Sub New()
-        Me(Commands.SupportedCommands.Filters) = False
-        Me(Commands.SupportedCommands.Find) = False
-        Me(Commands.SupportedCommands.Editing) = False
-        Me(Commands.SupportedCommands.GridArea) = False
-        Me(Commands.SupportedCommands.PrintList) = False
+        Me(SupportedCommands.Filters) = False
+        Me(SupportedCommands.Find) = False
+        Me(SupportedCommands.Editing) = False
+        Me(SupportedCommands.GridArea) = False
+        Me(SupportedCommands.PrintList) = False
     End Sub
 
     Public Overrides ReadOnly Property DataKey() As DataProvider.DataKeys
         Get
             ' Uses the RegistriIva_ChiusuraIVA data key rather than the plain register key.
-            Return DataProvider.DataKeys.RegistriIva_ChiusuraIVA
+            Return DataProvider.DataKeys.ChiusuraIVA
         End Get
     End Property
 

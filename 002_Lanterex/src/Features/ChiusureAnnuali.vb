@@ -39,7 +39,7 @@ Public Class ChiusureAnnuali
 
     Public Overrides ReadOnly Property DataKey() As Lanterex.Data.DataProvider.DataKeys
         Get
-            Return Data.DataProvider.DataKeys.ChiusureAnnuali
+            Return Data.DataProvider.DataKeys.RegistrazioniContabili
         End Get
     End Property
 
@@ -55,9 +55,9 @@ Public Class ChiusureAnnuali
         End Get
     End Property
 
-    Public Overrides ReadOnly Property ApplicationFolder() As Tools.ApplicationFolders
+    Public Overrides ReadOnly Property ApplicationFolder() As ApplicationFolders
         Get
-            Return Tools.ApplicationFolders.Contabilità
+            Return ApplicationFolders.Contabilità
         End Get
     End Property
 

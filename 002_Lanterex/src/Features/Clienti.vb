@@ -12,7 +12,7 @@ Namespace Features
     Public Sub New()
       MyBase.New()
       '
-      Me.Item(SupportedCommands.Printing) = False
+      Me.SupportedCommand(SupportedCommands.Printing) = False
       '
     End Sub
 

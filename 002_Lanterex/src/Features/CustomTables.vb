@@ -18,12 +18,12 @@ Namespace Features
 
         Public Sub New()
             MyBase.New()
-            MyBase.Item(SupportedCommands.Printing) = False
+            MyBase.SupportedCommand(SupportedCommands.Printing) = False
         End Sub
 
         Public Overrides ReadOnly Property DataKey As DataKeys
             Get
-                Return DataProvider.DataKeys.None
+                Return DataProvider.DataKeys.Anagrafiche
             End Get
         End Property
 
@@ -105,12 +105,12 @@ Namespace Features
 
         Public Sub New()
             MyBase.New()
-            MyBase.Item(SupportedCommands.Printing) = False
+            MyBase.SupportedCommand(SupportedCommands.Printing) = False
         End Sub
 
         Public Overrides ReadOnly Property DataKey As DataKeys
             Get
-                Return DataProvider.DataKeys.None
+                Return DataProvider.DataKeys.Anagrafiche
             End Get
         End Property
 
@@ -179,12 +179,12 @@ Namespace Features
 
         Public Sub New()
             MyBase.New()
-            MyBase.Item(SupportedCommands.Printing) = False
+            MyBase.SupportedCommand(SupportedCommands.Printing) = False
         End Sub
 
         Public Overrides ReadOnly Property DataKey As DataKeys
             Get
-                Return DataProvider.DataKeys.None
+                Return DataProvider.DataKeys.Anagrafiche
             End Get
         End Property
 
@@ -253,7 +253,7 @@ Namespace Features
 
         Public Sub New()
             MyBase.New()
-            MyBase.Item(SupportedCommands.Printing) = False
+            MyBase.SupportedCommand(SupportedCommands.Printing) = False
         End Sub
 
         Public Overrides ReadOnly Property Frequency As FrequencyMode
@@ -313,7 +313,7 @@ Namespace Features
 
         Public Sub New()
             MyBase.New()
-            MyBase.Item(SupportedCommands.Printing) = False
+            MyBase.SupportedCommand(SupportedCommands.Printing) = False
         End Sub
 
         Public Overrides ReadOnly Property Frequency As FrequencyMode
@@ -324,7 +324,7 @@ Namespace Features
 
         Public Overrides ReadOnly Property DataKey As DataKeys
             Get
-                Return DataProvider.DataKeys.CausaliDocumento
+                Return DataProvider.DataKeys.CausaliDocumenti
             End Get
         End Property
 
@@ -373,7 +373,7 @@ Namespace Features
 
         Public Sub New()
             MyBase.New()
-            MyBase.Item(SupportedCommands.Printing) = False
+            MyBase.SupportedCommand(SupportedCommands.Printing) = False
         End Sub
 
         Public Overrides ReadOnly Property DataKey As DataKeys
@@ -425,7 +425,7 @@ Namespace Features
 
         Public Sub New()
             MyBase.New()
-            MyBase.Item(SupportedCommands.Printing) = False
+            MyBase.SupportedCommand(SupportedCommands.Printing) = False
         End Sub
 
         Public Overrides ReadOnly Property Frequency As FrequencyMode
@@ -482,7 +482,7 @@ Namespace Features
 
         Public Sub New()
             MyBase.New()
-            MyBase.Item(SupportedCommands.Printing) = False
+            MyBase.SupportedCommand(SupportedCommands.Printing) = False
         End Sub
 
         Public Overrides ReadOnly Property Frequency As FrequencyMode
@@ -543,8 +543,8 @@ Namespace Features
         Public Sub New()
             MyBase.New()
             ' Templates are enabled only for this table.
-            MyBase.Item(SupportedCommands.Templates) = True
-            MyBase.Item(SupportedCommands.Printing) = False
+            MyBase.SupportedCommand(SupportedCommands.Templates) = True
+            MyBase.SupportedCommand(SupportedCommands.Printing) = False
         End Sub
 
         Public Overrides ReadOnly Property Image As Image
@@ -608,7 +608,7 @@ Namespace Features
 
         Public Sub New()
             MyBase.New()
-            MyBase.Item(SupportedCommands.Printing) = False
+            MyBase.SupportedCommand(SupportedCommands.Printing) = False
         End Sub
 
 
@@ -670,7 +670,7 @@ Namespace Features
 
         Public Sub New()
             MyBase.New()
-            MyBase.Item(SupportedCommands.Printing) = False
+            MyBase.SupportedCommand(SupportedCommands.Printing) = False
         End Sub
 
         Public Overrides ReadOnly Property Image As Image
@@ -795,7 +795,7 @@ Namespace Features
 
         Public Sub New()
             MyBase.New()
-            MyBase.Item(SupportedCommands.Printing) = False
+            MyBase.SupportedCommand(SupportedCommands.Printing) = False
         End Sub
 
         Public Overrides ReadOnly Property Frequency As FrequencyMode
@@ -852,7 +852,7 @@ Namespace Features
 
         Public Sub New()
             MyBase.New()
-            MyBase.Item(SupportedCommands.Printing) = False
+            MyBase.SupportedCommand(SupportedCommands.Printing) = False
         End Sub
 
         Public Overrides ReadOnly Property DataKey As DataKeys
@@ -909,7 +909,7 @@ Namespace Features
 
         Public Sub New()
             MyBase.New()
-            MyBase.Item(SupportedCommands.Printing) = False
+            MyBase.SupportedCommand(SupportedCommands.Printing) = False
         End Sub
 
         Public Overrides ReadOnly Property Image As Image
@@ -965,7 +965,7 @@ Namespace Features
         Inherits Feature
         Public Sub New()
             MyBase.New()
-            MyBase.Item(SupportedCommands.Printing) = False
+            MyBase.SupportedCommand(SupportedCommands.Printing) = False
 
         End Sub
         Public Overrides ReadOnly Property Frequency As FrequencyMode
@@ -1019,7 +1019,7 @@ Namespace Features
         Inherits Feature
         Public Sub New()
             MyBase.New()
-            MyBase.Item(SupportedCommands.Printing) = False
+            MyBase.SupportedCommand(SupportedCommands.Printing) = False
 
         End Sub
 
@@ -1133,9 +1133,9 @@ Namespace Features
             ' find them already set unless they are cleared.
             DataControl = New ArticoloDataControl()
             DataForm = New ArticoliDataForm()
-            MyBase.Item(SupportedCommands.PrintLabels) = True
+            MyBase.SupportedCommand(SupportedCommands.PrintLabels) = True
             ' Clone is enabled here; Clona below carries it out.
-            MyBase.Item(SupportedCommands.Clone) = True
+            MyBase.SupportedCommand(SupportedCommands.Clone) = True
         End Sub
 
         Public Overrides ReadOnly Property Image As Image
@@ -1350,7 +1350,7 @@ Namespace Features
 
         Public Sub New()
             MyBase.New()
-            MyBase.Item(SupportedCommands.Printing) = False
+            MyBase.SupportedCommand(SupportedCommands.Printing) = False
         End Sub
 
         Public Overrides ReadOnly Property DataKey As DataKeys
@@ -1405,11 +1405,11 @@ Namespace Features
             MyBase.New()
             ' All four add and edit commands are disabled together. Leaving any of them on would
             ' open an editing path this class does not set up.
-            MyBase.Item(SupportedCommands.AddNew) = False
-            MyBase.Item(SupportedCommands.Edit) = False
-            MyBase.Item(SupportedCommands.GridAddNew) = False
-            MyBase.Item(SupportedCommands.GridEdit) = False
-            MyBase.Item(SupportedCommands.Printing) = False
+            MyBase.SupportedCommand(SupportedCommands.AddNew) = False
+            MyBase.SupportedCommand(SupportedCommands.Edit) = False
+            MyBase.SupportedCommand(SupportedCommands.GridAddNew) = False
+            MyBase.SupportedCommand(SupportedCommands.GridEdit) = False
+            MyBase.SupportedCommand(SupportedCommands.Printing) = False
         End Sub
 
         Public Overrides ReadOnly Property Frequency As FrequencyMode

@@ -13,7 +13,7 @@ Namespace Features
 
     Public Sub New()
       '
-      Me.Item(SupportedCommands.Clone) = True
+      Me.SupportedCommand(SupportedCommands.Clone) = True
     End Sub
 
     ''' <summary>
@@ -168,7 +168,7 @@ Namespace Features
         '
         ' Effettua la copia delle righe dipendenti
         '
-        _currentTable = GenericTools.DataProvider.GetData(DataProvider.DataKeys.RigheDocumenti).Table
+        _currentTable = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Righe).Table
         ' Lines are copied the same way as the expenses above.
         _currentRow = _currentTable.Select(String.Format("IdDocumento = {0}", _currentId))
         '

@@ -20,7 +20,7 @@ Namespace Features
 
 		Public Overrides ReadOnly Property DataKey() As Lanterex.Data.DataProvider.DataKeys
 			Get
-				Return DataKeys.DocumentiFornitori
+				Return DataKeys.Documenti
 			End Get
 		End Property
 
@@ -30,13 +30,13 @@ Namespace Features
 			End Get
 		End Property
 
-		Public Overrides ReadOnly Property Tag() As Lanterex.ExtendedList
+		Public Overrides ReadOnly Property Tag() As Lanterex.Features.ExtendedList
 			Get
 				Return ExtendedList.FattureAccontoFornitori
 			End Get
 		End Property
 
-		Public Overrides ReadOnly Property ApplicationFolder() As Lanterex.ApplicationFolders
+		Public Overrides ReadOnly Property ApplicationFolder() As ApplicationFolders
 			Get
 				Return ApplicationFolders.Acquisti
 			End Get

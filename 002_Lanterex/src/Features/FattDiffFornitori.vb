@@ -19,7 +19,7 @@ Namespace Features
 
 		Public Overrides ReadOnly Property DataKey() As Lanterex.Data.DataProvider.DataKeys
 			Get
-				Return DataKeys.DocumentiFornitori
+				Return DataKeys.Documenti
 			End Get
 		End Property
 
@@ -29,13 +29,13 @@ Namespace Features
 			End Get
 		End Property
 
-		Public Overrides ReadOnly Property Tag() As Lanterex.ExtendedList
+		Public Overrides ReadOnly Property Tag() As Lanterex.Features.ExtendedList
 			Get
 				Return ExtendedList.FattureDifferiteFornitori
 			End Get
 		End Property
 
-		Public Overrides ReadOnly Property ApplicationFolder() As Lanterex.ApplicationFolders
+		Public Overrides ReadOnly Property ApplicationFolder() As ApplicationFolders
 			Get
 				Return ApplicationFolders.Acquisti
 			End Get

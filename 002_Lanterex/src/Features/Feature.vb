@@ -353,7 +353,7 @@ Namespace Features
                 ' Templates are loaded once and cached. This view is not reloaded when the active
                 ' company changes. It returns Nothing while no DataProvider exists.
                 If Me.mTemplates Is Nothing AndAlso GenericTools.DataProvider IsNot Nothing Then
-                    Me.mTemplates = GenericTools.DataProvider.GetData(Data.DataProvider.DataKeys.QUICK_TEMPLATES)
+                    Me.mTemplates = GenericTools.DataProvider.GetData(Data.DataProvider.DataKeys.Modelli)
                     ' Only templates whose TagFeature equals this feature's Tag as an integer are
                     ' visible, ordered by Id.
                     Me.mTemplates.RowFilter = "TagFeature = " & CInt(Me.Tag)
@@ -566,7 +566,7 @@ Namespace Features
                 Me.Key = key
                 Me.Value = value
             End Sub
-            Public Sub New(ByVal key As String, ByVal value As Object, ByVal displayMember As String, ByVal mappedMember As String, ByVal rowFilter As String)
+            Public Sub New(ByVal key As String, Optional ByVal value As Object = Nothing, Optional ByVal displayMember As String = Nothing, Optional ByVal mappedMember As String = Nothing, Optional ByVal rowFilter As String = Nothing)
                 Me.New(key, value)
                 Me.DisplayMember = displayMember
                 Me.MappedMember = mappedMember

@@ -56,9 +56,9 @@ Friend Class GiornaleMagazzino
         End Get
     End Property
 
-    Public Overrides ReadOnly Property ApplicationFolder() As Lanterex.Tools.ApplicationFolders
+    Public Overrides ReadOnly Property ApplicationFolder() As ApplicationFolders
         Get
-            Return Tools.ApplicationFolders.Magazzino
+            Return ApplicationFolders.Magazzino
         End Get
     End Property
 

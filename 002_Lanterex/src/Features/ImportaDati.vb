@@ -32,7 +32,7 @@ Public Class ImportaDati
 
     Public Overrides ReadOnly Property DataKey() As Lanterex.Data.DataProvider.DataKeys
         Get
-            Return Data.DataProvider.DataKeys.ChiusureAnnuali
+            Return Data.DataProvider.DataKeys.RegistrazioniContabili
         End Get
     End Property
 
@@ -50,9 +50,9 @@ Public Class ImportaDati
         End Get
     End Property
 
-    Public Overrides ReadOnly Property ApplicationFolder() As Tools.ApplicationFolders
+    Public Overrides ReadOnly Property ApplicationFolder() As ApplicationFolders
         Get
-            Return Tools.ApplicationFolders.Servizi
+            Return ApplicationFolders.Servizi
         End Get
     End Property
 

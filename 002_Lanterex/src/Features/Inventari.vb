@@ -36,9 +36,9 @@ Friend Class Inventari
         End Get
     End Property
 
-    Public Overrides ReadOnly Property ApplicationFolder() As Lanterex.Tools.ApplicationFolders
+    Public Overrides ReadOnly Property ApplicationFolder() As ApplicationFolders
         Get
-            Return Tools.ApplicationFolders.Magazzino
+            Return ApplicationFolders.Magazzino
         End Get
     End Property
 

@@ -152,7 +152,7 @@ Namespace Features
         ''' The form is created on the first Edit and reused for later ones. It is assigned before
         ''' MyBase.Edit runs, so the base edit sees this form.
         ''' </summary>
-        Public Overrides Sub Edit(ByVal row As System.Data.DataRowView, Optional ByVal templateMode As Lanterex.TemplateEditMode = Lanterex.TemplateEditMode.None, Optional ByVal AllowAddNew As Boolean = True, Optional ByVal AllowDelete As Boolean = True)
+        Public Overrides Sub Edit(ByVal row As System.Data.DataRowView, Optional ByVal templateMode As TemplateEditMode = TemplateEditMode.None, Optional ByVal AllowAddNew As Boolean = True, Optional ByVal AllowDelete As Boolean = True)
             If Me.DataForm Is Nothing Then
                 Me.DataForm = New Forms.DataForms.CausaleMagazzinoDataForm
             End If
@@ -220,7 +220,7 @@ Namespace Features
             End Get
         End Property
 
-        Public Overrides Sub Edit(ByVal row As System.Data.DataRowView, Optional ByVal templateMode As Lanterex.TemplateEditMode = TemplateEditMode.None, Optional ByVal AllowAddNew As Boolean = True, Optional ByVal AllowDelete As Boolean = True)
+        Public Overrides Sub Edit(ByVal row As System.Data.DataRowView, Optional ByVal templateMode As TemplateEditMode = TemplateEditMode.None, Optional ByVal AllowAddNew As Boolean = True, Optional ByVal AllowDelete As Boolean = True)
             If Me.DataForm Is Nothing Then
                 Me.DataForm = New Forms.DataForms.SimpleDataForm
             End If
@@ -261,9 +261,9 @@ Namespace Features
         ''' </summary>
         Public Overrides Function Delete(ByVal row As System.Data.DataRowView) As DeleteResult
             Try
-                Merci.Giacenze.AnnullaImpegni(row)
+                Tools.Merci.Giacenze.AnnullaImpegni(row)
             Catch ex As Exception
-                GenericTools.ShowMessage(ex)
+                Tools.GenericTools.ShowMessage(ex)
             End Try
             Return MyBase.Delete(row)
         End Function
@@ -535,7 +535,7 @@ Namespace Features
             ' When the preference is on, the text part of the number is the current year. It is
             ' read from the local clock when the row is created, not from any date field of the
             ' document.
-            If GenericTools.Preferenze.NumeroDocumentoConAnno Then
+            If Tools.GenericTools.Preferenze.NumeroDocumentoConAnno Then
                 row("NumeroParteTesto") = Now.Year.ToString
             End If
             Return MyBase.NewRowEndEdit(row)
@@ -593,7 +593,7 @@ Namespace Features
             row("IdTipoDocumento") = Enums.Documenti.Tipo.FatturaCliente
             row("Classe") = Enums.Documenti.Classe.Regolare
             row("NumeroParteNumerica") = NewDocumentNumber(Enums.Documenti.Tipo.FatturaCliente)
-            If GenericTools.Preferenze.NumeroDocumentoConAnno Then
+            If Tools.GenericTools.Preferenze.NumeroDocumentoConAnno Then
                 row("NumeroParteTesto") = Now.Year.ToString
             End If
             Return MyBase.NewRowEndEdit(row)
@@ -684,7 +684,7 @@ Namespace Features
             row("IdTipoDocumento") = Enums.Documenti.Tipo.FatturaDifferita
             row("Classe") = Enums.Documenti.Classe.Regolare
             row("NumeroParteNumerica") = NewDocumentNumber(Enums.Documenti.Tipo.FatturaDifferita)
-            If GenericTools.Preferenze.NumeroDocumentoConAnno Then
+            If Tools.GenericTools.Preferenze.NumeroDocumentoConAnno Then
                 row("NumeroParteTesto") = Now.Year.ToString
             End If
             Return MyBase.NewRowEndEdit(row)
@@ -742,7 +742,7 @@ Namespace Features
             row("IdTipoDocumento") = Enums.Documenti.Tipo.FatturaProfessionista
             row("Classe") = Enums.Documenti.Classe.Regolare
             row("NumeroParteNumerica") = NewDocumentNumber(Enums.Documenti.Tipo.FatturaProfessionista)
-            If GenericTools.Preferenze.NumeroDocumentoConAnno Then
+            If Tools.GenericTools.Preferenze.NumeroDocumentoConAnno Then
                 row("NumeroParteTesto") = Now.Year.ToString
             End If
             Return MyBase.NewRowEndEdit(row)
@@ -847,7 +847,7 @@ Namespace Features
             row("IdTipoDocumento") = Enums.Documenti.Tipo.NotaCreditoCliente
             row("Classe") = Enums.Documenti.Classe.Regolare
             row("NumeroParteNumerica") = NewDocumentNumber(Enums.Documenti.Tipo.NotaCreditoCliente)
-            If GenericTools.Preferenze.NumeroDocumentoConAnno Then
+            If Tools.GenericTools.Preferenze.NumeroDocumentoConAnno Then
                 row("NumeroParteTesto") = Now.Year.ToString
             End If
             Return MyBase.NewRowEndEdit(row)
@@ -904,7 +904,7 @@ Namespace Features
             row("IdTipoDocumento") = Enums.Documenti.Tipo.NotaDebitoCliente
             row("Classe") = Enums.Documenti.Classe.Regolare
             row("NumeroParteNumerica") = NewDocumentNumber(Enums.Documenti.Tipo.NotaDebitoCliente)
-            If GenericTools.Preferenze.NumeroDocumentoConAnno Then
+            If Tools.GenericTools.Preferenze.NumeroDocumentoConAnno Then
                 row("NumeroParteTesto") = Now.Year.ToString
             End If
             Return MyBase.NewRowEndEdit(row)
@@ -956,7 +956,7 @@ Namespace Features
             row("IdTipoDocumento") = Enums.Documenti.Tipo.FatturaFiscaleCliente
             row("Classe") = Enums.Documenti.Classe.Regolare
             row("NumeroParteNumerica") = NewDocumentNumber(Enums.Documenti.Tipo.FatturaFiscaleCliente)
-            If GenericTools.Preferenze.NumeroDocumentoConAnno Then
+            If Tools.GenericTools.Preferenze.NumeroDocumentoConAnno Then
                 row("NumeroParteTesto") = Now.Year.ToString
             End If
             Return MyBase.NewRowEndEdit(row)
@@ -1024,7 +1024,7 @@ Namespace Features
         Public Overrides Function NewRow() As System.Data.DataRowView
             Dim row = MyBase.NewRowCreate
             row("TipoListino") = Enums.Listini.Tipo.Vendita
-            row("IdValuta") = GenericTools.DefaultValutaId
+            row("IdValuta") = Tools.GenericTools.DefaultValutaId
             Return MyBase.NewRowEndEdit(row)
         End Function
         Public Overrides ReadOnly Property EditControl() As Forms.DataControls.DataControl
@@ -1036,7 +1036,7 @@ Namespace Features
                 Return MyBase.EditControl
             End Get
         End Property
-        Public Overrides Sub Edit(ByVal row As System.Data.DataRowView, Optional ByVal templateMode As Lanterex.TemplateEditMode = TemplateEditMode.None, Optional ByVal AllowAddNew As Boolean = True, Optional ByVal AllowDelete As Boolean = True)
+        Public Overrides Sub Edit(ByVal row As System.Data.DataRowView, Optional ByVal templateMode As TemplateEditMode = TemplateEditMode.None, Optional ByVal AllowAddNew As Boolean = True, Optional ByVal AllowDelete As Boolean = True)
             ' The form is created on the first Edit and reused, like the control above.
             If Me.DataForm Is Nothing Then
                 Me.DataForm = New Forms.DataForms.ListinoDataForm
@@ -1075,7 +1075,7 @@ Namespace Features
         End Property
         Public Overrides ReadOnly Property DataKey() As Data.DataProvider.DataKeys
             Get
-                Return DataProvider.DataKeys.Prezzi
+                Return DataProvider.DataKeys.ListiniArticoli
             End Get
         End Property
         Public Overrides ReadOnly Property Name() As String
@@ -1122,7 +1122,7 @@ Namespace Features
         End Property
         Public Overrides ReadOnly Property DataKey() As Data.DataProvider.DataKeys
             Get
-                Return DataProvider.DataKeys.Prezzi
+                Return DataProvider.DataKeys.ListiniArticoli
             End Get
         End Property
         Public Overrides ReadOnly Property Name() As String
@@ -1178,7 +1178,7 @@ Namespace Features
         End Property
         Public Overrides ReadOnly Property DataKey() As Data.DataProvider.DataKeys
             Get
-                Return DataProvider.DataKeys.OggettiFiltro
+                Return DataProvider.DataKeys.Documenti
             End Get
         End Property
         Public Overrides ReadOnly Property Name() As String
@@ -1210,7 +1210,7 @@ Namespace Features
         ''' Left empty: the base Edit is never called, so calling Edit opens no form for this
         ''' screen.
         ''' </summary>
-        Public Overrides Sub Edit(ByVal row As System.Data.DataRowView, Optional ByVal templateMode As Lanterex.TemplateEditMode = TemplateEditMode.None, Optional ByVal AllowAddNew As Boolean = True, Optional ByVal AllowDelete As Boolean = True)
+        Public Overrides Sub Edit(ByVal row As System.Data.DataRowView, Optional ByVal templateMode As TemplateEditMode = TemplateEditMode.None, Optional ByVal AllowAddNew As Boolean = True, Optional ByVal AllowDelete As Boolean = True)
         End Sub
     End Class
 

@@ -15,12 +15,12 @@ Public Class LibroGiornale
     Private mYear As Short
 
     Public Sub New()
-        Me(Commands.SupportedCommands.Editing) = False
+        Me(SupportedCommands.Editing) = False
         ' Editing is off overall but Edit stays on, so a row can still be opened.
-        Me(Commands.SupportedCommands.Edit) = True
-        Me(Commands.SupportedCommands.GridEdit) = False
-        Me(Commands.SupportedCommands.ReadingPane) = False
-        Me(Commands.SupportedCommands.PrintItem) = False
+        Me(SupportedCommands.Edit) = True
+        Me(SupportedCommands.GridEdit) = False
+        Me(SupportedCommands.ReadingPane) = False
+        Me(SupportedCommands.PrintItem) = False
     End Sub
 
     Public Overrides ReadOnly Property Image() As System.Drawing.Image
@@ -31,7 +31,7 @@ Public Class LibroGiornale
 
     Public Overrides ReadOnly Property DataKey() As DataProvider.DataKeys
         Get
-            Return DataProvider.DataKeys.LibroGiornale
+            Return DataProvider.DataKeys.RegistrazioniContabiliDettagli
         End Get
     End Property
 

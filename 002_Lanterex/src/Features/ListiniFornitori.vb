@@ -19,13 +19,13 @@ Namespace Features
 			End Get
 		End Property
 
-		Public Overrides ReadOnly Property Tag() As Lanterex.ExtendedList
+		Public Overrides ReadOnly Property Tag() As Lanterex.Features.ExtendedList
 			Get
 				Return ExtendedList.ListiniFornitori
 			End Get
 		End Property
 
-		Public Overrides ReadOnly Property ApplicationFolder() As Lanterex.ApplicationFolders
+		Public Overrides ReadOnly Property ApplicationFolder() As ApplicationFolders
 			Get
 				Return ApplicationFolders.Acquisti
 			End Get

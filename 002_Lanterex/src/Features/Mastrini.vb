@@ -13,11 +13,11 @@ Friend Class Mastrini
 
 
     Public Sub New()
-        Me(Commands.SupportedCommands.Filters) = False
-        Me(Commands.SupportedCommands.Find) = False
-        Me(Commands.SupportedCommands.Editing) = False
-        Me(Commands.SupportedCommands.GridArea) = False
-        Me(Commands.SupportedCommands.PrintList) = True
+        Me(SupportedCommands.Filters) = False
+        Me(SupportedCommands.Find) = False
+        Me(SupportedCommands.Editing) = False
+        Me(SupportedCommands.GridArea) = False
+        Me(SupportedCommands.PrintList) = True
     End Sub
 
     Public Overrides ReadOnly Property Image() As System.Drawing.Image

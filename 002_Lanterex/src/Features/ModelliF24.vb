@@ -24,13 +24,13 @@ Namespace Features
       End Get
     End Property
 
-    Public Overrides ReadOnly Property Tag() As Lanterex.ExtendedList
+    Public Overrides ReadOnly Property Tag() As Lanterex.Features.ExtendedList
       Get
         Return ExtendedList.ModelliF24
       End Get
     End Property
 
-    Public Overrides ReadOnly Property ApplicationFolder() As Lanterex.ApplicationFolders
+    Public Overrides ReadOnly Property ApplicationFolder() As ApplicationFolders
       Get
         Return ApplicationFolders.Contabilità
       End Get
@@ -46,7 +46,7 @@ Namespace Features
       End Get
     End Property
 
-		Public Overloads Overrides Sub Edit(ByVal row As System.Data.DataRowView, Optional ByVal templateMode As Lanterex.Features.Feature.TemplateEditMode = Lanterex.Features.Feature.TemplateEditMode.None, Optional ByVal AllowAddNew As Boolean = True, Optional ByVal AllowDelete As Boolean = True)
+		Public Overloads Overrides Sub Edit(ByVal row As System.Data.DataRowView, Optional ByVal templateMode As TemplateEditMode = TemplateEditMode.None, Optional ByVal AllowAddNew As Boolean = True, Optional ByVal AllowDelete As Boolean = True)
 			If DataForm Is Nothing Then
 				' Created once, before MyBase.Edit needs it.
 				DataForm = New Forms.DataForms.ModelloF24DataForm
@@ -61,7 +61,7 @@ Namespace Features
 			Dim row As DataRowView = MyBase.NewRowCreate
 
 			'pre popola il modello con i dati dell'azienda
-			Dim az As DataRowView = Tools.GenericTools.DataProvider.GetData(DataKeys.CompanyProfile)(0)
+			Dim az As DataRowView = Tools.GenericTools.DataProvider.GetData(DataKeys.Preferenze)(0)
 			row("RagioneSociale") = az("RagioneSociale1")
 			row("ComuneDomicilio") = az("SedeLegaleLocalità")
 			row("ProvinciaDomicilio") = az("SedeLegaleProvincia")

@@ -32,7 +32,7 @@ Friend Class MovimentiMerce
 
     Public Overrides ReadOnly Property DataKey() As Data.DataProvider.DataKeys
         Get
-            Return Data.DataProvider.DataKeys.Scontrino
+            Return Data.DataProvider.DataKeys.Movimenti
         End Get
     End Property
 
@@ -48,9 +48,9 @@ Friend Class MovimentiMerce
         End Get
     End Property
 
-    Public Overrides ReadOnly Property ApplicationFolder() As Tools.ApplicationFolders
+    Public Overrides ReadOnly Property ApplicationFolder() As ApplicationFolders
         Get
-            Return Tools.ApplicationFolders.Magazzino
+            Return ApplicationFolders.Magazzino
         End Get
     End Property
 

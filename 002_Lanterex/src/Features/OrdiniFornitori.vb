@@ -16,7 +16,7 @@ Namespace Features
 
     Public Overrides ReadOnly Property DataKey() As Lanterex.Data.DataProvider.DataKeys
       Get
-        Return DataKeys.DocumentiFornitori
+        Return DataKeys.Documenti
       End Get
     End Property
 
@@ -26,7 +26,7 @@ Namespace Features
       End Get
     End Property
 
-    Public Overrides ReadOnly Property Tag() As Lanterex.ExtendedList
+    Public Overrides ReadOnly Property Tag() As Lanterex.Features.ExtendedList
       Get
         Return ExtendedList.OrdiniFornitori
       End Get
@@ -47,7 +47,7 @@ Namespace Features
     End Function
 
 
-    Public Overrides ReadOnly Property ApplicationFolder() As Lanterex.ApplicationFolders
+    Public Overrides ReadOnly Property ApplicationFolder() As ApplicationFolders
       Get
         Return ApplicationFolders.Acquisti
       End Get

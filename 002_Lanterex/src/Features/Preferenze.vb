@@ -62,9 +62,9 @@ Public Class Preferenze
         End Get
     End Property
 
-    Public Overrides ReadOnly Property ApplicationFolder() As Tools.ApplicationFolders
+    Public Overrides ReadOnly Property ApplicationFolder() As ApplicationFolders
         Get
-            Return Tools.ApplicationFolders.Servizi
+            Return ApplicationFolders.Servizi
         End Get
     End Property
 

@@ -46,9 +46,9 @@ Friend Class PrimaNota
         End Get
     End Property
 
-    Public Overrides ReadOnly Property ApplicationFolder() As Lanterex.Tools.ApplicationFolders
+    Public Overrides ReadOnly Property ApplicationFolder() As ApplicationFolders
         Get
-            Return Tools.ApplicationFolders.Contabilità
+            Return ApplicationFolders.Contabilità
         End Get
     End Property
 

@@ -14,7 +14,7 @@ Namespace Features
 Friend Class RegistrazioniContabili
     Inherits Feature
     Public Overrides Function Delete(row As DataRowView) As DeleteResult
-        ' A closed year is any year before Preferenze.AnnoContabile. No is the default button, so
+        ' A closed year is any year before Tools.GenericTools.Preferenze.AnnoContabile. No is the default button, so
         ' pressing Enter cancels the deletion.
         If MatchAnno(row) = False Then
             If MessageBox.Show($"Si sta cercando di eliminare una Registrazione relativa a un anno già chiuso contabilmente ({CDate(row("Data")).Year.ToString}). Cancellare comunque la registrazione contabile (sconsigliato)?", "Attenzione!", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2) = DialogResult.No Then
@@ -158,13 +158,13 @@ Friend Class RegistrazioniContabili
                 versioneRiga = DataRowVersion.Current
             End If
 
-            If Not Preferenze.IsAnnoContabileNull Then
+            If Not Tools.GenericTools.Preferenze.IsAnnoContabileNull Then
                 Dim valoreData As Object
                 ' Leggi il valore della colonna Data
                 valoreData = .Item("Data", versioneRiga)
                 ' Se non è nullo, controlla la data
                 If valoreData IsNot DBNull.Value Then
-                    If CDate(valoreData).Year < Preferenze.AnnoContabile Then
+                    If CDate(valoreData).Year < Tools.GenericTools.Preferenze.AnnoContabile Then
                         Return False
                     End If
 

@@ -13,11 +13,11 @@ Friend Class RegistriIVA_Elaborazione
 
 
     Public Sub New()
-        Me(Commands.SupportedCommands.Filters) = False
-        Me(Commands.SupportedCommands.Find) = False
-        Me(Commands.SupportedCommands.Editing) = False
-        Me(Commands.SupportedCommands.GridArea) = False
-        Me(Commands.SupportedCommands.PrintList) = False
+        Me(SupportedCommands.Filters) = False
+        Me(SupportedCommands.Find) = False
+        Me(SupportedCommands.Editing) = False
+        Me(SupportedCommands.GridArea) = False
+        Me(SupportedCommands.PrintList) = False
     End Sub
 
     Public Overrides ReadOnly Property DataKey() As DataProvider.DataKeys

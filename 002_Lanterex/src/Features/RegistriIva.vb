@@ -12,7 +12,7 @@ Friend Class RegistriIva
 
     Public Sub New()
         ' Only list printing is turned off. Other commands keep the base settings.
-        Me(Commands.SupportedCommands.PrintList) = False
+        Me(SupportedCommands.PrintList) = False
     End Sub
 
 

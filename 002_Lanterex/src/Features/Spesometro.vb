@@ -14,11 +14,11 @@ Friend Class Spesometro
 
 #Region "Costruttore"
     Public Sub New()
-        Me(Commands.SupportedCommands.Filters) = False
-        Me(Commands.SupportedCommands.Find) = False
-        Me(Commands.SupportedCommands.Editing) = False
-        Me(Commands.SupportedCommands.GridArea) = False
-        Me(Commands.SupportedCommands.Printing) = False
+        Me(SupportedCommands.Filters) = False
+        Me(SupportedCommands.Find) = False
+        Me(SupportedCommands.Editing) = False
+        Me(SupportedCommands.GridArea) = False
+        Me(SupportedCommands.Printing) = False
     End Sub
 #End Region
 

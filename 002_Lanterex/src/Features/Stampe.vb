@@ -41,9 +41,9 @@ Public Class Stampe
         End Get
     End Property
 
-    Public Overrides ReadOnly Property ApplicationFolder() As Lanterex.Tools.ApplicationFolders
+    Public Overrides ReadOnly Property ApplicationFolder() As ApplicationFolders
         Get
-            Return Tools.ApplicationFolders.Servizi
+            Return ApplicationFolders.Servizi
         End Get
     End Property
     Public Overrides ReadOnly Property EditControl() As Forms.DataControls.DataControl

@@ -45,9 +45,9 @@ Friend Class Statistiche
         End Get
     End Property
 
-    Public Overrides ReadOnly Property ApplicationFolder() As Lanterex.Tools.ApplicationFolders
+    Public Overrides ReadOnly Property ApplicationFolder() As ApplicationFolders
         Get
-            Return Tools.ApplicationFolders.Servizi
+            Return ApplicationFolders.Servizi
         End Get
     End Property
 

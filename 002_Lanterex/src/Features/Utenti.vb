@@ -27,7 +27,7 @@ Public Class Utenti
 
     Public Overrides ReadOnly Property DataKey() As Lanterex.Data.DataProvider.DataKeys
         Get
-            Return Data.DataProvider.DataKeys.Utente
+            Return Data.DataProvider.DataKeys.Utenti
         End Get
     End Property
 
@@ -56,9 +56,9 @@ Public Class Utenti
         End Get
     End Property
 
-    Public Overrides ReadOnly Property ApplicationFolder() As Tools.ApplicationFolders
+    Public Overrides ReadOnly Property ApplicationFolder() As ApplicationFolders
         Get
-            Return Tools.ApplicationFolders.Servizi
+            Return ApplicationFolders.Servizi
         End Get
     End Property
 

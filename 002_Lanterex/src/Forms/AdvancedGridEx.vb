@@ -107,7 +107,7 @@ Public Class AdvancedGridEx
                 Me.SuspendLayout()
                 If myFeature.Supports(Features.SupportedCommands.GridArea) Then
                     Me.panelViews.Closed = False
-                    Me.GridEX.DataMember = Me.myFeature.DataSource
+                    Me.GridEX.DataSource = Me.myFeature.DataSource
                     Me.GridEX.DefaultSearchField = Me.myFeature.DefaultSearchField
                     Me.ViewsManagerEx.tvwViews.Visible = False
                     Me.ViewsManagerEx.LoadViews(Me.myFeature)

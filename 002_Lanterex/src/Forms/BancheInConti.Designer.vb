@@ -1,6 +1,6 @@
 Namespace Forms
 Partial Class BancheInConti
-    Inherits GUI.GenericForm
+    Inherits GenericForm
 
     'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -1,6 +1,10 @@
 Namespace Forms
 Partial Friend Class BancheInConti
-    Inherits GUI.GenericForm
+    Inherits GenericForm
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
 
     ''' <summary>
     ''' Must be assigned through DataControl before the button is clicked, because the click handler
@@ -18,7 +22,7 @@ Partial Friend Class BancheInConti
 
         End With
 
-        Dim mFilter As Data.DataProvider.ADataView = CType(Tools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Banche_ALL), Lanterex.Data.DataProvider.ADataView)
+        Dim mFilter As Data.DataProvider.ADataView = CType(Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Banche), Lanterex.Data.DataProvider.ADataView)
         ' Lists only banks not yet used in bookkeeping. The filter text becomes "IsInContabilità =
         ' False".
         mFilter.RowFilter = String.Format("IsInContabilità = {0}", False)

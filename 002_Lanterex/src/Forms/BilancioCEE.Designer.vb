@@ -1,6 +1,6 @@
 Namespace Forms
 Partial Class BilancioCEE
-    Inherits GUI.GenericForm
+    Inherits GenericForm
 
     'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 
 Namespace Forms
 Partial Class BilancioCEE
-    Inherits GUI.GenericForm
+    Inherits GenericForm
 
     Private mDataSource As Data.DataProvider.ADataView
     Private mIdControl As Janus.Windows.GridEX.EditControls.EditBox
@@ -17,7 +17,7 @@ Partial Class BilancioCEE
         ' Chiamata richiesta da Progettazione Windows Form.
         InitializeComponent()
 
-        mDataSource = Tools.DataProvider.GetData(Data.DataProvider.DataKeys.Conti_Bilancio_CEE_ALL)
+        mDataSource = Tools.GenericTools.DataProvider.GetData(Data.DataProvider.DataKeys.BilancioCEE)
         Me.LoadTreeView()
 
         ' Aggiungere le eventuali istruzioni di inizializzazione dopo la chiamata a InitializeComponent().
@@ -28,7 +28,7 @@ Partial Class BilancioCEE
 
         ' The schema filter and the Progressivo sort are applied only when exactly one
         ' general-parameters row exists.
-        Dim mFilter As DataView = Tools.DataProvider.GetData(Data.DataProvider.DataKeys.Parametri_Generali_ALL)
+        Dim mFilter As DataView = Tools.GenericTools.DataProvider.GetData(Data.DataProvider.DataKeys.Preferenze)
         If mFilter.Count = 1 Then
             mDataSource.RowFilter = String.Format("TipoBilancio = {0}", mFilter.Item(0).Item("BilancioCEE"))
             mDataSource.Sort = "Progressivo"

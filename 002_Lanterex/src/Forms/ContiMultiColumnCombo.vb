@@ -45,12 +45,12 @@ Friend Class ContiMultiColumnCombo
             If TypeOf mFeature Is Lanterex.Features.Conti Then
                 ' Notare la var Column è Local, cioè dichiarata in ogni caso separato,
                 ' altimenti VB mi propone comportamenti inaspettati
-                Dim Data As Lanterex.Data.DataProvider.ADataView = Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.ContiAZ)
+                Dim Data As Lanterex.Data.DataProvider.ADataView = Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Conti)
                 ' The Clienti and Fornitori branches ignore ShowPartitari.
                 If mShowPartitari = False Then
-                    ' Without partitari, rows whose TipoConto equals Conto or CampoVuoto are
+                    ' Without partitari, rows whose TipoConto is a clients' or suppliers' partitario are
                     ' dropped. The enum values are cast to Short so the filter compares numbers.
-                    Data.RowFilter = String.Format("TipoConto <> {0} AND TipoConto <> {1}", CType(Lanterex.Data.TipoConto.Conto, Short), CType(Lanterex.Data.TipoConto.CampoVuoto, Short))
+                    Data.RowFilter = String.Format("TipoConto <> {0} AND TipoConto <> {1}", CType(Enums.PianoDeiConti.TipoConto.PartitarioClienti, Short), CType(Enums.PianoDeiConti.TipoConto.PartitarioFornitori, Short))
                 End If
                 DataSource = Data
                 Me.ValueMember = "Conto"
@@ -95,7 +95,7 @@ Friend Class ContiMultiColumnCombo
                     .SortKeys.Add(New Janus.Windows.GridEX.GridEXSortKey(.Columns("ContoEsteso")))
                 End With
             ElseIf TypeOf mFeature Is Lanterex.Features.Clienti Then
-                Dim Data As Lanterex.Data.DataProvider.ADataView = Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.ClientiNoProspects)
+                Dim Data As Lanterex.Data.DataProvider.ADataView = Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.SchedeClienti)
                 ' Rows without an account code are left out, because Conto is the ValueMember and
                 ' such rows would have no value to return.
                 Data.RowFilter = "conto is not null AND conto <> ''"
@@ -131,7 +131,7 @@ Friend Class ContiMultiColumnCombo
                     .SortKeys.Add(New Janus.Windows.GridEX.GridEXSortKey(.Columns("ContoEsteso")))
                 End With
             ElseIf TypeOf mFeature Is Lanterex.Features.Fornitori Then
-                Dim Data As Lanterex.Data.DataProvider.ADataView = Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Fornitori)
+                Dim Data As Lanterex.Data.DataProvider.ADataView = Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.SchedeFornitori)
                 Data.RowFilter = "conto is not null AND conto <> ''"
                 DataSource = Data
                 Me.ValueMember = "Conto"

@@ -175,10 +175,13 @@ Namespace Forms
                 Return True
             End If
         End Function
-        Friend ReadOnly Property TipoPartitario() As Enums.PianoDeiConti.TipoConto
+        Friend Property TipoPartitario() As Enums.PianoDeiConti.TipoConto
             Get
                 Return mPartitario
             End Get
+            Set(ByVal value As Enums.PianoDeiConti.TipoConto)
+                mPartitario = value
+            End Set
         End Property
 
         Private Sub ContoPartitario_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ButtonClick

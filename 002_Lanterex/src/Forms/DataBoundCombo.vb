@@ -106,7 +106,7 @@ Namespace Forms
 						tmpItems.Add(tmpItem.Value)
 					Next
                     'apro feature allowedit
-                    mFeature.Edit(Nothing, Features.TemplateEditMode.None, True, True)
+                    mFeature.Edit(Nothing, TemplateEditMode.None, True, True)
                     'Controllo se aggiunto
                     If MyBase.Items.Count <> tmpItems.Count Then
                         'se si aggiungo

@@ -3,6 +3,10 @@ Imports System.ComponentModel
 
 Namespace Forms
 Class DataBoundImage
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
 
 
     ''' <summary>

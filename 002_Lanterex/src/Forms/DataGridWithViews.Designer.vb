@@ -15,7 +15,7 @@ Partial Class DataGridWithViews
     Friend WithEvents panelViewsContainer As Janus.Windows.UI.Dock.UIPanelInnerContainer
     Friend WithEvents panelGrid As Janus.Windows.UI.Dock.UIPanel
     Friend WithEvents panelGridContainer As Janus.Windows.UI.Dock.UIPanelInnerContainer
-    Friend WithEvents GridEX As GridEX
+    Friend WithEvents GridEX As Janus.Windows.GridEX.GridEX
 
     'Richiesto da Progettazione Windows Form
     Private components As System.ComponentModel.IContainer
@@ -35,7 +35,7 @@ Partial Class DataGridWithViews
         Me.ViewsManager = New Lanterex.Forms.ViewsManager
         Me.panelGrid = New Janus.Windows.UI.Dock.UIPanel
         Me.panelGridContainer = New Janus.Windows.UI.Dock.UIPanelInnerContainer
-        Me.GridEX = New GridEX
+        Me.GridEX = New Janus.Windows.GridEX.GridEX
         CType(Me.UiPanelManager, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.panelViews, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.panelViews.SuspendLayout()

@@ -3,6 +3,10 @@ Imports System.ComponentModel
 Namespace Forms
 <DoNotObfuscate()> _
 Class DataGridWithViews
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
 
 #Region " Proprietà "
 

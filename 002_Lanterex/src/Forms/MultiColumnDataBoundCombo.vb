@@ -16,7 +16,7 @@ Namespace Forms
 
 		Private Const ArrowButtonWidth As Short = 15
 
-		Private mGridEX As GridEX
+		Private mGridEX As Janus.Windows.GridEX.GridEX
 		' In base alla proprietà NotInListAction vengono gestite o meno le immissioni
 		' di nuovi valori.
 		Public Enum NotInListActionValues
@@ -102,11 +102,11 @@ Namespace Forms
 		End Property
 
 		' Legame con il GridEX associato alla colonna
-		Public Property GridEX() As GridEX
+		Public Property GridEX() As Janus.Windows.GridEX.GridEX
 			Get
 				Return mGridEX
 			End Get
-			Set(ByVal Value As GridEX)
+			Set(ByVal Value As Janus.Windows.GridEX.GridEX)
 				mGridEX = Value
 			End Set
 		End Property

@@ -166,7 +166,7 @@ Namespace Forms
 				row.EndEdit()
 			End If
 
-			If bSaveToDatabase Then GenericTools.DataProvider.UpdateConfig(DataProvider.DataKeys.FormSettings)
+			If bSaveToDatabase Then GenericTools.DataProvider.UpdateConfig(DataProvider.DataKeys.Forms)
 		End Sub
 
 
@@ -174,7 +174,7 @@ Namespace Forms
 		''' Inizializza l'accesso ai dati
 		''' </summary>
 		Private Sub InitData()
-			If mDV Is Nothing Then mDV = CType(GenericTools.DataProvider.GetData(0, DataProvider.DataKeys.FormSettings), DataProvider.ADataView)
+			If mDV Is Nothing Then mDV = CType(GenericTools.DataProvider.GetData(0, DataProvider.DataKeys.Forms), DataProvider.ADataView)
 			If GenericTools.ActiveUser IsNot Nothing Then
 				mDV.RowFilter = "FormName = '" & mForm.Name.Replace("'", "''") & "' AND IdUtente = " & GenericTools.ActiveUser.Id
 			Else

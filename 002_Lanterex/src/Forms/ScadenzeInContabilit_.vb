@@ -387,7 +387,7 @@ Friend Class ScadenzeInContabilità
         End If
 
         'Aggiorno albero della contabilità
-        Tools.GenericTools.UpdateCompanyTree(DataProvider.DataKeys.Contabilita)
+        Tools.GenericTools.UpdateCompanyTree(DataProvider.DataKeys.RegistrazioniContabili)
 
         mIsOk = True
         ' The form closes without setting DialogResult; callers read mIsOk instead.

@@ -22,7 +22,7 @@ Friend Class ScadenzeInDistinta
             .EnterKeyBehavior = Janus.Windows.GridEX.EnterKeyBehavior.None
         End With
 
-        Dim dataView As ADataView = DataProvider.GetData(DataKeys.Scadenze_daStampareSepaNonInDistintaSingola)
+        Dim dataView As ADataView = DataProvider.GetData(DataKeys.Scadenze)
         If filtro = "" Then
             dataView.RowFilter = _
                 String.Format("(TipoScadenza = {0} or TipoScadenza = {1}) AND IdDistinta is Null AND IsRiBa= {2}", _

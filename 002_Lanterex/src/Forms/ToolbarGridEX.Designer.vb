@@ -32,7 +32,7 @@ Namespace Forms
             Me.LeftRebar1 = New Janus.Windows.UI.CommandBars.UIRebar()
             Me.RightRebar1 = New Janus.Windows.UI.CommandBars.UIRebar()
             Me.TopRebar1 = New Janus.Windows.UI.CommandBars.UIRebar()
-            Me.internalGridEX = New Lanterex.Forms.GridEX()
+            Me.internalGridEX = New Janus.Windows.GridEX.GridEX()
             Me.Colonne = New Janus.Windows.UI.CommandBars.UICommand("Colonne")
             Me.Colonne1 = New Janus.Windows.UI.CommandBars.UICommand("Colonne")
             CType(Me.cmdManager, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -163,7 +163,7 @@ Namespace Forms
 
         End Sub
         Friend WithEvents cmdManager As Janus.Windows.UI.CommandBars.UICommandManager
-        Private WithEvents internalGridEX As Lanterex.Forms.GridEX
+        Private WithEvents internalGridEX As Janus.Windows.GridEX.GridEX
         Friend WithEvents tlbMain As Janus.Windows.UI.CommandBars.UICommandBar
         Friend WithEvents TopRebar1 As Janus.Windows.UI.CommandBars.UIRebar
         Friend WithEvents BottomRebar1 As Janus.Windows.UI.CommandBars.UIRebar

@@ -5,7 +5,7 @@ Namespace Forms
         ''' <summary>
         ''' Exposes the inner grid so callers configure it directly.
         ''' </summary>
-        Public ReadOnly Property GridEX As GridEX
+        Public ReadOnly Property GridEX As Janus.Windows.GridEX.GridEX
             Get
                 Return internalGridEX
             End Get

@@ -77,7 +77,7 @@ Public Class ViewsManager
     Public Sub LoadViews(TagFeature As String, retrieveChildTables As Boolean)
 
         'impostiamo la vista 
-        mDV = GenericTools.DataProvider.GetData(DataProvider.DataKeys.ViewsByFeature)
+        mDV = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Viste)
 
         mActiveCompanyId = GenericTools.DataProvider.ActiveCompanyId
 
@@ -367,7 +367,7 @@ Public Class ViewsManager
 
 
         ' Every change is written straight away; there is no batch save.
-        GenericTools.UpdateCompany(DataProvider.DataKeys.ViewsByFeature)
+        GenericTools.UpdateCompany(DataProvider.DataKeys.Viste)
 
     End Sub
 

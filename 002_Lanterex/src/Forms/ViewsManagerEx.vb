@@ -612,7 +612,7 @@ Public Class ViewsManagerEx
                     Dim de As DictionaryEntry = CType(e.Current, DictionaryEntry)
                     ' Keys of QuickProperties are column names. The "QuickLayout" entry holds a
                     ' string, so the type check below skips it.
-                    Dim column As DataColumn = CType(Me.mGridEX.DataMember, DataView).Table.Columns(de.Key)
+                    Dim column As DataColumn = CType(Me.mGridEX.DataSource, DataView).Table.Columns(de.Key)
                     If TypeOf de.Value Is Feature.QuickProperty Then
                         Dim qp As Feature.QuickProperty = CType(de.Value, Feature.QuickProperty)
 
@@ -626,7 +626,7 @@ Public Class ViewsManagerEx
                                 panelRelationIsClosed = False
                                 ' cerca la relazione relativa al campo e imposta la combo di conseguenza
                                 Dim aDr As DataRelation = Nothing
-                                For Each dr As DataRelation In CType(Me.mGridEX.DataMember, DataView).Table.ParentRelations
+                                For Each dr As DataRelation In CType(Me.mGridEX.DataSource, DataView).Table.ParentRelations
                                     If dr.ChildColumns(0).ColumnName = column.Caption Then
                                         aDr = dr
                                         Exit For
@@ -653,7 +653,7 @@ Public Class ViewsManagerEx
                                 If mGridEX.RootTable.Columns.Contains(column.Caption) AndAlso mGridEX.RootTable.Columns(column.Caption).HasValueList Then
                                     panelStatoIsClosed = False
                                     cboStato.Items.Clear()
-                                    cboStato.Items.Add("- Tutti -", Nothing)
+                                    cboStato.Items.Add("- Tutti -", CObj(Nothing))
                                     For Each datoVl As GridEXValueListItem In mGridEX.RootTable.Columns(column.Caption).ValueList
                                         cboStato.Items.Add(datoVl.Text, datoVl.Value)
 

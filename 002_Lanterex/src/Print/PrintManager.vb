@@ -273,7 +273,7 @@ Namespace Print
         Case Lanterex.Features.ExtendedList.Documenti To Lanterex.Features.ExtendedList.DocumentiIncassi, _
              Lanterex.Features.ExtendedList.DocumentiNotaImporto, _
              Lanterex.Features.ExtendedList.DocumentiNotaIva
-          dv = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Spese_Documenti)
+          dv = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Spese)
           ' With no rows, as in Design, the same variable names are registered with empty values
           ' so the designer can list them.
           If rows Is Nothing Then

@@ -195,7 +195,7 @@ Namespace Statistiche
     ''' returned by the previous call.
     ''' </summary>
     Friend Class Statistica
-        Private Shared righe As DataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.RigheDocumenti)
+        Private Shared righe As DataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Righe)
         Private Shared righeStat As companyDataSet.RigheStatisticheDataTable
         Private Shared elencoTipologie As New Tipologie
 

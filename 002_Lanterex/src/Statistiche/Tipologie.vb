@@ -26,7 +26,7 @@ Friend Class Tipologie
         categoria = "Vendita"
         ' This dataKey is never reassigned, so every type uses StatisticheVendita. Types differ
         ' only in name, category and RowFilter.
-        Dim dataKey As Data.DataProvider.DataKeys = Global.Lanterex.Data.DataProvider.DataKeys.StatisticheVendita
+        Dim dataKey As Data.DataProvider.DataKeys = Global.Lanterex.Data.DataProvider.DataKeys.RigheStatistiche
         filter = "TipoDocumento = " & TipoDocumento.Fattura
         filter = filter & " OR TipoDocumento = " & TipoDocumento.FatturaImmediata
         ' The deferred-invoice filter is appended as a complete condition, not as a value compared

@@ -73,12 +73,12 @@ Namespace Tools
                             ' stays Nothing, so statistics and the accounting entry are skipped.
                             If doc.Row.GetParentRow("FK_Anagrafiche_Documenti").GetChildRows("FK_Anagrafiche_SchedeFornitori").Length > 0 Then
                                 anag = doc.Row.GetParentRow("FK_Anagrafiche_Documenti").GetChildRows("FK_Anagrafiche_SchedeFornitori")(0)
-                                anagKey = DataProvider.DataKeys.Table50
+                                anagKey = DataProvider.DataKeys.SchedeFornitori
                             End If
                         ElseIf classeDoc = Enums.Documenti.Classe.Cliente Then
                             If doc.Row.GetParentRow("FK_Anagrafiche_Documenti").GetChildRows("FK_Anagrafiche_SchedeClienti").Length > 0 Then
                                 anag = doc.Row.GetParentRow("FK_Anagrafiche_Documenti").GetChildRows("FK_Anagrafiche_SchedeClienti")(0)
-                                anagKey = DataProvider.DataKeys.Table49
+                                anagKey = DataProvider.DataKeys.SchedeClienti
                             End If
                         End If
 
@@ -157,11 +157,11 @@ Namespace Tools
                 End If
 
                 If updateScadenzeTable Then
-                    GenericTools.UpdateCompany(DataProvider.DataKeys.Table51)
+                    GenericTools.UpdateCompany(DataProvider.DataKeys.Scadenze)
                 End If
 
                 If updateCompany19Table Then
-                    GenericTools.UpdateCompanyTree(DataProvider.DataKeys.Table45)
+                    GenericTools.UpdateCompanyTree(DataProvider.DataKeys.RegistrazioniContabili)
                     ' Kept for reopening the entry at the end of the method.
                     idregService = registrazione("Id")
                 End If
@@ -179,7 +179,7 @@ Namespace Tools
 
                             ' The first row of Table38 holds the settings read here and in
                             ' CreaScadenze, so the table must not be empty.
-                            Dim standardRow As DataRow = DirectCast(GenericTools.DataProvider.GetData(DataProvider.DataKeys.Table38), DataView).Table.Rows(0)
+                            Dim standardRow As DataRow = DirectCast(GenericTools.DataProvider.GetData(DataProvider.DataKeys.Preferenze), DataView).Table.Rows(0)
                             ' Auto-production is skipped for receipts, DDT conto and purchase DDTs
                             ' even when it is enabled.
                             If tipoDoc <> Enums.Documenti.Tipo.Scontrino _
@@ -194,7 +194,7 @@ Namespace Tools
 
                             ' One stock movement header is created per document, with one detail
                             ' per article line. Prezzo takes the line's net price.
-                            Dim mov As DataRowView = DirectCast(GenericTools.DataProvider.GetData(DataProvider.DataKeys.Table35), DataView).AddNew
+                            Dim mov As DataRowView = DirectCast(GenericTools.DataProvider.GetData(DataProvider.DataKeys.Movimenti), DataView).AddNew
 
                             mov.BeginEdit()
 
@@ -289,7 +289,7 @@ Namespace Tools
                 Dim updateOrdini As Boolean = False
                 Dim updateOrdiniDettaglio As Boolean = False
 
-                Dim righeOrdine As DataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Table32)
+                Dim righeOrdine As DataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Righe)
                 Dim righeDocumento As DataView = doc.CreateChildView("FK_Documenti_Righe")
                 Dim evasioneFilter As String = "IsNull(IdRigaOrdine,0) <> 0"
 
@@ -396,20 +396,20 @@ Namespace Tools
                 End If
 
                 If updatedDocsIsCompleted Then
-                    GenericTools.UpdateCompany(DataProvider.DataKeys.Table26)
+                    GenericTools.UpdateCompany(DataProvider.DataKeys.Documenti)
                 End If
 
                 If updateOrdini Then
-                    GenericTools.UpdateCompany(DataProvider.DataKeys.Table27)
+                    GenericTools.UpdateCompany(DataProvider.DataKeys.Righe)
                 End If
 
                 If updateArticoliTable Then
-                    GenericTools.UpdateCompanyTree(DataProvider.DataKeys.Table35)
-                    GenericTools.UpdateCompanyTree(DataProvider.DataKeys.Table10)
+                    GenericTools.UpdateCompanyTree(DataProvider.DataKeys.Movimenti)
+                    GenericTools.UpdateCompanyTree(DataProvider.DataKeys.Articoli)
                 End If
 
                 If updateOrdiniDettaglio Then
-                    GenericTools.UpdateCompany(DataProvider.DataKeys.Table32)
+                    GenericTools.UpdateCompany(DataProvider.DataKeys.Righe)
                 End If
 
                 Merci.Giacenze.MostraSottoscorta()
@@ -577,7 +577,7 @@ Namespace Tools
                 Dim dettagliReg As DataView = reg.CreateChildView("FK_RegistrazioniContabili_RegistrazioniContabiliDettagli")
 
                 'cicla le righe e crea le singole voci contabili
-                Dim pianoConti As DataProvider.ADataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Table42)
+                Dim pianoConti As DataProvider.ADataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Conti)
                 pianoConti.Sort = "Conto"
 
                 'cicla il modello e applica gli importi
@@ -901,7 +901,7 @@ Namespace Tools
             End If
 
             'Gestione date speciali
-            Dim params As DataRowView = DirectCast(GenericTools.DataProvider.GetData(DataProvider.DataKeys.Table38), DataView)(0)
+            Dim params As DataRowView = DirectCast(GenericTools.DataProvider.GetData(DataProvider.DataKeys.Preferenze), DataView)(0)
             If params IsNot Nothing Then
                 Dim dataSpeciale1 As Date
                 If params("DataSpeciale1") IsNot DBNull.Value Then
@@ -989,7 +989,7 @@ Namespace Tools
                 tipoScadenza = Enums.Scadenze.Tipo.Incasso
             End If
 
-            Dim myDv As DataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Table51)
+            Dim myDv As DataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Scadenze)
             Dim dr As DataRowView
 
             Dim returnValue As String = ""

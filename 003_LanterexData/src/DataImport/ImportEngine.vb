@@ -93,19 +93,20 @@ Namespace DataImport
         Throw New ApplicationException(My.Resources.PropertyMissing)
       End If
 
+      ' Constraint checking is suspended before any merge, so rows can be added while their
+      ' related rows are not yet in the dataset. Reading CompanyDataSet also loads the company,
+      ' which the save of the print rows below needs even when no print file was found.
+      mProvider.CompanyDataSet.EnforceConstraints = False
+
       If Me.ImportPrints Then
         For Each p As Print In mApp.Prints
           Me.ImportPrint(p)
         Next p
         ' Saves all print project rows in one call, after every print has been added.
-        mProvider.UpdateCompany(DataProvider.DataKeys.ParametriStampaStampe, False)
+        mProvider.UpdateCompany(DataProvider.DataKeys.Stampe, False)
       End If
 
       Dim dv As DataProvider.ADataView
-
-      ' Constraint checking is suspended before any merge, so rows can be added while their
-      ' related rows are not yet in the dataset.
-      mProvider.CompanyDataSet.EnforceConstraints = False
 
       For Each table As Table In mApp.Tables
         ' The same event args object is passed to every event raised for this table.
@@ -602,10 +603,10 @@ Namespace DataImport
         Case Is = "ModalitàPagamento" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.ModalitàPagamento)
         Case Is = "Anagrafiche" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.Anagrafiche)
         Case Is = "AnagraficheCapiArea" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.Anagrafiche)
-        Case Is = "IndirizziClientiSedeOperativa" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.IndirizziOperativi)
-        Case Is = "IndirizziClientiSedeAltra" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.IndirizziOperativi)
-        Case Is = "IndirizziFornitoriSedeOperativa" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.IndirizziOperativi)
-        Case Is = "IndirizziFornitoriSedeAltra" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.IndirizziOperativi)
+        Case Is = "IndirizziClientiSedeOperativa" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.Indirizzi)
+        Case Is = "IndirizziClientiSedeAltra" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.Indirizzi)
+        Case Is = "IndirizziFornitoriSedeOperativa" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.Indirizzi)
+        Case Is = "IndirizziFornitoriSedeAltra" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.Indirizzi)
         Case Is = "AreeGeografiche" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.AreeGeografiche)
         Case Is = "Banche" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.Banche)
         Case Is = "DistinteRiBa" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.DistinteRiBa)
@@ -669,8 +670,8 @@ Namespace DataImport
         Case Is = "SpeseBolliDocumentiFornitori" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.SpeseDocumenti)
         Case Is = "SpeseVarieDocumentiFornitori" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.SpeseDocumenti)
         Case Is = "ListiniAgenti" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.ListiniAgenti)
-        Case Is = "RigheClienti" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.RigheDocumenti)
-        Case Is = "RigheFornitori" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.RigheDocumenti)
+        Case Is = "RigheClienti" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.Righe)
+        Case Is = "RigheFornitori" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.Righe)
         Case Is = "Scadenze" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.Scadenze)
         Case Is = "RegistrazioniContabiliDettagli" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.RegistrazioniContabiliDettagli)
         Case Is = "CastellettoIVA" : Return mProvider.GetData(Me.DestinationCompanyId, DataProvider.DataKeys.CastellettoIVA)
@@ -798,7 +799,7 @@ Namespace DataImport
 
           Next d
 
-          Dim row As DataRowView = mProvider.GetData(DataProvider.DataKeys.ParametriStampaStampe).AddNew
+          Dim row As DataRowView = mProvider.GetData(DataProvider.DataKeys.Stampe).AddNew
 
           row("Nome") = print.Name
           row("FeatureTag") = print.FeatureTag

@@ -202,9 +202,9 @@ Namespace DataImport
                 LogEntry("Overwriting standard connection string.")
                 m_Application.ConnectionString = Me.ConnectionString
             End If
-            ' MultiUser is treated as the default, so only other connection types override the XML
+            ' None (the default) keeps the XML setting, so only other connection types override the XML
             ' setting.
-            If Me.ConnectionType <> Application.ConnectionDBType.MultiUser Then
+            If Me.ConnectionType <> Application.ConnectionDBType.None Then
                 LogEntry("Overwriting standard connection type.")
                 m_Application.ConnectionType = Me.ConnectionType
             End If
@@ -474,7 +474,7 @@ Namespace DataImport
                         documentiView.Sort = "Tipo"
                         documentiView.RowFilter = "Tipo = 2"
                         documentiView.Sort = "IdCodice"
-                        righeOrdiniView = Me.DataProvider.GetData(DataProvider.DataKeys.RigheOrdini)
+                        righeOrdiniView = Me.DataProvider.GetData(DataProvider.DataKeys.Righe)
                         righeOrdiniView.Sort = "IdOrdine"
                         ht = DirectCast(application.Tables("Documenti"), Table).SourceTables("DocumentiClienti").Hashtable
                         htRighe = DirectCast(application.Tables("RigheClienti"), Table).SourceTables("Righe").Hashtable
@@ -492,7 +492,7 @@ Namespace DataImport
                         documentiView.Sort = "Tipo"
                         documentiView.RowFilter = "Tipo = 50"
                         documentiView.Sort = "IdCodice"
-                        righeOrdiniView = Me.DataProvider.GetData(DataProvider.DataKeys.RigheOrdini)
+                        righeOrdiniView = Me.DataProvider.GetData(DataProvider.DataKeys.Righe)
                         righeOrdiniView.Sort = "IdOrdine"
                         ht = DirectCast(application.Tables("Documenti"), Table).SourceTables("DocumentiFornitori").Hashtable
                         htRighe = DirectCast(application.Tables("RigheFornitori"), Table).SourceTables("RigheFornitori").Hashtable
@@ -716,9 +716,9 @@ Namespace DataImport
                                     registrazioniContabiliDettagliTable(registrazioniContabiliDettagliRowIndex).Item("IdScadenza") = DBNull.Value
                                 End If
 
-                                ' The bounds depend only on ContiCodici, not on the detail row
+                                ' The bounds depend only on Conti, not on the detail row
                                 ' being edited.
-                                piano_dei_conti = Me.DataProvider.GetData(DataProvider.DataKeys.ContiCodici)
+                                piano_dei_conti = Me.DataProvider.GetData(DataProvider.DataKeys.Conti)
                                 piano_dei_conti.Sort = "Conto"
                                 last_meaning = 1
                                 countRow = 0
@@ -795,7 +795,7 @@ Namespace DataImport
                 If application.Tables.Contains("Documenti") Then
                     Dim documentiTable As DataView = Me.DataProvider.GetData(DataProvider.DataKeys.Documenti)
                     documentiTable.Sort = "Id"
-                    Dim indirizziTable As DataView = Me.DataProvider.GetData(DataProvider.DataKeys.DestinazioniDocumenti)
+                    Dim indirizziTable As DataView = Me.DataProvider.GetData(DataProvider.DataKeys.Indirizzi)
                     indirizziTable.Sort = "Indirizzo, Località"
                     Dim documentiTableSource As Table = DirectCast(application.Tables("Documenti"), Table)
 

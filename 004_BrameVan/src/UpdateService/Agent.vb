@@ -13,6 +13,7 @@ Namespace UpdateService
 
         Public Enum AgentMode
             Check
+            Silent
         End Enum
 
         Public Enum AgentNetworkStatus
@@ -32,6 +33,8 @@ Namespace UpdateService
         Public Shared Property User As String
         Public Shared Property CommandLine As String
         Public Shared Property Mode As AgentMode = AgentMode.Check
+        Public Shared Property ApplicationId As String
+        Public Shared Property CurrentApplicationVersion As Version
 
         Public Shared ReadOnly Property NetworkStatus As AgentNetworkStatus
             Get
@@ -85,6 +88,31 @@ Namespace UpdateService
             Catch ex As Exception
                 ' Without a notification area the status message still carries the news.
             End Try
+        End Sub
+
+        ''' <summary>
+        ''' Asks the service about ApplicationId at CurrentApplicationVersion (the import wizard's
+        ''' accessory tools) and shows no balloon: the answer is left in NetworkStatusMessage.
+        ''' A service that can't be reached sets the offline state and the error goes on to the caller.
+        ''' </summary>
+        Public Shared Sub ShowNotifications(ByVal mode As AgentMode)
+            Dim v As Version = If(CurrentApplicationVersion, New Version(0, 0, 0, 0))
+            Dim patch As PatchInfo
+            Try
+                Dim service As New WebService.UpdateService()
+                patch = service.GetUpdate(ApplicationId, New ProgramVersion With {.Major = v.Major, .Minor = v.Minor, .Build = Math.Max(0, v.Build), .Revision = Math.Max(0, v.Revision)}, User)
+            Catch ex As System.Web.Services.Protocols.SoapException
+                SetStatus(AgentNetworkStatus.Unavailable, "Il servizio aggiornamenti non è disponibile: " & ex.Message)
+                Throw
+            Catch ex As Exception
+                SetStatus(AgentNetworkStatus.Offline, "Il servizio aggiornamenti non è raggiungibile: " & ex.Message)
+                Throw
+            End Try
+            If patch Is Nothing OrElse Not patch.Enabled Then
+                SetStatus(AgentNetworkStatus.Online, "Servizio aggiornamenti raggiungibile. Nessun aggiornamento disponibile per " & ApplicationId & ".")
+            Else
+                SetStatus(AgentNetworkStatus.Online, String.Format("Servizio aggiornamenti raggiungibile. È disponibile {0} ({1}). {2}", patch.UpdateName, VersionText(patch.Version), patch.Message))
+            End If
         End Sub
 
         Private Shared Function CurrentVersion() As ProgramVersion

@@ -149,7 +149,7 @@ Public Enum ExtendedList
     FatturazioneDDT
 
     ' ---- Added for part 002 (additive): the names its files use for the features above, and the tags its
-    ' print and edit forms test that no feature of this list returns (new values after FatturazioneDDT).
+    ' print and edit forms test that no feature of this list returns (values from 1000, clear of the ones above).
     Aree = AreeGeografiche
     ArticoliColori = Colori
     ArticoliGiacenze = Giacenze
@@ -237,77 +237,77 @@ Public Enum ExtendedList
     Valuta = Valute
     __extAnagrafiche = Anagrafiche
     __extAssegni = Assegni
-    Carichi
-    CorrispettiviNonInviati
-    DatiInventario
-    DdtCliente
-    DocumentiCli
-    DocumentiCliAcquistati
-    DocumentiCliPointState
-    DocumentiFor
-    DocumentiForAcquistati
-    DocumentiTrasporto
-    EstrattoContoClienti
-    EstrattoContoFornitori
-    FattureAccompagnateNC
-    FattureAccompagnateND
-    FattureAccompagnatorie
-    FattureAccompagnatorieFornitori
-    FattureAccontoFornitori
-    FattureAcquisto
-    FattureCorrispettivi
-    FattureDifferite
-    FattureDifferiteClienti
-    FattureDifferiteFornitori
-    FattureEuropa
-    FattureEuropaAcquistati
-    FattureExport
-    FatturePA
-    FatturePAClienti
-    FatturePAClientiAcquistati
-    FatturePAFornitori
-    FatturePAFornitoriAcquistati
-    FattureProForma
-    FattureProfessionisti
-    FattureProfessionistiFornitori
-    FattureRicevute
-    FattureRicevuteFiscali
-    FattureVenditaPuntuale
-    FattureVenditaPuntualeAcquistati
-    GeneraFattureDDT
-    ImportaDati
-    ListiniCliente
-    NoteCreditoCliente
-    NoteCreditoResoFornitore
-    NoteDebitoCliente
-    NoteDiCredito
-    NoteDiCreditoEnasarco
-    NoteDiCreditoEnasarcoFornitore
-    NoteDiCreditoReso
-    NotePerFatturaConsegnato
-    NotePerFatturaDiretto
-    NotePerFatturaFornitore
-    NotePerFatturaFornitoreDiretto
-    OrdineAFornitore
-    OrdineDaCliente
-    OrdiniCli
-    OrdiniCliente
-    OrdiniFor
-    OrdiniFornitore
-    Preventivi
-    PreventiviCliente
-    PreventiviFornitore
-    PreventiviInterno
-    Proforma
-    ResiCliente
-    RicevutaFiscale
-    RichiesteAcquistiInterno
-    RichiesteOrdini
-    Scarichi
-    ScaricoMerceSuCommessa
-    SchedeClientiFornitori
-    ScontriniFiscali
-    StampaRegistroFatture
-    Trasferimenti
+    Carichi = 1000
+    CorrispettiviNonInviati = 1001
+    DatiInventario = 1002
+    DdtCliente = DDTClienti
+    DocumentiCli = 1003
+    DocumentiCliAcquistati = 1004
+    DocumentiCliPointState = 1005
+    DocumentiFor = 1006
+    DocumentiForAcquistati = 1007
+    DocumentiTrasporto = 1008
+    EstrattoContoClienti = 1009
+    EstrattoContoFornitori = 1010
+    FattureAccompagnateNC = 1011
+    FattureAccompagnateND = 1012
+    FattureAccompagnatorie = FattAccClienti
+    FattureAccompagnatorieFornitori = FattAccFornitori
+    FattureAccontoFornitori = FatturaAccontoFornitori
+    FattureAcquisto = 1013
+    FattureCorrispettivi = FattAccontoClienti
+    FattureDifferite = FattDifClienti
+    FattureDifferiteClienti = 1014
+    FattureDifferiteFornitori = FattDiffFornitori
+    FattureEuropa = 1015
+    FattureEuropaAcquistati = 1016
+    FattureExport = 1017
+    FatturePA = 1018
+    FatturePAClienti = 1019
+    FatturePAClientiAcquistati = 1020
+    FatturePAFornitori = 1021
+    FatturePAFornitoriAcquistati = 1022
+    FattureProForma = FatturaProForma
+    FattureProfessionisti = FattProfClienti
+    FattureProfessionistiFornitori = FattProfFornitori
+    FattureRicevute = 1023
+    FattureRicevuteFiscali = FattRicFisClienti
+    FattureVenditaPuntuale = 1024
+    FattureVenditaPuntualeAcquistati = 1025
+    GeneraFattureDDT = FatturazioneDDT
+    ImportaDati = 1026
+    ListiniCliente = ListiniClienti
+    NoteCreditoCliente = NoteCreditoClienti
+    NoteCreditoResoFornitore = 1027
+    NoteDebitoCliente = NoteDebitoClienti
+    NoteDiCredito = 1028
+    NoteDiCreditoEnasarco = 1029
+    NoteDiCreditoEnasarcoFornitore = 1030
+    NoteDiCreditoReso = 1031
+    NotePerFatturaConsegnato = 1032
+    NotePerFatturaDiretto = 1033
+    NotePerFatturaFornitore = 1034
+    NotePerFatturaFornitoreDiretto = 1035
+    OrdineAFornitore = 1036
+    OrdineDaCliente = 1037
+    OrdiniCli = 1038
+    OrdiniCliente = OrdiniClienti
+    OrdiniFor = 1039
+    OrdiniFornitore = 1040
+    Preventivi = 1041
+    PreventiviCliente = PreventiviClienti
+    PreventiviFornitore = 1042
+    PreventiviInterno = 1043
+    Proforma = 1044
+    ResiCliente = ResoCliente
+    RicevutaFiscale = 1045
+    RichiesteAcquistiInterno = 1046
+    RichiesteOrdini = 1047
+    Scarichi = 1048
+    ScaricoMerceSuCommessa = 1049
+    SchedeClientiFornitori = 1050
+    ScontriniFiscali = 1051
+    StampaRegistroFatture = 1052
+    Trasferimenti = 1053
 End Enum
 End Namespace

@@ -16,11 +16,11 @@ Partial Public Class AnagraficaDataControl
     Friend WithEvents UiGroupBox7 As Janus.Windows.EditControls.UIGroupBox
     Friend WithEvents UiGroupBox8 As Janus.Windows.EditControls.UIGroupBox
     Friend WithEvents chkElencoClientiFornitori As Janus.Windows.EditControls.UICheckBox
-    Friend WithEvents cboCausaleIVAVendita As Lanterex.Forms.DataControls.DataBoundCombo
+    Friend WithEvents cboCausaleIVAVendita As Lanterex.Forms.DataBoundCombo
     Friend WithEvents Label79 As System.Windows.Forms.Label
-    Friend WithEvents cboCausaleIVAAcquisto As Lanterex.Forms.DataControls.DataBoundCombo
+    Friend WithEvents cboCausaleIVAAcquisto As Lanterex.Forms.DataBoundCombo
     Friend WithEvents Label80 As System.Windows.Forms.Label
-    Friend WithEvents editPEC As Lanterex.Forms.DataControls.EmailEditBox
+    Friend WithEvents editPEC As Lanterex.Forms.EmailEditBox
     Friend WithEvents Label81 As System.Windows.Forms.Label
     Friend WithEvents UiGroupBox9 As Janus.Windows.EditControls.UIGroupBox
     Friend WithEvents editIndicePA As Janus.Windows.GridEX.EditControls.EditBox
@@ -38,9 +38,9 @@ Partial Public Class AnagraficaDataControl
 
     Friend WithEvents OpenFileDialog As System.Windows.Forms.OpenFileDialog
     Friend WithEvents gbBackground As Janus.Windows.EditControls.UIGroupBox
-    Friend WithEvents tabAnagrafica As Lanterex.Forms.DataControls.TabControlWithAutoFocus
+    Friend WithEvents tabAnagrafica As Lanterex.Forms.TabControlWithAutoFocus
     Friend WithEvents tabGenerale As Janus.Windows.UI.Tab.UITabPage
-    Friend WithEvents DataBoundImage As Lanterex.Forms.DataControls.DataBoundImage
+    Friend WithEvents DataBoundImage As Lanterex.Forms.DataBoundImage
     Friend WithEvents gbPrincipale As Janus.Windows.EditControls.UIGroupBox
     Friend WithEvents chkGiuridica As Janus.Windows.EditControls.UICheckBox
     Friend WithEvents Label18 As System.Windows.Forms.Label
@@ -55,8 +55,8 @@ Partial Public Class AnagraficaDataControl
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents editPartitaIVA As Janus.Windows.GridEX.EditControls.EditBox
     Friend WithEvents gbTelefoni As Janus.Windows.EditControls.UIGroupBox
-    Friend WithEvents editSito As Lanterex.Forms.DataControls.URLEditBox
-    Friend WithEvents editMail As Lanterex.Forms.DataControls.EmailEditBox
+    Friend WithEvents editSito As Lanterex.Forms.URLEditBox
+    Friend WithEvents editMail As Lanterex.Forms.EmailEditBox
     Friend WithEvents Label16 As System.Windows.Forms.Label
     Friend WithEvents editPassword As Janus.Windows.GridEX.EditControls.EditBox
     Friend WithEvents Label17 As System.Windows.Forms.Label
@@ -70,9 +70,9 @@ Partial Public Class AnagraficaDataControl
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents editTel1 As Janus.Windows.GridEX.EditControls.EditBox
     Friend WithEvents gbIndirizzo As Janus.Windows.EditControls.UIGroupBox
-    Friend WithEvents cboNazione As Lanterex.Forms.DataControls.DataBoundCombo
+    Friend WithEvents cboNazione As Lanterex.Forms.DataBoundCombo
     Friend WithEvents Label12 As System.Windows.Forms.Label
-    Friend WithEvents cboArea As Lanterex.Forms.DataControls.DataBoundCombo
+    Friend WithEvents cboArea As Lanterex.Forms.DataBoundCombo
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents editCap As Janus.Windows.GridEX.EditControls.EditBox
     Friend WithEvents Label5 As System.Windows.Forms.Label

@@ -37,7 +37,7 @@ Partial Class AssegnoDataControl
     Me.Label11 = New System.Windows.Forms.Label()
     Me.editImportoLettere = New Janus.Windows.GridEX.EditControls.EditBox()
     Me.editImporto = New Janus.Windows.GridEX.EditControls.NumericEditBox()
-    Me.cboBanca = New Lanterex.Forms.Controls.MultiColumnDataBoundCombo()
+    Me.cboBanca = New Lanterex.Forms.MultiColumnDataBoundCombo()
     Me.Label7 = New System.Windows.Forms.Label()
     Me.editIntestatoA = New Janus.Windows.GridEX.EditControls.EditBox()
     Me.Label3 = New System.Windows.Forms.Label()
@@ -252,7 +252,7 @@ Partial Class AssegnoDataControl
     Me.cboBanca.GridEX = Nothing
     Me.cboBanca.Location = New System.Drawing.Point(104, 84)
     Me.cboBanca.Name = "cboBanca"
-    Me.cboBanca.NotInListAction = Lanterex.Forms.Controls.MultiColumnDataBoundCombo.NotInListActionValues.DenyItem
+    Me.cboBanca.NotInListAction = Lanterex.Forms.MultiColumnDataBoundCombo.NotInListActionValues.DenyItem
     Me.cboBanca.SelectedIndex = -1
     Me.cboBanca.SelectedItem = Nothing
     Me.cboBanca.ShouldUpdateDataBase = False
@@ -457,7 +457,7 @@ Partial Class AssegnoDataControl
   Friend WithEvents Label6 As System.Windows.Forms.Label
   Friend WithEvents Label7 As System.Windows.Forms.Label
   Friend WithEvents editIntestatoA As Janus.Windows.GridEX.EditControls.EditBox
-  Friend WithEvents cboBanca As Lanterex.Forms.Controls.MultiColumnDataBoundCombo
+  Friend WithEvents cboBanca As Lanterex.Forms.MultiColumnDataBoundCombo
   Friend WithEvents editImporto As Janus.Windows.GridEX.EditControls.NumericEditBox
   Friend WithEvents editImportoLettere As Janus.Windows.GridEX.EditControls.EditBox
   Friend WithEvents Label8 As System.Windows.Forms.Label

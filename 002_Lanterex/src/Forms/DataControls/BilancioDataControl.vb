@@ -42,8 +42,8 @@ Public Class BilancioDataControl
                     ' Rejecting only after ElaboraBilancio lets the totals include the temporary
                     ' closing, then discards the pending rows it left in these two tables.
                     ' Swapping the order would drop the closing before it is counted.
-                    DataProvider.CompanyDataSet.RegistrazioniContabiliDettagli.RejectChanges()
-                    DataProvider.CompanyDataSet.RegistrazioniContabili.RejectChanges()
+                    Tools.GenericTools.DataProvider.CompanyDataSet.RegistrazioniContabiliDettagli.RejectChanges()
+                    Tools.GenericTools.DataProvider.CompanyDataSet.RegistrazioniContabili.RejectChanges()
                 End If
 
         End Select
@@ -137,7 +137,7 @@ Public Class BilancioDataControl
             Me.GridEX2.AutoSizeColumns()
 
         Catch Ex As Exception
-            ShowMessage(Ex)
+            Tools.GenericTools.ShowMessage(Ex)
         End Try
 
     End Sub

@@ -42,15 +42,15 @@ Partial Class ChiusuraIVADataControl
         Me.lblCreditoFineAnno = New System.Windows.Forms.Label()
         Me.lblPeriodo = New System.Windows.Forms.Label()
         Me.UiGroupBox4 = New Janus.Windows.EditControls.UIGroupBox()
-        Me.Riepiloghi = New Lanterex.Forms.DataControls.TabControlWithAutoFocus(Me.components)
+        Me.Riepiloghi = New Lanterex.Forms.TabControlWithAutoFocus(Me.components)
         Me.tabAcquisto = New Janus.Windows.UI.Tab.UITabPage()
         Me.splitAcquisto = New System.Windows.Forms.SplitContainer()
         Me.IVAAcquisti = New Lanterex.Forms.DataGridWithViews()
-        Me.gridAcquisto = New GridEX()
+        Me.gridAcquisto = New Janus.Windows.GridEX.GridEX()
         Me.tabVendita = New Janus.Windows.UI.Tab.UITabPage()
         Me.splitVendita = New System.Windows.Forms.SplitContainer()
         Me.IVAVendite = New Lanterex.Forms.DataGridWithViews()
-        Me.gridVendita = New GridEX()
+        Me.gridVendita = New Janus.Windows.GridEX.GridEX()
         Me.UiGroupBox1 = New Janus.Windows.EditControls.UIGroupBox()
         Me.cboSceltaFineAnno = New Janus.Windows.EditControls.UIComboBox()
         Me.lblSceltaFineAnno = New System.Windows.Forms.Label()
@@ -688,8 +688,8 @@ Partial Class ChiusuraIVADataControl
     Friend WithEvents lblLiquidazione As Label
     Friend WithEvents Label9 As Label
     Friend WithEvents splitAcquisto As SplitContainer
-    Friend WithEvents gridAcquisto As GridEX
+    Friend WithEvents gridAcquisto As Janus.Windows.GridEX.GridEX
     Friend WithEvents splitVendita As System.Windows.Forms.SplitContainer
-    Friend WithEvents gridVendita As GridEX
+    Friend WithEvents gridVendita As Janus.Windows.GridEX.GridEX
 End Class
 End Namespace

@@ -242,7 +242,7 @@ Public Class ChiusuraIVADataControl
 
                     ' The document grids are filled and shown only for cash-basis settlement.
                     ' Otherwise their panels stay collapsed.
-                    If GenericTools.Preferenze.LiquidazioneIVA = Lanterex.Enums.Preferenze.TipoLiquidazioneIVA.Cassa Then
+                    If GenericTools.Preferenze.LiquidazioneIVA = Lanterex.Enums.Preferenze.LiquidazioneIVA.Cassa Then
                         gridAcquisto.DataSource = ChiusuraIVA.DocumentiAcquisto
                         gridAcquisto.RetrieveStructure()
                         gridAcquisto.AutoSizeColumns()
@@ -278,9 +278,9 @@ Public Class ChiusuraIVADataControl
         lblPeriodo.Text = " " & cboPeriodo.Text & " - " & editAnno.Text
         lblCreditoPrecedente.Text = " " & CDec(editCredito.Value).ToString
 
-        If GenericTools.Preferenze.LiquidazioneIVA = Lanterex.Enums.Preferenze.TipoLiquidazioneIVA.Cassa Then
+        If GenericTools.Preferenze.LiquidazioneIVA = Lanterex.Enums.Preferenze.LiquidazioneIVA.Cassa Then
             lblLiquidazione.Text = " Per cassa"
-        ElseIf GenericTools.Preferenze.LiquidazioneIVA = Lanterex.Enums.Preferenze.TipoLiquidazioneIVA.Competenza Then
+        ElseIf GenericTools.Preferenze.LiquidazioneIVA = Lanterex.Enums.Preferenze.LiquidazioneIVA.Competenza Then
             lblLiquidazione.Text = " Per competenza"
         End If
     End Sub

@@ -49,15 +49,15 @@ Public Class ChiusureAnnualiDataControl
         If MessageBox.Show("Attenzione! Confermi la chiusura amministrativa? Le informazioni dell'anno corrente relative al fatturato di ogni anagrafica verranno azzerate.", "Chiusura Amministrativa", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
             Try
                 GenericTools.ShowMessage("Chiusura amministrativa in corso...")
-                Dim dv As DataView = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.AnagraficheInfo)
+                Dim dv As DataView = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Anagrafiche)
                 ChiusuraAmministrativa(dv)
                 ' Changes are written per data key. The customer info is saved before the supplier
                 ' info is loaded.
-                GenericTools.DataProvider.UpdateCompany(Lanterex.Data.DataProvider.DataKeys.AnagraficheInfo, False)
+                GenericTools.DataProvider.UpdateCompany(Lanterex.Data.DataProvider.DataKeys.Anagrafiche, False)
 
-                dv = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.AnagraficheFornitoriInfo)
+                dv = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Anagrafiche)
                 ChiusuraAmministrativa(dv)
-                GenericTools.DataProvider.UpdateCompany(Lanterex.Data.DataProvider.DataKeys.AnagraficheFornitoriInfo, False)
+                GenericTools.DataProvider.UpdateCompany(Lanterex.Data.DataProvider.DataKeys.Anagrafiche, False)
 
                 MessageBox.Show("Chiusura amministrativa eseguita.")
 
@@ -89,7 +89,7 @@ Public Class ChiusureAnnualiDataControl
         If mFeatures Is Nothing Then mFeatures = Feature.Features
 
         ' The three account combos share the chart-of-accounts feature.
-        Dim fea As Lanterex.Features.Feature = CType(mFeatures.Item(Lanterex.Features.ExtendedList.PianoDeiConti), Lanterex.Features.Feature)
+        Dim fea As Lanterex.Features.Feature = CType(mFeatures(Lanterex.Features.ExtendedList.PianoDeiConti), Lanterex.Features.Feature)
         cboContoProfittiPerdite.Feature = fea
         cboContoApertura.Feature = fea
         cboContoChiusura.Feature = fea
@@ -98,7 +98,7 @@ Public Class ChiusureAnnualiDataControl
         ' for Nothing.
         With cboCausaleProfittiPerdite
             .DisplayMember = "Codice"
-            .Feature = CType(mFeatures.Item(Lanterex.Features.ExtendedList.Causali), Lanterex.Features.Feature)
+            .Feature = CType(mFeatures(Lanterex.Features.ExtendedList.Causali), Lanterex.Features.Feature)
             .ValueMember = "Id"
 
             With .DropDownList
@@ -128,7 +128,7 @@ Public Class ChiusureAnnualiDataControl
 
         With cboCausaleApertura
             .DisplayMember = "Codice"
-            .Feature = CType(mFeatures.Item(Lanterex.Features.ExtendedList.Causali), Lanterex.Features.Feature)
+            .Feature = CType(mFeatures(Lanterex.Features.ExtendedList.Causali), Lanterex.Features.Feature)
             .ValueMember = "Id"
 
             With .DropDownList
@@ -156,7 +156,7 @@ Public Class ChiusureAnnualiDataControl
 
         With cboCausaleChiusura
             .DisplayMember = "Codice"
-            .Feature = CType(mFeatures.Item(Lanterex.Features.ExtendedList.Causali), Lanterex.Features.Feature)
+            .Feature = CType(mFeatures(Lanterex.Features.ExtendedList.Causali), Lanterex.Features.Feature)
             .ValueMember = "Id"
 
             With .DropDownList
@@ -314,7 +314,7 @@ Public Class ChiusureAnnualiDataControl
         End If
 
         Try
-            rc = mFeatures.Item(Lanterex.Features.ExtendedList.RegistrazioniContabili)
+            rc = mFeatures(Lanterex.Features.ExtendedList.RegistrazioniContabili)
             GenericTools.ShowMessage("Chiusura Conto Economico in corso...")
 
             Dim dInizio As New Date(cboDataChiusura.Value.Year, 1, 1)
@@ -325,7 +325,7 @@ Public Class ChiusureAnnualiDataControl
             dwf = "TipoOperazione <> {4} AND DataRegistrazione >= #{0}# AND DataRegistrazione <= #{1}# AND (SezioneConto = '{2}' OR SezioneConto = '{3}')"
             ' DataView filter expressions read #...# dates in the invariant format, so the dates
             ' must be written as MM/dd/yyyy regardless of the current culture.
-            dwf = String.Format(dwf, Format(dInizio, "MM/dd/yyyy"), Format(dFine, "MM/dd/yyyy"), "3", "4", "2")
+            dwf = String.Format(dwf, Strings.Format(dInizio, "MM/dd/yyyy"), Strings.Format(dFine, "MM/dd/yyyy"), "3", "4", "2")
 
             ' The loops below depend on this sort: rows with the same Conto must be adjacent so
             ' the inner loop can sum them in one pass, and rows with the same five-character
@@ -490,7 +490,7 @@ Public Class ChiusureAnnualiDataControl
         End If
 
         Try
-            rc = mFeatures.Item(Lanterex.Features.ExtendedList.RegistrazioniContabili)
+            rc = mFeatures(Lanterex.Features.ExtendedList.RegistrazioniContabili)
             GenericTools.ShowMessage("Chiusura Stato Patrimoniale in corso...")
 
             Dim dInizio As New Date(cboDataChiusura.Value.Year, 1, 1)
@@ -498,7 +498,7 @@ Public Class ChiusureAnnualiDataControl
 
             dwf = "TipoOperazione <> {4} AND DataRegistrazione >= #{0}# AND DataRegistrazione <= #{1}# AND (SezioneConto = '{2}' OR SezioneConto = '{3}')"
             ' Same query as the profit-and-loss close, but for SezioneConto 1 and 2.
-            dwf = String.Format(dwf, Format(dInizio, "MM/dd/yyyy"), Format(dFine, "MM/dd/yyyy"), "1", "2", "2")
+            dwf = String.Format(dwf, Strings.Format(dInizio, "MM/dd/yyyy"), Strings.Format(dFine, "MM/dd/yyyy"), "1", "2", "2")
 
             dws = "Conto, DataRegistrazione"
             dwc = New DataView(GenericTools.DataProvider.CompanyDataSet.RegistrazioniContabiliDettagli, dwf, dws, DataViewRowState.CurrentRows)

@@ -53,7 +53,7 @@ Public Class ContoDataControl
         Else
             If (Me.IsAddNew) Then
                 ' Static, so the data view is fetched once per control and reused on later checks.
-                Static dv As Data.DataProvider.ADataView = GenericTools.DataProvider.GetData(Data.DataProvider.DataKeys.PianoDeiConti)
+                Static dv As Data.DataProvider.ADataView = GenericTools.DataProvider.GetData(Data.DataProvider.DataKeys.Conti)
                 ' Find searches the sort key, so the view must be sorted by Conto before the
                 ' lookup.
                 dv.Sort = "Conto"
@@ -81,7 +81,7 @@ Public Class ContoDataControl
             ' Conto is rebuilt from SottoConto before the company data is written. Nothing is
             ' rebuilt when deleting.
             Me.Feature.CurrentRow("Conto") = GetConto()
-            GenericTools.UpdateCompany(Data.DataProvider.DataKeys.PianoDeiConti)
+            GenericTools.UpdateCompany(Data.DataProvider.DataKeys.Conti)
         End If
     End Sub
 

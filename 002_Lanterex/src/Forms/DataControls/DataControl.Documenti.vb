@@ -71,14 +71,14 @@ Namespace Forms.DataControls
               'calcola prezzo netto = prezzo iva esclusa
               ' ed importo netto = prezzo netto * quantità
               ' e imposta = prezzoiva - prezzo esclusa * quantità 
-              PrezzoNetto = Decimal.Round(System.Convert.ToDouble(ImportoNetto) / quantita, Preferenze.Decimali, MidpointRounding.AwayFromZero)
+              PrezzoNetto = Decimal.Round(System.Convert.ToDouble(ImportoNetto) / quantita, Tools.GenericTools.Preferenze.Decimali, MidpointRounding.AwayFromZero)
 
               prezzo = PrezzoScorporato(prezzoConIva, aliquotaIva)
 
               ' The same excess is spread over the quantity and taken off the unit price excluding
               ' VAT. For example, 0.01 over 4 units lowers it by 0.0025 before rounding to
               ' Preferenze.Decimali.
-              prezzo = Decimal.Round(System.Convert.ToDouble(prezzo) - System.Convert.ToDouble(mancanteDecimali) / quantita, Preferenze.Decimali, MidpointRounding.AwayFromZero)
+              prezzo = Decimal.Round(System.Convert.ToDouble(prezzo) - System.Convert.ToDouble(mancanteDecimali) / quantita, Tools.GenericTools.Preferenze.Decimali, MidpointRounding.AwayFromZero)
 
               ImportoNetto = Decimal.Round(ImportoNetto, 2, MidpointRounding.AwayFromZero)
 
@@ -88,14 +88,14 @@ Namespace Forms.DataControls
 
               segno = Math.Sign(GetValueEx(row.DataRow("Prezzo")))
 
-              PrezzoNetto = Decimal.Round(prezzoRigaScontato(prezzo, scontoMerceIncondizionato, scontoMerce1, scontoMerce2, scontoMerce3, scontoMerce4), Preferenze.Decimali, MidpointRounding.AwayFromZero)
+              PrezzoNetto = Decimal.Round(prezzoRigaScontato(prezzo, scontoMerceIncondizionato, scontoMerce1, scontoMerce2, scontoMerce3, scontoMerce4), Tools.GenericTools.Preferenze.Decimali, MidpointRounding.AwayFromZero)
 
               ImportoNetto = Decimal.Round(System.Convert.ToDouble(PrezzoNetto) * quantita, 2, MidpointRounding.AwayFromZero)
 
               ' This uses the price before row discounts, unlike ImportoIvato below.
-              t.PrezzoIvato = Decimal.Round(PrezzoIvato(prezzo, aliquotaIva), Preferenze.Decimali, MidpointRounding.AwayFromZero)
+              t.PrezzoIvato = Decimal.Round(PrezzoIvato(prezzo, aliquotaIva), Tools.GenericTools.Preferenze.Decimali, MidpointRounding.AwayFromZero)
 
-              ImportoIvato = Decimal.Round(System.Convert.ToDouble(Decimal.Round(PrezzoIvato(PrezzoNetto, aliquotaIva), Preferenze.Decimali, MidpointRounding.AwayFromZero)) * quantita, Preferenze.Decimali, MidpointRounding.AwayFromZero)
+              ImportoIvato = Decimal.Round(System.Convert.ToDouble(Decimal.Round(PrezzoIvato(PrezzoNetto, aliquotaIva), Tools.GenericTools.Preferenze.Decimali, MidpointRounding.AwayFromZero)) * quantita, Tools.GenericTools.Preferenze.Decimali, MidpointRounding.AwayFromZero)
 
               ' Tax is left unrounded here.
               Imposta = ImportoNetto * aliquotaIva

@@ -172,22 +172,22 @@ Public Class DistintaRiBaDataControl
         Dim view As DataView = row.CreateChildView("FK_DistinteRiBa_Scadenze")
 
         'ricostruisco l'array con gli elementi della distinta
-        DistinteRiBa.NumeroDisposizioni = 0
-        DistinteRiBa.TotaleDistinta = 0D
+        Contabilità.DistinteRiBa.NumeroDisposizioni = 0
+        Contabilità.DistinteRiBa.TotaleDistinta = 0D
 
-        DistinteRiBa.ClearRiBa()
+        Contabilità.DistinteRiBa.ClearRiBa()
         ' IdRiBa is set before the fill loop.
-        DistinteRiBa.IdRiBa = CInt(row.Item("Id"))
+        Contabilità.DistinteRiBa.IdRiBa = CInt(row.Item("Id"))
 
         For Each ScadenzaRow As DataRowView In view
-            DistinteRiBa.FillRiBa(ScadenzaRow)
+            Contabilità.DistinteRiBa.FillRiBa(ScadenzaRow)
         Next
 
         SetRiBa()
 
         ' Runs after SetRiBa, so the state recorded here already includes any merging; UndoChanges
         ' goes back through Reject.
-        DistinteRiBa.Accept()
+        Contabilità.DistinteRiBa.Accept()
     End Sub
 
     Private Sub OnGridRecordsDeleting(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
@@ -210,7 +210,7 @@ Public Class DistintaRiBaDataControl
 
             For Each id As Integer In deletedScadenze
                 'elimino ogni elemento scelto
-                DistinteRiBa.Delete(id)
+                Contabilità.DistinteRiBa.Delete(id)
             Next
 
 
@@ -231,9 +231,9 @@ Public Class DistintaRiBaDataControl
         If Not deleting Then
             ' Instalments are saved under the current batch Id, then both customer and supplier
             ' due-date data are refreshed; deletion goes to the base class instead.
-            DistinteRiBa.SaveScadenze(CInt(Feature.CurrentRow("Id")))
+            Contabilità.DistinteRiBa.SaveScadenze(CInt(Feature.CurrentRow("Id")))
 
-            GenericTools.UpdateCompany(DataKeys.ScadenzeClienti, DataKeys.ScadenzeFornitori)
+            GenericTools.UpdateCompany(DataKeys.Scadenze, DataKeys.Scadenze)
         Else
             MyBase.UpdateChanges(deleting)
         End If
@@ -247,11 +247,11 @@ Public Class DistintaRiBaDataControl
     Friend Sub AddDistinta(ByVal rows() As GridEXRow)
 
         'imposto l'ID della riba
-        DistinteRiBa.IdRiBa = CInt(Feature.CurrentRow("Id"))
+        Contabilità.DistinteRiBa.IdRiBa = CInt(Feature.CurrentRow("Id"))
 
         For Each row As GridEXRow In rows
             'aggiungo una scadenza
-            DistinteRiBa.FillRiBa(DirectCast(row.DataRow, DataRowView))
+            Contabilità.DistinteRiBa.FillRiBa(DirectCast(row.DataRow, DataRowView))
         Next
 
         'consento di cliccare sulla checkbox
@@ -262,7 +262,7 @@ Public Class DistintaRiBaDataControl
     End Sub
 
     Friend Overrides Sub UndoChanges()
-        DistinteRiBa.Reject()
+        Contabilità.DistinteRiBa.Reject()
 
         SetRiBa()
 
@@ -379,16 +379,16 @@ Public Class DistintaRiBaDataControl
         If chkAccorpa.CheckState = Windows.Forms.CheckState.Checked Then
 
             'accorpo gli elementi della distinta
-            DistinteRiBa.IsAccorpamento = True
+            Contabilità.DistinteRiBa.IsAccorpamento = True
             ' The merge runs before the grid is rebound, so the grid shows the merged rows.
-            DistinteRiBa.AccorpaRiBa()
-            Distinta.GridEX.DataSource = DistinteRiBa.Distinte
+            Contabilità.DistinteRiBa.AccorpaRiBa()
+            Distinta.GridEX.DataSource = Contabilità.DistinteRiBa.Distinte
 
         Else
 
             'separo gli elementi della distinta
-            DistinteRiBa.IsAccorpamento = False
-            Distinta.GridEX.DataSource = DistinteRiBa.Distinte
+            Contabilità.DistinteRiBa.IsAccorpamento = False
+            Distinta.GridEX.DataSource = Contabilità.DistinteRiBa.Distinte
 
             'ricarico la sorgente
             'in questo modo evito che se é stata caricata una scadenza
@@ -398,8 +398,8 @@ Public Class DistintaRiBaDataControl
 
         End If
         ' These values come from DistinteRiBa, not from the bound columns.
-        editTotale.Value = DistinteRiBa.TotaleDistinta
-        editNumero.Value = DistinteRiBa.NumeroDisposizioni
+        editTotale.Value = Contabilità.DistinteRiBa.TotaleDistinta
+        editNumero.Value = Contabilità.DistinteRiBa.NumeroDisposizioni
 
     End Sub
 
@@ -425,7 +425,7 @@ Public Class DistintaRiBaDataControl
                                   Me.SalvaFile.FileName, _
                                   CBool(Me.chkAccorpa.CheckState), _
                                   Me.cboBanca.CurrentRow, _
-                                  (CType(GenericTools.DataProvider.GetData(CreditorInstitution), System.Data.DataView))(0), _
+                                  (CType(GenericTools.DataProvider.GetData(DataKeys.Preferenze), System.Data.DataView))(0), _
                                   CDate(Me.cboDataPresentazione.BindableValue), _
                                   CShort(Me.editNumero.Value), _
                                   chkCR.Checked)

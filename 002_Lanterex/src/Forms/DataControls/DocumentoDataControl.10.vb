@@ -17,7 +17,7 @@ Imports FatturaElettronica.WebService.Client.Base
 
 Namespace Forms.DataControls
     Partial Public Class DocumentoDataControl
-        Inherits Forms.DataControl
+        Inherits Forms.DataControls.DataControl
 
 #Region "Importazione documenti"
 
@@ -76,7 +76,7 @@ Namespace Forms.DataControls
                 If Me.ValidateImport Then
                     Cursor.Current = Cursors.WaitCursor
                     'Richiediamo un elenco completo di documenti che in teoria possiamo collegare alla vendita
-                    Dim ddts As ADataView = DataProvider.GetData(DataKeys.DocumentiTytoDDs)
+                    Dim ddts As ADataView = DataProvider.GetData(DataKeys.Documenti)
                     Dim sb As New StringBuilder(String.Format("Stato = {0}", CInt(Enums.Documenti.Stato.Emesso)))
                     sb.Append(String.Format(" AND IdAnagrafica = {0}", CInt(Me.cboAnagrafica.BindableValue)))
                     ' This parenthesis stays open so the extra OR terms below fall inside it.

@@ -242,7 +242,7 @@ Namespace Forms.DataControls
 
         Private Sub cboIndirizzi_ValueChanged(sender As Object, e As EventArgs) Handles cboIndirizzi.ValueChanged
             If cboIndirizzi.Value IsNot DBNull.Value AndAlso IsNumeric(cboIndirizzi.Value) Then
-                Dim view As System.Data.DataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.EntityClienteIndirizzi)
+                Dim view As System.Data.DataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Indirizzi)
                 If view IsNot Nothing Then
                     view.Sort = "Id"
                     Dim pos As Integer = view.Find(cboIndirizzi.Value)
@@ -319,7 +319,7 @@ Namespace Forms.DataControls
                     If row IsNot Nothing Then
                         editScontoPagamento.Value = row("Sconto")
                         If row("IdSpesa") IsNot DBNull.Value Then
-                            Dim speseView As DataProvider.ADataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.EntitySpese)
+                            Dim speseView As DataProvider.ADataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Spese)
                             speseView.Sort = "Id"
                             Dim drvSpesa As System.Data.DataRowView = .AddNew
                             drvSpesa.BeginEdit()

@@ -21,6 +21,7 @@ Namespace Forms.DataControls
             Disattivato = 0
             SoloTotali = 1
             AccorpaArticoli = 2
+            DettaglioCompleto = 3
         End Enum
 
         Public Enum TipoPrezzoListino
@@ -198,7 +199,7 @@ Namespace Forms.DataControls
 
         Private Sub btnProForma_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnProForma.Click
             ' Imports a pro-forma document with the state Emesso.
-            Me.ImportDocument(Documenti.Tipo.Proforma, Documenti.Stato.Emesso)
+            Me.ImportDocument(Enums.Documenti.Tipo.Proforma, Enums.Documenti.Stato.Emesso)
         End Sub
 
 #End Region
@@ -251,15 +252,15 @@ Namespace Forms.DataControls
             If Not String.IsNullOrEmpty(filter) Then
                 ' Sales lists are type 1 and purchase lists type 2; any other folder leaves the
                 ' type at 0.
-                If Feature.ApplicationFolder = Lanterex.Features.ApplicationFolders.Vendite Then
+                If Feature.ApplicationFolder = ApplicationFolders.Vendite Then
                     tipoGrigliato = 1
-                ElseIf Feature.ApplicationFolder = Lanterex.Features.ApplicationFolders.Acquisti Then
+                ElseIf Feature.ApplicationFolder = ApplicationFolders.Acquisti Then
                     tipoGrigliato = 2
                 End If
 
                 filter &= " AND TipoListino = " & tipoGrigliato
                 ' Sorted by IdListino here; the drop-down sorts again by Nome.
-                For Each article As companyDataSet.ListiniArticoliRow In DataProvider.CompanyDataSet.ListiniArticoli.Select(filter, "IdListino")
+                For Each article As companyDataSet.ListiniArticoliRow In Tools.GenericTools.DataProvider.CompanyDataSet.ListiniArticoli.Select(filter, "IdListino")
                     Dim row As System.Data.DataRow = _PrezziDaListino.NewRow
                     row("IdListino") = article.IdListino
                     row("Nome") = article.NomeListino
@@ -302,7 +303,7 @@ Namespace Forms.DataControls
                 If grdRighe.GridEX.GetRow.DataRow("IdListino") IsNot DBNull.Value Then
                     Dim idListino As Integer = grdRighe.GridEX.GetRow.DataRow("IdListino")
                     If _PrezziDaListino.Select("IdListino =" & idListino).Length = 0 Then
-                        Dim listini() As companyDataSet.ListiniRow = DataProvider.CompanyDataSet.Listini.Select("Id = " & idListino)
+                        Dim listini() As companyDataSet.ListiniRow = Tools.GenericTools.DataProvider.CompanyDataSet.Listini.Select("Id = " & idListino)
                         If listini.Length > 0 Then
                             Dim row As DataRow = _PrezziDaListino.NewRow
                             row("IdListino") = idListino
@@ -415,7 +416,7 @@ Namespace Forms.DataControls
             Dim _filter As String = String.Format("IdAnagrafica = {0} AND Id <> {5} AND ({1} OR IdTipoDocumento = {2} OR IdTipoDocumento = {3} OR IdTipoDocumento = {4}) ", anagraficaId, whereFilter, 2, 5, 6, Feature.CurrentRow("Id"))
 
             ' Newest documents come first, so the first five matches are the most recent prices.
-            For Each dr As companyDataSet.DocumentiRow In DataProvider.CompanyDataSet.Documenti.Select(_filter, "Data DESC")
+            For Each dr As companyDataSet.DocumentiRow In Tools.GenericTools.DataProvider.CompanyDataSet.Documenti.Select(_filter, "Data DESC")
                 For Each riga As Lanterex.Data.companyDataSet.RigheRow In dr.GetRigheRowsByFK_Documenti_Righe
                     If riga(campoFiltroGrigliato) IsNot DBNull.Value Then
                         If riga(campoFiltroGrigliato) = idGrigliato Then
@@ -559,7 +560,7 @@ Namespace Forms.DataControls
 
         Private Sub btnCollegaFatture_Click(sender As Object, e As EventArgs) Handles btnCollegaFatture.Click
             ' The selected document type decides which invoices are linked.
-            CollegaFatture(CType(cboTipo.SelectedValue, Documenti.Tipo))
+            CollegaFatture(CType(cboTipo.SelectedValue, Enums.Documenti.Tipo))
         End Sub
 
     End Class

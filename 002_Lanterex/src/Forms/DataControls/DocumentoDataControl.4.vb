@@ -71,7 +71,7 @@ Namespace Forms.DataControls
                     ' RetrieveStructure reads the columns of the list's data, and Columns.Clear
                     ' then drops them, so only the columns added below are shown.
                     .RetrieveStructure()
-                    .HeaderFormatStyle.TextAlignment = TextAlignment.Center
+                    .HeaderFormatStyle.TextAlignment = Janus.Windows.GridEX.TextAlignment.Center
                     .Columns.Clear()
                     Dim column As GridEXColumn
                     column = New GridEXColumn()
@@ -89,7 +89,7 @@ Namespace Forms.DataControls
                 .DisplayMember = "Codice"
                 With .DropDownList
                     .RetrieveStructure()
-                    .HeaderFormatStyle.TextAlignment = TextAlignment.Center
+                    .HeaderFormatStyle.TextAlignment = Janus.Windows.GridEX.TextAlignment.Center
                     .Columns.Clear()
                     Dim column As GridEXColumn
                     column = New GridEXColumn()
@@ -123,7 +123,7 @@ Namespace Forms.DataControls
                 .DisplayMember = "RagioneSociale1"
                 With .DropDownList
                     .RetrieveStructure()
-                    .HeaderFormatStyle.TextAlignment = TextAlignment.Center
+                    .HeaderFormatStyle.TextAlignment = Janus.Windows.GridEX.TextAlignment.Center
                     .Columns.Clear()
                     Dim column As GridEXColumn
                     column = New GridEXColumn()
@@ -166,7 +166,7 @@ Namespace Forms.DataControls
                 .DisplayMember = "Nome"
                 With .DropDownList
                     .RetrieveStructure()
-                    .HeaderFormatStyle.TextAlignment = TextAlignment.Center
+                    .HeaderFormatStyle.TextAlignment = Janus.Windows.GridEX.TextAlignment.Center
                     .Columns.Clear()
                     Dim column As GridEXColumn
                     column = New GridEXColumn()
@@ -186,7 +186,7 @@ Namespace Forms.DataControls
                 .DisplayMember = "RagioneSociale1"
                 With .DropDownList
                     .RetrieveStructure()
-                    .HeaderFormatStyle.TextAlignment = TextAlignment.Center
+                    .HeaderFormatStyle.TextAlignment = Janus.Windows.GridEX.TextAlignment.Center
                     .Columns.Clear()
 
                     Dim column As GridEXColumn
@@ -239,7 +239,7 @@ Namespace Forms.DataControls
                 .DisplayMember = "Nome"
                 With .DropDownList
                     .RetrieveStructure()
-                    .HeaderFormatStyle.TextAlignment = TextAlignment.Center
+                    .HeaderFormatStyle.TextAlignment = Janus.Windows.GridEX.TextAlignment.Center
                     .Columns.Clear()
                     Dim column As GridEXColumn
                     column = New GridEXColumn()
@@ -254,7 +254,7 @@ Namespace Forms.DataControls
                     ' Format "n" shows the rate with group separators and decimals. Far alignment
                     ' right-aligns it like the other numbers.
                     column.FormatString = "n"
-                    column.TextAlignment = TextAlignment.Far
+                    column.TextAlignment = Janus.Windows.GridEX.TextAlignment.Far
                     .Columns.Add(column)
 
                     .AutoSizeColumns()
@@ -318,7 +318,7 @@ Namespace Forms.DataControls
                 .Value = "Id"
                 With .DropDownList
                     .RetrieveStructure()
-                    .HeaderFormatStyle.TextAlignment = TextAlignment.Center
+                    .HeaderFormatStyle.TextAlignment = Janus.Windows.GridEX.TextAlignment.Center
                     .Columns.Clear()
                     Dim column As GridEXColumn
                     column = New GridEXColumn()
@@ -367,7 +367,7 @@ Namespace Forms.DataControls
                 .DisplayMember = "RagioneSociale1"
                 With .DropDownList
                     .RetrieveStructure()
-                    .HeaderFormatStyle.TextAlignment = TextAlignment.Center
+                    .HeaderFormatStyle.TextAlignment = Janus.Windows.GridEX.TextAlignment.Center
                     .Columns.Clear()
                     Dim column As GridEXColumn
                     column = New GridEXColumn()
@@ -425,7 +425,7 @@ Namespace Forms.DataControls
                 .ValueMember = "Id"
                 With .DropDownList
                     .RetrieveStructure()
-                    .HeaderFormatStyle.TextAlignment = TextAlignment.Center
+                    .HeaderFormatStyle.TextAlignment = Janus.Windows.GridEX.TextAlignment.Center
                     .Columns.Clear()
                     Dim column As GridEXColumn
 
@@ -483,28 +483,28 @@ Namespace Forms.DataControls
                     column.Key = "Giacenza"
                     column.Caption = "Giacenza"
                     column.DataMember = "Giacenza"
-                    column.TextAlignment = TextAlignment.Far
+                    column.TextAlignment = Janus.Windows.GridEX.TextAlignment.Far
                     .Columns.Add(column)
 
                     column = New GridEXColumn()
                     column.Key = "Disponibili"
                     column.Caption = "Disponibili"
                     column.DataMember = "Disponibili"
-                    column.TextAlignment = TextAlignment.Far
+                    column.TextAlignment = Janus.Windows.GridEX.TextAlignment.Far
                     .Columns.Add(column)
 
                     column = New GridEXColumn()
                     column.Key = "Impegnati"
                     column.Caption = "Impegnati"
                     column.DataMember = "Impegnati"
-                    column.TextAlignment = TextAlignment.Far
+                    column.TextAlignment = Janus.Windows.GridEX.TextAlignment.Far
                     .Columns.Add(column)
 
                     column = New GridEXColumn()
                     column.Key = "Ordinati"
                     column.Caption = "Ordinati"
                     column.DataMember = "Ordinati"
-                    column.TextAlignment = TextAlignment.Far
+                    column.TextAlignment = Janus.Windows.GridEX.TextAlignment.Far
                     .Columns.Add(column)
 
                     ' This looks up the column by the key mKeyFields(0), which exists because it
@@ -525,7 +525,7 @@ Namespace Forms.DataControls
                 .Feature = Feature.Features(Features.ExtendedList.Prestazioni)
                 With .DropDownList
                     .RetrieveStructure()
-                    .HeaderFormatStyle.TextAlignment = TextAlignment.Center
+                    .HeaderFormatStyle.TextAlignment = Janus.Windows.GridEX.TextAlignment.Center
                     .Columns.Clear()
                     Dim column As GridEXColumn
 
@@ -560,7 +560,7 @@ Namespace Forms.DataControls
                 .ValueMember = "Id"
                 With .DropDownList
                     .RetrieveStructure()
-                    .HeaderFormatStyle.TextAlignment = TextAlignment.Center
+                    .HeaderFormatStyle.TextAlignment = Janus.Windows.GridEX.TextAlignment.Center
                     .Columns.Clear()
                     Dim column As GridEXColumn
 
@@ -609,28 +609,28 @@ Namespace Forms.DataControls
                     column.Key = "Giacenza"
                     column.Caption = "Giacenza"
                     column.DataMember = "Giacenza"
-                    column.TextAlignment = TextAlignment.Far
+                    column.TextAlignment = Janus.Windows.GridEX.TextAlignment.Far
                     .Columns.Add(column)
 
                     column = New GridEXColumn()
                     column.Key = "Disponibili"
                     column.Caption = "Disponibili"
                     column.DataMember = "Disponibili"
-                    column.TextAlignment = TextAlignment.Far
+                    column.TextAlignment = Janus.Windows.GridEX.TextAlignment.Far
                     .Columns.Add(column)
 
                     column = New GridEXColumn()
                     column.Key = "Impegnati"
                     column.Caption = "Impegnati"
                     column.DataMember = "Impegnati"
-                    column.TextAlignment = TextAlignment.Far
+                    column.TextAlignment = Janus.Windows.GridEX.TextAlignment.Far
                     .Columns.Add(column)
 
                     column = New GridEXColumn()
                     column.Key = "Ordinati"
                     column.Caption = "Ordinati"
                     column.DataMember = "Ordinati"
-                    column.TextAlignment = TextAlignment.Far
+                    column.TextAlignment = Janus.Windows.GridEX.TextAlignment.Far
                     .Columns.Add(column)
 
                     ' The name list is always sorted by Nome, whatever the key field is.

@@ -138,7 +138,7 @@ Partial Class DocumentoDataControl
     ''' </summary>
     Private Sub OnLeaveField(ByVal sender As Object, ByVal e As EventArgs)
 
-        If TypeOf sender Is Janus.Windows.GridEX.EditControls.NumericEditBox OrElse TypeOf sender Is Controls.MultiColumnDataBoundCombo Then
+        If TypeOf sender Is Janus.Windows.GridEX.EditControls.NumericEditBox OrElse TypeOf sender Is Lanterex.Forms.MultiColumnDataBoundCombo Then
             If sender.modified Then Compute()
         Else
             Compute()
@@ -208,7 +208,7 @@ Partial Class DocumentoDataControl
         btnAnnullaFatturato.Visible = CType(cboStato.SelectedValue IsNot DBNull.Value _
             AndAlso cboStato.SelectedValue = 2 AndAlso TypeOf ParentForm Is DataForms.DocumentoDataForm, Boolean)
 
-        If cboTipo.SelectedValue IsNot DBNull.Value AndAlso cboTipo.SelectedValue = Documenti.Tipo.SaldoDDT Then
+        If cboTipo.SelectedValue IsNot DBNull.Value AndAlso cboTipo.SelectedValue = Enums.Documenti.Tipo.SaldoDDT Then
             If TypeOf ParentForm Is DataForms.DocumentoDataForm Then
                 ' For SaldoDDT, the status can be changed only if the CambioStatoDDT preference
                 ' allows it.
@@ -267,14 +267,14 @@ Partial Class DocumentoDataControl
         Dim state As String = "Dettagli" & Me.Feature.Tag.ToString
         grdRighe.SetDataBinding(dv, state)
 
-        If Not Preferenze() Is Nothing Then
+        If Not GenericTools.Preferenze() Is Nothing Then
             ' With Decimali = 2 the format is "n2" and the mask is "Number2".
-            Me.grdRighe.GridEX.RootTable.Columns("Prezzo").FormatString = String.Format("n{0}", Preferenze.Decimali)
-            Me.grdRighe.GridEX.RootTable.Columns("PrezzoIvato").FormatString = String.Format("n{0}", Preferenze.Decimali)
-            Me.grdRighe.GridEX.RootTable.Columns("PrezzoNetto").FormatString = String.Format("n{0}", Preferenze.Decimali)
-            Me.grdRighe.GridEX.RootTable.Columns("Prezzo").InputMask = String.Format("Number{0}", Preferenze.Decimali)
-            Me.grdRighe.GridEX.RootTable.Columns("PrezzoIvato").InputMask = String.Format("Number{0}", Preferenze.Decimali)
-            Me.grdRighe.GridEX.RootTable.Columns("PrezzoNetto").InputMask = String.Format("Number{0}", Preferenze.Decimali)
+            Me.grdRighe.GridEX.RootTable.Columns("Prezzo").FormatString = String.Format("n{0}", GenericTools.Preferenze.Decimali)
+            Me.grdRighe.GridEX.RootTable.Columns("PrezzoIvato").FormatString = String.Format("n{0}", GenericTools.Preferenze.Decimali)
+            Me.grdRighe.GridEX.RootTable.Columns("PrezzoNetto").FormatString = String.Format("n{0}", GenericTools.Preferenze.Decimali)
+            Me.grdRighe.GridEX.RootTable.Columns("Prezzo").InputMask = String.Format("Number{0}", GenericTools.Preferenze.Decimali)
+            Me.grdRighe.GridEX.RootTable.Columns("PrezzoIvato").InputMask = String.Format("Number{0}", GenericTools.Preferenze.Decimali)
+            Me.grdRighe.GridEX.RootTable.Columns("PrezzoNetto").InputMask = String.Format("Number{0}", GenericTools.Preferenze.Decimali)
         End If
 
         If grdRighe.GridEX.RootTable.Columns("IdListino") IsNot Nothing Then
@@ -295,7 +295,7 @@ Partial Class DocumentoDataControl
         ' handled as generic sale.
         If articolo Is Nothing Then articolo = GetArticle()
 
-        Dim gestione As Articoli.Gestione
+        Dim gestione As Enums.Articoli.Gestione
         If articolo IsNot Nothing Then
             gestione = CType(articolo("Gestione"), Lanterex.Enums.Articoli.Gestione)
             Me.grdRighe.GridEX.RootTable.Columns("IdListino").EditType = Janus.Windows.GridEX.EditType.MultiColumnDropDown : Me.grdRighe.GridEX.RootTable.Columns("IdMagazzino").EditType = Janus.Windows.GridEX.EditType.MultiColumnCombo
@@ -317,7 +317,7 @@ Partial Class DocumentoDataControl
         SetPrezzoEditType()
 
         Select Case gestione
-            Case Articoli.Gestione.VenditaAbbigliamento
+            Case Enums.Articoli.Gestione.VenditaAbbigliamento
                 With grdRighe.GridEX.RootTable
                     .Columns("Tag").EditType = Janus.Windows.GridEX.EditType.DropDownList
                     .Columns("Colore").EditType = Janus.Windows.GridEX.EditType.MultiColumnDropDown
@@ -367,7 +367,7 @@ Partial Class DocumentoDataControl
                         .Enabled = True
                     End With
                 End With
-            Case Articoli.Gestione.Deposito, Articoli.Gestione.Magazzino
+            Case Enums.Articoli.Gestione.Deposito, Enums.Articoli.Gestione.Magazzino
                 With grdRighe.GridEX.RootTable
                     .Columns("Tag").EditType = Janus.Windows.GridEX.EditType.MultiColumnDropDown
                     .Columns("TagExtra").EditType = Janus.Windows.GridEX.EditType.TextBox
@@ -414,7 +414,7 @@ Partial Class DocumentoDataControl
                         .Enabled = True
                     End With
                 End With
-            Case Articoli.Gestione.VenditaGenerica
+            Case Enums.Articoli.Gestione.VenditaGenerica
                 With grdRighe.GridEX.RootTable
                     DisableColumnField(.Columns("Tag"))
                     DisableColumnField(.Columns("TagExtra"))

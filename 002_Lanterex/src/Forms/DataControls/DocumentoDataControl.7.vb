@@ -17,7 +17,7 @@ Partial Public Class DocumentoDataControl
         If id Is Nothing Then Return Nothing
 
         'ridimensiono i dati e imposto il filtro 
-        Dim dv As Data.DataProvider.ADataView = Tools.GenericTools.DataProvider.GetData(DataKeys.ImpostaLite)
+        Dim dv As Data.DataProvider.ADataView = Tools.GenericTools.DataProvider.GetData(DataKeys.CausaliIVA)
         dv.RowFilter = "Id = " & id.ToString
 
         If dv.Count = 1 Then
@@ -32,15 +32,15 @@ Partial Public Class DocumentoDataControl
     ''' </summary>
     Friend Function ValidateEmissione() As Boolean
         'Emetti Fattura Elettronica
-        Dim tipo As Documenti.Tipo = CType(Me.cboTipo.SelectedValue, Documenti.Tipo)
+        Dim tipo As Enums.Documenti.Tipo = CType(Me.cboTipo.SelectedValue, Enums.Documenti.Tipo)
         ' These types cannot be issued without a warehouse causale.
         Select Case tipo
-            Case Documenti.Tipo.FatturaDiVenditaImmediata,
-                 Documenti.Tipo.TrasferimentoProduzione,
-                 Documenti.Tipo.FatturaDiVenditaDifferita,
-                 Documenti.Tipo.OrdineAFornitore,
-                 Documenti.Tipo.DDTDiVendita,
-                 Documenti.Tipo.ScontrinoFiscale
+            Case Enums.Documenti.Tipo.FatturaDiVenditaImmediata,
+                 Enums.Documenti.Tipo.TrasferimentoProduzione,
+                 Enums.Documenti.Tipo.FatturaDiVenditaDifferita,
+                 Enums.Documenti.Tipo.OrdineAFornitore,
+                 Enums.Documenti.Tipo.DDTDiVendita,
+                 Enums.Documenti.Tipo.ScontrinoFiscale
                 If Me.cboCausaleMagazzino.SelectedItem Is Nothing Then
                     MessageBox.Show("E' necessario indicare una causale di magazzino.", "Impossibile continuare", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Me.tabDocumento.SelectedIndex = 0
@@ -51,9 +51,9 @@ Partial Public Class DocumentoDataControl
 
         ' Immediate invoices, production transfers and receipts skip the zero-price check.
         Select Case tipo
-            Case Documenti.Tipo.FatturaDiVenditaImmediata,
-                 Documenti.Tipo.TrasferimentoProduzione,
-                 Documenti.Tipo.ScontrinoFiscale
+            Case Enums.Documenti.Tipo.FatturaDiVenditaImmediata,
+                 Enums.Documenti.Tipo.TrasferimentoProduzione,
+                 Enums.Documenti.Tipo.ScontrinoFiscale
 
             Case Else
                 Dim dv As DataView = CType(Me.grdRighe.DataSource, DataView) ' (Output) vista locale dei dettagli
@@ -84,7 +84,7 @@ Partial Public Class DocumentoDataControl
 
         ' For Autofatture with no Scadenze child rows, a missing payment is only a warning; any
         ' other class passes this step.
-        If Me.cboPagamento.SelectedItem Is Nothing AndAlso Me.Feature.CurrentRow("Classe") = Documenti.Classe.Autofatture _
+        If Me.cboPagamento.SelectedItem Is Nothing AndAlso Me.Feature.CurrentRow("Classe") = Enums.Documenti.Classe.Autofatture _
                 AndAlso CType(Me.Feature.CurrentRow.Row.GetChildRows("FK_Documenti_Scadenze"), companyDataSet.ScadenzeRow()).Length = 0 Then
 
             If MessageBox.Show("Non e' stato impostato un Pagamento e non potranno essere create le relative scadenze. Proseguire comunque?", "Attenzione", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2) = DialogResult.No Then
@@ -138,7 +138,7 @@ Partial Public Class DocumentoDataControl
             Dim filter As String ' filtro tipo
             Dim filter2 As String ' filtro classe
 
-            Dim tipo As Documenti.Tipo = CType(Me.cboTipo.SelectedValue, Documenti.Tipo)
+            Dim tipo As Enums.Documenti.Tipo = CType(Me.cboTipo.SelectedValue, Enums.Documenti.Tipo)
 
             ' The type decides how wide the number series is. The first group is unique per type
             ' alone. The second is unique per type and party. The third shares one series across
@@ -147,81 +147,81 @@ Partial Public Class DocumentoDataControl
             ' party. For any unlisted type, filter stays Nothing; VB compares Nothing as equal to
             ' "", so the duplicate check is skipped.
             Select Case tipo
-                Case Documenti.Tipo.FatturaDiVenditaImmediata, _
-                     Documenti.Tipo.OrdineInterno, _
-                     Documenti.Tipo.NotaDiCredito, _
-                     Documenti.Tipo.NotaDiAddebito, _
-                     Documenti.Tipo.ScontrinoFiscale, _
-                     Documenti.Tipo.ScaricoTicket
+                Case Enums.Documenti.Tipo.FatturaDiVenditaImmediata, _
+                     Enums.Documenti.Tipo.OrdineInterno, _
+                     Enums.Documenti.Tipo.NotaDiCredito, _
+                     Enums.Documenti.Tipo.NotaDiAddebito, _
+                     Enums.Documenti.Tipo.ScontrinoFiscale, _
+                     Enums.Documenti.Tipo.ScaricoTicket
 
                     filter = "IdTipoDocumento = " & CInt(tipo)
                     filter2 = ""
 
-                Case Documenti.Tipo.TrasferimentoProduzione, _
-                     Documenti.Tipo.NotaDiCreditoSuFatturaDiAcquistoDifferita, _
-                     Documenti.Tipo.NotaDiAddebitoSuFatturaDiAcquistoDifferita
+                Case Enums.Documenti.Tipo.TrasferimentoProduzione, _
+                     Enums.Documenti.Tipo.NotaDiCreditoSuFatturaDiAcquistoDifferita, _
+                     Enums.Documenti.Tipo.NotaDiAddebitoSuFatturaDiAcquistoDifferita
 
                     filter = String.Format("IdTipoDocumento = {0} AND IdAnagrafica = {1}", CInt(tipo), Me.cboAnagrafica.BindableValue)
                     filter2 = ""
 
-                Case Documenti.Tipo.FatturaDiVenditaDifferita, _
-                     Documenti.Tipo.FatturaPFDifferita, _
-                     Documenti.Tipo.FatturaPFImmediata, _
-                     Documenti.Tipo.DDTDiVendita, _
-                     Documenti.Tipo.NotaDiCreditoSuFatturaPFDifferita, _
-                     Documenti.Tipo.DDTPF, _
-                     Documenti.Tipo.OrdinePF, _
-                     Documenti.Tipo.ControlloDiQualita, _
-                     Documenti.Tipo.Buono, _
-                     Documenti.Tipo.RichiestaDiPreventivo, _
-                     Documenti.Tipo.PreventiviClienti, _
-                     Documenti.Tipo.OrdineDaCliente, _
-                     Documenti.Tipo.ScaricoMerceSuCommessa, _
-                     Documenti.Tipo.Ordine, _
-                     Documenti.Tipo.Comanda, _
-                     Documenti.Tipo.VerificaPiano612012, _
-                     Documenti.Tipo.FatturaRiepilogativa, _
-                     Documenti.Tipo.NotaDiCreditoSuFatturaDiVenditaDifferita
+                Case Enums.Documenti.Tipo.FatturaDiVenditaDifferita, _
+                     Enums.Documenti.Tipo.FatturaPFDifferita, _
+                     Enums.Documenti.Tipo.FatturaPFImmediata, _
+                     Enums.Documenti.Tipo.DDTDiVendita, _
+                     Enums.Documenti.Tipo.NotaDiCreditoSuFatturaPFDifferita, _
+                     Enums.Documenti.Tipo.DDTPF, _
+                     Enums.Documenti.Tipo.OrdinePF, _
+                     Enums.Documenti.Tipo.ControlloDiQualita, _
+                     Enums.Documenti.Tipo.Buono, _
+                     Enums.Documenti.Tipo.RichiestaDiPreventivo, _
+                     Enums.Documenti.Tipo.PreventiviClienti, _
+                     Enums.Documenti.Tipo.OrdineDaCliente, _
+                     Enums.Documenti.Tipo.ScaricoMerceSuCommessa, _
+                     Enums.Documenti.Tipo.Ordine, _
+                     Enums.Documenti.Tipo.Comanda, _
+                     Enums.Documenti.Tipo.VerificaPiano612012, _
+                     Enums.Documenti.Tipo.FatturaRiepilogativa, _
+                     Enums.Documenti.Tipo.NotaDiCreditoSuFatturaDiVenditaDifferita
 
                     Dim sb As New StringBuilder
 
-                    sb.Append(String.Format("IdTipoDocumento <> {0} AND ", Convert.ToInt32(Documenti.Tipo.FatturaDiVenditaImmediata)))
-                    sb.Append(String.Format("IdTipoDocumento <> {0} AND ", Convert.ToInt32(Documenti.Tipo.NotaDiAddebito)))
-                    sb.Append(String.Format("IdTipoDocumento <> {0} AND ", Convert.ToInt32(Documenti.Tipo.NotaDiCredito)))
-                    sb.Append(String.Format("IdTipoDocumento <> {0} AND ", Convert.ToInt32(Documenti.Tipo.ScontrinoFiscale)))
-                    sb.Append(String.Format("IdTipoDocumento <> {0} AND ", Convert.ToInt32(Documenti.Tipo.OrdineInterno)))
-                    sb.Append(String.Format("IdTipoDocumento <> {0}", Convert.ToInt32(Documenti.Tipo.ScaricoTicket)))
+                    sb.Append(String.Format("IdTipoDocumento <> {0} AND ", Convert.ToInt32(Enums.Documenti.Tipo.FatturaDiVenditaImmediata)))
+                    sb.Append(String.Format("IdTipoDocumento <> {0} AND ", Convert.ToInt32(Enums.Documenti.Tipo.NotaDiAddebito)))
+                    sb.Append(String.Format("IdTipoDocumento <> {0} AND ", Convert.ToInt32(Enums.Documenti.Tipo.NotaDiCredito)))
+                    sb.Append(String.Format("IdTipoDocumento <> {0} AND ", Convert.ToInt32(Enums.Documenti.Tipo.ScontrinoFiscale)))
+                    sb.Append(String.Format("IdTipoDocumento <> {0} AND ", Convert.ToInt32(Enums.Documenti.Tipo.OrdineInterno)))
+                    sb.Append(String.Format("IdTipoDocumento <> {0}", Convert.ToInt32(Enums.Documenti.Tipo.ScaricoTicket)))
 
                     filter = sb.ToString
-                    filter2 = String.Format("Classe = {0}", CInt(Documenti.Classe.Fatture))
+                    filter2 = String.Format("Classe = {0}", CInt(Enums.Documenti.Classe.Fatture))
 
-                Case Documenti.Tipo.OrdineAFornitore, _
-                     Documenti.Tipo.OfferteFornitori, _
-                     Documenti.Tipo.DDTDiAcquisto, _
-                     Documenti.Tipo.FatturaDiAcquistoDifferita, _
-                     Documenti.Tipo.FatturaDiAcquistoImmediata, _
-                     Documenti.Tipo.RapportiniDiProduzione, _
-                     Documenti.Tipo.CarichiDaProduzione, _
-                     Documenti.Tipo.ScaricoPerMaterialeDaDistruggere, _
-                     Documenti.Tipo.ScaricoPerRotture, _
-                     Documenti.Tipo.ScaricoPerConsumoInterno, _
-                     Documenti.Tipo.CaricoPerReso, _
-                     Documenti.Tipo.CaricoPerOmaggio, _
-                     Documenti.Tipo.CaricoPerRinvenimento, _
-                     Documenti.Tipo.CaricoPerConsegnaTemporanea, _
-                     Documenti.Tipo.ScaricoPerOmaggio, _
-                     Documenti.Tipo.ScaricoPerPrelievoTemporaneo, _
-                     Documenti.Tipo.Adeguamento, _
-                     Documenti.Tipo.CaricoPer612Catalogo
+                Case Enums.Documenti.Tipo.OrdineAFornitore, _
+                     Enums.Documenti.Tipo.OfferteFornitori, _
+                     Enums.Documenti.Tipo.DDTDiAcquisto, _
+                     Enums.Documenti.Tipo.FatturaDiAcquistoDifferita, _
+                     Enums.Documenti.Tipo.FatturaDiAcquistoImmediata, _
+                     Enums.Documenti.Tipo.RapportiniDiProduzione, _
+                     Enums.Documenti.Tipo.CarichiDaProduzione, _
+                     Enums.Documenti.Tipo.ScaricoPerMaterialeDaDistruggere, _
+                     Enums.Documenti.Tipo.ScaricoPerRotture, _
+                     Enums.Documenti.Tipo.ScaricoPerConsumoInterno, _
+                     Enums.Documenti.Tipo.CaricoPerReso, _
+                     Enums.Documenti.Tipo.CaricoPerOmaggio, _
+                     Enums.Documenti.Tipo.CaricoPerRinvenimento, _
+                     Enums.Documenti.Tipo.CaricoPerConsegnaTemporanea, _
+                     Enums.Documenti.Tipo.ScaricoPerOmaggio, _
+                     Enums.Documenti.Tipo.ScaricoPerPrelievoTemporaneo, _
+                     Enums.Documenti.Tipo.Adeguamento, _
+                     Enums.Documenti.Tipo.CaricoPer612Catalogo
 
                     Dim filterDocumenti As String = Features.FattDiffFornitori.GetFatturaDifferitaFornitoriFilter(True).ToString
 
                     Dim sb As New StringBuilder
 
-                    sb.Append(String.Format("(IdTipoDocumento = {0} OR ", Convert.ToInt32(Documenti.Tipo.OrdineAFornitore)))
-                    sb.Append(String.Format("IdTipoDocumento = {0} OR ", Convert.ToInt32(Documenti.Tipo.DDTDiAcquisto)))
-                    sb.Append(String.Format("IdTipoDocumento = {0} OR ", Convert.ToInt32(Documenti.Tipo.FatturaDiAcquistoDifferita)))
-                    sb.Append(String.Format("IdTipoDocumento = {0} OR ", Convert.ToInt32(Documenti.Tipo.FatturaDiAcquistoImmediata)))
+                    sb.Append(String.Format("(IdTipoDocumento = {0} OR ", Convert.ToInt32(Enums.Documenti.Tipo.OrdineAFornitore)))
+                    sb.Append(String.Format("IdTipoDocumento = {0} OR ", Convert.ToInt32(Enums.Documenti.Tipo.DDTDiAcquisto)))
+                    sb.Append(String.Format("IdTipoDocumento = {0} OR ", Convert.ToInt32(Enums.Documenti.Tipo.FatturaDiAcquistoDifferita)))
+                    sb.Append(String.Format("IdTipoDocumento = {0} OR ", Convert.ToInt32(Enums.Documenti.Tipo.FatturaDiAcquistoImmediata)))
                     ' The parentheses close the OR list so that the IdAnagrafica condition applies
                     ' to all of it.
                     sb.Append(String.Format("{0}) AND ", filterDocumenti))
@@ -303,7 +303,7 @@ Partial Public Class DocumentoDataControl
 
 
         ' A payment is required except for Autofatture and for the three feature tags listed.
-        If Me.cboPagamento.Value Is DBNull.Value AndAlso Me.Feature.CurrentRow("Classe") <> Documenti.Classe.Autofatture _
+        If Me.cboPagamento.Value Is DBNull.Value AndAlso Me.Feature.CurrentRow("Classe") <> Enums.Documenti.Classe.Autofatture _
             AndAlso Me.Feature.Tag <> ExtendedList.ScaricoMerceSuCommessa _
             AndAlso Me.Feature.Tag <> ExtendedList.OrdineDaCliente _
             AndAlso Me.Feature.Tag <> ExtendedList.OrdineAFornitore Then

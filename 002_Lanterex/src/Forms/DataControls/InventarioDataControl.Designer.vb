@@ -46,7 +46,7 @@ Partial Class InventarioDataControl
         Me.lblNumeroArticoli = New System.Windows.Forms.Label()
         Me.edtTotale = New Janus.Windows.GridEX.EditControls.NumericEditBox()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.grdInventario = New Lanterex.Forms.DataControls.DataGridWithViews()
+        Me.grdInventario = New Lanterex.Forms.DataGridWithViews()
         CType(Me.gbBackground, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.tabInventari, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.tabInventari.SuspendLayout()
@@ -360,7 +360,7 @@ Partial Class InventarioDataControl
     Friend WithEvents tabGeneale As Janus.Windows.UI.Tab.UITabPage
     Friend WithEvents tabInventario As Janus.Windows.UI.Tab.UITabPage
 
-    Friend WithEvents grdInventario As Lanterex.Forms.DataControls.DataGridWithViews
+    Friend WithEvents grdInventario As Lanterex.Forms.DataGridWithViews
     Friend WithEvents UiGroupBox2 As Janus.Windows.EditControls.UIGroupBox
     Friend WithEvents Label18 As System.Windows.Forms.Label
     Friend WithEvents cboData As Janus.Windows.CalendarCombo.CalendarCombo

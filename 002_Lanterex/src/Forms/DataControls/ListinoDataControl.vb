@@ -310,7 +310,7 @@ OnExit:
     End Sub
 
     Private Sub OnCellUpdated(ByVal sender As System.Object, ByVal e As Janus.Windows.GridEX.ColumnActionEventArgs)
-      Dim grid As GridEX = CType(e.Column.GridEX, GridEX)
+      Dim grid As Janus.Windows.GridEX.GridEX = CType(e.Column.GridEX, Janus.Windows.GridEX.GridEX)
       grid.GetRow()
       Select Case e.Column.Key
         Case "IdArticolo"
@@ -345,7 +345,7 @@ OnExit:
     End Sub
 
     Friend Sub OnUpdatingRecord(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
-      Dim grid As GridEX = Me.Prezzi.GridEX
+      Dim grid As Janus.Windows.GridEX.GridEX = Me.Prezzi.GridEX
       If grid.GetRow IsNot Nothing AndAlso grid.GetRow.DataRow IsNot Nothing Then
         Dim row As DataRow = CType(grid.GetRow.DataRow, DataRowView).Row
         ' A price row must point to an article or a service. Setting RowError leaves the row in

@@ -16,7 +16,7 @@ Partial Class MagazzinoDataControl
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents gbBackground As Janus.Windows.EditControls.UIGroupBox
-    Friend WithEvents tabMagazzini As Lanterex.Forms.DataControls.TabControlWithAutoFocus
+    Friend WithEvents tabMagazzini As Lanterex.Forms.TabControlWithAutoFocus
     Friend WithEvents UiTabPage1 As Janus.Windows.UI.Tab.UITabPage
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents editNote As Janus.Windows.GridEX.EditControls.EditBox
@@ -38,7 +38,7 @@ Partial Class MagazzinoDataControl
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.gbBackground = New Janus.Windows.EditControls.UIGroupBox()
-        Me.tabMagazzini = New Lanterex.Forms.DataControls.TabControlWithAutoFocus(Me.components)
+        Me.tabMagazzini = New Lanterex.Forms.TabControlWithAutoFocus(Me.components)
         Me.UiTabPage1 = New Janus.Windows.UI.Tab.UITabPage()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.editNote = New Janus.Windows.GridEX.EditControls.EditBox()

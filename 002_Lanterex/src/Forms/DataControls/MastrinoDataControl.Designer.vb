@@ -28,13 +28,13 @@ Partial Class MastrinoDataControl
         Dim UiComboBoxItem3 As Janus.Windows.EditControls.UIComboBoxItem = New Janus.Windows.EditControls.UIComboBoxItem()
         Me.gbBackground = New Janus.Windows.EditControls.UIGroupBox()
         Me.UiGroupBox2 = New Janus.Windows.EditControls.UIGroupBox()
-        Me.Mastrini = New Lanterex.Forms.DataControls.DataGridWithViews()
+        Me.Mastrini = New Lanterex.Forms.DataGridWithViews()
         Me.UiGroupBox1 = New Janus.Windows.EditControls.UIGroupBox()
         Me.chkElaboraControPartite = New Janus.Windows.EditControls.UICheckBox()
         Me.btnElabora = New Janus.Windows.EditControls.UIButton()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.cboAlConto = New Lanterex.Forms.DataControls.ContiMultiColumnCombo()
-        Me.cboConto = New Lanterex.Forms.DataControls.ContiMultiColumnCombo()
+        Me.cboAlConto = New Lanterex.Forms.ContiMultiColumnCombo()
+        Me.cboConto = New Lanterex.Forms.ContiMultiColumnCombo()
         Me.cboDataAl = New Janus.Windows.CalendarCombo.CalendarCombo()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.cboDataDal = New Janus.Windows.CalendarCombo.CalendarCombo()
@@ -323,10 +323,10 @@ Partial Class MastrinoDataControl
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents cboDataDal As Janus.Windows.CalendarCombo.CalendarCombo
     Friend WithEvents Label18 As System.Windows.Forms.Label
-    Friend WithEvents cboConto As Lanterex.Forms.DataControls.ContiMultiColumnCombo
+    Friend WithEvents cboConto As Lanterex.Forms.ContiMultiColumnCombo
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents cboAlConto As Lanterex.Forms.DataControls.ContiMultiColumnCombo
-    Friend WithEvents Mastrini As Lanterex.Forms.DataControls.DataGridWithViews
+    Friend WithEvents cboAlConto As Lanterex.Forms.ContiMultiColumnCombo
+    Friend WithEvents Mastrini As Lanterex.Forms.DataGridWithViews
     Friend WithEvents chkElaboraControPartite As Janus.Windows.EditControls.UICheckBox
 End Class
 End Namespace

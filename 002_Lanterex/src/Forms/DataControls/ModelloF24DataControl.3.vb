@@ -422,7 +422,7 @@ Partial Public Class ModelloF24DataControl
     ''' </summary>
     Friend Overrides Sub UpdateChanges(ByVal deleting As Boolean)
         If Not deleting Then
-            Tools.GenericTools.UpdateCompany(DataProvider.DataKeys.TipoPagamentoF24, DataProvider.DataKeys.TributoF24)
+            Tools.GenericTools.UpdateCompany(DataProvider.DataKeys.ModelliF24, DataProvider.DataKeys.Tributi)
         Else
             MyBase.UpdateChanges(deleting)
         End If

@@ -45,10 +45,10 @@ Public Class MovimentoMerceDataControl
 
         ' The edit button on the article combo appears only when at least one of these modules is
         ' licensed.
-        If License.Modules(ApplicationModulesList.CapoConto).Active Or _
-            License.Modules(ApplicationModulesList.Commercio).Active Or _
-            License.Modules(ApplicationModulesList.Produzione).Active Or _
-            License.Modules(ApplicationModulesList.CRM).Active Then
+        If Licensing.License.Modules(ApplicationModulesList.CapoConto).Active Or _
+            Licensing.License.Modules(ApplicationModulesList.Commercio).Active Or _
+            Licensing.License.Modules(ApplicationModulesList.Produzione).Active Or _
+            Licensing.License.Modules(ApplicationModulesList.CRM).Active Then
             cboArticolo.ShowEditButton = True
         Else
             cboArticolo.ShowEditButton = False
@@ -552,7 +552,7 @@ Public Class MovimentoMerceDataControl
     ''' </summary>
     Private Function GetIva(ByVal id As Object) As DataRowView
         If id IsNot Nothing Then
-            Dim dvCodiciIva As ADataView = GenericTools.DataProvider.GetData(DataKeys.IvaCodici)
+            Dim dvCodiciIva As ADataView = GenericTools.DataProvider.GetData(DataKeys.CausaliIVA)
             dvCodiciIva.RowFilter = "Id = " & id.ToString
             If dvCodiciIva.Count = 1 Then
                 Return dvCodiciIva(0)
@@ -698,7 +698,7 @@ Public Class MovimentoMerceDataControl
             If Not idReparto Is System.DBNull.Value Then
                 .SetValue("IdReparto", idReparto)
             End If
-            If gestione = Articoli.Gestione.Abbigliamento Then
+            If gestione = Enums.Articoli.Gestione.Abbigliamento Then
                 .SetValue("IdTaglia", articolo("IdTaglia"))
             Else
                 .SetValue("IdTaglia", System.DBNull.Value)
@@ -780,7 +780,7 @@ Public Class MovimentoMerceDataControl
         If articolo Is Nothing Then articolo = GetArticle()
 
         ' With no article, IdListino is locked and the Select below runs with this initial value.
-        Dim gestione As Articoli.Gestione = 1
+        Dim gestione As Enums.Articoli.Gestione = 1
         If articolo Is Nothing Then
             grdRighe.GridEX.RootTable.Columns("IdListino").EditType = EditType.NoEdit
         Else
@@ -789,7 +789,7 @@ Public Class MovimentoMerceDataControl
         End If
 
         Select Case gestione
-            Case Articoli.Gestione.Abbigliamento
+            Case Enums.Articoli.Gestione.Abbigliamento
                 ' Carica l'elenco delle possibili taglie e dei colori legati all'articolo.
                 With grdRighe.GridEX.RootTable
                     .Columns("Tag").EditType = EditType.DropDownList
@@ -846,7 +846,7 @@ Public Class MovimentoMerceDataControl
                         .Enabled = True
                     End With
                 End With
-            Case Articoli.Gestione.Lotti, Articoli.Gestione.Seriali
+            Case Enums.Articoli.Gestione.Lotti, Enums.Articoli.Gestione.Seriali
                 ' Carica l'elenco dei possibili lotti che sono legati ad una tabella figlia dell'articolo.
                 With grdRighe.GridEX.RootTable
                     .Columns("Tag").EditType = EditType.AutoComplete
@@ -893,7 +893,7 @@ Public Class MovimentoMerceDataControl
                 End With
             ' Plain articles have no size, colour or lot, so these columns are locked and any
             ' value left from another article type is cleared.
-            Case Articoli.Gestione.Normale
+            Case Enums.Articoli.Gestione.Normale
                 ' Blocca la modifica di tutte le colonne dipendenti dall'articolo.
                 With grdRighe.GridEX.RootTable
                     DisableColumnField(.Columns("Tag"))
@@ -1102,7 +1102,7 @@ Public Class MovimentoMerceDataControl
                 ' The flag is restored in Finally, so it returns to True even when the update
                 ' fails.
                 GenericTools.DataProvider.AcceptChangesDuringUpdate = False
-                GenericTools.UpdateCompany({DataKeys.AzioniMagazzino, DataKeys.AzioniMerci})
+                GenericTools.UpdateCompany({DataKeys.GiornaleMagazzino, DataKeys.Movimenti})
             Finally
                 GenericTools.DataProvider.AcceptChangesDuringUpdate = True
             End Try
@@ -1112,7 +1112,7 @@ Public Class MovimentoMerceDataControl
             Try
                 Dim dvGiornale As DataRowView = Feature.CurrentRow
                 ' La routine non è eseguita solo con lo scontrino.
-                If Not dvGiornale Is Nothing Then Giacenze.Aggiorna(dvGiornale, False, False)
+                If Not dvGiornale Is Nothing Then Tools.Merci.Giacenze.Aggiorna(dvGiornale, False, False)
                 ' Devo forzare l'accept perché il recupero dei dati su cui basare l'aggiornamento
                 ' delle giacenze lo fa leggendo dalla tabella sul db.
                 With GenericTools.DataProvider.CompanyDataSet
@@ -1122,7 +1122,7 @@ Public Class MovimentoMerceDataControl
                 ' Necessario l'update della company per ricaricare le giacenze nel motore db e poterle
                 ' mostrare nella stessa form di immissione movimenti.
                 GenericTools.UpdateCompany({DataKeys.Articoli, DataKeys.Giacenze})
-                Giacenze.MostraSottoscorta()
+                Tools.Merci.Giacenze.MostraSottoscorta()
             Catch ex As Exception
                 GenericTools.ShowMessage(ex)
             End Try

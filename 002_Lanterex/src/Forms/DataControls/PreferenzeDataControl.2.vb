@@ -86,7 +86,7 @@ Namespace Forms.DataControls
       With Me.cboBarcode
         .DisplayMember = "Nome"
         .ValueMember = "Codice"
-        .DataSource = Tools.GenericTools.DataProvider.GetData(DataProvider.DataKeys.TipoBarcode)
+        .DataSource = Tools.GenericTools.DataProvider.GetData(DataProvider.DataKeys.Barcodes)
       End With
       Me.AddBinding(Me.editDataSpeciale1, "Text", "DataSpeciale1")
       Me.AddBinding(Me.editDataSpeciale2, "Text", "DataSpeciale2")

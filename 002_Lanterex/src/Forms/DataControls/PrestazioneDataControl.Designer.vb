@@ -1,7 +1,7 @@
 Namespace Forms.DataControls
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class PrestazioneDataControl
-    Inherits Lanterex.Forms.DataControl
+    Inherits Lanterex.Forms.DataControls.DataControl
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -4,7 +4,7 @@ Namespace Forms.DataControls
 ''' Nome is empty.
 ''' </summary>
 Public Class PrestazioneDataControl
-    Inherits Lanterex.Forms.DataControl
+    Inherits Lanterex.Forms.DataControls.DataControl
 
     Protected Overrides Sub OnDataSourceChanged()
         With cboCategoria

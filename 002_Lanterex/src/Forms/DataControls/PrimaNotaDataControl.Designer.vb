@@ -49,7 +49,7 @@ Partial Class PrimaNotaDataControl
     Me.cboTipo = New Janus.Windows.EditControls.UIComboBox()
     Me.editDocumentoId = New Janus.Windows.GridEX.EditControls.EditBox()
     Me.editScadenzaId = New Janus.Windows.GridEX.EditControls.EditBox()
-    Me.cboSoggetto = New Lanterex.Forms.DataControls.AnagraficaMultiColumnCombo()
+    Me.cboSoggetto = New Lanterex.Forms.AnagraficaMultiColumnCombo()
     Me.editRifPagamento = New Janus.Windows.GridEX.EditControls.EditBox()
     Me.editNote = New Janus.Windows.GridEX.EditControls.EditBox()
     CType(Me.gbDocumento, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -405,7 +405,7 @@ Partial Class PrimaNotaDataControl
     Me.cboSoggetto.GridEX = Nothing
     Me.cboSoggetto.Location = New System.Drawing.Point(84, 84)
     Me.cboSoggetto.Name = "cboSoggetto"
-    Me.cboSoggetto.NotInListAction = Lanterex.Forms.DataControls.MultiColumnDataBoundCombo.NotInListActionValues.DenyItem
+    Me.cboSoggetto.NotInListAction = Lanterex.Forms.MultiColumnDataBoundCombo.NotInListActionValues.DenyItem
     Me.cboSoggetto.ProcessUpDownArrowKeys = True
     Me.cboSoggetto.SelectedIndex = -1
     Me.cboSoggetto.SelectedItem = Nothing

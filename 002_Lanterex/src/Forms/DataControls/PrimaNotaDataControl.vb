@@ -122,17 +122,17 @@ Namespace Forms.DataControls
         Dim Campo As String = String.Empty
         Dim ControlloFocus As Control
         With myScadenza
-          Dim tipo As Scadenze.Tipo = .TipoScadenza
+          Dim tipo As Enums.Scadenze.Tipo = .TipoScadenza
           If Not .IdAnagrafica = cboSoggetto.Value Then
             Campo = "Soggetto"
             ControlloFocus = cboSoggetto
           ElseIf Not .IsIdModalitàPagamentoNull AndAlso Not .IdModalitàPagamento = cboModalita.SelectedValue Then
             Campo = "Modalità di pagamento"
             ControlloFocus = cboModalita
-          ElseIf (tipo = Scadenze.Tipo.Cliente OrElse tipo = Scadenze.Tipo.PresoAReddito) AndAlso Not .ImportoDaPagare = editImportoEntrata.Value Then
+          ElseIf (tipo = Enums.Scadenze.Tipo.Cliente OrElse tipo = Enums.Scadenze.Tipo.PresoAReddito) AndAlso Not .ImportoDaPagare = editImportoEntrata.Value Then
             Campo = "Importo da pagare"
             ControlloFocus = editImportoEntrata
-          ElseIf (tipo = Scadenze.Tipo.Fornitore OrElse tipo = Scadenze.Tipo.AltroFornitore) AndAlso Not .ImportoDaPagare = editImportoUscita.Value Then
+          ElseIf (tipo = Enums.Scadenze.Tipo.Fornitore OrElse tipo = Enums.Scadenze.Tipo.AltroFornitore) AndAlso Not .ImportoDaPagare = editImportoUscita.Value Then
             Campo = "Importo da pagare"
             ControlloFocus = editImportoUscita
           ElseIf Not cboData.BindableValue = myScadenza.DataScadenza Then
@@ -342,7 +342,7 @@ Namespace Forms.DataControls
       If myScadenza IsNot Nothing Then
         ' prima nota
         Select Case myScadenza.TipoScadenza
-          Case Scadenze.Tipo.Cliente, Scadenze.Tipo.PresoAReddito
+          Case Enums.Scadenze.Tipo.Cliente, Enums.Scadenze.Tipo.PresoAReddito
             ' 1 and 2 are the values of the Entrata and Uscita items of cboTipo. Every type other
             ' than customer or income is booked as outgoing.
             cboTipo.SelectedValue = 1

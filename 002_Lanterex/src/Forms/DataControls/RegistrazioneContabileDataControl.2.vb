@@ -363,11 +363,11 @@ Partial Public Class RegistrazioneContabileDataControl
             gdd = Dettagli.GridEX.RootTable.Columns("NomeConto").DropDown
             Dim key As Lanterex.Data.DataProvider.DataKeys
             If tipo = Enums.PianoDeiConti.TipoConto.Ordinario OrElse tipo = Enums.PianoDeiConti.TipoConto.RegFondiTes Then
-                key = Data.DataProvider.DataKeys.PianoDeiConti
+                key = Data.DataProvider.DataKeys.Conti
             ElseIf tipo = Enums.PianoDeiConti.TipoConto.Cliente Then
-                key = Data.DataProvider.DataKeys.SchedaCliente
+                key = Data.DataProvider.DataKeys.SchedeClienti
             ElseIf tipo = Enums.PianoDeiConti.TipoConto.Fornitore Then
-                key = Data.DataProvider.DataKeys.SchedaFornitore
+                key = Data.DataProvider.DataKeys.SchedeFornitori
             End If
             Dim dv As DataView = Lanterex.Tools.GenericTools.DataProvider.GetData(key)
             dv.RowFilter = "Conto is not null OR Conto <> ''"
@@ -376,7 +376,7 @@ Partial Public Class RegistrazioneContabileDataControl
             ' c1 and c2 stay Nothing unless the PianoDeiConti list is used, and the check below
             ' relies on that.
             Dim displayfield As String = "", c1, c2 As Janus.Windows.GridEX.GridEXColumn
-            If key = Lanterex.Data.DataProvider.DataKeys.PianoDeiConti Then
+            If key = Lanterex.Data.DataProvider.DataKeys.Conti Then
                 gdd.ValueMember = "Nome"
                 gdd.DisplayMember = "Nome"
                 displayfield = "Nome"
@@ -414,7 +414,7 @@ Partial Public Class RegistrazioneContabileDataControl
     End Sub
 
     Private Function GetIva(ByVal id As Object) As DataRowView
-        Dim dv As Data.DataProvider.ADataView = Tools.GenericTools.DataProvider.GetData(Data.DataProvider.DataKeys.CausaleIva)
+        Dim dv As Data.DataProvider.ADataView = Tools.GenericTools.DataProvider.GetData(Data.DataProvider.DataKeys.CausaliIVA)
         ' Returns Nothing unless exactly one row matches, so a missing or duplicated Id yields no
         ' causale.
         dv.RowFilter = "Id = " & id.ToString()

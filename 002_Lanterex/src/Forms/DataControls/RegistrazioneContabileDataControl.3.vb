@@ -34,10 +34,10 @@ Partial Public Class RegistrazioneContabileDataControl
                     If sourceRow("Conto") Is DBNull.Value = False Then
                         If sourceRow("TipoConto") = PianoDeiConti.TipoConto.Cliente Then
                             idCausale = 2
-                            key = DataKeys.Clienti
+                            key = DataKeys.SchedeClienti
                         ElseIf sourceRow("TipoConto") = PianoDeiConti.TipoConto.Fornitore Then
                             idCausale = 1
-                            key = DataKeys.Fornitori
+                            key = DataKeys.SchedeFornitori
                         End If
                         ' An Integer compared with Nothing is compared with 0. This exits, keeping
                         ' the current link, when the account is neither a customer nor a supplier.
@@ -60,7 +60,7 @@ Partial Public Class RegistrazioneContabileDataControl
                             ' RowFilter date literals go between # signs in month/day/year order,
                             ' whatever the user's date format.
                             sb.Append(String.Format(" AND DocumentoData = #{0}#", CDate(Me.cboDataDocumento.Value).ToString("MM/dd/yyyy")))
-                            Dim dvAll As DataView = GenericTools.DataProvider.GetData(DataKeys.EmissioniIVAClienti)
+                            Dim dvAll As DataView = GenericTools.DataProvider.GetData(DataKeys.CastellettoIVA)
                             dvAll.RowFilter = sb.ToString
                             ' The link is written only on a unique match. No match or several
                             ' matches fall through and clear the link.
@@ -315,11 +315,11 @@ Partial Public Class RegistrazioneContabileDataControl
             ' sounds and the combo opens with whatever list it had before.
             If Me.Dettagli.GridEX.GetValue("TipoConto") Is DBNull.Value = False Then
                 If Me.Dettagli.GridEX.GetValue("TipoConto") = PianoDeiConti.TipoConto.Cliente Then
-                    Me.cboConto.Feature = Feature.Features.Item(Features.ExtendedList.EsClienteList)
+                    Me.cboConto.Feature = Feature.Features(Features.ExtendedList.EsClienteList)
                 ElseIf Me.Dettagli.GridEX.GetValue("TipoConto") = PianoDeiConti.TipoConto.Fornitore Then
-                    Me.cboConto.Feature = Feature.Features.Item(Features.ExtendedList.EsFornitoreList)
+                    Me.cboConto.Feature = Feature.Features(Features.ExtendedList.EsFornitoreList)
                 Else
-                    Me.cboConto.Feature = Feature.Features.Item(Features.ExtendedList.Conti)
+                    Me.cboConto.Feature = Feature.Features(Features.ExtendedList.Conti)
                 End If
             Else
                 Beep()

@@ -41,7 +41,7 @@ Partial Public Class RegistrazioneContabileDataControl
             Me.cboDataCompetenza.Focus()
             Return False
 
-        ElseIf cboTipoRegistrazione.SelectedValue <> RegistrazioniContabili.Tipo.RegistrazioneEconomicaSoloConto Then
+        ElseIf cboTipoRegistrazione.SelectedValue <> Enums.RegistrazioniContabili.Tipo.RegistrazioneEconomicaSoloConto Then
 
             ' Document date, number, counterparty, VAT register and both detail grids are required
             ' for every registration type except RegistrazioneEconomicaSoloConto.
@@ -119,13 +119,13 @@ Partial Public Class RegistrazioneContabileDataControl
             ' mismatch warning is skipped.
             If cboRegistroIva.SelectedItem IsNot Nothing AndAlso cboRegistroIva.SelectedItem.DataRow IsNot Nothing Then
                 tipo = CInt(CType(cboRegistroIva.SelectedItem.DataRow, DataRowView)("tipo"))
-                If Me.cboTipoRegistrazione.SelectedValue = RegistrazioniContabili.Tipo.RegistrazioneEconomicaIncrocio Then
+                If Me.cboTipoRegistrazione.SelectedValue = Enums.RegistrazioniContabili.Tipo.RegistrazioneEconomicaIncrocio Then
                     ' For Incrocio, registers of tipo 3 or 4 raise the warning. For SoloDocumento,
                     ' tipo 1, 2 or 5 do. Other registration types never warn.
                     If tipo = 3 OrElse tipo = 4 Then
                         avviso = True
                     End If
-                ElseIf Me.cboTipoRegistrazione.SelectedValue = RegistrazioniContabili.Tipo.RegistrazioneEconomicaSoloDocumento Then
+                ElseIf Me.cboTipoRegistrazione.SelectedValue = Enums.RegistrazioniContabili.Tipo.RegistrazioneEconomicaSoloDocumento Then
                     If tipo = 1 OrElse tipo = 2 OrElse tipo = 5 Then
                         avviso = True
                     End If
@@ -386,7 +386,7 @@ Partial Public Class RegistrazioneContabileDataControl
                 .DisplayMember = "NumeroRegistrazione"
                 ' cboEmissione takes its rows straight from GetData instead of a Feature, and the
                 ' sort below lists the newest registration date first.
-                .DataSource = Lanterex.Tools.GenericTools.DataProvider.GetData(DataProvider.DataKeys.DatiEmissione)
+                .DataSource = Lanterex.Tools.GenericTools.DataProvider.GetData(DataProvider.DataKeys.RegistriIva)
                 .ValueMember = "Id"
                 With .DropDownList
                     .RetrieveStructure()
@@ -534,7 +534,7 @@ Partial Public Class RegistrazioneContabileDataControl
 
         Dim rv As DataView
 
-        If Me.cboTipoRegistrazione.SelectedValue = RegistrazioniContabili.Tipo.RegistrazioneEconomicaIncrocio Then
+        If Me.cboTipoRegistrazione.SelectedValue = Enums.RegistrazioniContabili.Tipo.RegistrazioneEconomicaIncrocio Then
             ' Vendite
             rv = row.CreateChildView("FK_Anagrafiche_SchedeClienti")
             If rv.Count > 0 Then
@@ -548,7 +548,7 @@ Partial Public Class RegistrazioneContabileDataControl
             Else
                 Beep()
             End If
-        ElseIf Me.cboTipoRegistrazione.SelectedValue = RegistrazioniContabili.Tipo.RegistrazioneEconomicaSoloDocumento Then
+        ElseIf Me.cboTipoRegistrazione.SelectedValue = Enums.RegistrazioniContabili.Tipo.RegistrazioneEconomicaSoloDocumento Then
             ' Acquisti
             rv = row.CreateChildView("FK_Anagrafiche_SchedeFornitori")
             If rv.Count > 0 Then
@@ -560,7 +560,7 @@ Partial Public Class RegistrazioneContabileDataControl
             Else
                 Beep()
             End If
-        ElseIf Me.cboTipoRegistrazione.SelectedValue = RegistrazioniContabili.Tipo.RegistrazioneEconomicaSoloConto Then
+        ElseIf Me.cboTipoRegistrazione.SelectedValue = Enums.RegistrazioniContabili.Tipo.RegistrazioneEconomicaSoloConto Then
             If row("IsCliente") = True And row("IsFornitore") = True Then
                 ' For a counterparty that is both client and supplier, TipoAnagrafica picks the
                 ' client or supplier card. Any other value leaves the account untouched.

@@ -549,11 +549,11 @@ Partial Public Class RegistrazioneContabileDataControl
             ' Acquisto with no registry.
             If tipoConto = PianoDeiConti.TipoConto.Cliente Then
                 ' dobbiamo impostare i dati creando il riferimento alla riga appena caricata perchÃ© ci andrÃ  ad influire
-                dataKey = DataProvider.DataKeys.ListinoClienti
+                dataKey = DataProvider.DataKeys.Listini
                 regTipo = RegistrazioniContabili.Tipo.Acquisto
             ElseIf tipoConto = PianoDeiConti.TipoConto.Fornitore Then
                 ' dobbiamo impostare i dati creando il riferimento alla riga appena caricata perchÃ© ci andrÃ  ad influire
-                dataKey = DataProvider.DataKeys.ListinoFornitori
+                dataKey = DataProvider.DataKeys.Listini
                 regTipo = RegistrazioniContabili.Tipo.Vendita
             Else
                 ' in questa casistica (amministrative o a contabilitÃ  semplificata) Ã¨ possibile far scegliere tutti i tipi di documenti

@@ -31,8 +31,8 @@ Namespace Forms.DataControls
         ''' InitializeComponent. The views are fetched while the control is being built, before any
         ''' data is bound.
         ''' </summary>
-        Dim Partite As DataView = GenericTools.DataProvider.GetData(Data.DataProvider.DataKeys.PartiteContabili)
-        Dim Scad As DataView = GenericTools.DataProvider.GetData(Data.DataProvider.DataKeys.RegistrazioniScadenze)
+        Dim Partite As DataView = GenericTools.DataProvider.GetData(Data.DataProvider.DataKeys.Partite)
+        Dim Scad As DataView = GenericTools.DataProvider.GetData(Data.DataProvider.DataKeys.Scadenze)
 
 #End Region
 

@@ -1,6 +1,6 @@
 Namespace Forms.DataControls
 Partial Class RegistroIvaDataControl
-    Inherits Lanterex.Forms.DataControl
+    Inherits Lanterex.Forms.DataControls.DataControl
 
     'UserControl overrides dispose to clean up the component list.
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

@@ -2,6 +2,10 @@ Imports Lanterex.Forms
 
 Namespace Forms.DataControls
 Public Class RegistroIvaDataControl
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
 
     Protected Overrides Sub OnDataSourceChanged()
         AddBinding(editNome, "Text", "Nome")

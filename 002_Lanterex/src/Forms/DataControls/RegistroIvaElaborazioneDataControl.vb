@@ -159,24 +159,24 @@ Public Class RegistroIvaElaborazioneDataControl
         ' The designer gives the items 1–12 for the months, 13 for free choice, 14 for the year
         ' and 15–18 for the quarters, and the enum cases must keep matching these values.
         Select Case CInt(cboPeriodo.SelectedValue)
-            Case PeriodoCombo.PeriodoSelezionabile.PrimoTrimestre
+            Case PeriodoCombo.Periodi.Trimestre1
                 ' CType parses these strings with the current culture, so the day-first literals
                 ' need a culture that reads day/month/year.
                 cboDataDal.BindableValue = CType("01/01/" & Now.Year, Date)
                 cboDataAl.BindableValue = CType("31/03/" & Now.Year, Date)
-            Case PeriodoCombo.PeriodoSelezionabile.SecondoTrimestre
+            Case PeriodoCombo.Periodi.Trimestre2
                 cboDataDal.BindableValue = CType("01/04/" & Now.Year, Date)
                 cboDataAl.BindableValue = CType("30/06/" & Now.Year, Date)
-            Case PeriodoCombo.PeriodoSelezionabile.TerzoTrimestre
+            Case PeriodoCombo.Periodi.Trimestre3
                 cboDataDal.BindableValue = CType("01/07/" & Now.Year, Date)
                 cboDataAl.BindableValue = CType("30/09/" & Now.Year, Date)
-            Case PeriodoCombo.PeriodoSelezionabile.QuartoTrimestre
+            Case PeriodoCombo.Periodi.Trimestre4
                 cboDataDal.BindableValue = CType("01/10/" & Now.Year, Date)
                 cboDataAl.BindableValue = CType("31/12/" & Now.Year, Date)
-            Case PeriodoCombo.PeriodoSelezionabile.Gennaio
+            Case PeriodoCombo.Periodi.Gennaio
                 cboDataDal.BindableValue = CType("01/01/" & Now.Year, Date)
                 cboDataAl.BindableValue = CType("31/01/" & Now.Year, Date)
-            Case PeriodoCombo.PeriodoSelezionabile.Febbraio
+            Case PeriodoCombo.Periodi.Febbraio
                 cboDataDal.BindableValue = CType("01/02/" & Now.Year, Date)
                 ' Any year divisible by 4 gets the 29th, e.g. 2024 gives 29/02/2024.
                 If Now.Year Mod 4 = 0 Then
@@ -184,40 +184,40 @@ Public Class RegistroIvaElaborazioneDataControl
                 Else
                     cboDataAl.BindableValue = CType("28/02/" & Now.Year, Date)
                 End If
-            Case PeriodoCombo.PeriodoSelezionabile.Marzo
+            Case PeriodoCombo.Periodi.Marzo
                 cboDataDal.BindableValue = CType("01/03/" & Now.Year, Date)
                 cboDataAl.BindableValue = CType("31/03/" & Now.Year, Date)
-            Case PeriodoCombo.PeriodoSelezionabile.Aprile
+            Case PeriodoCombo.Periodi.Aprile
                 cboDataDal.BindableValue = CType("01/04/" & Now.Year, Date)
                 cboDataAl.BindableValue = CType("30/04/" & Now.Year, Date)
-            Case PeriodoCombo.PeriodoSelezionabile.Maggio
+            Case PeriodoCombo.Periodi.Maggio
                 cboDataDal.BindableValue = CType("01/05/" & Now.Year, Date)
                 cboDataAl.BindableValue = CType("31/05/" & Now.Year, Date)
-            Case PeriodoCombo.PeriodoSelezionabile.Giugno
+            Case PeriodoCombo.Periodi.Giugno
                 cboDataDal.BindableValue = CType("01/06/" & Now.Year, Date)
                 cboDataAl.BindableValue = CType("30/06/" & Now.Year, Date)
-            Case PeriodoCombo.PeriodoSelezionabile.Luglio
+            Case PeriodoCombo.Periodi.Luglio
                 cboDataDal.BindableValue = CType("01/07/" & Now.Year, Date)
                 cboDataAl.BindableValue = CType("31/07/" & Now.Year, Date)
-            Case PeriodoCombo.PeriodoSelezionabile.Agosto
+            Case PeriodoCombo.Periodi.Agosto
                 cboDataDal.BindableValue = CType("01/08/" & Now.Year, Date)
                 cboDataAl.BindableValue = CType("31/08/" & Now.Year, Date)
-            Case PeriodoCombo.PeriodoSelezionabile.Settembre
+            Case PeriodoCombo.Periodi.Settembre
                 cboDataDal.BindableValue = CType("01/09/" & Now.Year, Date)
                 cboDataAl.BindableValue = CType("30/09/" & Now.Year, Date)
-            Case PeriodoCombo.PeriodoSelezionabile.Ottobre
+            Case PeriodoCombo.Periodi.Ottobre
                 cboDataDal.BindableValue = CType("01/10/" & Now.Year, Date)
                 cboDataAl.BindableValue = CType("31/10/" & Now.Year, Date)
-            Case PeriodoCombo.PeriodoSelezionabile.Novembre
+            Case PeriodoCombo.Periodi.Novembre
                 cboDataDal.BindableValue = CType("01/11/" & Now.Year, Date)
                 cboDataAl.BindableValue = CType("30/11/" & Now.Year, Date)
-            Case PeriodoCombo.PeriodoSelezionabile.Dicembre
+            Case PeriodoCombo.Periodi.Dicembre
                 cboDataDal.BindableValue = CType("01/12/" & Now.Year, Date)
                 cboDataAl.BindableValue = CType("31/12/" & Now.Year, Date)
-            Case PeriodoCombo.PeriodoSelezionabile.Anno
+            Case PeriodoCombo.Periodi.Anno
                 cboDataDal.BindableValue = CType("01/01/" & Now.Year, Date)
                 cboDataAl.BindableValue = CType("31/12/" & Now.Year, Date)
-            Case PeriodoCombo.PeriodoSelezionabile.SceltaLibera
+            Case PeriodoCombo.Periodi.SceltaLibera
                 cboDataDal.BindableValue = CType("01/01/" & Now.Year, Date)
                 cboDataAl.BindableValue = Now
                 cboDataDal.ReadOnly = False

@@ -19,7 +19,7 @@ Public Class RepartoDataControl
             AddBinding(cboCausaleIVA, "SelectedValue", "IdCausaleIVA")
             cboCausaleIVA.DisplayMember = "Nome"
             cboCausaleIVA.ValueMember = "Id"
-            cboCausaleIVA.Feature = Lanterex.Features.Feature.Features(ExtendedList.CausaleIva)
+            cboCausaleIVA.Feature = Me.Feature.Features(ExtendedList.CausaleIva)
         End If
 
         ' The number is bound through Text, not Value, so the empty-text check in ValidateData

@@ -47,7 +47,7 @@ Partial Class ScadenzaDataControl
     Friend WithEvents editBancaAnagrafica As Janus.Windows.GridEX.EditControls.EditBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents editPartitaAnno As Janus.Windows.GridEX.EditControls.NumericEditBox
-    Friend WithEvents cboAnagrafica As Lanterex.Forms.DataControls.AnagraficaDataPanel
+    Friend WithEvents cboAnagrafica As Lanterex.Forms.AnagraficaDataPanel
     Friend WithEvents editTipoDocumento As Janus.Windows.GridEX.EditControls.EditBox
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents Label15 As System.Windows.Forms.Label
@@ -91,7 +91,7 @@ Partial Class ScadenzaDataControl
         Me.editNumDoc_Testo = New Janus.Windows.GridEX.EditControls.EditBox()
         Me.editTipoDocumento = New Janus.Windows.GridEX.EditControls.EditBox()
         Me.Label14 = New System.Windows.Forms.Label()
-        Me.cboAnagrafica = New Lanterex.Forms.DataControls.AnagraficaDataPanel()
+        Me.cboAnagrafica = New Lanterex.Forms.AnagraficaDataPanel()
         Me.editBancaAnagrafica = New Janus.Windows.GridEX.EditControls.EditBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()

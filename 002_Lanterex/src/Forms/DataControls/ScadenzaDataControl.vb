@@ -13,13 +13,13 @@ Public Class ScadenzaDataControl
             With cboModalitàPagamento
                 .DisplayMember = "Nome"
                 .ValueMember = "Id"
-                .Feature = Lanterex.Feature.Features(Lanterex.Features.ExtendedList.ModalitàPagamento)
+                .Feature = Me.Feature.Features(Lanterex.Features.ExtendedList.ModalitàPagamento)
             End With
             ' Bindings are added only when a data provider exists. The base call comes after them,
             ' once they are in place.
             AddBinding(cboModalitàPagamento, "SelectedValue", "IdModalitàPagamento")
             AddBinding(cboAnagrafica.cboAnagrafica, "Value", "IdAnagrafica")
-            cboAnagrafica.Feature = Lanterex.Feature.Features(Lanterex.Features.ExtendedList.Anagrafiche)
+            cboAnagrafica.Feature = Me.Feature.Features(Lanterex.Features.ExtendedList.Anagrafiche)
             AddBinding(cboTipoScadenza, "SelectedValue", "TipoScadenza")
             AddBinding(cboDataDocumento, "BindableValue", "DocumentoData")
             AddBinding(cboDataPagamento, "BindableValue", "DataPagamento")
@@ -52,7 +52,7 @@ Public Class ScadenzaDataControl
             Static ParametriAbi As DataRowView
             ' Static locals are read only on the first call for this instance, so later changes to
             ' the parameters row are not seen.
-            Static SP As DataView = Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Parametri)
+            Static SP As DataView = Lanterex.Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Preferenze)
             ' If the parameters view does not hold exactly one row, the visible checkbox and its
             ' tab stops stay as they were.
             If SP.Count = 1 Then

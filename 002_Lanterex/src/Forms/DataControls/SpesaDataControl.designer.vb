@@ -30,7 +30,7 @@ Partial Class SpesaDataControl
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SpesaDataControl))
         Me.gbBackGround = New Janus.Windows.EditControls.UIGroupBox()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me.cboIVA = New Lanterex.Forms.DataControls.MultiColumnDataBoundCombo()
+        Me.cboIVA = New Lanterex.Forms.MultiColumnDataBoundCombo()
         Me.editNome = New Janus.Windows.GridEX.EditControls.EditBox()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -78,7 +78,7 @@ Partial Class SpesaDataControl
         Me.cboIVA.GridEX = Nothing
         Me.cboIVA.Location = New System.Drawing.Point(101, 27)
         Me.cboIVA.Name = "cboIVA"
-        Me.cboIVA.NotInListAction = Lanterex.Forms.DataControls.MultiColumnDataBoundCombo.NotInListActionValues.IgnoreItem
+        Me.cboIVA.NotInListAction = Lanterex.Forms.MultiColumnDataBoundCombo.NotInListActionValues.IgnoreItem
         Me.cboIVA.SelectedIndex = -1
         Me.cboIVA.SelectedItem = Nothing
         Me.cboIVA.ShouldUpdateDataBase = True

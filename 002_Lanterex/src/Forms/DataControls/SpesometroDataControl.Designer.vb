@@ -25,13 +25,13 @@ Partial Class SpesometroDataControl
         Dim UiComboBoxItem1 As Janus.Windows.EditControls.UIComboBoxItem = New Janus.Windows.EditControls.UIComboBoxItem()
         Dim UiComboBoxItem2 As Janus.Windows.EditControls.UIComboBoxItem = New Janus.Windows.EditControls.UIComboBoxItem()
         Me.gbBackground = New Janus.Windows.EditControls.UIGroupBox()
-        Me.tabSpesometro = New Lanterex.Forms.DataControls.TabControlWithAutoFocus(Me.components)
+        Me.tabSpesometro = New Lanterex.Forms.TabControlWithAutoFocus(Me.components)
         Me.tabDocumenti = New Janus.Windows.UI.Tab.UITabPage()
         Me.grdDocumenti = New Janus.Windows.GridEX.GridEX()
         Me.salva = New Janus.Windows.EditControls.UIButton()
         Me.carica = New Janus.Windows.EditControls.UIButton()
         Me.elabora = New Janus.Windows.EditControls.UIButton()
-        Me.tabGenerale = New Lanterex.Forms.DataControls.TabControlWithAutoFocus(Me.components)
+        Me.tabGenerale = New Lanterex.Forms.TabControlWithAutoFocus(Me.components)
         Me.tabImpostazioni = New Janus.Windows.UI.Tab.UITabPage()
         Me.UiGroupBox3 = New Janus.Windows.EditControls.UIGroupBox()
         Me.periodo = New Janus.Windows.EditControls.UIComboBox()
@@ -464,7 +464,7 @@ Partial Class SpesometroDataControl
 
     End Sub
     Friend WithEvents gbBackground As Janus.Windows.EditControls.UIGroupBox
-    Friend WithEvents tabGenerale As Lanterex.Forms.DataControls.TabControlWithAutoFocus
+    Friend WithEvents tabGenerale As Lanterex.Forms.TabControlWithAutoFocus
     Friend WithEvents tabImpostazioni As Janus.Windows.UI.Tab.UITabPage
     Friend WithEvents UiGroupBox3 As Janus.Windows.EditControls.UIGroupBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
@@ -490,7 +490,7 @@ Partial Class SpesometroDataControl
     Friend WithEvents salva As Janus.Windows.EditControls.UIButton
     Friend WithEvents carica As Janus.Windows.EditControls.UIButton
     Friend WithEvents elabora As Janus.Windows.EditControls.UIButton
-    Friend WithEvents tabSpesometro As Lanterex.Forms.DataControls.TabControlWithAutoFocus
+    Friend WithEvents tabSpesometro As Lanterex.Forms.TabControlWithAutoFocus
     Friend WithEvents tabDocumenti As Janus.Windows.UI.Tab.UITabPage
     Friend WithEvents grdDocumenti As Janus.Windows.GridEX.GridEX
     Friend WithEvents periodo As Janus.Windows.EditControls.UIComboBox

@@ -287,13 +287,13 @@ Partial Public Class SpesometroDataControl
 
             ' Document types not listed here are reported as "TD01".
             Select Case tipo
-                Case Lanterex.Enums.Documenti.Tipo.FatturaImmediataDiAccompagnamento,
-                    Lanterex.Enums.Documenti.Tipo.AutofatturaPerAcquistoDaUE
+                Case Lanterex.Enums.Documenti.Tipo.NotaCredito,
+                    Lanterex.Enums.Documenti.Tipo.NotaCreditoFornitore
 
                     .TipoDocumento = "TD04"
 
-                Case Lanterex.Enums.Documenti.Tipo.FatturaImportazioneDaExtraUE,
-                    Lanterex.Enums.Documenti.Tipo.AutofatturaPerAcquistoDaExtraUE
+                Case Lanterex.Enums.Documenti.Tipo.NotaDebito,
+                    Lanterex.Enums.Documenti.Tipo.NotaDebitoFornitore
 
                     .TipoDocumento = "TD05"
 
@@ -500,7 +500,7 @@ Partial Public Class SpesometroDataControl
         ' Only issued or registered documents are included; drafts and other states are excluded.
         sb.Append(String.Format("(Stato = {0} OR Stato = {1})",
                                 CInt(Lanterex.Enums.Documenti.Stato.Emesso),
-                                CInt(Lanterex.Enums.Documenti.Stato.Registrato)))
+                                CInt(Lanterex.Enums.Documenti.Stato.Fatturato)))
 
         sb.Append(" AND ")
 
@@ -509,24 +509,24 @@ Partial Public Class SpesometroDataControl
             Case TipologiaComunicazioneEnum.FattureEmesse
                 sb.Append(
                     String.Format("(IdTipoDocumento = {0} OR IdTipoDocumento = {1} OR IdTipoDocumento = {2} OR IdTipoDocumento = {3} OR IdTipoDocumento = {4} OR IdTipoDocumento = {5} OR IdTipoDocumento = {6})",
-                                 CInt(Lanterex.Enums.Documenti.Tipo.Fattura),
+                                 CInt(Lanterex.Enums.Documenti.Tipo.FatturaAcconto),
                                  CInt(Lanterex.Enums.Documenti.Tipo.FatturaAccompagnatoria),
                                  CInt(Lanterex.Enums.Documenti.Tipo.FatturaDifferita),
-                                 CInt(Lanterex.Enums.Documenti.Tipo.FatturaReverseCharge),
-                                 CInt(Lanterex.Enums.Documenti.Tipo.FatturaImportazioneDaUE),
-                                 CInt(Lanterex.Enums.Documenti.Tipo.FatturaImmediataDiAccompagnamento),
-                                 CInt(Lanterex.Enums.Documenti.Tipo.FatturaImportazioneDaExtraUE)))
+                                 CInt(Lanterex.Enums.Documenti.Tipo.FatturaProfessionista),
+                                 CInt(Lanterex.Enums.Documenti.Tipo.RicevutaFiscale),
+                                 CInt(Lanterex.Enums.Documenti.Tipo.NotaCredito),
+                                 CInt(Lanterex.Enums.Documenti.Tipo.NotaDebito)))
 
 
             Case TipologiaComunicazioneEnum.FattureRicevute
                 sb.Append(
                     String.Format("(IdTipoDocumento = {0} OR IdTipoDocumento = {1} OR IdTipoDocumento = {2} OR IdTipoDocumento = {3} OR IdTipoDocumento = {4} OR IdTipoDocumento = {5})",
-                                 CInt(Lanterex.Enums.Documenti.Tipo.BollaDiAccompagnamentoPerAcquisto),
-                                 CInt(Lanterex.Enums.Documenti.Tipo.NotaCreditoPerAcquisto),
-                                 CInt(Lanterex.Enums.Documenti.Tipo.VenditaDiInvestimento),
-                                 CInt(Lanterex.Enums.Documenti.Tipo.NotaCreditoReverseCharge),
-                                 CInt(Lanterex.Enums.Documenti.Tipo.AutofatturaPerAcquistoDaUE),
-                                 CInt(Lanterex.Enums.Documenti.Tipo.AutofatturaPerAcquistoDaExtraUE)))
+                                 CInt(Lanterex.Enums.Documenti.Tipo.FatturaAccompagnatoriaFornitore),
+                                 CInt(Lanterex.Enums.Documenti.Tipo.FatturaDifferitaFornitore),
+                                 CInt(Lanterex.Enums.Documenti.Tipo.FatturaProfessionistaFornitore),
+                                 CInt(Lanterex.Enums.Documenti.Tipo.FatturaAccontoFornitore),
+                                 CInt(Lanterex.Enums.Documenti.Tipo.NotaCreditoFornitore),
+                                 CInt(Lanterex.Enums.Documenti.Tipo.NotaDebitoFornitore)))
         End Select
 
         Return sb.ToString

@@ -17,7 +17,7 @@ Public Class StampaDataControl
         ' features that support printing are offered, keyed by their integer tag.
         If Me.cboFeature.Items.Count = 0 Then
             Dim feat As Feature
-            For Each feat In Lanterex.Features.Feature.Features.Values
+            For Each feat In Me.Feature.Features.Values
                 If feat.Supports(SupportedCommands.Printing) Then
                     Me.cboFeature.Items.Add(feat.Name, CInt(feat.Tag))
                 End If
@@ -61,7 +61,7 @@ Public Class StampaDataControl
         Else
             'verifica che il tipo di stampa indicato
             'sia supportato dalla feature associata
-            Dim feat As Feature = Lanterex.Features.Feature.Features(CType(CInt(Me.cboFeature.SelectedItem.Value), ExtendedList))
+            Dim feat As Feature = Me.Feature.Features(CType(CInt(Me.cboFeature.SelectedItem.Value), ExtendedList))
             Dim sc As SupportedCommands
             Select Case DirectCast(Me.cboTipo.SelectedValue, PrintMode)
                 Case PrintMode.Unione

@@ -80,7 +80,7 @@ Partial Class StatisticaDataControl
         Dim UiComboBoxItem77 As Janus.Windows.EditControls.UIComboBoxItem = New Janus.Windows.EditControls.UIComboBoxItem()
         Dim UiComboBoxItem78 As Janus.Windows.EditControls.UIComboBoxItem = New Janus.Windows.EditControls.UIComboBoxItem()
         Me.gbBackground = New Janus.Windows.EditControls.UIGroupBox()
-        Me.tabStat = New Lanterex.Forms.DataControls.TabControlWithAutoFocus(Me.components)
+        Me.tabStat = New Lanterex.Forms.TabControlWithAutoFocus(Me.components)
         Me.tabImpostazioni = New Janus.Windows.UI.Tab.UITabPage()
         Me.btnElabora = New Janus.Windows.EditControls.UIButton()
         Me.UiGroupBox5 = New Janus.Windows.EditControls.UIGroupBox()
@@ -112,8 +112,8 @@ Partial Class StatisticaDataControl
         Me.Label6 = New System.Windows.Forms.Label()
         Me.tabElaborazione = New Janus.Windows.UI.Tab.UITabPage()
         Me.btnExpand = New Janus.Windows.EditControls.UIButton()
-        Me.grdStat = New Lanterex.Forms.GridEX()
-        Me.grdStatFiltri = New Lanterex.Forms.GridEX()
+        Me.grdStat = New Janus.Windows.GridEX.GridEX()
+        Me.grdStatFiltri = New Janus.Windows.GridEX.GridEX()
         CType(Me.gbBackground, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.tabStat, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.tabStat.SuspendLayout()
@@ -960,8 +960,8 @@ Partial Class StatisticaDataControl
     Friend WithEvents tabElaborazione As Janus.Windows.UI.Tab.UITabPage
     Friend WithEvents cboSceltaStatistica As Janus.Windows.EditControls.UIComboBox
     Friend WithEvents btnElabora As Janus.Windows.EditControls.UIButton
-    Friend WithEvents grdStat As GridEX
-    Friend WithEvents grdStatFiltri As GridEX
+    Friend WithEvents grdStat As Janus.Windows.GridEX.GridEX
+    Friend WithEvents grdStatFiltri As Janus.Windows.GridEX.GridEX
     Friend WithEvents cboPeriodo As PeriodoCombo
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label

@@ -345,7 +345,7 @@ Public Class StatisticaDataControl
         End If
     End Sub
 
-    Private Sub SetGridStatTotals(grd As GridEX)
+    Private Sub SetGridStatTotals(grd As Janus.Windows.GridEX.GridEX)
 
         ' Every table that has columns must hold all eight columns named below; a missing key
         ' makes these lines fail.
@@ -380,7 +380,7 @@ Public Class StatisticaDataControl
 
     End Sub
 
-    Private Sub SetGridStat(grd As GridEX)
+    Private Sub SetGridStat(grd As Janus.Windows.GridEX.GridEX)
         With grd
             .RootTable.Columns.Remove(.RootTable.Columns("Id"))
             .RootTable.Columns.Remove(.RootTable.Columns("PrezzoNetto"))
@@ -443,7 +443,7 @@ Public Class StatisticaDataControl
 
     End Sub
 
-    Private Function LoadLayouts(grd As GridEX) As Janus.Windows.GridEX.GridEXLayout
+    Private Function LoadLayouts(grd As Janus.Windows.GridEX.GridEX) As Janus.Windows.GridEX.GridEXLayout
         Dim ly, ys As Janus.Windows.GridEX.GridEXLayout
 
         Dim obj As Object
@@ -472,7 +472,7 @@ Public Class StatisticaDataControl
 
     End Function
 
-    Private Sub SaveLayouts(grd As GridEX)
+    Private Sub SaveLayouts(grd As Janus.Windows.GridEX.GridEX)
 
         ' The check is on grdStatFiltri for both grids. Nothing is saved while the filter grid is
         ' unbound, as after CurrentRowChanged.

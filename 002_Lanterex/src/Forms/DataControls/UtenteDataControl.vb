@@ -44,7 +44,7 @@ Public Class UtenteDataControl
             RootsAdded = True
 
             For Each s As ApplicationFolders In folders
-                If s <> ApplicationFolders.None Then
+                If s <> ApplicationFolders.Nessuno Then
                     ' The key is the numeric value of the enum as a string, which is what the
                     ' lookup by CStr(f.ApplicationFolder) below expects.
                     tn = tvAccessi.Nodes.Add(s, [Enum].GetName(GetType(ApplicationFolders), s))
@@ -66,7 +66,7 @@ Public Class UtenteDataControl
         For Each e As ExtendedList In values
             f = features(e)
 
-            If f IsNot Nothing AndAlso f.ApplicationFolder <> ApplicationFolders.None Then
+            If f IsNot Nothing AndAlso f.ApplicationFolder <> ApplicationFolders.Nessuno Then
 
 
                 tn = tvAccessi.Nodes(CStr(f.ApplicationFolder))

@@ -1,6 +1,6 @@
 Namespace Forms.DataForms
 Public Class AnagraficaDataForm
-    Inherits Lanterex.Forms.DataForm
+    Inherits Lanterex.Forms.DataForms.DataForm
 
     Protected Overrides Sub StartEdition()
         ' Base setup first, then select the first tab so the code field is on screen when it takes

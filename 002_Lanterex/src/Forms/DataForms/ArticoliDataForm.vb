@@ -4,7 +4,7 @@ Imports Lanterex.Forms.DataControls.ArticoloDataControl
 
 Namespace Forms.DataForms
 Public Class ArticoliDataForm
-    Inherits Lanterex.Forms.DataForm
+    Inherits Lanterex.Forms.DataForms.DataForm
     '---------------------------------------------------------------------------
     Protected Overrides Sub StartEdition()
         ' Base setup first, then select the first tab so the code field can take focus.

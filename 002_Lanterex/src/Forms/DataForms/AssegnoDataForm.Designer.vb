@@ -1,7 +1,7 @@
 Namespace Forms.DataForms
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class AssegnoDataForm
-    Inherits Lanterex.Forms.DataForm
+    Inherits Lanterex.Forms.DataForms.DataForm
 
     'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -1,6 +1,6 @@
 Namespace Forms.DataForms
 Partial Class CausaleContabileDataForm
-    Inherits Lanterex.Forms.DataForm
+    Inherits Lanterex.Forms.DataForms.DataForm
 
     'Form overrides dispose to clean up the component list.
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

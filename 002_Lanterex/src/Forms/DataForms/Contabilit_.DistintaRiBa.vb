@@ -69,11 +69,11 @@ Namespace Forms.DataForms
         Private Sub CreaRegistrazione(ByVal RiBa As DataControls.DistintaRiBaDataControl, ByVal BancaId As Integer)
 
             ' With no fiscal year set, any presentation date is posted without warning.
-            If Not Preferenze.IsAnnoContabileNull Then
+            If Not Tools.GenericTools.Preferenze.IsAnnoContabileNull Then
 
                 Dim DataPresentazione As Date = RiBa.cboDataPresentazione.BindableValue
 
-                If (DataPresentazione.Year < Preferenze.AnnoContabile) Then
+                If (DataPresentazione.Year < Tools.GenericTools.Preferenze.AnnoContabile) Then
 
                     ' Button2 makes No the default, so pressing Enter cancels the posting.
                     If (MessageBox.Show("La Registrazione contabile sarebbe relativa a un anno già chiuso contabilmente. Salvare comunque la registrazione contabile (sconsigliato)?", "Attenzione!", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2) = DialogResult.No) Then
@@ -101,7 +101,7 @@ Namespace Forms.DataForms
 
             ' Uses the first row of the view, so at least one row must exist.
             Dim CurrentDistinta As DataRowView = CType(Feature.Features(Features.ExtendedList.CausaliContabili_DistinteRiBa).DataSource, DataView)(0)
-            Dim DataCausaliContabili As DataView = CType(DataProvider.GetData(DataProvider.DataKeys.CausaliContabili), DataView)
+            Dim DataCausaliContabili As DataView = CType(Tools.GenericTools.DataProvider.GetData(DataProvider.DataKeys.CausaliContabili), DataView)
             ' DataView.Find searches the sort key, so this sort is required; Find returns -1 when
             ' the Id is missing, and indexing -1 throws.
             DataCausaliContabili.Sort = "Id"
@@ -173,7 +173,7 @@ Namespace Forms.DataForms
                 Next
 
 
-                Dim ContoDataView As System.Data.DataView = Tools.GenericTools.DataProvider.GetData(DataProvider.DataKeys.RiferimentiContabili)
+                Dim ContoDataView As System.Data.DataView = Tools.GenericTools.DataProvider.GetData(DataProvider.DataKeys.Conti)
 
 
                 ContoDataView.RowFilter = "IdBanca = " & BancaId

@@ -1,6 +1,6 @@
 Namespace Forms.DataForms
 Partial Class ContoDataForm
-    Inherits Lanterex.Forms.DataForm
+    Inherits Lanterex.Forms.DataForms.DataForm
 
     'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

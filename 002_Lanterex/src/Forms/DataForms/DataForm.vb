@@ -342,7 +342,7 @@ Public Class DataForm
             ' Aggiorna il numero del modello corrente
             If Me.EditMode = DataFormEditMode.AddNewTemplate AndAlso Not mFeature.Templates Is Nothing Then
                 ' The template counter is updated only when a template was saved.
-                GenericTools.UpdateCompany(DataKeys.TemplateLastId)
+                GenericTools.UpdateCompany(DataKeys.Modelli)
             End If
 
             ' After a successful save the form is back in Edit mode, so a second save updates the
@@ -512,7 +512,7 @@ Public Class DataForm
                     Close()
                 End If
 
-            Case ControlChars.Esc
+            Case ChrW(Keys.Escape)
                 ' Esc goes through OnClosing, so pending changes are still prompted for.
                 Close()
         End Select

@@ -163,7 +163,7 @@ Public Class DocumentoDataForm
             ' Pending changes are saved before a blank document opens; if the save fails, no new
             ' document is opened.
             If Me.ValidateMini AndAlso Me.UpdateChanges(False) Then
-                Me.Edit(Nothing, Features.TemplateEditMode.None, True, True)
+                Me.Edit(Nothing, TemplateEditMode.None, True, True)
             End If
         Else
             MyBase.cmdManager_CommandClick(sender, e)

@@ -34,7 +34,7 @@ Public Class MovimentoMerceDataForm
             If Me.MovimentoMerceDataControl1.PrintEcr() Then
                 ' A new record is started only when the save succeeds.
                 If Me.UpdateChanges(False) Then
-                    Me.Edit(Nothing, Lanterex.Features.TemplateEditMode.None, True, True)
+                    Me.Edit(Nothing, TemplateEditMode.None, True, True)
                 End If
             End If
             e.Handled = True

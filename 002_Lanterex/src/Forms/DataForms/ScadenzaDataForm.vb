@@ -143,7 +143,7 @@ Namespace Forms.DataForms
                         CType(.DataSource, DataView).RowFilter = "Id = " & CInt(rowBindingManager("Id"))
                         If CType(.DataSource, DataView).Count = 1 Then
                             .CurrencyManager.Position = 0
-                            .Edit(rowBindingManager, Features.TemplateEditMode.None, True, True)
+                            .Edit(rowBindingManager, TemplateEditMode.None, True, True)
                         End If
                         CType(.DataSource, DataView).RowFilter = filterSaved
 

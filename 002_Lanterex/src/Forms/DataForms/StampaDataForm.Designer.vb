@@ -1,6 +1,6 @@
 Namespace Forms.DataForms
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Class StampaDataForm
-    Inherits Lanterex.Forms.DataForm
+    Inherits Lanterex.Forms.DataForms.DataForm
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

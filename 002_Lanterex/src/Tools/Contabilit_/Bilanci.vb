@@ -19,7 +19,7 @@ Class Bilanci
     ' m_conti stay Nothing for the rest of the run.
     If GenericTools.DataProvider.ActiveCompanyId Then
       m_giornale = GenericTools.DataProvider.CompanyDataSet.RegistrazioniContabiliDettagli
-      m_conti = GenericTools.DataProvider.GetData(DataProvider.DataKeys.ContiBilanci)
+      m_conti = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Conti)
       m_conti.Sort = "ContoEsteso"
     End If
 

@@ -135,10 +135,10 @@ Namespace Tools.Contabilità
 
             ' The preference must be Competenza or Cassa; any other value leaves method Nothing.
             Select Case GenericTools.Preferenze.LiquidazioneIVA
-                Case Enums.LiquidazioneIVAType.Competenza
+                Case Enums.Preferenze.LiquidazioneIVA.Competenza
                     dateColumn = "DataCompetenza"
                     method = AddressOf ElaboraRegistroPerCompetenza
-                Case Enums.LiquidazioneIVAType.Cassa
+                Case Enums.Preferenze.LiquidazioneIVA.Cassa
                     dateColumn = "DataRegistrazione"
                     method = AddressOf ElaboraRegistroPerCassa
             End Select
@@ -338,7 +338,7 @@ Namespace Tools.Contabilità
         Private Shared Sub ElaboraRegistroPerCassa(ByVal tipoRegistro As RegistriIVA.Registro, ByVal filtroDate As String)
             ' The registry view is Static, so it is fetched once and reused across calls; its
             ' RowFilter is reset on every call.
-            Static registroView As DataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Registro)
+            Static registroView As DataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.RegistriIva)
             Dim tabella As DataTable = Nothing
             Dim table As DataTable = Nothing
             Dim filter As String = String.Empty
@@ -554,8 +554,8 @@ Namespace Tools.Contabilità
         End Sub
         Private Shared Sub ElaboraRegistroPerCompetenza(ByVal tipoRegistro As RegistriIVA.Registro, ByVal filtroDate As String)
             ' These Static lookups are fetched on the first call and reused afterwards.
-            Static registroView As DataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Registro)
-            Static riepilogoView As DataTable = CType(GenericTools.DataProvider.GetData(DataProvider.DataKeys.RegistrazioniContabiliTotali), DataView).Table
+            Static registroView As DataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.RegistriIva)
+            Static riepilogoView As DataTable = CType(GenericTools.DataProvider.GetData(DataProvider.DataKeys.RegistrazioniContabili), DataView).Table
 
             Dim tabella As DataTable = Nothing
             Dim filter As String = Nothing

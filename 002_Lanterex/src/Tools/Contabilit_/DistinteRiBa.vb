@@ -116,7 +116,7 @@ Friend Class DistinteRiBa
     Public Shared Sub SaveScadenze(ByVal id As Integer)
         Dim dw As DataView = mDistinte.DefaultView
         dw.RowStateFilter = DataViewRowState.Deleted
-        Dim scaamica As DataView = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.ScadenzeClientiFornitori)
+        Dim scaamica As DataView = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Scadenze)
         scaamica.Sort = "Id"
 
         SetIdDistinta(dw, scaamica, True)

@@ -115,8 +115,8 @@ Namespace Tools.Contabilità
 
         Friend Sub Export()
 
-            ' Overwrites any existing file and writes text in the system's default ANSI code page.
-            Dim strm As New System.IO.StreamWriter(Me.PathFile, False, System.Text.Encoding.Default)
+            ' Overwrites any existing file and writes text in the Western ANSI code page (1252), without a byte order mark.
+            Dim strm As New System.IO.StreamWriter(Me.PathFile, False, System.Text.Encoding.GetEncoding(1252))
             strm.WriteLine(CreaF4())
             strm.WriteLine(Crea10())
             strm.WriteLine(Crea20())
@@ -654,7 +654,7 @@ Namespace Tools.Contabilità
             a.Append(Stringa(F24.Item("ABIVersamento"), 5))
             a.Append(Stringa(F24.Item("CABVersamento"), 5))
             a.Append(Stringa(F24.Item("AddebitoConto"), 12, True))
-            c = GenericTools.DataProvider.GetData(DataProvider.DataKeys.CodiceCinAbi)
+            c = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Banche)
             ' DataView.Find searches on the sort key, so the view must be sorted on Nome before
             ' the lookup.
             c.Sort = "Nome"
@@ -722,16 +722,16 @@ Namespace Tools.Contabilità
 
         ''' <summary>
         ''' Writes an amount as digits only, with two implied decimals. With l = 15 the mask is
-        ''' thirteen zeros then ".00", so 1234.5 formats as 0000000001234,50 and becomes
-        ''' 000000000123450 once the comma is removed. The result is exactly l characters only when
-        ''' the current culture's decimal separator is a comma and the value is not negative. This
-        ''' is why callers turn negative balances positive first.
+        ''' thirteen zeros then ".00", so 1234.5 formats as 0000000001234.50 and becomes
+        ''' 000000000123450 once the point is removed, whatever the current culture. The result is
+        ''' exactly l characters when the value is not negative. This is why callers turn negative
+        ''' balances positive first.
         ''' </summary>
         Private Function CreaImporto(ByVal importo As Decimal, ByVal l As Short) As String
             Dim c As String = ""
 
             c = c.PadLeft(l - 2, "0") & ".00"
-            Return String.Format("{0:" & c & "}", importo).Replace(",", "")
+            Return String.Format(Globalization.CultureInfo.InvariantCulture, "{0:" & c & "}", importo).Replace(".", "")
         End Function
 
         ''' <summary>

@@ -102,7 +102,7 @@ Friend Class ExportRiBa
     Friend Function Export() As Boolean
         Try
             Dim sw As StreamWriter
-            sw = New StreamWriter(File, False, Encoding.Default)
+            sw = New StreamWriter(File, False, Encoding.GetEncoding(1252))
 
             ' CreaIB must run before CreaEF because it sets mNomeSupp, which the closing record
             ' repeats.

@@ -14,11 +14,11 @@ Friend Class Mastrino
   Public Shared Function elaboramastrino(ByVal dalconto As String, ByVal alconto As String, ByVal da As DateTime, ByVal a As DateTime, ByVal tipoconto As TipoConto, ByVal IsElaboraControPartite As Boolean) As DataView
     Dim dv As DataView, dvdettaglimastrino As DataView
     If tipoconto = TipoConto.Cliente Then
-      dv = GenericTools.DataProvider.GetData(DataProvider.DataKeys.PianoDeiContiClienti)
+      dv = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Conti)
     ElseIf tipoconto = TipoConto.Fornitore Then
-      dv = GenericTools.DataProvider.GetData(DataProvider.DataKeys.PianoDeiContiFornitori)
+      dv = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Conti)
     ElseIf tipoconto = TipoConto.Banca Then
-      dv = GenericTools.DataProvider.GetData(DataProvider.DataKeys.PianoDeiContiBanche)
+      dv = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Conti)
     End If
     dv.RowFilter = "conto >='" & dalconto & "' and conto <='" & alconto & "'"
     dvdettaglimastrino = GenericTools.DataProvider.GetData(DataProvider.DataKeys.RegistrazioniContabiliDettagli)

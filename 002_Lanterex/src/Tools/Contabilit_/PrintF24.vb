@@ -31,7 +31,7 @@ Namespace Tools.Contabilità
         ''' </summary>
         Private mF24Img As New Bitmap(IO.Path.Combine(Environment.CurrentDirectory, "f24_p1.bmp"))
 
-        Friend Sub bh(f24 As DataRowView, printer As Printing.PrinterSettings)
+        Friend Sub Print(f24 As DataRowView, printer As Printing.PrinterSettings)
 
             ' mf24 must be assigned before SetChildView, because SetChildView reads the field, not
             ' its argument.
@@ -55,7 +55,7 @@ Namespace Tools.Contabilità
                 Try
                     p.Print()
                 Catch ex As Exception
-                    ShowMessage(ex.ToString, MessageType.ErrorMessage, True)
+                    GenericTools.ShowMessage(ex.ToString, GenericTools.MessageType.ErrorMessage, True)
                 End Try
 
             Next

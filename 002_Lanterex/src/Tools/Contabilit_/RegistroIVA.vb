@@ -8,19 +8,19 @@ Class RegistroIVA
 
     Public Shared ReadOnly Property Dettagli As DataView
         Get
-            Return DataProvider.CompanyDataSet.DettagliRegistroIVA.DefaultView
+            Return Tools.GenericTools.DataProvider.CompanyDataSet.DettagliRegistroIVA.DefaultView
         End Get
     End Property
     Public Shared ReadOnly Property Riepilogo As DataView
         Get
-            Return DataProvider.CompanyDataSet.RiepilogoRegistroIVA.DefaultView
+            Return Tools.GenericTools.DataProvider.CompanyDataSet.RiepilogoRegistroIVA.DefaultView
         End Get
     End Property
 
     Public Shared Sub ElaboraRegistro(registroIva As DataRowView, da As Date, a As Date, progressivo As Integer)
-        mRegistroIVA = DataProvider.CompanyDataSet.RegistriIVA_Elaborazione
-        mDettagli = DataProvider.CompanyDataSet.DettagliRegistroIVA
-        mRiepilogo = DataProvider.CompanyDataSet.RiepilogoRegistroIVA
+        mRegistroIVA = Tools.GenericTools.DataProvider.CompanyDataSet.RegistriIVA_Elaborazione
+        mDettagli = Tools.GenericTools.DataProvider.CompanyDataSet.DettagliRegistroIVA
+        mRiepilogo = Tools.GenericTools.DataProvider.CompanyDataSet.RiepilogoRegistroIVA
 
         ' Both dates must fall in one year because the starting number below is counted from 1
         ' January of da's year.
@@ -45,7 +45,7 @@ Class RegistroIVA
             ' reads the same either way.
             maxDate = Format(da.Date.Subtract(New TimeSpan(1, 0, 0, 0)), "MM/dd/yyyy") 'un giorno prima da da
             filter = String.Format("DataRegistrazione >=#{0}# And DataRegistrazione <=#{1}# And IdRegistroIVA={2}", minDate, maxDate, registroIva("Id"))
-            With CType(DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.RegistriIVA_Progressivi), DataView)
+            With CType(Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.RegistriIva), DataView)
                 .RowFilter = filter
                 progressivo = .Count
             End With

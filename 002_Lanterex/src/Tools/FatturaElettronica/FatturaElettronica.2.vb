@@ -102,7 +102,7 @@ Namespace Tools.FatturaElettronica
 		''' Vendite is treated as a purchase. docs must hold at least one row.
 		''' </summary>
 		Private Shared Sub BuildHeader(ByRef fattura As Global.FatturaElettronica.Ordinaria.FatturaOrdinaria, ByRef docs As companyDataSet.DocumentiRow())
-			If docs(0).Classe = Classe.Vendite Then
+			If docs(0).Classe = Enums.Documenti.Classe.Vendite Then
 				BuildHeaderFatturaVendita(fattura, docs)
 			Else
 				BuildHeaderFatturaAcquisto(fattura, docs)

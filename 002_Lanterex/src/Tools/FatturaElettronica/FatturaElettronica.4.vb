@@ -25,7 +25,7 @@ Partial Public Class FatturaElettronica
 #Region "Export"
 
 #Region "Build Body"
-	Private Overloads Shared Sub BuildBodyDatiRiepilogo(ByRef bodyItem As FatturaElettronicaBody, doc As Data.companyDataSet.DocumentiRow)
+	Private Overloads Shared Sub BuildBodyDatiRiepilogo(ByRef bodyItem As FatturaElettronicaBody.FatturaElettronicaBody, doc As Data.companyDataSet.DocumentiRow)
 
 		'BodyDatiRiepilogoRows add
 		For slot As Integer = 1 To 4 Step +1
@@ -90,7 +90,7 @@ Partial Public Class FatturaElettronica
 	''' <summary>
 	''' Adds a summary with rate, taxable amount and tax all zero and Natura N2.2.
 	''' </summary>
-	Private Shared Sub AddZeroValuesRiepilogoIVA(ByRef bodyItem As FatturaElettronicaBody)
+	Private Shared Sub AddZeroValuesRiepilogoIVA(ByRef bodyItem As FatturaElettronicaBody.FatturaElettronicaBody)
 		Dim t As New FatturaElettronicaBody.DatiBeniServizi.DatiRiepilogo()
 		'https://forum.infoedile.it/viewtopic.php?p=85684#p85684
 		t.AliquotaIVA = 0
@@ -156,7 +156,7 @@ Partial Public Class FatturaElettronica
 		Return r
 	End Function
 
-	Private Overloads Shared Sub BuildBodyDatiPagamento(ByRef bodyItem As FatturaElettronicaBody, doc As Data.companyDataSet.DocumentiRow)
+	Private Overloads Shared Sub BuildBodyDatiPagamento(ByRef bodyItem As FatturaElettronicaBody.FatturaElettronicaBody, doc As Data.companyDataSet.DocumentiRow)
 		' Only documents with Stato 3 get payment data; others are left without DatiPagamento.
 		If doc.Stato <> 3 Then
 			Return
@@ -168,7 +168,7 @@ Partial Public Class FatturaElettronica
 		bodyItem.DatiPagamento.Add(datiPagamento)
 	End Sub
 
-	Private Overloads Shared Sub BuildBodyAllegati(ByRef bodyItem As FatturaElettronicaBody, stampaId As Integer, doc As Data.companyDataSet.DocumentiRow)
+	Private Overloads Shared Sub BuildBodyAllegati(ByRef bodyItem As FatturaElettronicaBody.FatturaElettronicaBody, stampaId As Integer, doc As Data.companyDataSet.DocumentiRow)
 		If Preferenze().SdiExportAsPdf AndAlso stampaId <> -1 Then
 			' Slashes are not allowed in file names, so number "12/A" becomes "12 A" and the date
 			' uses dashes.
@@ -310,13 +310,13 @@ Partial Public Class FatturaElettronica
 		Select Case tempTipo
 			Case Enums.Documenti.Tipo.FatturaAccompagnatoria
 				Return "fattura accompagnatoria"
-			Case Enums.Documenti.Tipo.FatturaAlProfessionista
+			Case Enums.Documenti.Tipo.FatturaProfessionista
 				Return "fattura professionista"
 			Case Enums.Documenti.Tipo.FatturaDifferita, 42 To 53
 				Return "fattura differita"
-			Case Enums.Documenti.Tipo.FatturaAllAccorpamento
+			Case Enums.Documenti.Tipo.FatturaAcconto
 				Return "fattura acconto"
-			Case Enums.Documenti.Tipo.NotaDiCredito
+			Case Enums.Documenti.Tipo.NotaCredito
 				Return "nota di credito"
 			Case Else
 				Return "nota di debito"
@@ -381,7 +381,7 @@ Partial Public Class FatturaElettronica
 
 		Return True
 	End Function
-	Private Shared Function ImportaBody(body As FatturaElettronicaBody, ByRef anagrafica As Data.companyDataSet.AnagraficheRow, ByRef messages As List(Of String), fileName As String) As Data.companyDataSet.DocumentiRow
+	Private Shared Function ImportaBody(body As FatturaElettronicaBody.FatturaElettronicaBody, ByRef anagrafica As Data.companyDataSet.AnagraficheRow, ByRef messages As List(Of String), fileName As String) As Data.companyDataSet.DocumentiRow
 		Dim doc As companyDataSet.DocumentiRow = DataProvider.CompanyDataSet.Documenti.NewDocumentiRow
 		' The row is added to the table before any field is set, so every later step works on a
 		' row already in the dataset.

@@ -60,7 +60,7 @@ Namespace Tools.FatturaElettronica
           Next
         Next
         GenericTools.Preferenze.SdiUltimoDownload = lastUpdateMax
-        GenericTools.UpdateCompany(Lanterex.Data.DataProvider.DataKeys.DocumentoTestata, Lanterex.Data.DataProvider.DataKeys.Company)
+        GenericTools.UpdateCompany(Lanterex.Data.DataProvider.DataKeys.Documenti, Lanterex.Data.DataProvider.DataKeys.Preferenze)
       Catch ex As Exception
         ' After an error, the time is not saved and UpdateCompany is skipped.
         trn.Nodes.Add("Si e' verificato un errore.")

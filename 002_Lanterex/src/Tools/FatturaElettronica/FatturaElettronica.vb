@@ -23,7 +23,7 @@ Namespace Tools.FatturaElettronica
     Partial Public Class FatturaElettronica
 
 #Region " Member Variables "
-        Private Shared sdiAddressBase As New Uri("https://einvoice-service.example")
+        Private Shared sdiAddressBase As New Uri(My.Settings.SdiAddressBase)
 #End Region
 
 #Region "Importa (fatture elettroniche)"
@@ -442,7 +442,7 @@ Namespace Tools.FatturaElettronica
                 For Each doc As Companydataset.DocumentiRow In docs
                     doc.XmlFileName = xmlFileName
                 Next
-                GenericTools.DataProvider.UpdateCompany(UpdateDocumenti, False)
+                GenericTools.DataProvider.UpdateCompany(Lanterex.Data.DataProvider.DataKeys.Documenti, False)
             End If
 
             ' salva sul desktop per l'invio
@@ -471,7 +471,7 @@ Namespace Tools.FatturaElettronica
             Next
             ' Rows added here are persisted at once, separately from the document update in
             ' Esporta.
-            GenericTools.DataProvider.UpdateCompany(UpdateFattureElettroniche, False)
+            GenericTools.DataProvider.UpdateCompany(Lanterex.Data.DataProvider.DataKeys.FattureElettroniche, False)
         End Sub
 
 #End Region

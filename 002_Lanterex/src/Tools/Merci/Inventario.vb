@@ -2,12 +2,12 @@ Namespace Tools.Merci
 Friend Class Inventario
 
     Friend Sub AllineaGiacenze(inventario As DataRowView)
-        Dim vMovimenti As DataView = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.MovimentoCorrente)
+        Dim vMovimenti As DataView = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Movimenti)
         ' Any movement dated on or after the inventory day, even the same day, means the stock has
         ' moved since the count, so nothing is copied back.
         vMovimenti.RowFilter = String.Format("DataMovimento >= #{0}# AND IdMagazzino = {1}", CDate(inventario.Item("Data")).ToString("MM/dd/yyyy"), inventario.Item("IdMagazzino"))
         If vMovimenti.Count = 0 Then
-            Dim vGiacenze As DataView = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.GiacenzaCorrente)
+            Dim vGiacenze As DataView = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Giacenze)
             vGiacenze.RowFilter = String.Format("IdMagazzino = {0}", inventario.Item("IdMagazzino"))
             vGiacenze.Sort = "IdArticolo, Tag, Colore, TagExtra, TagData"
             Dim vDettagliGiacenza As DataView = inventario.CreateChildView("FK_Inventari_DettagliInventario")
@@ -67,7 +67,7 @@ Friend Class Inventario
             situazioneColonne.Dispose()
         End If
 
-        Dim vGiacenza As DataView = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.GiacenzaCorrente)
+        Dim vGiacenza As DataView = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Giacenze)
         vGiacenza.RowFilter = String.Format("IdMagazzino = {0}", inventario.Item("IdMagazzino"))
         vGiacenza.Sort = "IdArticolo, Tag, Colore, TagExtra, TagData"
 
@@ -86,7 +86,7 @@ Friend Class Inventario
             vGiacenzaInventarioPrecedente.Sort = "IdArticolo, Tag, Colore, TagExtra, TagData"
         End If
 
-        Dim vMovimenti As DataView = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.MovimentoCorrente)
+        Dim vMovimenti As DataView = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Movimenti)
 
         Dim dataPartenza As Date
         Dim dataArrivo As Date

@@ -26,6 +26,15 @@ Namespace Articoli
     ''' Gestione per lotti
     ''' </summary>
     Lots = 4
+        ' Added for part 002 (additive): the names its files use for these values.
+        Abbigliamento = SizesAndColors
+        Deposito = 100
+        Lotti = Lots
+        Magazzino = 101
+        Normale = Standard
+        Seriali = SerialNumbers
+        VenditaAbbigliamento = 102
+        VenditaGenerica = Standard
   End Enum
 End Namespace
 #End Region
@@ -46,6 +55,9 @@ Namespace Assegni
     ''' Assegno Circolare
     ''' </summary>
     AssegnoCircolare = 2
+        ' Added for part 002 (additive): the names its files use for these values.
+        ImportoPredefinito = 100
+        NonTrasferibile = 101
   End Enum
 End Namespace
 #End Region
@@ -93,6 +105,9 @@ Namespace Bilanci
     ''' Indica un bilancio patrimoniale
     ''' </summary>
     Patrimoniale = 2
+        ' Added for part 002 (additive): the names its files use for these values.
+        Conti = Economico
+        Stato = Patrimoniale
   End Enum
   ''' <summary>
   ''' Rappresenta la selezione dei conti da inserire all'interno di un bilancio
@@ -106,6 +121,8 @@ Namespace Bilanci
     ''' Seleziona solo i conti effettivamente attivi
     ''' </summary>
     SoloAttivi = 2
+        ' Added for part 002 (additive): the names its files use for these values.
+        Attivi = SoloAttivi
   End Enum
   ''' <summary>
   ''' Rappresenta la tipologia di dettaglio nella stampa di un bilancio
@@ -146,6 +163,11 @@ Namespace BilanciCEE
     ''' Partite di Ordine
     ''' </summary>
     Ordine = 4
+        ' Added for part 002 (additive): the names its files use for these values.
+        ContiDOrdine = Ordine
+        ContoEconomico = Economico
+        StatoPatrimonialeAttivo = Attività
+        StatoPatrimonialePassivo = Passività
   End Enum
   ''' <summary>
   ''' Livello di dettaglio nella stampa del Bilancio in accordo con la Quarta Direttiva europea
@@ -186,6 +208,8 @@ Namespace CausaliMagazzino
     ''' Documento di produzione
     ''' </summary>
     Produzione = 4
+        ' Added for part 002 (additive): the names its files use for these values.
+        ModificaInventario = Movimento
   End Enum
 End Namespace
 #End Region
@@ -205,6 +229,8 @@ Namespace DistinteRiBa
     ''' Stato di Fase di Presentazione della Distinta
     ''' </summary>
     Presentata = 2
+        ' Added for part 002 (additive): the name its files use for this value.
+        Aperto = Bozza
   End Enum
 End Namespace
 
@@ -257,6 +283,26 @@ Namespace Documenti
     ''' Documento da non Fatturare
     ''' </summary>
     DDTNonFatturare = 10
+        ' Added for part 002 (additive): the names its files use for these values.
+        AccontoScontato = FatturaAccontoScontataInFattura
+        Accreditato = ResoAccreditato
+        Annullato = OrdineAnnullato
+        Aperto = Emesso
+        Archiviato = Emesso
+        Attivo = Emesso
+        Chiuso = PreventivoChiuso
+        Completato = Fatturato
+        DaEvadere = Emesso
+        DaEvadereParzialmente = OrdineParzialmenteEvaso
+        DaFatturare = Emesso
+        Evaso = OrdineEvaso
+        InBozza = Bozza
+        NonFatturare = DDTNonFatturare
+        NonImpostato = 100
+        ParzialmenteEvaso = OrdineParzialmenteEvaso
+        RiscontatoInFattura = FatturaAccontoScontataInFattura
+        ScontataInFattura = FatturaAccontoScontataInFattura
+        Trasformato = Fatturato
   End Enum
   ''' <summary>
   ''' Enumerazione delle tipologie di classificazioni di un Documento
@@ -270,6 +316,18 @@ Namespace Documenti
     ''' Documento con Classe di Acquisto
     ''' </summary>
     Acquisti = 2
+        ' Added for part 002 (additive): the names its files use for these values.
+        Acquisto = Acquisti
+        Autofatture = 100
+        Cliente = Vendite
+        DocumentoDiAcquisto = Acquisti
+        DocumentoDiTrasporto = 101
+        DocumentoDiVendita = Vendite
+        FatturaDifferita = 102
+        Fatture = Vendite
+        Fornitore = Acquisti
+        Regolare = Vendite
+        Vendita = Vendite
   End Enum
   ''' <summary>
   ''' Enumerazione delle tipologie di Documenti Accompagnatori e Contabili ammessi dalla normativa
@@ -465,6 +523,141 @@ Namespace Documenti
     ''' Acquisto da San Marino con IVA
     ''' </summary>
     AcquistoDaSanMarinoConIva = 54
+        ' Added for part 002 (additive): the names its files use for these values.
+        Adeguamento = 100
+        Buono = 101
+        CarichiDaProduzione = 102
+        CaricoPer612Catalogo = 103
+        CaricoPerConsegnaTemporanea = 104
+        CaricoPerOmaggio = 105
+        CaricoPerReso = 106
+        CaricoPerRinvenimento = 107
+        Comanda = 108
+        ControlloDiQualita = 109
+        DDTAcquisto = DDTFornitore
+        DDTC = DDT
+        DDTCliente = DDT
+        DDTDiAcquisto = DDTFornitore
+        DDTDiVendita = DDT
+        DDTF = DDTFornitore
+        DDTPF = 110
+        DocumentoIngressoAcconto = 111
+        DocumentoTrasporto = DDT
+        DocumentoTrasportoConto = 112
+        Fattura = FatturaAccompagnatoria
+        FatturaAccontoFornitori = FatturaAccontoFornitore
+        FatturaBreve = 113
+        FatturaCliente = FatturaAccompagnatoria
+        FatturaDiAcconto = FatturaAcconto
+        FatturaDiAcquistoDifferita = FatturaDifferitaFornitore
+        FatturaDiAcquistoImmediata = FatturaAccompagnatoriaFornitore
+        FatturaDiVenditaDifferita = FatturaDifferita
+        FatturaDiVenditaImmediata = FatturaAccompagnatoria
+        FatturaDifferita01 = 114
+        FatturaDifferita02 = 115
+        FatturaDifferita03 = 116
+        FatturaDifferita04 = 117
+        FatturaDifferita05 = 118
+        FatturaDifferita06 = 119
+        FatturaDifferita07 = 120
+        FatturaDifferita08 = 121
+        FatturaDifferita09 = 122
+        FatturaDifferita10 = 123
+        FatturaDifferita11 = 124
+        FatturaDifferita12 = 125
+        FatturaDifferitaAcquisto = FatturaDifferitaFornitore
+        FatturaDifferitaAcquisto01 = 126
+        FatturaDifferitaAcquisto02 = 127
+        FatturaDifferitaAcquisto03 = 128
+        FatturaDifferitaAcquisto04 = 129
+        FatturaDifferitaAcquisto05 = 130
+        FatturaDifferitaAcquisto06 = 131
+        FatturaDifferitaAcquisto07 = 132
+        FatturaDifferitaAcquisto08 = 133
+        FatturaDifferitaAcquisto09 = 134
+        FatturaDifferitaAcquisto10 = 135
+        FatturaDifferitaAcquisto11 = 136
+        FatturaDifferitaAcquisto12 = 137
+        FatturaElettronicaAD_PA_Forfettaria = 138
+        FatturaElettronicaAD_PA_Ordinaria = 139
+        FatturaElettronicaAD_SDI = 140
+        FatturaElettronicaAD_SDIB2B = 141
+        FatturaElettronicaDB_PA_Forfettaria = 142
+        FatturaElettronicaDB_PA_Ordinaria = 143
+        FatturaElettronicaDB_SDI = 144
+        FatturaElettronicaDB_SDIB2B = 145
+        FatturaElettronicaDF_PA_Forfettaria = 146
+        FatturaElettronicaDF_PA_Ordinaria = 147
+        FatturaElettronicaDF_SDI = 148
+        FatturaElettronicaDF_SDIB2B = 149
+        FatturaFiscaleCliente = RicevutaFiscale
+        FatturaImmediata = FatturaAccompagnatoria
+        FatturaNC = 150
+        FatturaPFDifferita = 151
+        FatturaPFImmediata = 152
+        FatturaRiepilogativa = 153
+        FattureDifferiteAltroPaeseConDDTFornitori = 154
+        FattureDifferiteAltroPaeseFornitori = 155
+        FattureDifferiteAutoconsegnaConDdTFornitori = 156
+        FattureDifferiteAutoconsegnaFornitori = 157
+        FattureDifferiteConDdTFornitori = 158
+        FattureDifferiteConsegnaDirettaConDDTFornitori = 159
+        FattureDifferiteConsegnaDirettaFornitori = 160
+        FattureDifferiteContoDepositoConDDTFornitori = 161
+        FattureDifferiteContoDepositoFornitori = 162
+        FattureDifferiteContoLavoroConDDTFornitori = 163
+        FattureDifferiteContoLavoroFornitori = 164
+        FattureDifferiteFornitori = FatturaDifferitaFornitore
+        FattureDifferiteRiparazioneFornitori = 165
+        FattureDifferiteRitiroMerceFornitori = 166
+        FattureProfessionistiFornitori = FatturaProfessionistaFornitore
+        NotaCreditoAcquisto = NotaCreditoFornitore
+        NotaCreditoCliente = NotaCredito
+        NotaDebitoCliente = NotaDebito
+        NotaDebitoVenita = 167
+        NotaDiAddebito = NotaDebito
+        NotaDiAddebitoSuFatturaDiAcquistoDifferita = 168
+        NotaDiCredito = NotaCredito
+        NotaDiCreditoSuFatturaDiAcquistoDifferita = 169
+        NotaDiCreditoSuFatturaDiVenditaDifferita = 170
+        NotaDiCreditoSuFatturaPFDifferita = 171
+        NoteCreditoFornitori = NotaCreditoFornitore
+        NoteDebitoFornitori = NotaDebitoFornitore
+        OfferteFornitori = PreventivoFornitore
+        Ordine = OrdineCliente
+        OrdineAFornitore = OrdineFornitore
+        OrdineDaCliente = OrdineCliente
+        OrdineInterno = 172
+        OrdinePF = 173
+        OrdiniFornitori = OrdineFornitore
+        ParcellaAcquisto = FatturaProfessionistaFornitore
+        PreventiviClienti = Preventivo
+        PreventiviFornitori = PreventivoFornitore
+        PreventivoCliente = Preventivo
+        PreventivoF = PreventivoFornitore
+        Proforma = FatturaProForma
+        RapportiniDiProduzione = 174
+        ReintegroMerce = 175
+        ResoFornitore = 176
+        RichiestaDiPreventivo = Preventivo
+        SaldoDDT = 177
+        ScaricoMerceSuCommessa = 178
+        ScaricoPerConsumoInterno = 179
+        ScaricoPerMaterialeDaDistruggere = 180
+        ScaricoPerOmaggio = 181
+        ScaricoPerPrelievoTemporaneo = 182
+        ScaricoPerRotture = 183
+        ScaricoTicket = 184
+        ScontrinoFiscale = Scontrino
+        TYTO = 185
+        TrasferimentoProduzione = 186
+        VerificaPiano612012 = 187
+        ' Added for part 002 (additive): the names its files use for these values.
+        Ncdd = 100
+        NotaCreditoAcconto = 101
+        ' Added for part 002 (additive): the names its files use for these values.
+        DDTFornitori = DDTFornitore
+        FattureAccompagnatorieFornitori = FatturaAccompagnatoriaFornitore
   End Enum
 End Namespace
 #End Region
@@ -484,6 +677,10 @@ Namespace Inventari
     ''' Inventario con il Costo Ultimo noto
     ''' </summary>
     CostoUltimo = 2
+        ' Added for part 002 (additive): the names its files use for these values.
+        MQInv = CostoUltimo
+        MQP = CostoMedio
+        Prezzo_di_acquisto_medio = CostoMedio
   End Enum
 End Namespace
 #End Region
@@ -502,6 +699,11 @@ Namespace Listini
     ''' Listino di acquisto
     ''' </summary>
     Acquisti = 2
+        ' Added for part 002 (additive): the names its files use for these values.
+        Acquisto = Acquisti
+        Fornitore = Acquisti
+        Fornitori = Acquisti
+        Vendita = Vendite
   End Enum
   ''' <summary>
   ''' Enumerazione delle tipologie di calcolo dei prezzi
@@ -527,6 +729,11 @@ Namespace Listini
     ''' Listino creato in automatico sul Costo Medio di magazzino (per articolo)
     ''' </summary>
     CostoMedioPerArticolo = 5
+        ' Added for part 002 (additive): the names its files use for these values.
+        CostoMedioArticolo = CostoMedioPerArticolo
+        CostoMedioListino = CostoMedioPerListino
+        CostoUltimoArticolo = CostoUltimoPerArticolo
+        CostoUltimoListino = CostoUltimoPerListino
   End Enum
 End Namespace
 #End Region
@@ -590,6 +797,13 @@ Namespace ModelliContabili
     ''' Abbuono
     ''' </summary>
     Abbuono = 10
+        ' Added for part 002 (additive): the names its files use for these values.
+        ImpostaDeducibile = ImpostaDetraibile
+        ImpostaIndeducibile = ImpostaIndetraibile
+        ImpostaTotale = Imposta
+        Manuale = 100
+        Ritenuta = RitenutadiAcconto
+        TotaleGeneraleEsatto = Totale
   End Enum
   ''' <summary>
   ''' Enumerazione delle tipologie di Azioni da svolgere sulla corrispondente linea Clienti/Fornitori
@@ -607,6 +821,9 @@ Namespace ModelliContabili
     ''' Non svolge alcuna riga clienti
     ''' </summary>
     Ignora = 3
+        ' Added for part 002 (additive): the names its files use for these values.
+        Genera = Apre
+        Nuova = Apre
   End Enum
 End Namespace
 #End Region
@@ -642,6 +859,8 @@ Namespace ModelliF24
     ''' Altri Enti o non definiti nei precedenti
     ''' </summary>
     Altri = 6
+        ' Added for part 002 (additive): the names its files use for these values.
+        Enti = EntiLocali
   End Enum
 
   ''' <summary>
@@ -698,6 +917,9 @@ Namespace Pagamenti
     ''' Data indicata al momento dell'Inserimento
     ''' </summary>
     Indicata = 4
+        ' Added for part 002 (additive): the names its files use for these values.
+        DataInizioScadenze = 100
+        FineMeseDataDocumento = 101
   End Enum
   ''' <summary>
   ''' Enumerazione delle possibili tipologie di prima rata da inserire
@@ -719,6 +941,11 @@ Namespace Pagamenti
     ''' Somma di imponibile e spese
     ''' </summary>
     ConSpese = 4
+        ' Added for part 002 (additive): the names its files use for these values.
+        StessoImportoCostiInRate = 100
+        StessoImportoMenoCosti = 101
+        StessoImportoMenoCostiInPrimaRata = 102
+        StessoImportoMenoSpeseTrasporto = 103
   End Enum
 End Namespace
 #End Region
@@ -750,6 +977,15 @@ Namespace PianoDeiConti
     ''' Sezione 5: Conto d'ordine
     ''' </summary>
     Ordine = 5
+        ' Added for part 002 (additive): the names its files use for these values.
+        Avere = 100
+        CostiESildo = Costi
+        CostoRettificaRiduzione = Costi
+        Credito = Attività
+        Dare = 101
+        Debito = Passività
+        Patrimoniale = Attività
+        Utile = Ricavi
   End Enum
   ''' <summary>
   ''' Tipologie di Conto
@@ -771,6 +1007,25 @@ Namespace PianoDeiConti
     ''' Conto di Fornitura Bancaria
     ''' </summary>
     Bancario = 4
+        ' Added for part 002 (additive): the names its files use for these values.
+        Acquisti = 100
+        Azienda = 101
+        Banca = Bancario
+        Cliente = PartitarioClienti
+        ClienteAttivo = PartitarioClienti
+        ClienteFornitore = 102
+        Conto = Contabile
+        Fornitore = PartitarioFornitori
+        FornitoreAttivo = PartitarioFornitori
+        Mastro = 103
+        MastroCliente = PartitarioClienti
+        MastroFornitore = PartitarioFornitori
+        Ordinario = Contabile
+        PC_Clienti = PartitarioClienti
+        PC_Fornitori = PartitarioFornitori
+        PianoDeiConti = 104
+        RegFondiTes = Bancario
+        Vendite = 105
   End Enum
 End Namespace
 
@@ -828,6 +1083,11 @@ Namespace PrimaNota
     GirocontoUscita = 4
     SaldoInizialePositivo = 5
     SaldoInizialeNegativo = 6
+        ' Added for part 002 (additive): the names its files use for these values.
+        GirocontoInEntrata = GirocontoEntrata
+        GirocontoInUscita = GirocontoUscita
+        SaldoFinale = 100
+        SaldoIniziale = SaldoInizialePositivo
   End Enum
 End Namespace
 
@@ -852,6 +1112,12 @@ Namespace RegistrazioniContabili
     ''' Tipologia operativa Normale
     ''' </summary>
     Normale = 3
+        ' Added for part 002 (additive): the names its files use for these values.
+        Distinta_RiBa = 100
+        NoCosti = Normale
+        OrdinariaAltresi = Normale
+        PagamentoFornitore = Normale
+        Riapertura = Apertura
   End Enum
   ''' <summary>
   ''' Enumerazione dei segni positivo/negativo
@@ -869,6 +1135,9 @@ Namespace RegistrazioniContabili
     ''' multiplier it turns any amount into 0.
     ''' </summary>
     Negativo = -1
+        ' Added for part 002 (additive): the names its files use for these values.
+        IVAInDetrazione = Positivo
+        NonDefinito = 100
   End Enum
   ''' <summary>
   ''' Enumerazione delle tipologie di Registrazioni in Prima Nota
@@ -887,6 +1156,17 @@ Namespace RegistrazioniContabili
     ''' CausaliMagazzino.Causale the same value 3 means Movimento.
     ''' </summary>
     Contabile = 3
+        ' Added for part 002 (additive): the names its files use for these values.
+        ChiusuraGestione = 100
+        FatturaVendita = Vendita
+        Giroconto = Contabile
+        Libera = Contabile
+        Normale = Contabile
+        Pagamento = 101
+        RegistrazioneEconomicaIncrocio = 102
+        RegistrazioneEconomicaSoloConto = 103
+        RegistrazioneEconomicaSoloDocumento = 104
+        RegistrazionePartiteChiuse = 105
   End Enum
 End Namespace
 
@@ -919,6 +1199,12 @@ Namespace RegistriIVA
     ''' Registro IVA Corrispettivi
     ''' </summary>
     Corrispettivi = 5
+        ' Added for part 002 (additive): the names its files use for these values.
+        ACorrispettivi = Corrispettivi
+        Acquisti = Acquisto
+        Apertura = 100
+        IVANonInScadenza = 101
+        VCorrispettivi = Corrispettivi
   End Enum
 End Namespace
 
@@ -947,6 +1233,24 @@ Namespace Scadenze
     ''' Scadenza di Pagamento a Fornitore
     ''' </summary>
     PagamentoFornitore = 4
+        ' Added for part 002 (additive): the names its files use for these values.
+        AccontoAFornitore = 100
+        AccreditoCliente = 101
+        AddebitoFornitore = 102
+        AltroFornitore = 103
+        Attiva = IncassoCliente
+        Cliente = 104
+        Fornitore = 105
+        Generica = 106
+        Incasso = 107
+        Pagamento = 108
+        Passiva = PagamentoFornitore
+        PresoAReddito = 109
+        RimborsoAPersona = 110
+        ScadenzaClienteEmessa = IncassoCliente
+        ScadenzaClienteEmessaRientro = PagamentoCliente
+        ScadenzaFornitoreEmessa = PagamentoFornitore
+        ScadenzaFornitoreEmessaRientro = IncassoFornitore
   End Enum
 End Namespace
 
@@ -962,6 +1266,10 @@ Namespace Utenti
   Public Enum Livello
     Admin = 0
     User = 1
+        ' Added for part 002 (additive): the names its files use for these values.
+        Amministratore = Admin
+        NoAuth = 100
+        Sviluppo = Admin
   End Enum
 End Namespace
 

@@ -1,0 +1,68 @@
+' Written for part 002 from its callers (Feature, the Features, DataForm, AdvancedGridEx, part 001's main window):
+' the commands a Feature can support. Feature keeps one bit a command in a BitArray(23), so the distinct values
+' stay below 23; the other names the callers use are the same commands under another name.
+Namespace Features
+
+    Public Enum SupportedCommands
+        AddNew = 0
+        Edit = 1
+        Delete = 2
+        Clona = 3
+        Cancel = 4
+        Ok = 5
+        Editing = 6
+        GridEditing = 7
+        GridArea = 8
+        Printing = 9
+        Preview = 10
+        PrintForm = 11
+        PrintList = 12
+        PrintLabels = 13
+        PrintMerge = 14
+        Templates = 15
+        Export = 16
+        Import = 17
+        Attachments = 18
+        Find = 19
+        Filters = 20
+        ReadingPane = 21
+        FatturaElettronicaExport = 22
+
+        ' The same commands under the names other callers use.
+        Inserimento = AddNew
+        Insert = AddNew
+        NewItem = AddNew
+        GridAddNew = AddNew
+        Modifica = Edit
+        Modify = Edit
+        GridEdit = Edit
+        Cancellazione = Delete
+        GridDelete = Delete
+        Clone = Clona
+        Grid = GridArea
+        Print = Printing
+        PrintItem = PrintForm
+        StampaSchede = PrintForm
+        CardPrint = PrintForm
+        StampaElenchi = PrintList
+        ListsPrint = PrintList
+        StampaEtichette = PrintLabels
+        LabelsPrint = PrintLabels
+        StampaUnione = PrintMerge
+        UtilizzoModelli = Templates
+        GridExport = Export
+        ExportToExcel = Export
+        ImportFatturaElettronica = Import
+        Filtri = Filters
+        Searching = Find
+        ExportFatturaElettronica = FatturaElettronicaExport
+    End Enum
+
+    ''' <summary>
+    ''' The list of a folder's features in the main window.
+    ''' </summary>
+    Public Class FeaturesList
+        Inherits Forms.ListViewBase
+    End Class
+
+End Namespace

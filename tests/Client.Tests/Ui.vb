@@ -1,0 +1,100 @@
+Imports System.Reflection
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+''' <summary>
+''' The program's windows live on one thread with a message loop for the whole run, as in the
+''' program: the steps of a test run there, and a timer answers the dialogs they open (message boxes
+''' are read and closed, input boxes get the queued text).
+''' </summary>
+Friend NotInheritable Class Ui
+
+    Friend Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+
+    ''' <summary>The texts of the message boxes shown so far.</summary>
+    Friend Shared ReadOnly Messages As New List(Of String)
+    ''' <summary>Answers to the next Yes/No or OK/Cancel questions; without one the last button (No, Cancel) is chosen.</summary>
+    Friend Shared ReadOnly Answers As New Queue(Of DialogResult)
+    ''' <summary>Texts typed into the next input boxes; without one the box is cancelled.</summary>
+    Friend Shared ReadOnly Inputs As New Queue(Of String)
+
+    Private Shared ReadOnly mReady As New ManualResetEvent(False)
+    Private Shared mMarshal As Control
+
+    Shared Sub New()
+        Dim t As New Thread(Sub()
+                                mMarshal = New Control()
+                                mMarshal.CreateControl()
+                                Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+                                AddHandler timer.Tick, AddressOf AnswerDialogs
+                                timer.Start()
+                                mReady.Set()
+                                Application.Run()
+                            End Sub)
+        t.IsBackground = True
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        mReady.WaitOne()
+    End Sub
+
+    ''' <summary>Runs a step on the windows' thread.</summary>
+    Friend Shared Sub Run(ByVal steps As Action)
+        Dim failure As Exception = Nothing
+        mMarshal.Invoke(New MethodInvoker(Sub()
+                                              Try
+                                                  steps()
+                                              Catch ex As TargetInvocationException
+                                                  failure = ex.InnerException
+                                              Catch ex As Exception
+                                                  failure = ex
+                                              End Try
+                                          End Sub))
+        If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>Lets the windows' thread work until the condition holds.</summary>
+    Friend Shared Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 30)
+        Dim limit As Date = Now.AddSeconds(seconds)
+        Do
+            Dim done As Boolean
+            Run(Sub() done = condition())
+            If done Then Return
+            Thread.Sleep(50)
+        Loop While Now < limit
+        Throw New TimeoutException("Condizione non raggiunta entro " & seconds & " secondi.")
+    End Sub
+
+    ''' <summary>Calls a private member of the program, as its own event handlers do.</summary>
+    Friend Shared Function [Call](ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
+        Return target.GetType().GetMethod(name, Flags).Invoke(target, args)
+    End Function
+
+    Friend Shared Function Field(Of T)(ByVal target As Object, ByVal name As String) As T
+        Return CType(target.GetType().GetField(name, Flags).GetValue(target), T)
+    End Function
+
+    Private Shared Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            If Not f.Modal Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", Flags).GetValue(f)))
+                Dim buttons = f.Controls.OfType(Of Button)().Select(Function(b) b.DialogResult).ToList()
+                If buttons.Count > 1 AndAlso Answers.Count > 0 Then
+                    f.DialogResult = Answers.Dequeue()
+                Else
+                    f.DialogResult = buttons.Last()
+                End If
+            ElseIf f.Controls.OfType(Of TextBox)().Count() = 1 AndAlso f.AcceptButton IsNot Nothing Then
+                If Inputs.Count > 0 Then
+                    f.Controls.OfType(Of TextBox)().Single().Text = Inputs.Dequeue()
+                    f.AcceptButton.PerformClick()
+                Else
+                    f.CancelButton.PerformClick()
+                End If
+            Else
+                f.Close()
+            End If
+        Next
+    End Sub
+
+End Class
