@@ -3,7 +3,7 @@
 set -uo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
-dotnet build Lanterex.sln -nologo -v q 2>&1 | grep -E "error|rror\(s\)" | sort -u
+flock /tmp/lanterex-build.lock dotnet build Lanterex.sln -nologo -v q 2>&1 | grep -E "error|rror\(s\)" | sort -u
 [ "${PIPESTATUS[0]}" -eq 0 ] || { echo "build failed"; echo "0 passed, 1 failed"; exit 1; }
 
 runner="$(find ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48 -name xunit.console.exe | head -1)"
