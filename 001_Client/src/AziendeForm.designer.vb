@@ -42,7 +42,7 @@ Partial Class AziendeForm
         Me.TopRebar1 = New Janus.Windows.UI.CommandBars.UIRebar()
         Me.gbBackground = New Janus.Windows.EditControls.UIGroupBox()
         Me.chkRicordaAzienda = New Janus.Windows.EditControls.UICheckBox()
-        Me.GridEX = New Lanterex.Forms.GridEX()
+        Me.GridEX = New Janus.Windows.GridEX.GridEX()
         CType(Me.cmdManager, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BottomRebar1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.UiCommandBar1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -319,7 +319,7 @@ Partial Class AziendeForm
     Friend WithEvents cmdNew As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents cmdProperties As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents cmdDelete As Janus.Windows.UI.CommandBars.UICommand
-    Friend WithEvents GridEX As Lanterex.Forms.GridEX
+    Friend WithEvents GridEX As Janus.Windows.GridEX.GridEX
     Friend WithEvents BottomRebar1 As Janus.Windows.UI.CommandBars.UIRebar
     Friend WithEvents LeftRebar1 As Janus.Windows.UI.CommandBars.UIRebar
     Friend WithEvents RightRebar1 As Janus.Windows.UI.CommandBars.UIRebar

@@ -279,7 +279,7 @@ Partial Friend Class MainFormEx
         Dim featureId As ExtendedList
 
         For Each favorite As UICommand In cmdPreferiti.Commands
-            favorite.Checked = InheritableBoolean.False
+            favorite.Checked = Janus.Windows.UI.InheritableBoolean.False
         Next
 
         Dim featureNames As String() = [Enum].GetNames(GetType(ExtendedList))
@@ -329,28 +329,28 @@ Partial Friend Class MainFormEx
                                     folder.Commands.Add(command)
                                 Else
                                     command = folder.Commands(feature.Tag.ToString())
-                                    command.Visible = InheritableBoolean.True
-                                    command.BaseCommand.Checked = InheritableBoolean.False
+                                    command.Visible = Janus.Windows.UI.InheritableBoolean.True
+                                    command.BaseCommand.Checked = Janus.Windows.UI.InheritableBoolean.False
                                     If command.TextAlignment = Janus.Windows.UI.CommandBars.ContentAlignment.BottomLeft Then
                                         command.TextAlignment = Janus.Windows.UI.CommandBars.ContentAlignment.MiddleCenter
                                     End If
                                 End If
                             Else
                                 If folder.Commands.Contains(feature.Tag.ToString()) Then
-                                    folder.Commands(feature.Tag.ToString()).Visible = InheritableBoolean.False
+                                    folder.Commands(feature.Tag.ToString()).Visible = Janus.Windows.UI.InheritableBoolean.False
                                 End If
                             End If
                         Else
                             If folder.Commands.Contains(feature.Tag.ToString()) Then
-                                folder.Commands(feature.Tag.ToString()).Visible = InheritableBoolean.False
+                                folder.Commands(feature.Tag.ToString()).Visible = Janus.Windows.UI.InheritableBoolean.False
                             End If
                         End If
                     ElseIf License.Active Then
                         If folder.Commands.Contains(feature.Tag.ToString()) Then
-                            If folder.Commands(feature.Tag.ToString()).Visible = InheritableBoolean.True Then
+                            If folder.Commands(feature.Tag.ToString()).Visible = Janus.Windows.UI.InheritableBoolean.True Then
                                 hiddenCommands = True
                             End If
-                            folder.Commands(feature.Tag.ToString()).Visible = InheritableBoolean.False
+                            folder.Commands(feature.Tag.ToString()).Visible = Janus.Windows.UI.InheritableBoolean.False
                         End If
                     End If
                 End If
@@ -367,13 +367,13 @@ Partial Friend Class MainFormEx
             If cmdPreferiti.Commands.Contains(mCurrentFeature.Tag.ToString()) Then
                 cmdPreferitiRemove.Text = String.Format("Rimuovi '{0}' dai preferiti", mCurrentFeature.Name)
                 cmdPreferitiRemove.ToolTipText = cmdPreferitiRemove.Text
-                cmdPreferitiAdd.Visible = InheritableBoolean.False
-                cmdPreferitiRemove.Visible = InheritableBoolean.True
+                cmdPreferitiAdd.Visible = Janus.Windows.UI.InheritableBoolean.False
+                cmdPreferitiRemove.Visible = Janus.Windows.UI.InheritableBoolean.True
             Else
                 cmdPreferitiAdd.Text = String.Format("Aggiungi '{0}' ai preferiti", mCurrentFeature.Name)
                 cmdPreferitiAdd.ToolTipText = cmdPreferitiAdd.Text
-                cmdPreferitiAdd.Visible = InheritableBoolean.True
-                cmdPreferitiRemove.Visible = InheritableBoolean.False
+                cmdPreferitiAdd.Visible = Janus.Windows.UI.InheritableBoolean.True
+                cmdPreferitiRemove.Visible = Janus.Windows.UI.InheritableBoolean.False
             End If
         End If
 

@@ -317,8 +317,8 @@ Partial Friend Class MainFormEx
 
                             ' Cambio della feature corrente ed aggiornamento del controllo accessorio (se presente)
                             Static Checked As Janus.Windows.UI.CommandBars.UICommand = Nothing
-                            If Checked IsNot Nothing Then Checked.Checked = InheritableBoolean.False
-                            e.Command.Checked = InheritableBoolean.True
+                            If Checked IsNot Nothing Then Checked.Checked = Janus.Windows.UI.InheritableBoolean.False
+                            e.Command.Checked = Janus.Windows.UI.InheritableBoolean.True
                             Checked = e.Command
 
                             Me.OnCurrentFeatureChanged(selectedFeature)
@@ -381,7 +381,7 @@ Partial Friend Class MainFormEx
     Private Sub GridEX_CurrentLayoutChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridEX.CurrentLayoutChanged
         ' mCurrentFeature must be set whenever the layout changes, since its DataSource is read
         ' with no null check.
-        GridEX.DataMember = mCurrentFeature.DataSource
+        GridEX.DataSource = mCurrentFeature.DataSource
     End Sub
 
     Private Sub GridEX_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridEX.DoubleClick
@@ -479,7 +479,7 @@ Partial Friend Class MainFormEx
                                 If risp = Windows.Forms.DialogResult.Yes Then
 
                                     Dim rows() As DataRowView
-                                    Dim dv As DataView = CType(GenericTools.DataProvider.GetData(DataProvider.DataKeys.ScadenzeDistinteRiba), DataView)
+                                    Dim dv As DataView = CType(GenericTools.DataProvider.GetData(DataProvider.DataKeys.Scadenze), DataView)
                                     ' Sorting by IdDistinta lets FindRows return every scadenza of
                                     ' this distinta. Setting IdDistinta to DBNull detaches each
                                     ' one so a new distinta can pick it up again.
@@ -521,7 +521,7 @@ Partial Friend Class MainFormEx
 
                     ' I dati aziendali sono alterati, quindi vengono aggiornati, mainform provvede ad interpellare il dataProvider.UpdateCompanyTree...Relationships
                     If TypeOf mCurrentFeature Is Utenti = False Then GenericTools.UpdateCompanyTree(mCurrentFeature.DataKey)
-                    If TypeOf mCurrentFeature Is Utenti Then GenericTools.DataProvider.UpdateConfig(DataProvider.DataKeys.Autorizzazioni, DataProvider.DataKeys.Moduli)
+                    If TypeOf mCurrentFeature Is Utenti Then GenericTools.DataProvider.UpdateConfig(DataProvider.DataKeys.Utenti)
 
                 End If
 
@@ -575,7 +575,7 @@ Partial Friend Class MainFormEx
             ' Utilizzo delle operazioni non multiple in assenza del layout tabellare Grid (Features.Spedizioni)
             PrintManager.DataRow = CType(mCurrentFeature.DataSource, DataView)(0).Row
 
-        ElseIf mCurrentFeature.DataKey = DataProvider.DataKeys.RegistrazioniContabiliMastrino Then
+        ElseIf mCurrentFeature.DataKey = DataProvider.DataKeys.Mastrini Then
             ' Stampa del Mastrino via elenco
             PrintManager.DataRow = Nothing
             ' The Mastrino prints from the grid inside its own edit control, not from the main

@@ -115,7 +115,7 @@ Partial Class MainFormEx
     Friend WithEvents cmdFilter1 As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents cmdFind1 As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents advancedGrid As Lanterex.Forms.AdvancedGridEx
-    Friend WithEvents GridEX As Lanterex.Forms.GridEX
+    Friend WithEvents GridEX As Janus.Windows.GridEX.GridEX
     Friend WithEvents panelClientAreaContainer As Janus.Windows.UI.Dock.UIPanel
     Friend WithEvents Separator1 As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents cmdManagerOperazioni As Janus.Windows.UI.CommandBars.UICommandManager

@@ -46,8 +46,8 @@ Partial Friend Class MainFormEx : Inherits Form
             If mCurrentFeature IsNot Nothing AndAlso ActiveUser.UserDataRow IsNot Nothing Then ' memorizzo l'ultima sezione visitata
                 ActiveUser.UserDataRow.Feature = mCurrentFeature.Tag.ToString
                 Try
-                    ' Only the user feature key is written back to the configuration.
-                    GenericTools.DataProvider.UpdateConfig(Lanterex.Data.DataProvider.DataKeys.userFeature)
+                    ' Only the users' table (holding the last section) is written back to the configuration.
+                    GenericTools.DataProvider.UpdateConfig(Lanterex.Data.DataProvider.DataKeys.Utenti)
                 Catch ex As Exception
                     Throw ex
                 End Try
@@ -59,7 +59,7 @@ Partial Friend Class MainFormEx : Inherits Form
             ' ECRManager and DataProvider are released last, after the layout and last-section
             ' saves above have finished.
             If ECRManager IsNot Nothing Then ECRManager.Dispose()
-            If DataProvider IsNot Nothing Then DataProvider.Dispose()
+            If GenericTools.DataProvider IsNot Nothing Then GenericTools.DataProvider.Dispose()
         End If
         ' The base Dispose runs in both cases, whether disposing is true or false.
         MyBase.Dispose(disposing)

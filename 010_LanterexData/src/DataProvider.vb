@@ -90,6 +90,8 @@ Public Class DataProvider
         PrimaNota
         CausaliPrimaNota
         FattureElettroniche
+        ' Added for part 001 (additive): the key of no single table, which the main window compares a section's key with.
+        Tutte
     End Enum
 
     Public Enum DatabaseConnectionType

@@ -273,9 +273,17 @@ namespace Janus.Windows.EditControls
 
         internal ObjectCollection BaseItems { get { return base.Items; } }
 
+        /// <summary>Bound, the list keeps the bound view's order (a sorted item list would no longer match the bound rows).</summary>
+        protected override void OnDataSourceChanged(EventArgs e)
+        {
+            if (DataSource != null && base.Sorted) { base.Sorted = false; RefreshItems(); }
+            base.OnDataSourceChanged(e);
+        }
+
         internal UIComboBoxItem ItemAt(int index)
         {
-            object o = base.Items[index];
+            // Bound, the row comes from the bound list (its order is the one SelectedIndex follows; the items may lag a re-sort).
+            object o = DataSource != null && DataManager != null && index < DataManager.Count ? DataManager.List[index] : base.Items[index];
             var item = o as UIComboBoxItem;
             if (item != null) return item;
             return new UIComboBoxItem(GetItemText(o), string.IsNullOrEmpty(ValueMember) ? o : FilterItemOnProperty(o, ValueMember)) { DataRow = o };

@@ -10,9 +10,9 @@ namespace Janus.Windows.GridEX
     [ToolboxItem(false)]
     public class GridEXDropDown : GridEX
     {
-        public GridEXDropDown() { ReadOnly = true; GroupByBoxVisible = false; }
-        public GridEXColumnCollection Columns { get { return RootTable.Columns; } }
-        public GridEXSortKeyCollection SortKeys { get { return RootTable.SortKeys; } }
+        public GridEXDropDown() { MarkStructured(); ReadOnly = true; GroupByBoxVisible = false; }
+        public GridEXColumnCollection Columns { get { return Root.Columns; } }
+        public GridEXSortKeyCollection SortKeys { get { return Root.SortKeys; } }
         public string Key { get; set; }
         public string ValueMember { get; set; } = "";
         public string DisplayMember { get; set; } = "";

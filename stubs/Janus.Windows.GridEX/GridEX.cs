@@ -19,6 +19,7 @@ namespace Janus.Windows.GridEX
     {
         internal readonly InnerGrid dgv;
         GridEXTable rootTable;
+        bool structured;                // RootTable is Nothing until the grid is bound, given a layout or a table
         object dataSource; string dataMember = "";
         CurrencyManager cm;
         IList list;
@@ -159,9 +160,9 @@ namespace Janus.Windows.GridEX
         public InheritableBoolean AllowDelete { get { return allowDelete; } set { allowDelete = value; } }
         bool readOnly;
         public bool ReadOnly { get { return readOnly; } set { readOnly = value; ApplyReadOnly(); } }
-        internal bool CanEdit { get { return !readOnly && allowEdit != InheritableBoolean.False && RootTable.AllowEdit != InheritableBoolean.False; } }
-        internal bool CanAddNew { get { return !readOnly && (allowAddNew == InheritableBoolean.True || RootTable.AllowAddNew == InheritableBoolean.True) && bindingList != null && bindingList.AllowNew; } }
-        internal bool CanDelete { get { return !readOnly && (allowDelete == InheritableBoolean.True || RootTable.AllowDelete == InheritableBoolean.True); } }
+        internal bool CanEdit { get { return !readOnly && allowEdit != InheritableBoolean.False && rootTable.AllowEdit != InheritableBoolean.False; } }
+        internal bool CanAddNew { get { return !readOnly && (allowAddNew == InheritableBoolean.True || rootTable.AllowAddNew == InheritableBoolean.True) && bindingList != null && bindingList.AllowNew; } }
+        internal bool CanDelete { get { return !readOnly && (allowDelete == InheritableBoolean.True || rootTable.AllowDelete == InheritableBoolean.True); } }
         void ApplyReadOnly() { dgv.ReadOnly = !CanEdit; }
         SelectionMode selectionMode = SelectionMode.SingleSelection;
         public SelectionMode SelectionMode { get { return selectionMode; } set { selectionMode = value; dgv.MultiSelect = value == SelectionMode.MultipleSelection; } }
@@ -170,9 +171,14 @@ namespace Janus.Windows.GridEX
         #region Structure
         public GridEXTable RootTable
         {
-            get { return rootTable; }
-            set { rootTable = value ?? new GridEXTable(); rootTable.GridEX = this; OnStructureChanged(); }
+            get { return structured ? rootTable : null; }
+            set { structured = value != null; rootTable = value ?? new GridEXTable(); rootTable.GridEX = this; OnStructureChanged(); }
         }
+
+        /// <summary>The root table whether or not the grid has a structure yet (the stand-in's own use).</summary>
+        internal GridEXTable Root { get { return rootTable; } }
+        /// <summary>The grid has a structure from now on: a bound list, a loaded layout or RetrieveStructure.</summary>
+        internal void MarkStructured() { structured = true; }
 
         /// <summary>The root table and all its child tables.</summary>
         public GridEXTableCollection Tables
@@ -223,6 +229,7 @@ namespace Janus.Windows.GridEX
         /// <summary>Builds the columns from the bound data (and the child tables from its relations/list members when asked).</summary>
         public void RetrieveStructure(bool retrieveChildTables)
         {
+            structured = true;
             BeginStructureUpdate();
             try
             {
@@ -283,6 +290,7 @@ namespace Janus.Windows.GridEX
                 list = cm != null ? cm.List : DataAccess.GetList(dataSource, dataMember);
                 bindingList = list as IBindingList;
                 if (cm != null) { cm.PositionChanged += Cm_PositionChanged; cm.ListChanged += Cm_ListChanged; }
+                structured = true;
                 if (rootTable.Columns.Count == 0) rootTable.BuildColumns(list);
                 else foreach (var c in rootTable.Columns) if (c.Type == null && !string.IsNullOrEmpty(c.DataMember)) c.Type = DataAccess.GetMemberType(list, c.DataMember);
             }
@@ -766,6 +774,8 @@ namespace Janus.Windows.GridEX
             d[c] = value;
         }
 
+        int cellUpdatedDepth;
+
         /// <summary>Writes a cell as an edit by the user does: UpdatingCell, the value, CellUpdated; the row commit follows UpdateMode.</summary>
         internal bool WriteCell(GridEXRow r, GridEXColumn column, object value, bool userEdit)
         {
@@ -793,8 +803,18 @@ namespace Janus.Windows.GridEX
             if (value is string s && column.Type != null && column.Type != typeof(string) && s.Length == 0) value = DBNull.Value;
             r.SetCellValue(column, value);
             r.Cells[column].DataChanged = true;
-            CellUpdated?.Invoke(this, new ColumnActionEventArgs(column));
-            CellValueChanged?.Invoke(this, new ColumnActionEventArgs(column));
+            // A value the program writes from its own CellUpdated handler raises no further CellUpdated (as in the
+            // real grid, where only an edit made in the grid does); handlers that rewrite cells would recurse.
+            if (cellUpdatedDepth == 0)
+            {
+                cellUpdatedDepth++;
+                try
+                {
+                    CellUpdated?.Invoke(this, new ColumnActionEventArgs(column));
+                    CellValueChanged?.Invoke(this, new ColumnActionEventArgs(column));
+                }
+                finally { cellUpdatedDepth--; }
+            }
             if (UpdateMode == UpdateMode.CellUpdate && pendingNewItem == null) CommitPendingEdit();
             InvalidateRows();
             return true;
@@ -1430,6 +1450,15 @@ namespace Janus.Windows.GridEX
 
         private static string Clean(string v) { return (v ?? "").Replace("\t", " ").Replace("\r", " ").Replace("\n", " "); }
 
+        /// <summary>The data rows (DataRow) of the selected records, in selection order.</summary>
+        public System.Data.DataRow[] SelectedDataRows()
+        {
+            return SelectedItems.Cast<GridEXSelectedItem>().Select(s => s.GetRow())
+                .Where(r => r != null && r.RowType == RowType.Record)
+                .Select(r => r.DataRow is System.Data.DataRowView v ? v.Row : r.DataRow as System.Data.DataRow)
+                .Where(d => d != null).ToArray();
+        }
+
         /// <summary>Asks for a text and moves to the first row that holds it in a visible column.</summary>
         public void ShowFindDialog()
         {
@@ -1469,5 +1498,5 @@ namespace Janus.Windows.GridEX
         public bool WashMode { get; set; }
     }
 
-    public enum GridArea { NoWhere, Cell, ColumnHeader, RowHeader, GroupByBox, NewRowArea }
+    public enum GridArea { NoWhere, Cell, ColumnHeader, RowHeader, GroupByBox, NewRowArea, PreviewRow, RowSelector = RowHeader }
 }

@@ -113,7 +113,7 @@ namespace Janus.Windows.GridEX
         public static string Write(GridEX grid)
         {
             var root = new XElement("GridEXLayoutData");
-            var t = grid.RootTable;
+            var t = grid.Root;
             var te = new XElement("RootTable", new XAttribute("Key", t.Key ?? ""), new XAttribute("DataMember", t.DataMember ?? ""), new XAttribute("Caption", t.Caption ?? ""));
             foreach (var c in t.Columns)
             {
@@ -205,7 +205,8 @@ namespace Janus.Windows.GridEX
             var root = Parse(layout);
             var te = root?.Element("RootTable");
             if (te == null) return false;
-            var t = grid.RootTable;
+            grid.MarkStructured();
+            var t = grid.Root;
             var old = new Dictionary<string, GridEXColumn>(StringComparer.OrdinalIgnoreCase);
             foreach (var c in t.Columns) if (c.Key != null) old[c.Key] = c;
             var cols = new List<GridEXColumn>();

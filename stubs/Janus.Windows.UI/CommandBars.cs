@@ -159,6 +159,7 @@ namespace Janus.Windows.UI.CommandBars
             mText = string.IsNullOrEmpty(text) ? null : text;
             mCommands = new UICommandCollection(this);
         }
+        public UICommand(string key, string text, int imageIndex) : this(key, text) { mImageIndex = imageIndex; }
 
         public event CommandEventHandler Click;
         public event CommandEventHandler Popup;
@@ -269,6 +270,7 @@ namespace Janus.Windows.UI.CommandBars
         public bool IsChecked
         {
             get { return mChecked == InheritableBoolean.Default ? (Base != null && Base.IsChecked) : mChecked == InheritableBoolean.True; }
+            set { Checked = value ? InheritableBoolean.True : InheritableBoolean.False; }
         }
 
         [Browsable(false)]

@@ -238,8 +238,27 @@ namespace Janus.Windows.UI.Dock
     /// <summary>The area of a panel that holds its controls.</summary>
     public class UIPanelInnerContainer : Panel { }
 
-    /// <summary>A pager strip inside a panel (kept as a plain panel).</summary>
-    public class UIPager : Panel { }
+    /// <summary>A pager strip inside a panel (kept as a plain panel): it shows one child control, filling it.</summary>
+    public class UIPager : Panel
+    {
+        private Control mChild;
+
+        /// <summary>The smallest size the pager keeps.</summary>
+        public Size MinSize { get { return MinimumSize; } set { MinimumSize = value; } }
+
+        /// <summary>The control the pager shows; setting another replaces it.</summary>
+        public Control ChildControl
+        {
+            get { return mChild; }
+            set
+            {
+                if (mChild == value) return;
+                if (mChild != null) Controls.Remove(mChild);
+                mChild = value;
+                if (mChild != null) { mChild.Dock = DockStyle.Fill; Controls.Add(mChild); }
+            }
+        }
+    }
 
     /// <summary>A group of panels shown as tabs or as tiles.</summary>
     public class UIPanelGroup : UIPanelBase

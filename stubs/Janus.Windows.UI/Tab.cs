@@ -100,8 +100,9 @@ namespace Janus.Windows.UI.Tab
         public TabVisualStyle VisualStyle { get; set; }
         public bool ShowFocusRectangle { get; set; }
 
-        public void BeginInit() { }
-        public void EndInit() { }
+        private bool mInitializing;
+        public void BeginInit() { mInitializing = true; }
+        public void EndInit() { mInitializing = false; }
 
         /// <summary>Puts a page into the strip, at the place its order among all pages gives it.</summary>
         internal void ShowPage(UITabPage page)
@@ -114,7 +115,7 @@ namespace Janus.Windows.UI.Tab
                 if (base.TabPages.Contains(p)) pos++;
             }
             base.TabPages.Insert(pos, page);
-            if (base.TabPages.Count == 1) OnSelectedIndexChanged(EventArgs.Empty);
+            if (base.TabPages.Count == 1 && !mInitializing) OnSelectedIndexChanged(EventArgs.Empty);
         }
 
         internal void HidePage(UITabPage page)

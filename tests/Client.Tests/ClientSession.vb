@@ -52,14 +52,14 @@ Friend NotInheritable Class ClientSession
         Dim spl As New SplashScreen
         AddHandler spl.lblStatus.TextChanged, Sub() SplashStatuses.Add(spl.Status)
         spl.Show()
-        Dim app As New My.MyApplication()
+        Dim app As New Global.Client.My.MyApplication()
         app.SplashScreen = spl
 
         ' MyApplication_Startup after the licence: the data path, then the maintenance with its progress on the splash.
         Dim conn As New Connection()
         conn.EnableConnection()
         Dim progress = CType([Delegate].CreateDelegate(GetType(DataProvider.MaintenanceProgressEventHandler), app,
-                                                       GetType(My.MyApplication).GetMethod("MaintenanceProgress", Ui.Flags)),
+                                                       GetType(Global.Client.My.MyApplication).GetMethod("MaintenanceProgress", Ui.Flags)),
                              DataProvider.MaintenanceProgressEventHandler)
         AddHandler GenericTools.DataProvider.MaintenanceProgress, progress
         GenericTools.DataProvider.DoMaintenance(spl)
@@ -76,9 +76,9 @@ Friend NotInheritable Class ClientSession
         GenericTools.DataProvider.UpdateConfig(DataProvider.DataKeys.Utenti)
 
         ' The main window, as the application framework creates and shows it.
-        My.MySettings.Default("BlogFeedUrl") = FeedFile
+        Global.Client.My.MySettings.Default("BlogFeedUrl") = FeedFile
         AddHandler Syndication.FeedUpdate, Sub(sender, e) FeedTitles.AddRange(e.RssFeed.Channel.Items.Select(Function(i) i.Title))
-        Main = My.MyProject.Forms.MainFormEx
+        Main = Global.Client.My.MyProject.Forms.MainFormEx
         Main.Show()
     End Sub
 

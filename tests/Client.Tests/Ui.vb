@@ -13,32 +13,39 @@ Friend NotInheritable Class Ui
 
     ''' <summary>The texts of the message boxes shown so far.</summary>
     Friend Shared ReadOnly Messages As New List(Of String)
-    ''' <summary>Answers to the next Yes/No or OK/Cancel questions; without one the last button (No, Cancel) is chosen.</summary>
+    ''' <summary>Answers to the next Yes/No or OK/Cancel questions; without one the last button (No, Cancel) is clicked.</summary>
     Friend Shared ReadOnly Answers As New Queue(Of DialogResult)
     ''' <summary>Texts typed into the next input boxes; without one the box is cancelled.</summary>
     Friend Shared ReadOnly Inputs As New Queue(Of String)
 
     Private Shared ReadOnly mReady As New ManualResetEvent(False)
+    Private Shared ReadOnly mLock As New Object
     Private Shared mMarshal As Control
+    Private Shared ReadOnly mAnswered As New HashSet(Of Form)
 
-    Shared Sub New()
-        Dim t As New Thread(Sub()
-                                mMarshal = New Control()
-                                mMarshal.CreateControl()
-                                Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-                                AddHandler timer.Tick, AddressOf AnswerDialogs
-                                timer.Start()
-                                mReady.Set()
-                                Application.Run()
+    ''' <summary>Starts the windows' thread at the first step.</summary>
+    Private Shared Sub EnsureThread()
+        SyncLock mLock
+            If mMarshal IsNot Nothing Then Return
+            Dim t As New Thread(Sub()
+                                    mMarshal = New Control()
+                                    mMarshal.CreateControl()
+                                    Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+                                    AddHandler timer.Tick, AddressOf AnswerDialogs
+                                    timer.Start()
+                                    mReady.Set()
+                                    Application.Run()
                             End Sub)
-        t.IsBackground = True
-        t.SetApartmentState(ApartmentState.STA)
-        t.Start()
-        mReady.WaitOne()
+            t.IsBackground = True
+            t.SetApartmentState(ApartmentState.STA)
+            t.Start()
+            mReady.WaitOne()
+        End SyncLock
     End Sub
 
     ''' <summary>Runs a step on the windows' thread.</summary>
     Friend Shared Sub Run(ByVal steps As Action)
+        EnsureThread()
         Dim failure As Exception = Nothing
         mMarshal.Invoke(New MethodInvoker(Sub()
                                               Try
@@ -75,15 +82,17 @@ Friend NotInheritable Class Ui
 
     Private Shared Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-            If Not f.Modal Then Continue For
+            If Not f.Modal OrElse Not mAnswered.Add(f) Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
+                ' Its buttons set the result when clicked: the one named as the queued answer, else the last.
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", Flags).GetValue(f)))
-                Dim buttons = f.Controls.OfType(Of Button)().Select(Function(b) b.DialogResult).ToList()
+                Dim buttons = f.Controls.OfType(Of Button)().ToList()
+                Dim choice As Button = buttons.Last()
                 If buttons.Count > 1 AndAlso Answers.Count > 0 Then
-                    f.DialogResult = Answers.Dequeue()
-                Else
-                    f.DialogResult = buttons.Last()
+                    Dim answer As String = Answers.Dequeue().ToString()
+                    choice = buttons.First(Function(b) b.Text.Replace("&", "") = answer)
                 End If
+                choice.PerformClick()
             ElseIf f.Controls.OfType(Of TextBox)().Count() = 1 AndAlso f.AcceptButton IsNot Nothing Then
                 If Inputs.Count > 0 Then
                     f.Controls.OfType(Of TextBox)().Single().Text = Inputs.Dequeue()

@@ -55,8 +55,12 @@ Public Class DataProviderTests
 
         Dim version As New XmlDocument
         version.Load(Path.Combine(folder, "version.xml"))
-        Assert.Equal("1", version.SelectSingleNode("dataVersion/@major").Value)
-        Assert.Equal("1", version.SelectSingleNode("dataVersion/@minor").Value)
+        ' The data folder reaches the last version of maintenance.xml.
+        Dim maintenance As New XmlDocument
+        maintenance.Load(Path.Combine(ProgramFolder, "maintenance.xml"))
+        Dim last = maintenance.SelectNodes("//version").Cast(Of XmlElement)().Last()
+        Assert.Equal(last.GetAttribute("major"), version.SelectSingleNode("dataVersion/@major").Value)
+        Assert.Equal(last.GetAttribute("minor"), version.SelectSingleNode("dataVersion/@minor").Value)
 
         Using dp As New DataProvider(folder)
             Assert.Equal(0, dp.GetData(DataKeys.Aziende).Count)

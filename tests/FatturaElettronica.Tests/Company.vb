@@ -52,6 +52,7 @@ Public Class Company
         ' the document types of the invoices issued and of the ones received
         For Each t In {Lanterex.Enums.Documenti.Tipo.FatturaAccompagnatoria, Lanterex.Enums.Documenti.Tipo.FatturaAccompagnatoriaFornitore,
                        Lanterex.Enums.Documenti.Tipo.FatturaDifferitaFornitore, Lanterex.Enums.Documenti.Tipo.FatturaProfessionistaFornitore}
+            If provider.GetData(DataKeys.TipiDocumento).Table.Select("Id = " & CInt(t)).Length > 0 Then Continue For
             Dim tipo = provider.GetData(DataKeys.TipiDocumento).AddNew()
             tipo("Id") = CInt(t)
             tipo("Nome") = t.ToString()

@@ -170,11 +170,11 @@ Public Enum ExtendedList
     CodiciIva = CausaliIVA
     CondizioniPagamento = Pagamenti
     ConticontabiliDefiniti = Conti
-    ConticontabiliDefinitiClienti = Conti
-    ConticontabiliDefinitiFornitori = Conti
-    ContoCliente = Conti
-    ContoFornitore = Conti
-    DatiRegistrazioneContabile = RegistrazioniContabili
+    ConticontabiliDefinitiClienti = Clienti
+    ConticontabiliDefinitiFornitori = Fornitori
+    ContoCliente = Clienti
+    ContoFornitore = Fornitori
+    DatiRegistrazioneContabile = ModelliContabili
     Distinta = DistinteRiBa
     DistintaMultipla = DistinteRiBa
     Documenti = DDTFornitori
@@ -182,8 +182,8 @@ Public Enum ExtendedList
     DocumentiNotaImporto = NoteCreditoClienti
     DocumentiNotaIva = NoteDebitoClienti
     ElencoIVA = RegistriIva
-    EsClienteList = Conti
-    EsFornitoreList = Conti
+    EsClienteList = Clienti
+    EsFornitoreList = Fornitori
     FeatureAnagraficheFornitori = Fornitori
     FeatureArticoli = Articoli
     FeatureListini = ListiniClienti

@@ -36,6 +36,9 @@ Public Enum ApplicationModulesList
     Merceria = Professional
     CienteQuavaBex_gestionale = SDK
     CienteLanvarel_Fisconline = SDK
+    ' Added for part 001 (additive): the names the main window tests, as the modules above that grant them.
+    Personalizzazione = SDK
+    FatturaElettronica = Fatturazione
 End Enum
 
 End Namespace

@@ -266,6 +266,9 @@ Partial Class DocumentoDataControl
         ' The grid layout is keyed per feature, e.g. "Dettagli" plus the feature tag.
         Dim state As String = "Dettagli" & Me.Feature.Tag.ToString
         grdRighe.SetDataBinding(dv, state)
+        ' Without a saved view the grid takes its columns from the data, so the price-list and expense
+        ' look-ups read below come from GridEXLayouts.
+        If grdRighe.GridEX.RootTable.Columns("IdListino").DropDown Is Nothing Then GridEXLayouts.colListino(grdRighe.GridEX.RootTable.Columns("IdListino"), grdRighe.GridEX)
 
         If Not GenericTools.Preferenze() Is Nothing Then
             ' With Decimali = 2 the format is "n2" and the mask is "Number2".
@@ -283,6 +286,7 @@ Partial Class DocumentoDataControl
 
         state = "Spese" & Me.Feature.Tag.ToString
         grdSpese.SetDataBinding(row.CreateChildView("FK_Documenti_SpeseDocumenti"), state)
+        If grdSpese.GridEX.RootTable.Columns("IdSpesa").DropDown Is Nothing Then GridEXLayouts.colSpesa(grdSpese.GridEX.RootTable.Columns("IdSpesa"), grdSpese.GridEX)
         CType(grdSpese.GridEX.RootTable.Columns("IdSpesa").DropDown, Janus.Windows.GridEX.GridEX).ColumnAutoResize = True
         Righe_SelectionChanged(Nothing)
         AddHandler grdRighe.GridEX.SelectionChanged, AddressOf OnSelectionChanged

@@ -346,11 +346,11 @@ Namespace Tools.Contabilità
             If (tipoRegistro = RegistriIVA.Registro.Acquisti Or tipoRegistro = RegistriIVA.Registro.ACorrispettivi) Then
                 tabella = ChiusuraIVA.tabellaAcquisti
                 table = ChiusuraIVA.docAcquisto
-                filter = String.Format("Tipo = {0} Or Tipo = {1}", RegistriIVA.Registro.Acquisti, RegistriIVA.Registro.ACorrispettivi)
+                filter = String.Format("Tipo = {0} Or Tipo = {1}", CInt(RegistriIVA.Registro.Acquisti), CInt(RegistriIVA.Registro.ACorrispettivi))
             ElseIf (tipoRegistro = RegistriIVA.Registro.Vendite Or tipoRegistro = RegistriIVA.Registro.VCorrispettivi) Then
                 tabella = ChiusuraIVA.tabellaVendite
                 table = ChiusuraIVA.docVendita
-                filter = String.Format("Tipo = {0} Or Tipo = {1}", RegistriIVA.Registro.Vendite, RegistriIVA.Registro.VCorrispettivi)
+                filter = String.Format("Tipo = {0} Or Tipo = {1}", CInt(RegistriIVA.Registro.Vendite), CInt(RegistriIVA.Registro.VCorrispettivi))
             End If
             ' The document table is cleared on each call, so it holds only this run's documents.
             table.Clear()
@@ -555,7 +555,7 @@ Namespace Tools.Contabilità
         Private Shared Sub ElaboraRegistroPerCompetenza(ByVal tipoRegistro As RegistriIVA.Registro, ByVal filtroDate As String)
             ' These Static lookups are fetched on the first call and reused afterwards.
             Static registroView As DataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.RegistriIva)
-            Static riepilogoView As DataTable = CType(GenericTools.DataProvider.GetData(DataProvider.DataKeys.RegistrazioniContabili), DataView).Table
+            Static riepilogoView As DataTable = CType(GenericTools.DataProvider.GetData(DataProvider.DataKeys.CastellettoIVA), DataView).Table
 
             Dim tabella As DataTable = Nothing
             Dim filter As String = Nothing
@@ -563,10 +563,10 @@ Namespace Tools.Contabilità
             ' Only Acquisti and Vendite are handled; any other type leaves tabella Nothing.
             If (tipoRegistro = RegistriIVA.Registro.Acquisti) Then
                 tabella = ChiusuraIVA.tabellaAcquisti
-                filter = String.Format("Tipo = {0} Or Tipo = {1}", RegistriIVA.Registro.Acquisti, RegistriIVA.Registro.ACorrispettivi)
+                filter = String.Format("Tipo = {0} Or Tipo = {1}", CInt(RegistriIVA.Registro.Acquisti), CInt(RegistriIVA.Registro.ACorrispettivi))
             ElseIf (tipoRegistro = RegistriIVA.Registro.Vendite) Then
                 tabella = ChiusuraIVA.tabellaVendite
-                filter = String.Format("Tipo = {0} Or Tipo = {1}", RegistriIVA.Registro.Vendite, RegistriIVA.Registro.VCorrispettivi)
+                filter = String.Format("Tipo = {0} Or Tipo = {1}", CInt(RegistriIVA.Registro.Vendite), CInt(RegistriIVA.Registro.VCorrispettivi))
             End If
 
             registroView.RowFilter = filter

@@ -13,12 +13,12 @@ Friend Class Mastrino
 
   Public Shared Function elaboramastrino(ByVal dalconto As String, ByVal alconto As String, ByVal da As DateTime, ByVal a As DateTime, ByVal tipoconto As TipoConto, ByVal IsElaboraControPartite As Boolean) As DataView
     Dim dv As DataView, dvdettaglimastrino As DataView
-    If tipoconto = TipoConto.Cliente Then
+    If tipoconto = TipoConto.Contabile Then
       dv = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Conti)
-    ElseIf tipoconto = TipoConto.Fornitore Then
-      dv = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Conti)
-    ElseIf tipoconto = TipoConto.Banca Then
-      dv = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Conti)
+    ElseIf tipoconto = TipoConto.PartitarioClienti Then
+      dv = GenericTools.DataProvider.GetData(DataProvider.DataKeys.SchedeClienti)
+    ElseIf tipoconto = TipoConto.PartitarioFornitori Then
+      dv = GenericTools.DataProvider.GetData(DataProvider.DataKeys.SchedeFornitori)
     End If
     dv.RowFilter = "conto >='" & dalconto & "' and conto <='" & alconto & "'"
     dvdettaglimastrino = GenericTools.DataProvider.GetData(DataProvider.DataKeys.RegistrazioniContabiliDettagli)
@@ -34,7 +34,7 @@ Friend Class Mastrino
       ' The view is sorted by conto, so a repeated code is processed only once.
       If contox <> dvRow("conto") Then
         contox = dvRow("conto")
-        If tipoconto = TipoConto.Fornitore OrElse tipoconto = TipoConto.Banca Then
+        If tipoconto = TipoConto.PartitarioClienti OrElse tipoconto = TipoConto.PartitarioFornitori Then
           sezioneConto = Sezione.Patrimoniale
         Else
           sezioneConto = CInt(dvRow("sezione"))
@@ -53,7 +53,7 @@ Friend Class Mastrino
         Dim r As DataRow = dtmastrino.NewRow
         r("conto") = dvRow("conto")
         r("contoesteso") = dvRow("contoesteso")
-        If tipoconto = TipoConto.Cliente Then
+        If tipoconto = TipoConto.Contabile Then
           r("nome") = dvRow("nome")
         Else
           r("nome") = dvRow("ragionesociale")

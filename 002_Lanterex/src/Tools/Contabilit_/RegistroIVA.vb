@@ -45,7 +45,7 @@ Class RegistroIVA
             ' reads the same either way.
             maxDate = Format(da.Date.Subtract(New TimeSpan(1, 0, 0, 0)), "MM/dd/yyyy") 'un giorno prima da da
             filter = String.Format("DataRegistrazione >=#{0}# And DataRegistrazione <=#{1}# And IdRegistroIVA={2}", minDate, maxDate, registroIva("Id"))
-            With CType(Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.RegistriIva), DataView)
+            With CType(Tools.GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.CastellettoIVA), DataView)
                 .RowFilter = filter
                 progressivo = .Count
             End With

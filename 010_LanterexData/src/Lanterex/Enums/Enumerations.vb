@@ -1163,9 +1163,9 @@ Namespace RegistrazioniContabili
         Libera = Contabile
         Normale = Contabile
         Pagamento = 101
-        RegistrazioneEconomicaIncrocio = 102
-        RegistrazioneEconomicaSoloConto = 103
-        RegistrazioneEconomicaSoloDocumento = 104
+        RegistrazioneEconomicaIncrocio = Vendita
+        RegistrazioneEconomicaSoloConto = Contabile
+        RegistrazioneEconomicaSoloDocumento = Acquisto
         RegistrazionePartiteChiuse = 105
   End Enum
 End Namespace

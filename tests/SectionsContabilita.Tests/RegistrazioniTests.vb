@@ -1,0 +1,179 @@
+Imports Janus.Windows.GridEX
+Imports Lanterex.Data
+Imports Lanterex.Data.DataProvider
+Imports Lanterex.Features
+Imports Lanterex.Forms.DataForms
+Imports Lanterex.Tools
+
+''' <summary>Journal entries as the first-note section makes them: its editor, the ledger and the VAT register.</summary>
+<Collection("Company database")>
+Public Class RegistrazioniTests
+
+    Private ReadOnly mDb As CompanyDatabase
+
+    Public Sub New(db As CompanyDatabase)
+        mDb = db
+        ' The program's users work in Italian: its period combos write dates day first.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
+    End Sub
+
+    ''' <summary>A section's control as the main window shows it in its pane.</summary>
+    Friend Shared Function Shown(feature As Feature) As Control
+        Dim c = feature.EditControl
+        Dim host As New Form With {.Width = 900, .Height = 600}
+        c.Dock = DockStyle.Fill
+        host.Controls.Add(c)
+        host.Show()
+        Return c
+    End Function
+
+    ''' <summary>The section as the main window holds it: made by FeaturesCollection, bound to the list's context.</summary>
+    Friend Shared Function Section(features As FeaturesCollection, tag As ExtendedList) As Feature
+        Dim f = features(tag)
+        f.BindingContext = New BindingContext()
+        Return f
+    End Function
+
+    ''' <summary>Writes a line of a grid of the editor as the user types it, cell by cell.</summary>
+    Friend Shared Sub TypeLine(grid As GridEX, ParamArray cells() As Object)
+        grid.MoveToNewRecord()
+        For i = 0 To cells.Length - 1 Step 2
+            grid.SetValue(CStr(cells(i)), cells(i + 1))
+        Next
+        grid.UpdateData()
+    End Sub
+
+    ''' <summary>Picks an account of the chart in the line's account-name drop-down, as the user does.</summary>
+    Friend Shared Sub PickAccount(grid As GridEX, name As String)
+        Dim dd = CType(grid.RootTable.Columns("NomeConto").DropDown, GridEX)
+        Assert.True(dd.Find(dd.RootTable.Columns("Nome"), ConditionOperator.Equal, name, -1, 1), "account " & name)
+        grid.SetValue("NomeConto", name)
+    End Sub
+
+    ''' <summary>
+    ''' An invoice entry written in the entry editor and saved: tipo 2 a sale to the client (client in Dare, revenue and VAT
+    ''' in Avere), tipo 1 a purchase from the supplier (supplier in Avere, cost and VAT in Dare), on the taxable amount
+    ''' given at 22%; the revenue or cost line carries lineAmount. Returns whether the editor closed saving.
+    ''' </summary>
+    Friend Shared Function WriteInvoice(ui As UiDriver, feature As Feature, ledger As Ledger, tipo As Short, imponibile As Double, lineAmount As Double) As Boolean
+        Dim saved As Boolean
+        Dim sale = (tipo = 2)
+        Dim imposta = Math.Round(imponibile * 0.22, 2)
+        ui.WhileShowing(Of RegistrazioneContabileDataForm)(
+            Sub() feature.Edit(Nothing, Lanterex.TemplateEditMode.Normal, True, True),
+            Sub(form)
+                Dim dc = form.Controls.OfType(Of Lanterex.Forms.DataControls.RegistrazioneContabileDataControl)().Single()
+                UiDriver.Ctl(Of Object)(dc, "cboModello").Text = If(sale, "Vendita a Rossi", "Acquisto da Bianchi")
+                UiDriver.Ctl(Of Object)(dc, "cboTipoRegistrazione").SelectedValue = tipo
+                UiDriver.Ctl(Of Object)(UiDriver.Ctl(Of Object)(dc, "cboAnagrafica"), "cboAnagrafica").Value = If(sale, ledger.IdCliente, ledger.IdFornitore)
+                UiDriver.Ctl(Of Object)(dc, "cboRegistroIva").SelectedValue = If(sale, ledger.IdRegVendite, ledger.IdRegAcquisti)
+                UiDriver.Ctl(Of Object)(dc, "cboDataDocumento").BindableValue = Today
+                UiDriver.Ctl(Of Object)(dc, "editNumDoc_Numero").Value = 7
+                Dim righe = UiDriver.Ctl(Of GridEX)(UiDriver.Ctl(Of Object)(dc, "Dettagli"), "GridEX")
+                TypeLine(righe, "IdCausaleContabile", ledger.IdCausale, "TipoConto", If(sale, 2, 3), If(sale, "Dare", "Avere"), imponibile + imposta)
+                For Each account In {If(sale, "Ricavi vendite", "Acquisto merci"), If(sale, "Erario c/IVA vendite", "Erario c/IVA acquisti")}
+                    righe.MoveToNewRecord()
+                    righe.SetValue("IdCausaleContabile", ledger.IdCausale)
+                    righe.SetValue("TipoConto", 1)
+                    PickAccount(righe, account)
+                    righe.SetValue(If(sale, "Avere", "Dare"), If(account.StartsWith("Erario"), imposta, lineAmount))
+                    righe.UpdateData()
+                Next
+                Dim iva = UiDriver.Ctl(Of GridEX)(UiDriver.Ctl(Of Object)(dc, "IVA"), "GridEX")
+                TypeLine(iva, "IdCausaleIVA", ledger.IdIva22, "Imponibile", imponibile)
+                UiDriver.ClickCommand(form, "cmdSave")
+                saved = Not form.Visible OrElse form.DialogResult <> DialogResult.None
+                If Not saved Then
+                    ' Refused: the user leaves the editor without saving.
+                    ui.Answer = Function(text) DialogResult.No
+                    form.Close()
+                End If
+            End Sub)
+        Return saved
+    End Function
+
+    <Fact>
+    Public Sub ABalancedSaleIsSavedAndShowsInTheLedgerAndTheVatRegister()
+        mDb.Fresh()
+        Dim ledger As New Ledger()
+        Dim features As New FeaturesCollection()
+        Dim registrazioni = Section(features, ExtendedList.RegistrazioniContabili)
+        Dim ui As New UiDriver()
+        Assert.True(WriteInvoice(ui, registrazioni, ledger, 2, 100.0, 100.0))
+        Assert.Empty(ui.Messages)
+
+        ' Read back from the company database.
+        mDb.Open()
+        Dim saved = GenericTools.DataProvider.GetData(DataKeys.RegistrazioniContabili)
+        Assert.Equal(1, saved.Count)
+        Dim righe = saved(0).CreateChildView("FK_RegistrazioniContabili_RegistrazioniContabiliDettagli")
+        Assert.Equal(3, righe.Count)
+        Assert.Equal(122.0, righe.Cast(Of DataRowView).Sum(Function(r) CDbl(r("Dare"))))
+        Assert.Equal(122.0, righe.Cast(Of DataRowView).Sum(Function(r) If(r("Avere") Is DBNull.Value, 0, CDbl(r("Avere")))))
+        Dim iva = saved(0).CreateChildView("FK_RegistrazioniContabili_CastellettoIVA")
+        Assert.Equal(22.0, CDbl(iva(0)("Imposta")))
+
+        ' The ledger of the revenue account, as its section works it out for this year.
+        features = New FeaturesCollection()
+        Dim mastrino = Shown(Section(features, ExtendedList.Mastrini))
+        UiDriver.Ctl(Of Object)(mastrino, "cboTipoConto").SelectedValue = CShort(1)
+        UiDriver.Ctl(Of Object)(mastrino, "cboConto").Value = "   40"
+        UiDriver.Ctl(Of Object)(mastrino, "btnElabora").PerformClick()
+        Dim movimenti = GenericTools.DataProvider.CompanyDataSet.DettagliMastrino.Select()
+        Assert.Single(movimenti)
+        Assert.Equal(100.0, CDbl(movimenti(0)("Avere")))
+        Assert.Equal(-100.0, CDbl(movimenti(0)("Saldo")))
+
+        ' The sales VAT register of this month.
+        Dim registro = Shown(Section(features, ExtendedList.RegistriIVA_Elaborazione))
+        UiDriver.Ctl(Of Object)(registro, "cboRegistroIVA").SelectedValue = ledger.IdRegVendite
+        UiDriver.Ctl(Of Object)(registro, "cboPeriodo").SelectedValue = Today.Month
+        UiDriver.Ctl(Of Object)(registro, "btnElabora").PerformClick()
+        Dim righeRegistro = GenericTools.DataProvider.CompanyDataSet.DettagliRegistroIVA.Select("Progressivo = 1")
+        Assert.Single(righeRegistro)
+        Assert.Equal(100.0, CDbl(righeRegistro(0)("Imponibile")))
+        Assert.Equal(22.0, CDbl(righeRegistro(0)("Imposta")))
+    End Sub
+
+    <Fact>
+    Public Sub AnUnbalancedEntryIsRefusedWhenTheUserDoesNotConfirmIt()
+        mDb.Fresh()
+        Dim ledger As New Ledger()
+        Dim registrazioni = Section(New FeaturesCollection(), ExtendedList.RegistrazioniContabili)
+        Dim ui As New UiDriver()
+        ' The revenue line says 90 where the client owes 122 with 22 of VAT.
+        ui.Answer = Function(text) If(text.Contains("scostamenti"), DialogResult.No, DialogResult.Yes)
+        Assert.False(WriteInvoice(ui, registrazioni, ledger, 2, 100.0, 90.0))
+        Assert.Contains(ui.Messages, Function(m) m.Contains("scostamenti tra dare e avere"))
+        mDb.Open()
+        Assert.Equal(0, GenericTools.DataProvider.GetData(DataKeys.RegistrazioniContabili).Count)
+        Assert.Equal(0, GenericTools.DataProvider.GetData(DataKeys.RegistrazioniContabiliDettagli).Count)
+    End Sub
+
+    <Fact>
+    Public Sub TheVatSettlementOfAMonthIsTheSalesVatLessThePurchaseVat()
+        mDb.Fresh()
+        Dim ledger As New Ledger()
+        ' The company settles its VAT monthly (its preferences).
+        Dim preferenze = GenericTools.DataProvider.GetData(DataKeys.Preferenze)(0)
+        preferenze("PeriodoIVA") = 1
+        preferenze.EndEdit()
+        GenericTools.DataProvider.UpdateCompany({DataKeys.Preferenze})
+        Dim features As New FeaturesCollection()
+        Dim registrazioni = Section(features, ExtendedList.RegistrazioniContabili)
+        Dim ui As New UiDriver()
+        Assert.True(WriteInvoice(ui, registrazioni, ledger, 2, 100.0, 100.0))   ' VAT on sales 22
+        Assert.True(WriteInvoice(ui, registrazioni, ledger, 1, 50.0, 50.0))     ' VAT on purchases 11
+
+        Dim chiusura = Section(features, ExtendedList.ChiusuraIVA)
+        Dim control = Shown(chiusura)
+        UiDriver.Ctl(Of Object)(control, "cboPeriodo").SelectedValue = Today.Month
+        UiDriver.Ctl(Of Object)(control, "editAnno").Text = Today.Year.ToString()
+        ui.Answering(Sub() UiDriver.Ctl(Of Object)(control, "btnElabora").PerformClick())
+        Dim esito = chiusura.DataSource(0)
+        Assert.True(esito("IsCredito") IsNot DBNull.Value, String.Join(" | ", ui.Messages))
+        Assert.False(CBool(esito("IsCredito")))
+        Assert.Equal(11.0, CDbl(esito("Importo")))
+    End Sub
+
+End Class
