@@ -8,17 +8,20 @@ flock /tmp/lanterex-build.lock dotnet build Lanterex.sln -nologo -v q 2>&1 | gre
 
 runner="$(find ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48 -name xunit.console.exe | head -1)"
 mapfile -t dlls < <(dotnet sln Lanterex.sln list | grep -E "^tests/.*\.Tests\.vbproj$" | sed -E "s#^(tests/[^/]+)/([^/]+)\.vbproj#\1/bin/\2.dll#")
-rm -f /tmp/lanterex-tests.xml
-timeout 3000 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "${dlls[@]}" -noshadow -parallel none -xml /tmp/lanterex-tests.xml
+rm -rf /tmp/lanterex-tests && mkdir -p /tmp/lanterex-tests
+# One runner a test assembly, each under its own time limit, so that one stuck window can't hold up the rest.
+for dll in "${dlls[@]}"; do
+  name="$(basename "$dll" .dll)"
+  timeout 900 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$dll" -noshadow -parallel none -xml "/tmp/lanterex-tests/$name.xml" \
+    || [ -s "/tmp/lanterex-tests/$name.xml" ] || echo "$name: no result (timed out or crashed)" | tee "/tmp/lanterex-tests/$name.missing"
+done
 python3 - <<'PY'
-import sys, xml.etree.ElementTree as ET
-try:
-    root = ET.parse('/tmp/lanterex-tests.xml').getroot()
-except Exception:
-    print("0 passed, 1 failed"); sys.exit(1)
+import glob, sys, xml.etree.ElementTree as ET
 p = f = s = 0
-for a in root.iter('assembly'):
-    p += int(a.get('passed', 0)); f += int(a.get('failed', 0)) + int(a.get('errors', 0) or 0); s += int(a.get('skipped', 0))
+for path in glob.glob('/tmp/lanterex-tests/*.xml'):
+    for a in ET.parse(path).getroot().iter('assembly'):
+        p += int(a.get('passed', 0)); f += int(a.get('failed', 0)) + int(a.get('errors', 0) or 0); s += int(a.get('skipped', 0))
+f += len(glob.glob('/tmp/lanterex-tests/*.missing'))
 print(f"{p} passed, {f} failed" + (f", {s} skipped" if s else ""))
 sys.exit(1 if f or p == 0 else 0)
 PY

@@ -148,6 +148,8 @@ Partial Public Class configDataSet
             ' position.
             Me.columnAutorizzazioni = AddColumn(Me, "Autorizzazioni", GetType(String))
             Me.columnAutorizzazioni.MaxLength = 254
+            ' A new user starts with every section allowed, as the user editor's flag string does.
+            Me.columnAutorizzazioni.DefaultValue = New String("1"c, 254)
             Me.columnIsRicordaAzienda = AddColumn(Me, "IsRicordaAzienda", GetType(Boolean))
             Me.columnFeature = AddColumn(Me, "Feature", GetType(String))
             Me.columnFeature.MaxLength = 100

@@ -269,6 +269,8 @@ namespace Janus.Windows.EditControls
         public UIComboBox()
         {
             mItems = new UIComboBoxItemCollection(this);
+            // The Janus combo's first child is its edit box (callers select its text on focus); Mono's ComboBox shows none.
+            Controls.Add(new TextBox { Visible = false, Size = System.Drawing.Size.Empty });
         }
 
         internal ObjectCollection BaseItems { get { return base.Items; } }
@@ -276,7 +278,9 @@ namespace Janus.Windows.EditControls
         /// <summary>Bound, the list keeps the bound view's order (a sorted item list would no longer match the bound rows).</summary>
         protected override void OnDataSourceChanged(EventArgs e)
         {
-            if (DataSource != null && base.Sorted) { base.Sorted = false; RefreshItems(); }
+            if (DataSource != null && base.Sorted) base.Sorted = false;
+            // The items are there when DataSourceChanged handlers run (Mono's ComboBox fills them after the event).
+            if (DataManager != null) { var rows = new object[DataManager.Count]; DataManager.List.CopyTo(rows, 0); SetItemsCore(rows); }
             base.OnDataSourceChanged(e);
         }
 

@@ -299,6 +299,26 @@ namespace Janus.Windows.GridEX.EditControls
         public new int Maximum { get { return (int)base.Maximum; } set { base.Maximum = value; } }
         public new int Minimum { get { return (int)base.Minimum; } set { base.Minimum = value; } }
         public new int Increment { get { return (int)base.Increment; } set { base.Increment = value; } }
+        /// <summary>The number as text; an empty text (a null column bound to Text) keeps the number shown, as the box always holds one.</summary>
+        public override string Text
+        {
+            get { return base.Text; }
+            set { if (!string.IsNullOrEmpty(value)) base.Text = value; }
+        }
+        /// <summary>The value for data binding: a null (DBNull) column shows the lowest value the box allows from 0.</summary>
+        [Bindable(true)]
+        public object BindableValue
+        {
+            get { return Value; }
+            set { Value = value == null || value is DBNull ? Math.Max(Minimum, 0) : Convert.ToInt32(value); }
+        }
+        public event EventHandler BindableValueChanged;
+        protected override void OnValueChanged(EventArgs e)
+        {
+            base.OnValueChanged(e);
+            var h = BindableValueChanged;
+            if (h != null) h(this, e);
+        }
     }
 
     /// <summary>A text box that accepts input by a mask (0 digit, 9 optional digit, A alphanumeric, L letter…).</summary>

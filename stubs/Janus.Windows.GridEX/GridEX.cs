@@ -542,8 +542,8 @@ namespace Janus.Windows.GridEX
         /// <summary>Rows shown (records, group headers, new-record and total rows), in display order.</summary>
         internal List<GridEXRow> ViewRows { get { EnsureRows(); return viewRows; } }
 
-        /// <summary>Number of rows shown, without the new-record and total rows.</summary>
-        public int RowCount { get { EnsureRows(); return viewRows.Count(r => r.RowType != RowType.NewRecord && r.RowType != RowType.TotalRow); } }
+        /// <summary>Number of rows shown, the new-record row included (callers take RowCount - 2 as the last record), the total row not.</summary>
+        public int RowCount { get { EnsureRows(); return viewRows.Count(r => r.RowType != RowType.TotalRow); } }
 
         /// <summary>Number of records that pass the filter.</summary>
         public int RecordCount { get { EnsureRows(); return filteredRecords.Count; } }

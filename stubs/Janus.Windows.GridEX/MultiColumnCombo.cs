@@ -118,16 +118,16 @@ namespace Janus.Windows.GridEX.EditControls
             return null;
         }
 
-        /// <summary>The value (ValueMember) of the selected record; Nothing when no record is selected.</summary>
+        /// <summary>The value (ValueMember) of the selected record; Nothing when no record is selected (DBNull when set so by its binding).</summary>
         [Bindable(true)]
         public object Value
         {
             get { return value; }
             set
             {
-                if (value is DBNull) value = null;
-                var item = FindByValue(value);
-                SelectItem(item, true, item == null ? null : value);
+                // A bound field without a value stays DBNull, as the program's checks of bound combos expect.
+                var item = value is DBNull ? null : FindByValue(value);
+                SelectItem(item, true, item == null ? (value is DBNull ? value : null) : value);
             }
         }
 
@@ -154,7 +154,7 @@ namespace Janus.Windows.GridEX.EditControls
                 internalText = true;
                 try { textBox.Text = item == null ? "" : DisplayOf(item); } finally { internalText = false; }
             }
-            if (!DataAccess.ValuesEqual(old, value) || (old == null) != (value == null)) OnValueChanged(EventArgs.Empty);
+            if (!DataAccess.ValuesEqual(old, value) || (old == null || old is DBNull) != (value == null || value is DBNull)) OnValueChanged(EventArgs.Empty);
         }
 
         public override string Text

@@ -286,7 +286,7 @@ namespace Janus.Windows.UI.CommandBars
         }
 
         /// <summary>The child commands (for a link: its base command's, when it has none of its own).</summary>
-        public UICommandCollection Commands { get { return mCommands; } }
+        public UICommandCollection Commands { get { return EffectiveCommands; } }
 
         internal UICommandCollection EffectiveCommands
         {

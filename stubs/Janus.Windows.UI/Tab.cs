@@ -178,6 +178,13 @@ namespace Janus.Windows.UI.Tab
             }
         }
 
+        /// <summary>A hidden page (out of the strip, so without a parent) stays part of its tab control: it binds with the tab control's BindingContext.</summary>
+        public override BindingContext BindingContext
+        {
+            get { return Parent == null && Owner != null ? Owner.BindingContext : base.BindingContext; }
+            set { base.BindingContext = value; }
+        }
+
         /// <summary>The page's position among the tab control's pages.</summary>
         public int Index { get { return Owner == null ? -1 : Owner.TabPages.IndexOf(this); } }
 

@@ -619,6 +619,7 @@ namespace FenviRia.TurboDB
                             {
                                 reader.Close();
                                 if (reader.RecordsAffected > 0) affected += reader.RecordsAffected;
+                                if (reader.RecordsAffected == 1) st.Result = InsertedRecord(s, ts.Sql) ?? st.Result;
                             }
                         }
                     }
@@ -1145,6 +1146,30 @@ namespace FenviRia.TurboDB
                 if (s.Transaction != null) cmd.Transaction = s.Transaction;
                 foreach (object a in args) cmd.Parameters.Add(new SqliteParameter { Value = a });
                 cmd.ExecuteNonQuery();
+            }
+        }
+
+        /// <summary>
+        /// After an INSERT into a table numbered by its AUTOINC field, the record as stored, as the
+        /// command's result: a data adapter that refreshes inserted rows from their command
+        /// (UpdatedRowSource Both or FirstReturnedRecord) takes the number the database gave.
+        /// Nothing for any other statement.
+        /// </summary>
+        private static Table InsertedRecord(Session s, string sql)
+        {
+            if (!sql.StartsWith("INSERT INTO [", StringComparison.OrdinalIgnoreCase)) return null;
+            int end = sql.IndexOf(']');
+            if (end < 13) return null;
+            string table = sql.Substring(13, end - 13);
+            bool autoInc = false;
+            foreach (ColumnInfo c in TableColumns(s, table)) if (c.AutoInc) autoInc = true;
+            if (!autoInc) return null;
+            using (SqliteCommand cmd = s.Conn.CreateCommand())
+            {
+                cmd.CommandText = "SELECT * FROM " + QuoteName(table) + " WHERE rowid = last_insert_rowid()";
+                if (s.Transaction != null) cmd.Transaction = s.Transaction;
+                using (SqliteDataReader reader = cmd.ExecuteReader())
+                    return Materialize(s, reader, table);
             }
         }
 

@@ -44,6 +44,12 @@ Friend NotInheritable Class ClientSession
                           "<?xml version=""1.0""?><rss version=""2.0""><channel><title>Lanterex News</title><link>http://blog.software-house.example</link>" &
                           "<item><title>Nuova versione</title><link>http://blog.software-house.example/nuova-versione</link>" &
                           "<description>Le novità della versione.</description><pubDate>Mon, 14 Dec 2026 09:00:00 +0100</pubDate></item></channel></rss>")
+        Dim cleanUp As EventHandler = Sub()
+                                          File.Delete(FeedFile)
+                                          If Directory.Exists(Folder) Then Directory.Delete(Folder, True)
+                                      End Sub
+        AddHandler AppDomain.CurrentDomain.DomainUnload, cleanUp
+        AddHandler AppDomain.CurrentDomain.ProcessExit, cleanUp
         Ui.Run(AddressOf Start)
         Ui.WaitFor(Function() Ui.Field(Of Object)(Main, "mFeatures") IsNot Nothing)
     End Sub

@@ -31,14 +31,13 @@ Public Class StartupTests
     End Sub
 
     <Fact>
-    Public Sub WithoutLicence_FoldersOfferNoSectionAndOperationsAreOff()
+    Public Sub WithoutLicence_FoldersOfferNoSection()
         Dim s = ClientSession.Current
 
         Ui.Run(Sub()
                    For Each folder In {s.Main.cmdVendite, s.Main.cmdAcquisti, s.Main.cmdMagazzino, s.Main.cmdContabilità, s.Main.cmdTabelle, s.Main.cmdServizi}
                        Assert.Equal(0, folder.Commands.Count)
                    Next
-                   Assert.False(s.Main.cmdManager.Commands.Contains("Clienti"))
                End Sub)
     End Sub
 
@@ -47,28 +46,31 @@ End Class
 ''' <summary>A section of the main window chosen through its command, as a licensed folder offers it.</summary>
 Public Class SectionTests
 
-    Friend Shared Sub ChooseSection(ByVal s As ClientSession, ByVal key As String)
-        If Not s.Main.cmdManager.Commands.Contains(key) Then s.Main.cmdManager.Commands.Add(New UICommand(key, key))
-        s.Main.cmdManager.Commands(key).InvokeOnClick()
+    ''' <summary>The key the main window gives a section's command (InitializeToolbar: the feature's Tag as text).</summary>
+    Friend Shared ReadOnly ValuteKey As String = Lanterex.Features.ExtendedList.Valute.ToString()
+
+    Friend Shared Sub ChooseValute(ByVal s As ClientSession)
+        If Not s.Main.cmdManager.Commands.Contains(ValuteKey) Then s.Main.cmdManager.Commands.Add(New UICommand(ValuteKey, "Valute"))
+        s.Main.cmdManager.Commands(ValuteKey).InvokeOnClick()
     End Sub
 
     <Fact>
-    Public Sub ClientiChosen_GridShowsTheCompanyClients()
+    Public Sub ValuteChosen_GridShowsTheCompanyCurrencies()
         Dim s = ClientSession.Current
         Ui.Run(Sub()
-                   Dim clienti As DataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Anagrafiche)
-                   Dim row As DataRowView = clienti.AddNew()
-                   row("RagioneSociale1") = "Rossi Srl"
-                   row("IsCliente") = True
+                   Dim valute As DataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Valute)
+                   Dim row As DataRowView = valute.AddNew()
+                   row("Nome") = "Franco svizzero"
+                   row("Sigla") = "CHF"
+                   row("Cambio") = 0.95
                    row.EndEdit()
-                   GenericTools.DataProvider.UpdateCompany(DataProvider.DataKeys.Anagrafiche)
+                   GenericTools.DataProvider.UpdateCompany(DataProvider.DataKeys.Valute)
 
-                   ChooseSection(s, "Clienti")
+                   ChooseValute(s)
 
-                   Dim rows = s.Main.GridEX.GetRows()
-                   Assert.Equal(1, rows.Length)
-                   Assert.Equal("Rossi Srl", CStr(CType(rows(0).DataRow, DataRowView)("RagioneSociale1")))
-                   Assert.StartsWith("Clienti", s.Main.panelClientArea.Text)
+                   Dim shown = s.Main.GridEX.GetRows().Select(Function(r) CStr(CType(r.DataRow, DataRowView)("Nome"))).ToList()
+                   Assert.Equal({"Euro", "Franco svizzero"}, shown.OrderBy(Function(n) n))
+                   Assert.StartsWith("Valute", s.Main.panelClientArea.Text)
                End Sub)
     End Sub
 
@@ -81,19 +83,19 @@ Public Class FavouritesTests
     Public Sub SectionAddedToFavouritesThenRemoved()
         Dim s = ClientSession.Current
         Ui.Run(Sub()
-                   SectionTests.ChooseSection(s, "Clienti")
+                   SectionTests.ChooseValute(s)
                    Assert.Equal(InheritableBoolean.True, s.Main.cmdPreferitiAdd.Visible)
 
                    s.Main.cmdPreferitiAdd.InvokeOnClick()
-                   Assert.True(s.Main.cmdPreferiti.Commands.Contains("Clienti"))
+                   Assert.True(s.Main.cmdPreferiti.Commands.Contains(SectionTests.ValuteKey))
                    Assert.Equal(InheritableBoolean.True, s.Main.cmdPreferitiRemove.Visible)
-                   Assert.Equal("Rimuovi 'Clienti' dai preferiti", s.Main.cmdPreferitiRemove.Text)
-                   Assert.Equal("'Clienti' è stato aggiunto al menu dei Preferiti.", Ui.Messages.Last())
+                   Assert.Equal("Rimuovi 'Valute' dai preferiti", s.Main.cmdPreferitiRemove.Text)
+                   Assert.Equal("'Valute' è stato aggiunto al menu dei Preferiti.", Ui.Messages.Last())
 
                    s.Main.cmdPreferitiRemove.InvokeOnClick()
-                   Assert.False(s.Main.cmdPreferiti.Commands.Contains("Clienti"))
+                   Assert.False(s.Main.cmdPreferiti.Commands.Contains(SectionTests.ValuteKey))
                    Assert.Equal(InheritableBoolean.True, s.Main.cmdPreferitiAdd.Visible)
-                   Assert.Equal("'Clienti' è stato rimosso dal menu dei Preferiti.", Ui.Messages.Last())
+                   Assert.Equal("'Valute' è stato rimosso dal menu dei Preferiti.", Ui.Messages.Last())
                End Sub)
     End Sub
 

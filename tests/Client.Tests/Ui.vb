@@ -71,11 +71,7 @@ Friend NotInheritable Class Ui
         Throw New TimeoutException("Condizione non raggiunta entro " & seconds & " secondi.")
     End Sub
 
-    ''' <summary>Calls a private member of the program, as its own event handlers do.</summary>
-    Friend Shared Function [Call](ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
-        Return target.GetType().GetMethod(name, Flags).Invoke(target, args)
-    End Function
-
+    ''' <summary>A private field of the program's window.</summary>
     Friend Shared Function Field(Of T)(ByVal target As Object, ByVal name As String) As T
         Return CType(target.GetType().GetField(name, Flags).GetValue(target), T)
     End Function

@@ -30,7 +30,7 @@ Public Class Ledger
         Add(DataKeys.Conti, "Conto", code, "Nome", name, "Sezione", sezione, "TipoConto", 1)
     End Sub
 
-    Private Shared Function Add(key As DataKeys, ParamArray values() As Object) As Integer
+    Friend Shared Function Add(key As DataKeys, ParamArray values() As Object) As Integer
         Dim dv = GenericTools.DataProvider.GetData(key)
         Dim r = dv.AddNew()
         For i = 0 To values.Length - 1 Step 2

@@ -24,8 +24,8 @@ Public Class UiDriver
         Throw New MissingMemberException(owner.GetType().Name, name)
     End Function
 
-    ''' <summary>Runs open (which shows a modal form of type TForm) and, once that form is shown, act on it.</summary>
-    Public Sub WhileShowing(Of TForm As Form)(open As Action, act As Action(Of TForm))
+    ''' <summary>Runs open (which shows a modal form of type TForm, named formName when given) and, once that form is shown, act on it.</summary>
+    Public Sub WhileShowing(Of TForm As Form)(open As Action, act As Action(Of TForm), Optional formName As String = Nothing)
         Dim failure As Exception = Nothing
         Dim done As Boolean = False
         Using timer As New Timer With {.Interval = 50}
@@ -40,7 +40,7 @@ Public Class UiDriver
                         End If
                     Next
                     If done Then Return
-                    Dim target = Application.OpenForms.OfType(Of TForm)().FirstOrDefault(Function(x) x.Visible)
+                    Dim target = Application.OpenForms.OfType(Of TForm)().FirstOrDefault(Function(x) x.Visible AndAlso (formName Is Nothing OrElse x.Name = formName))
                     If target Is Nothing Then Return
                     done = True
                     ' Run the user's steps from the form's message loop, not inside this tick, so that this timer

@@ -11,7 +11,7 @@ Imports Lanterex.Tools
 ''' and two articles with their VAT rate.
 ''' </summary>
 Public Class DocumentData
-    Public Shared Iva22, Iva10, Magazzino, CausaleVendita, CausaleAcquisto, Cliente, Fornitore, ArticoloA, ArticoloB As Integer
+    Public Shared Iva22, Iva10, Magazzino, CausaleVendita, CausaleAcquisto, Pagamento, Cliente, Fornitore, ArticoloA, ArticoloB As Integer
 
     Public Shared Sub Ensure()
         Dim dp = GenericTools.DataProvider
@@ -24,17 +24,21 @@ Public Class DocumentData
         Add(DataKeys.Magazzini, New Object() {"Nome", "Sede"})
         Add(DataKeys.CausaliMagazzino, New Object() {"Codice", "VEN", "Nome", "Vendita", "Tipo", 2, "IsCarico", False})
         Add(DataKeys.CausaliMagazzino, New Object() {"Codice", "ACQ", "Nome", "Acquisto", "Tipo", 1, "IsCarico", True})
-        GenericTools.UpdateCompany(DataKeys.CausaliIVA, DataKeys.Magazzini, DataKeys.CausaliMagazzino)
+        ' Paid at once on the document date, one instalment (PeriodoPrimaRata 1, TipoPrimaRata 1: "Normale").
+        Add(DataKeys.Pagamenti, New Object() {"Nome", "Rimessa diretta", "Rate", 1, "PeriodoPrimaRata", 1, "TipoPrimaRata", 1, "InizioScadenze", 0, "Periodicità", 0, "FineMese", False, "GiorniExtra", 0, "GiorniEsatti", False})
+        GenericTools.UpdateCompany(DataKeys.CausaliIVA, DataKeys.Magazzini, DataKeys.CausaliMagazzino, DataKeys.Pagamenti)
         Read()
         Add(DataKeys.Anagrafiche, New Object() {"RagioneSociale1", "Rossi Mario srl", "IsCliente", True, "IsFornitore", False, "IsAttivo", True, "PartitaIVA", "01234567897"})
         Add(DataKeys.Anagrafiche, New Object() {"RagioneSociale1", "Bianchi forniture spa", "IsCliente", False, "IsFornitore", True, "IsAttivo", True})
         Add(DataKeys.Articoli, New Object() {"Codice", "A1", "Nome", "Vite", "IdCausaleIVA", Iva22, "Gestione", 1, "IsAttivo", True})
         Add(DataKeys.Articoli, New Object() {"Codice", "B2", "Nome", "Libro", "IdCausaleIVA", Iva10, "Gestione", 1, "IsAttivo", True})
+        ' The customer's sales card, as the customer editor makes it: payment, no discount, no turnover yet.
+        Add(DataKeys.SchedeClienti, New Object() {"IdAnagrafica", Id(DataKeys.Anagrafiche, "RagioneSociale1 = 'Rossi Mario srl'"), "IdPagamento", Pagamento, "Sconto", 0.0, "FatturatoAnnoCorrente", 0.0, "FattureAnnoCorrente", 0})
         Dim pref = GenericTools.Preferenze()
         pref.IdCausaleMagazzinoVendita = CausaleVendita
         pref.IdCausaleMagazzinoAcquisto = CausaleAcquisto
         pref.IdMagazzinoDocumenti = Magazzino
-        GenericTools.UpdateCompany(DataKeys.Anagrafiche, DataKeys.Articoli, DataKeys.Preferenze)
+        GenericTools.UpdateCompany(DataKeys.Anagrafiche, DataKeys.SchedeClienti, DataKeys.Articoli, DataKeys.Preferenze)
         Read()
     End Sub
 
@@ -44,6 +48,7 @@ Public Class DocumentData
         Magazzino = Id(DataKeys.Magazzini, "Nome = 'Sede'")
         CausaleVendita = Id(DataKeys.CausaliMagazzino, "Codice = 'VEN'")
         CausaleAcquisto = Id(DataKeys.CausaliMagazzino, "Codice = 'ACQ'")
+        Pagamento = Id(DataKeys.Pagamenti, "Nome = 'Rimessa diretta'")
         Cliente = Id(DataKeys.Anagrafiche, "RagioneSociale1 = 'Rossi Mario srl'")
         Fornitore = Id(DataKeys.Anagrafiche, "RagioneSociale1 = 'Bianchi forniture spa'")
         ArticoloA = Id(DataKeys.Articoli, "Codice = 'A1'")
@@ -86,6 +91,23 @@ Public Module Ui
 
     ''' <summary>The answer given to the message boxes the program asks (Yes, No or OK).</summary>
     Public Answer As DialogResult = DialogResult.Yes
+    ''' <summary>The texts of the message boxes answered.</summary>
+    Public ReadOnly Messages As New List(Of String)
+
+    ''' <summary>Runs an action answering the message boxes it opens.</summary>
+    Public Sub WithAnswers(action As Action)
+        Answer = DialogResult.Yes
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                           If f.Modal AndAlso Not TypeOf f Is DataForm Then Reply(f)
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+            timer.Stop()
+        End Using
+    End Sub
 
     ''' <summary>
     ''' Runs open (which shows the editor modally) and, once the editor is shown, the user's steps on it. Whatever
@@ -108,12 +130,10 @@ Public Module Ui
                         ' Outside the tick, so the boxes the steps open are answered by the next ticks.
                         form.BeginInvoke(New Action(
                             Sub()
-                                Console.WriteLine("steps start")
                                 Try
                                     steps(form)
                                 Catch ex As Exception
                                     failure = ex
-                                    Console.WriteLine("steps failed " & ex.ToString())
                                 End Try
                                 If form.Visible Then
                                     Answer = DialogResult.No
@@ -130,7 +150,9 @@ Public Module Ui
     End Sub
 
     Private Sub Reply(box As Form)
-        Console.WriteLine("reply " & box.Text & " " & String.Join("|", box.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) f.Name & "=" & CStr(f.GetValue(box)))))
+        ' The text of Mono's message box, kept for the tests that look for a refusal.
+        Dim text = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        If text IsNot Nothing Then Messages.Add(CStr(text.GetValue(box)))
         Dim buttons = AllControls(box).OfType(Of Button)().ToList()
         Dim b = buttons.FirstOrDefault(Function(x) x.DialogResult = Answer OrElse x.Text.Replace("&", "") = Answer.ToString())
         If b Is Nothing Then b = buttons.FirstOrDefault(Function(x) x.DialogResult = DialogResult.OK OrElse x.Text.Replace("&", "") = "OK")

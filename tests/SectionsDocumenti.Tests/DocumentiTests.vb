@@ -48,37 +48,47 @@ Public Class DocumentiTests
         grid.UpdateData()
     End Sub
 
+    ''' <summary>The stock of an article in the database, 0 before its first movement.</summary>
+    Private Shared Function Giacenza(articolo As Integer) As Double
+        Dim rows = GenericTools.DataProvider.GetData(DataKeys.Giacenze).Table.Select("IdArticolo = " & articolo)
+        Return If(rows.Length = 0, 0.0, CDbl(rows.Single()("Giacenza")))
+    End Function
+
     <Fact>
     Public Sub ASalesInvoiceWithTwoVatRatesIsSavedWithItsTotalsAndItsStockMovement()
         Using host As New Form()
             Dim feature = Open(ExtendedList.FattureAccompagnatorie, host)
-            Dim id As Integer
-            WithEditor(Sub() feature.Edit(Nothing, Lanterex.TemplateEditMode.Normal, True, True),
-                Sub(form)
-                    Dim dc = Member(Of DocumentoDataControl)(form, "myDataControl")
-                    Dim cliente = Member(Of Object)(Member(Of Object)(dc, "cboAnagrafica"), "cboAnagrafica")
-                    cliente.Value = DocumentData.Cliente
-                    AddLine(dc, "A1", 2, 100D)
-                    AddLine(dc, "B2", 3, 10D)
-                    id = CInt(feature.CurrentRow("Id"))
-                    ' Emissione (Alt+F12): saves the invoice and makes its stock movement.
-                    Member(Of Janus.Windows.UI.CommandBars.UICommand)(form, "cmdEmetti").PerformClick()
-                End Sub)
+            Dim stock = Giacenza(DocumentData.ArticoloA)
+            ' Emissione (Alt+F12): saves the invoice and makes its stock movement.
+            Dim id = NewDocument(feature, DocumentData.Cliente, "cmdEmetti", "A1", 2, 100D, "B2", 3, 10D)
 
             ' Read back by a new provider, as after a restart.
             mDb.Open()
-            Dim doc = GenericTools.DataProvider.GetData(DataKeys.Documenti).Table.Select("Id = " & id)
-            Assert.Single(doc)
-            Assert.Equal(DocumentData.Cliente, CInt(doc(0)("IdAnagrafica")))
-            Assert.Equal(230.0, CDbl(doc(0)("TotaleImponibile")), 2)
-            Assert.Equal(47.0, CDbl(doc(0)("TotaleImposta")), 2)
-            Assert.Equal(277.0, CDbl(doc(0)("TotaleFattura")), 2)
+            Dim saved = GenericTools.DataProvider.GetData(DataKeys.Documenti).Table.Select("Id = " & id)
+            Assert.Single(saved)
+            Assert.Equal(DocumentData.Cliente, CInt(saved(0)("IdAnagrafica")))
+            Assert.Equal(230.0, CDbl(saved(0)("TotaleImponibile")), 2)
+            Assert.Equal(47.0, CDbl(saved(0)("TotaleImposta")), 2)
+            Assert.Equal(277.0, CDbl(saved(0)("TotaleFattura")), 2)
+            ' The VAT summary: one slot a rate, in the order the lines give them.
+            Assert.Equal(DocumentData.Iva22, CInt(saved(0)("IdIVA1")))
+            Assert.Equal(200.0, CDbl(saved(0)("IVA1Imponibile")), 2)
+            Assert.Equal(44.0, CDbl(saved(0)("IVA1Imposta")), 2)
+            Assert.Equal(DocumentData.Iva10, CInt(saved(0)("IdIVA2")))
+            Assert.Equal(30.0, CDbl(saved(0)("IVA2Imponibile")), 2)
+            Assert.Equal(3.0, CDbl(saved(0)("IVA2Imposta")), 2)
+            Assert.Equal(CInt(Lanterex.Enums.Documenti.Stato.Emesso), CInt(saved(0)("Stato")))
             Dim righe = GenericTools.DataProvider.GetData(DataKeys.Righe).Table.Select("IdDocumento = " & id, "ImportoNetto DESC")
             Assert.Equal(2, righe.Length)
             Assert.Equal(200.0, CDbl(righe(0)("ImportoNetto")), 2)
             Assert.Equal(DocumentData.Iva22, CInt(righe(0)("IdCausaleIVA")))
             Assert.Equal(30.0, CDbl(righe(1)("ImportoNetto")), 2)
             Assert.Equal(DocumentData.Iva10, CInt(righe(1)("IdCausaleIVA")))
+
+            Dim scadenze = GenericTools.DataProvider.GetData(DataKeys.Scadenze).Table.Select("IdDocumento = " & id)
+            Assert.Single(scadenze)
+            Assert.Equal(277.0, CDbl(scadenze(0)("Importo")), 2)
+            Assert.Equal(CInt(Lanterex.Enums.Scadenze.Tipo.IncassoCliente), CInt(scadenze(0)("TipoScadenza")))
 
             Dim mov = GenericTools.DataProvider.GetData(DataKeys.Movimenti).Table.Select("IdDocumento = " & id)
             Assert.Single(mov)
@@ -88,6 +98,103 @@ Public Class DocumentiTests
             Assert.Equal(DocumentData.ArticoloA, CInt(giornale(0)("IdArticolo")))
             Assert.Equal(2.0, CDbl(giornale(0)("Quantità")))
             Assert.Equal(DocumentData.ArticoloB, CInt(giornale(1)("IdArticolo")))
+            Assert.Equal(stock - 2.0, Giacenza(DocumentData.ArticoloA))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Opens a new document of the feature in its editor, enters the party, the payment and the lines, and gives the
+    ''' command (Emissione, Salva); returns the document's Id.
+    ''' </summary>
+    Private Function NewDocument(feature As Feature, party As Integer, command As String, ParamArray lines() As Object) As Integer
+        Dim doc As DataRow = Nothing
+        WithEditor(Sub() feature.Edit(Nothing, Lanterex.TemplateEditMode.Normal, True, True),
+            Sub(form)
+                Dim dc = Member(Of DocumentoDataControl)(form, "myDataControl")
+                If party <> 0 Then Member(Of Object)(Member(Of Object)(dc, "cboAnagrafica"), "cboAnagrafica").Value = party
+                Member(Of Object)(dc, "cboPagamento").Value = DocumentData.Pagamento
+                For i = 0 To lines.Length - 1 Step 3
+                    AddLine(dc, CStr(lines(i)), CDbl(lines(i + 1)), CDec(lines(i + 2)))
+                Next
+                doc = feature.CurrentRow.Row
+                Member(Of Janus.Windows.UI.CommandBars.UICommand)(form, command).PerformClick()
+            End Sub)
+        ' The Id the database gave the document when it was saved; 0 when it was not.
+        Return If(doc.RowState = DataRowState.Detached OrElse doc.RowState = DataRowState.Deleted, 0, CInt(doc("Id")))
+    End Function
+
+    <Fact>
+    Public Sub DeliveryNotesOfACustomerAreInvoicedIntoOneDeferredInvoice()
+        Using host As New Form()
+            Dim ddt = Open(ExtendedList.DdtCliente, host)
+            Dim ddt1 = NewDocument(ddt, DocumentData.Cliente, "cmdEmetti", "A1", 1, 100D)
+            Dim ddt2 = NewDocument(ddt, DocumentData.Cliente, "cmdEmetti", "B2", 2, 10D)
+            ' Each delivery note issued moved its goods out of the warehouse.
+            Assert.Equal(2, GenericTools.DataProvider.GetData(DataKeys.Movimenti).Table.Select("IdDocumento IN (" & ddt1 & "," & ddt2 & ")").Length)
+
+            ' "Genera fatture da DDT": the screen is its edit control; the period is the current month.
+            Dim fatturazione = ddt.Features(ExtendedList.GeneraFattureDDT)
+            fatturazione.BindingContext = host.BindingContext
+            Dim control = fatturazione.EditControl
+            host.Controls.Add(control)
+            host.Show()
+            Dim before = GenericTools.DataProvider.GetData(DataKeys.Documenti).Table.Select("IdTipoDocumento = 4").Length
+            WithAnswers(Sub() Member(Of Janus.Windows.EditControls.UIButton)(control, "elabora").PerformClick())
+
+            mDb.Open()
+            Dim documenti = GenericTools.DataProvider.GetData(DataKeys.Documenti).Table
+            Dim fatture = documenti.Select("IdTipoDocumento = 4")
+            Assert.Equal(before + 1, fatture.Length)
+            Dim fattura = fatture.OrderBy(Function(r) CInt(r("Id"))).Last()
+            Assert.Equal(DocumentData.Cliente, CInt(fattura("IdAnagrafica")))
+            ' A reference line and the article line of each delivery note.
+            Dim righe = GenericTools.DataProvider.GetData(DataKeys.Righe).Table.Select("IdDocumento = " & CInt(fattura("Id")))
+            Assert.Equal(4, righe.Length)
+            Assert.Equal(2, righe.Count(Function(r) r("Descrizione").ToString().StartsWith("Rif. ns. DDT")))
+            Assert.Equal(120.0, righe.Sum(Function(r) If(r("ImportoNetto") Is DBNull.Value, 0.0, CDbl(r("ImportoNetto")))), 2)
+            For Each d In {ddt1, ddt2}
+                Assert.Equal(CInt(Lanterex.Enums.Documenti.Stato.Fatturato), CInt(documenti.Select("Id = " & d)(0)("Stato")))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub APurchaseInvoiceIsSavedWithItsLinesAndDeleted()
+        Using host As New Form()
+            Dim feature = Open(ExtendedList.FattureAccompagnatorieFornitori, host)
+            Dim id = NewDocument(feature, DocumentData.Fornitore, "cmdSave", "A1", 5, 40D)
+
+            mDb.Open()
+            Dim doc = GenericTools.DataProvider.GetData(DataKeys.Documenti).Table.Select("Id = " & id)
+            Assert.Single(doc)
+            Assert.Equal(DocumentData.Fornitore, CInt(doc(0)("IdAnagrafica")))
+            Assert.Equal(CInt(Lanterex.Enums.Documenti.Classe.Acquisti), CInt(doc(0)("Classe")))
+            Assert.Equal(DocumentData.CausaleAcquisto, CInt(doc(0)("IdCausaleMagazzino")))
+            Assert.Equal(244.0, CDbl(doc(0)("TotaleFattura")), 2)
+            Assert.Single(GenericTools.DataProvider.GetData(DataKeys.Righe).Table.Select("IdDocumento = " & id))
+
+            ' Deleted from the list as the main window does (the feature's Delete, then the save).
+            Dim feature2 = Open(ExtendedList.FattureAccompagnatorieFornitori, host)
+            Dim view = CType(feature2.DataSource, DataView)
+            Dim row = view.Cast(Of DataRowView)().First(Function(r) CInt(r("Id")) = id)
+            Assert.Equal(Lanterex.DeleteResult.Deleted, feature2.Delete(row))
+            GenericTools.UpdateCompanyTree(DataKeys.Documenti)
+            mDb.Open()
+            Assert.Empty(GenericTools.DataProvider.GetData(DataKeys.Documenti).Table.Select("Id = " & id))
+            Assert.Empty(GenericTools.DataProvider.GetData(DataKeys.Righe).Table.Select("IdDocumento = " & id))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ADocumentWithoutCustomerIsRefused()
+        Using host As New Form()
+            Dim feature = Open(ExtendedList.FattureAccompagnatorie, host)
+            Dim count = GenericTools.DataProvider.GetData(DataKeys.Documenti).Table.Rows.Count
+            Messages.Clear()
+            NewDocument(feature, 0, "cmdSave", "A1", 1, 10D)
+            Assert.Contains("E' necessario indicare un'anagrafica.", Messages)
+            mDb.Open()
+            Assert.Equal(count, GenericTools.DataProvider.GetData(DataKeys.Documenti).Table.Rows.Count)
         End Using
     End Sub
 

@@ -46,21 +46,27 @@ Public NotInheritable Class Ui
             Seen.Add("unexpected: " & DialogText(f))
             If [Error] Is Nothing Then [Error] = New TimeoutException("left open: " & DialogText(f))
             Dim b = AllControls(f).OfType(Of Button)().FirstOrDefault(Function(x) x.Text.Replace("&", "") = "No" OrElse x.Text = "OK")
-            If b IsNot Nothing Then Click(b) Else f.Close()
+            Run(f, Sub(x) If b IsNot Nothing Then Click(b) Else x.Close())
             Return
         End If
         If mSteps.Peek()(Me, f) Then mSteps.Dequeue()
     End Sub
 
+    ' A one-shot timer of its own: a timer does not tick again while its own tick runs.
     Private Sub Run(f As Form, action As Action(Of Form))
-        f.BeginInvoke(New Action(Sub()
-                                     Try
-                                         action(f)
-                                     Catch ex As Exception
-                                         If [Error] Is Nothing Then [Error] = ex
-                                         Seen.Add("error: " & ex.Message)
-                                     End Try
-                                 End Sub))
+        Dim once As New System.Windows.Forms.Timer With {.Interval = 10}
+        AddHandler once.Tick, Sub()
+                                  once.Stop()
+                                  once.Dispose()
+                                  Try
+                                      action(f)
+                                  Catch ex As Exception
+                                      If [Error] Is Nothing Then [Error] = ex
+                                      Seen.Add("error: " & ex.Message)
+                                      If Environment.GetEnvironmentVariable("UI_TRACE") IsNot Nothing Then Console.WriteLine(ex.ToString())
+                                  End Try
+                              End Sub
+        once.Start()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

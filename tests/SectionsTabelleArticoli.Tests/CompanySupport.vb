@@ -58,7 +58,16 @@ Public Class CompanyDatabase
                    Using dp As New DataProvider(Folder)
                        dp.ActiveCompanyId = CompanyId
                        dp.LoadCompanyData()
-                       view = New DataView(dp.GetData(key).Table.Copy())
+                       ' The values only (the provider's tables carry expressions over their relations).
+                       Dim source = dp.GetData(key).Table
+                       Dim copy As New DataTable(source.TableName)
+                       For Each c As DataColumn In source.Columns
+                           copy.Columns.Add(c.ColumnName, c.DataType)
+                       Next
+                       For Each r As DataRow In source.Rows
+                           copy.Rows.Add(r.ItemArray)
+                       Next
+                       view = New DataView(copy)
                    End Using
                End Sub)
         Return view

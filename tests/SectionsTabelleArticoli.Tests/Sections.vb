@@ -25,6 +25,7 @@ Friend Class Section
                    window = New Form With {.Text = "Lanterex", .Size = New Drawing.Size(1000, 700)}
                    list = New AdvancedGridEx With {.Dock = DockStyle.Fill}
                    window.Controls.Add(list)
+                   window.ActiveControl = list.GridEX
                    window.Show()
                    list.Feature = features(tag)
                    features(tag).BindingContext = list.GridEX.BindingContext

@@ -14,8 +14,11 @@ Friend NotInheritable Class Ui
     Friend Shared ReadOnly Messages As New List(Of String)
     ''' <summary>Answers to the next questions with more than one button; without one the last (No, Cancel) is chosen.</summary>
     Friend Shared ReadOnly Answers As New Queue(Of DialogResult)
-    ''' <summary>What the user does in the next editors that open, one step each.</summary>
+    ''' <summary>What the user does in the next modal windows that open (editors, dialogs), one step each.</summary>
     Friend Shared ReadOnly EditorSteps As New Queue(Of Action(Of Form))
+
+    ''' <summary>Exceptions the windows' message loop caught (the program's handlers that failed).</summary>
+    Friend Shared ReadOnly Errors As New List(Of Exception)
 
     Private Shared ReadOnly mReady As New ManualResetEvent(False)
     Private Shared mMarshal As Control
@@ -28,7 +31,8 @@ Friend NotInheritable Class Ui
         SyncLock mStart
             If mMarshal IsNot Nothing Then Return
             Dim t As New Thread(Sub()
-                                    mMarshal = New Control()
+                                    AddHandler Application.ThreadException, Sub(o, e) Errors.Add(e.Exception)
+                    mMarshal = New Control()
                                     mMarshal.CreateControl()
                                     Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
                                     AddHandler timer.Tick, AddressOf PlayUser
@@ -56,6 +60,8 @@ Friend NotInheritable Class Ui
                                                   failure = ex
                                               End Try
                                           End Sub))
+        If failure Is Nothing AndAlso Errors.Count > 0 Then failure = Errors(0)
+        Errors.Clear()
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
@@ -63,6 +69,9 @@ Friend NotInheritable Class Ui
     Friend Shared Function Field(Of T)(ByVal target As Object, ByVal name As String) As T
         Dim type = target.GetType()
         Do While type IsNot Nothing
+            ' A WithEvents field is a property over the field _name.
+            Dim p = type.GetProperty(name, Flags Or BindingFlags.DeclaredOnly)
+            If p IsNot Nothing AndAlso p.GetIndexParameters().Length = 0 Then Return CType(p.GetValue(target), T)
             Dim f = type.GetField(name, Flags Or BindingFlags.DeclaredOnly)
             If f IsNot Nothing Then Return CType(f.GetValue(target), T)
             type = type.BaseType
@@ -91,22 +100,32 @@ Friend NotInheritable Class Ui
 
     Private Shared Sub PlayUser(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-            If Environment.GetEnvironmentVariable("UI_DEBUG") IsNot Nothing Then Console.Error.WriteLine("form " & f.GetType().Name & " modal=" & f.Modal & " visible=" & f.Visible)
             If Not f.Modal OrElse Not f.Visible Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", Flags).GetValue(f)))
                 Dim buttons = f.Controls.OfType(Of Button)().ToList()
-                Dim answer = buttons.Last().DialogResult
-                If buttons.Count > 1 AndAlso Answers.Count > 0 Then answer = Answers.Dequeue()
-                buttons.First(Function(b) b.DialogResult = answer).PerformClick()
-            ElseIf TypeOf f Is Lanterex.Forms.DataForms.DataForm AndAlso Not mHandled.Contains(f) Then
-                mHandled.Add(f)
-                If EditorSteps.Count > 0 Then
-                    EditorSteps.Dequeue()(f)
+                If buttons.Count > 1 AndAlso Answers.Count > 0 Then
+                    f.DialogResult = Answers.Dequeue()
                 Else
-                    f.Close()
+                    buttons.Last().PerformClick()
                 End If
-                mHandled.Remove(f)
+            ElseIf Not mHandled.Contains(f) Then
+                mHandled.Add(f)
+                ' The step runs after this tick (a timer does not tick again inside its own handler, and the
+                ' step's message boxes need it).
+                Dim stepOnForm As Action(Of Form) = If(EditorSteps.Count > 0, EditorSteps.Dequeue(), Sub(x) x.Close())
+                mMarshal.BeginInvoke(New MethodInvoker(Sub()
+                                                           Try
+                                                               stepOnForm(f)
+                                                           Catch ex As Exception
+                                                               Errors.Add(ex)
+                                                               Answers.Clear()
+                                                               Answers.Enqueue(DialogResult.No)
+                                                               f.Close()
+                                                           Finally
+                                                               mHandled.Remove(f)
+                                                           End Try
+                                                       End Sub))
             End If
         Next
     End Sub

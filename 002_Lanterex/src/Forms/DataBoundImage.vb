@@ -64,7 +64,8 @@ Class DataBoundImage
     End Sub
 
     Private Function EmptyBitmap() As Bitmap
-        Return New Bitmap(picImage.Width, picImage.Height, Imaging.PixelFormat.Format16bppArgb1555)
+        ' 32 bits ARGB: Mono's GDI+ makes no 16 bits ARGB bitmap.
+        Return New Bitmap(picImage.Width, picImage.Height, Imaging.PixelFormat.Format32bppArgb)
     End Function
 
 

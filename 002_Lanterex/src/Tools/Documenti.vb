@@ -1104,7 +1104,10 @@ Namespace Tools
                                                 Where Not Array.IndexOf(fattureDifferiteCliente, tipo.Id) = -1 _
                                                 Select tipo
 
-            Dim fattureDifferiteClienteDataView As DataView = fattureDifferiteClienteQuery.AsDataView()
+            ' Mono has no LINQ AsDataView (it throws PlatformNotSupportedException): the same rows come from a view of
+            ' the table filtered on the same Ids.
+            Dim fattureDifferiteClienteDataView As New DataView(GenericTools.DataProvider.CompanyDataSet.TipiDocumento, _
+                "Id IN (" & String.Join(",", fattureDifferiteCliente) & ")", "", DataViewRowState.CurrentRows)
 
             Return fattureDifferiteClienteDataView
 

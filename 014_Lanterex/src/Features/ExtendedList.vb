@@ -162,7 +162,7 @@ Public Enum ExtendedList
     Causali = CausaliContabili
     CausaliContabili_DistinteRiBa = CausaliContabili
     CausaliMagMerci = CausaliMagazzino
-    CausaliPagamento = Pagamenti
+    CausaliPagamento = Preferenze
     CausaliRigaIva = CausaliIVA
     CausaliScadenze = CausaliContabili
     ClientiFornitori = Anagrafiche
@@ -275,7 +275,7 @@ Public Enum ExtendedList
     FattureVenditaPuntuale = 1024
     FattureVenditaPuntualeAcquistati = 1025
     GeneraFattureDDT = FatturazioneDDT
-    ImportaDati = 1026
+    ImportaDati = Importa
     ListiniCliente = ListiniClienti
     NoteCreditoCliente = NoteCreditoClienti
     NoteCreditoResoFornitore = 1027

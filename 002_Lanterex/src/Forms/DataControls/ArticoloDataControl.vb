@@ -385,6 +385,19 @@ Namespace Forms.DataControls
         End Function
 
         ''' <summary>
+        ''' Saves the article with the rows its grids edit: the components and the stock rows (minimum stock).
+        ''' </summary>
+        Friend Overrides Sub UpdateChanges(ByVal deleting As Boolean)
+            If Not deleting Then
+                Me.grdComponenti.GridEX.UpdateData()
+                Me.grdGiacenze.GridEX.UpdateData()
+                Lanterex.Tools.GenericTools.UpdateCompany(DataKeys.Articoli, DataKeys.Componenti, DataKeys.Giacenze)
+            Else
+                MyBase.UpdateChanges(deleting)
+            End If
+        End Sub
+
+        ''' <summary>
         ''' Annulla le modifiche apportate alla riga attiva
         ''' </summary>
         Friend Overrides Sub UndoChanges()

@@ -229,11 +229,11 @@ Public Class DistintaRiBaDataControl
 
     Friend Overrides Sub UpdateChanges(ByVal deleting As Boolean)
         If Not deleting Then
-            ' Instalments are saved under the current batch Id, then both customer and supplier
-            ' due-date data are refreshed; deletion goes to the base class instead.
+            ' Instalments are linked to the current batch Id, then the batch and its due dates are
+            ' saved (the batch first, as their parent); deletion goes to the base class instead.
             Contabilità.DistinteRiBa.SaveScadenze(CInt(Feature.CurrentRow("Id")))
 
-            GenericTools.UpdateCompany(DataKeys.Scadenze, DataKeys.Scadenze)
+            GenericTools.UpdateCompany(DataKeys.DistinteRiBa, DataKeys.Scadenze)
         Else
             MyBase.UpdateChanges(deleting)
         End If

@@ -428,6 +428,18 @@ Partial Public Class DocumentoDataControl
     End Function
 
     ''' <summary>
+    ''' A document is saved with its lines and expenses, the two child tables its form compares
+    ''' (ChildRelation1 and 2). Deleting goes to the base class.
+    ''' </summary>
+    Friend Overrides Sub UpdateChanges(ByVal deleting As Boolean)
+        If Not deleting Then
+            Tools.GenericTools.UpdateCompany(DataKeys.Documenti, DataKeys.Righe, DataKeys.SpeseDocumenti)
+        Else
+            MyBase.UpdateChanges(deleting)
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Column edit types depend on the licence. Without MagazzinoAvanzato, code and description are
     ''' plain text. Without Preventivazione, the service column cannot be edited.
     ''' </summary>

@@ -289,6 +289,16 @@ OnExit:
       End If
     End Function
 
+    Friend Overrides Sub UpdateChanges(ByVal deleting As Boolean)
+      ' The list is saved with its prices (the rows of the Prezzi grid), the list first.
+      If Not deleting Then
+        Prezzi.GridEX.UpdateData()
+        Tools.GenericTools.UpdateCompany(DataProvider.DataKeys.Listini, DataProvider.DataKeys.ListiniArticoli)
+      Else
+        MyBase.UpdateChanges(deleting)
+      End If
+    End Sub
+
     Friend Overrides Sub UndoChanges()
       With CType(Prezzi.GridEX.DataSource, DataView)
         ' Row errors are cleared as well, so a later ValidateData is not blocked by errors left

@@ -71,12 +71,11 @@ Namespace Forms.DataControls
 
     Friend Overrides Sub UpdateChanges(ByVal deleting As Boolean)
 
-      ' A save refreshes the company's VAT registers and posting reasons. The base update runs
+      ' A save writes the company's entry models and their lines. The base update runs
       ' only when deleting.
       If Not deleting Then
-        ' aggiorna il registro iva nella collezione di AziendaCorrente
         ' aggiorna i modelli contabili nella collezione di AziendaCorrente
-        Lanterex.Tools.GenericTools.UpdateCompany(DataProvider.DataKeys.RegistriIVA, DataProvider.DataKeys.CausaliContabili)
+        Lanterex.Tools.GenericTools.UpdateCompany(DataProvider.DataKeys.ModelliContabili, DataProvider.DataKeys.ModelliContabiliDettagli)
       Else
         MyBase.UpdateChanges(deleting)
       End If

@@ -371,6 +371,9 @@ Public Class MovimentoMerceDataControl
         ' changes raised during binding.
         RemoveHandler grdRighe.GridEX.SelectionChanged, AddressOf OnGridSelectionChanged
         grdRighe.SetDataBinding(row.CreateChildView("FK_Movimenti_GiornaleMagazzino"), "Movimenti_GiornaleMagazzino")
+        ' Without a saved view the grid takes its columns from the data, so the price-list drop-down that
+        ' BindListini fills comes from GridEXLayouts.
+        If grdRighe.GridEX.RootTable.Columns("IdListino").DropDown Is Nothing Then GridEXLayouts.colListino(grdRighe.GridEX.RootTable.Columns("IdListino"), grdRighe.GridEX)
 
         If Not GenericTools.Preferenze Is Nothing Then
             grdRighe.GridEX.RootTable.Columns("IdMagazzino").DefaultValue = GenericTools.Preferenze("IdMagazzinoMerci")

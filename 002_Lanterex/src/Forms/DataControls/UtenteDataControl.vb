@@ -59,7 +59,8 @@ Public Class UtenteDataControl
 
         Static features As FeaturesCollection = Feature.Features
 
-        Dim values() As ExtendedList = CType([Enum].GetValues(GetType(ExtendedList)), ExtendedList())
+        ' Distinct: names that share a value (aliases of a feature's tag) take one position, as the flag string has.
+        Dim values() As ExtendedList = CType([Enum].GetValues(GetType(ExtendedList)), ExtendedList()).Distinct().ToArray()
 
         Dim f As Feature
 

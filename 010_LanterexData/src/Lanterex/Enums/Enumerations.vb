@@ -298,7 +298,7 @@ Namespace Documenti
         Evaso = OrdineEvaso
         InBozza = Bozza
         NonFatturare = DDTNonFatturare
-        NonImpostato = 100
+        NonImpostato = Bozza
         ParzialmenteEvaso = OrdineParzialmenteEvaso
         RiscontatoInFattura = FatturaAccontoScontataInFattura
         ScontataInFattura = FatturaAccontoScontataInFattura
@@ -323,7 +323,7 @@ Namespace Documenti
         DocumentoDiAcquisto = Acquisti
         DocumentoDiTrasporto = 101
         DocumentoDiVendita = Vendite
-        FatturaDifferita = 102
+        FatturaDifferita = Acquisti
         Fatture = Vendite
         Fornitore = Acquisti
         Regolare = Vendite
@@ -547,13 +547,13 @@ Namespace Documenti
         Fattura = FatturaAccompagnatoria
         FatturaAccontoFornitori = FatturaAccontoFornitore
         FatturaBreve = 113
-        FatturaCliente = FatturaAccompagnatoria
+        FatturaCliente = FatturaAcconto
         FatturaDiAcconto = FatturaAcconto
         FatturaDiAcquistoDifferita = FatturaDifferitaFornitore
         FatturaDiAcquistoImmediata = FatturaAccompagnatoriaFornitore
         FatturaDiVenditaDifferita = FatturaDifferita
         FatturaDiVenditaImmediata = FatturaAccompagnatoria
-        FatturaDifferita01 = 114
+        FatturaDifferita01 = FatturaDifferita
         FatturaDifferita02 = 115
         FatturaDifferita03 = 116
         FatturaDifferita04 = 117
@@ -918,8 +918,8 @@ Namespace Pagamenti
     ''' </summary>
     Indicata = 4
         ' Added for part 002 (additive): the names its files use for these values.
-        DataInizioScadenze = 100
-        FineMeseDataDocumento = 101
+        DataInizioScadenze = Indicata
+        FineMeseDataDocumento = FineMese
   End Enum
   ''' <summary>
   ''' Enumerazione delle possibili tipologie di prima rata da inserire
@@ -942,10 +942,10 @@ Namespace Pagamenti
     ''' </summary>
     ConSpese = 4
         ' Added for part 002 (additive): the names its files use for these values.
-        StessoImportoCostiInRate = 100
-        StessoImportoMenoCosti = 101
-        StessoImportoMenoCostiInPrimaRata = 102
-        StessoImportoMenoSpeseTrasporto = 103
+        StessoImportoCostiInRate = Normale
+        StessoImportoMenoCosti = ConIVA
+        StessoImportoMenoCostiInPrimaRata = SoloIVA
+        StessoImportoMenoSpeseTrasporto = ConSpese
   End Enum
 End Namespace
 #End Region
@@ -978,11 +978,11 @@ Namespace PianoDeiConti
     ''' </summary>
     Ordine = 5
         ' Added for part 002 (additive): the names its files use for these values.
-        Avere = 100
+        Avere = Passività
         CostiESildo = Costi
         CostoRettificaRiduzione = Costi
         Credito = Attività
-        Dare = 101
+        Dare = Attività
         Debito = Passività
         Patrimoniale = Attività
         Utile = Ricavi
@@ -1009,7 +1009,7 @@ Namespace PianoDeiConti
     Bancario = 4
         ' Added for part 002 (additive): the names its files use for these values.
         Acquisti = 100
-        Azienda = 101
+        Azienda = Bancario
         Banca = Bancario
         Cliente = PartitarioClienti
         ClienteAttivo = PartitarioClienti
@@ -1017,13 +1017,13 @@ Namespace PianoDeiConti
         Conto = Contabile
         Fornitore = PartitarioFornitori
         FornitoreAttivo = PartitarioFornitori
-        Mastro = 103
+        Mastro = Bancario
         MastroCliente = PartitarioClienti
         MastroFornitore = PartitarioFornitori
         Ordinario = Contabile
         PC_Clienti = PartitarioClienti
         PC_Fornitori = PartitarioFornitori
-        PianoDeiConti = 104
+        PianoDeiConti = Contabile
         RegFondiTes = Bancario
         Vendite = 105
   End Enum
@@ -1086,8 +1086,8 @@ Namespace PrimaNota
         ' Added for part 002 (additive): the names its files use for these values.
         GirocontoInEntrata = GirocontoEntrata
         GirocontoInUscita = GirocontoUscita
-        SaldoFinale = 100
-        SaldoIniziale = SaldoInizialePositivo
+        SaldoFinale = SaldoInizialePositivo
+        SaldoIniziale = SaldoInizialeNegativo
   End Enum
 End Namespace
 
@@ -1157,16 +1157,16 @@ Namespace RegistrazioniContabili
     ''' </summary>
     Contabile = 3
         ' Added for part 002 (additive): the names its files use for these values.
-        ChiusuraGestione = 100
+        ChiusuraGestione = Contabile
         FatturaVendita = Vendita
         Giroconto = Contabile
         Libera = Contabile
         Normale = Contabile
-        Pagamento = 101
+        Pagamento = Contabile
         RegistrazioneEconomicaIncrocio = Vendita
         RegistrazioneEconomicaSoloConto = Contabile
         RegistrazioneEconomicaSoloDocumento = Acquisto
-        RegistrazionePartiteChiuse = 105
+        RegistrazionePartiteChiuse = Contabile
   End Enum
 End Namespace
 
@@ -1202,8 +1202,8 @@ Namespace RegistriIVA
         ' Added for part 002 (additive): the names its files use for these values.
         ACorrispettivi = Corrispettivi
         Acquisti = Acquisto
-        Apertura = 100
-        IVANonInScadenza = 101
+        Apertura = Acquisto
+        IVANonInScadenza = Acquisto
         VCorrispettivi = Corrispettivi
   End Enum
 End Namespace
@@ -1234,19 +1234,19 @@ Namespace Scadenze
     ''' </summary>
     PagamentoFornitore = 4
         ' Added for part 002 (additive): the names its files use for these values.
-        AccontoAFornitore = 100
-        AccreditoCliente = 101
-        AddebitoFornitore = 102
-        AltroFornitore = 103
+        AccontoAFornitore = IncassoFornitore
+        AccreditoCliente = PagamentoCliente
+        AddebitoFornitore = IncassoFornitore
+        AltroFornitore = PagamentoCliente
         Attiva = IncassoCliente
-        Cliente = 104
-        Fornitore = 105
-        Generica = 106
-        Incasso = 107
-        Pagamento = 108
+        Cliente = IncassoCliente
+        Fornitore = PagamentoFornitore
+        Generica = IncassoCliente
+        Incasso = IncassoCliente
+        Pagamento = PagamentoFornitore
         Passiva = PagamentoFornitore
-        PresoAReddito = 109
-        RimborsoAPersona = 110
+        PresoAReddito = IncassoFornitore
+        RimborsoAPersona = PagamentoCliente
         ScadenzaClienteEmessa = IncassoCliente
         ScadenzaClienteEmessaRientro = PagamentoCliente
         ScadenzaFornitoreEmessa = PagamentoFornitore

@@ -1,0 +1,76 @@
+Imports Janus.Windows.UI.CommandBars
+Imports Lanterex.Data.DataProvider
+Imports Lanterex.Features
+Imports Lanterex.Forms.DataControls
+Imports Lanterex.Tools
+
+''' <summary>Users and permissions: a user kept out of the accounting folder.</summary>
+<Collection("Company database")>
+Public Class UtentiTests
+
+    Private ReadOnly mDb As CompanyDatabase
+
+    Public Sub New(db As CompanyDatabase)
+        mDb = db
+    End Sub
+
+    <Fact>
+    Public Sub AUserWithoutTheAccountingFolderLosesItsSections()
+        mDb.Open()
+        Dim f = PagamentiTests.Sezione(ExtendedList.Utenti)
+        Using u As New Ui(
+            Ui.On("UtenteDataForm", Sub(form)
+                                        Dim c = Ui.AllControls(form).OfType(Of UtenteDataControl)().Single()
+                                        Ui.Field(Of Control)(c, "editNome").Text = "Magazziniere"
+                                        Ui.Field(Of Control)(c, "editPassword").Text = "scaffale"
+                                        Ui.Field(Of Control)(c, "editVerifica").Text = "scaffale"
+                                        Ui.Field(Of Object)(c, "cboLivello").SelectedValue = Lanterex.Enums.Utenti.Livello.User
+                                        Dim tree = Ui.Field(Of TreeView)(c, "tvAccessi")
+                                        ' The folder's box clicked twice: on (all its sections on), then off (all off).
+                                        Dim contabilita = tree.Nodes(CStr(CInt(Lanterex.ApplicationFolders.Contabilità)))
+                                        contabilita.Checked = True
+                                        contabilita.Checked = False
+                                        Ui.Field(Of UICommand)(form, "cmdSave").PerformClick()
+                                    End Sub))
+            f.Edit(Nothing)
+            If u.Error IsNot Nothing Then Throw u.Error
+        End Using
+
+        ' Read back from the configuration database: the flag of each section, at its tag, as the main window reads it.
+        mDb.Open()
+        Dim utente = GenericTools.DataProvider.GetData(DataKeys.Utenti).Cast(Of DataRowView)().Single(Function(r) CStr(r("Nome")) = "Magazziniere")
+        Dim accessi = CStr(utente("Autorizzazioni"))
+        Assert.Equal("scaffale", utente("Password"))
+        For Each tag In {ExtendedList.DistinteRiBa, ExtendedList.Assegni, ExtendedList.ModelliF24, ExtendedList.Scadenze, ExtendedList.ElencoClientiFornitori}
+            Assert.Equal("0"c, accessi(CInt(tag)))
+        Next
+        For Each tag In {ExtendedList.Clienti, ExtendedList.Statistiche, ExtendedList.Stampe, ExtendedList.MovimentiMerce}
+            Assert.Equal("1"c, accessi(CInt(tag)))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub AUserWhosePasswordsDifferIsRefused()
+        mDb.Open()
+        Dim f = PagamentiTests.Sezione(ExtendedList.Utenti)
+        Dim prima = f.DataSource.Count
+        Using u As New Ui(
+            Ui.On("UtenteDataForm", Sub(form)
+                                        Dim c = Ui.AllControls(form).OfType(Of UtenteDataControl)().Single()
+                                        Ui.Field(Of Control)(c, "editNome").Text = "Contabile"
+                                        Ui.Field(Of Control)(c, "editPassword").Text = "partita"
+                                        Ui.Field(Of Control)(c, "editVerifica").Text = "partite"
+                                        Ui.Field(Of UICommand)(form, "cmdSave").PerformClick()
+                                    End Sub),
+            Ui.Answer("OK"),
+            Ui.On("UtenteDataForm", Sub(form) form.Close()),
+            Ui.Answer("No"))
+            f.Edit(Nothing)
+            If u.Error IsNot Nothing Then Throw u.Error
+            Assert.Equal({"Password e password di verifica devono corrispondere.", "Si desidera salvare le modifiche?"}, u.Seen)
+        End Using
+        mDb.Open()
+        Assert.Equal(prima, GenericTools.DataProvider.GetData(DataKeys.Utenti).Count)
+    End Sub
+
+End Class
