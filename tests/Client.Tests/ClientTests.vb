@@ -50,8 +50,13 @@ Public Class SectionTests
     Friend Shared ReadOnly ValuteKey As String = Lanterex.Features.ExtendedList.Valute.ToString()
 
     Friend Shared Sub ChooseValute(ByVal s As ClientSession)
-        If Not s.Main.cmdManager.Commands.Contains(ValuteKey) Then s.Main.cmdManager.Commands.Add(New UICommand(ValuteKey, "Valute"))
-        s.Main.cmdManager.Commands(ValuteKey).InvokeOnClick()
+        Choose(s, Lanterex.Features.ExtendedList.Valute)
+    End Sub
+
+    Friend Shared Sub Choose(ByVal s As ClientSession, ByVal section As Lanterex.Features.ExtendedList)
+        Dim key = section.ToString()
+        If Not s.Main.cmdManager.Commands.Contains(key) Then s.Main.cmdManager.Commands.Add(New UICommand(key, key))
+        s.Main.cmdManager.Commands(key).InvokeOnClick()
     End Sub
 
     <Fact>

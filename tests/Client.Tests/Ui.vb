@@ -89,6 +89,14 @@ Friend NotInheritable Class Ui
                     choice = buttons.First(Function(b) b.Text.Replace("&", "") = answer)
                 End If
                 choice.PerformClick()
+            ElseIf f.GetType().Name = "FatturaElettronicaForm" Then
+                ' The e-invoice header confirmed; when its checks keep it open, its errors are read and it is cancelled.
+                Dim ok As Button = AllControls(f).OfType(Of Button)().First(Function(b) b.Name = "btnOk")
+                GetType(Button).GetMethod("OnClick", Flags).Invoke(ok, {EventArgs.Empty})
+                If f.DialogResult <> DialogResult.OK Then
+                    Messages.AddRange(AllControls(f).OfType(Of ListBox)().First(Function(l) l.Name = "lstErrori").Items.Cast(Of Object)().Select(Function(i) i.ToString()))
+                    f.Close()
+                End If
             ElseIf f.Controls.OfType(Of TextBox)().Count() = 1 AndAlso f.AcceptButton IsNot Nothing Then
                 If Inputs.Count > 0 Then
                     f.Controls.OfType(Of TextBox)().Single().Text = Inputs.Dequeue()
@@ -101,5 +109,14 @@ Friend NotInheritable Class Ui
             End If
         Next
     End Sub
+
+    Private Shared Iterator Function AllControls(ByVal c As Control) As IEnumerable(Of Control)
+        For Each x As Control In c.Controls
+            Yield x
+            For Each y In AllControls(x)
+                Yield y
+            Next
+        Next
+    End Function
 
 End Class

@@ -14,10 +14,10 @@ Public Class Ledger
         IdRegVendite = Add(DataKeys.RegistriIva, "Codice", "V", "Nome", "Vendite", "Tipo", 1, "IsIntracomunitaria", False)
         IdRegAcquisti = Add(DataKeys.RegistriIva, "Codice", "A", "Nome", "Acquisti", "Tipo", 3, "IsIntracomunitaria", False)
         IdCausale = Add(DataKeys.CausaliContabili, "Codice", "FV", "Nome", "Fattura di vendita")
-        Conto("   12", "Crediti verso clienti", 1)
+        Conto("   12", "Crediti verso clienti", 1, 2)
         Conto("   15", "Erario c/IVA acquisti", 1)
         Conto("   25", "Erario c/IVA vendite", 2)
-        Conto("   27", "Debiti verso fornitori", 2)
+        Conto("   27", "Debiti verso fornitori", 2, 3)
         Conto("   50", "Acquisto merci", 3)
         Conto("   40", "Ricavi vendite", 4)
         IdCliente = Add(DataKeys.Anagrafiche, "Codice", "C1", "RagioneSociale1", "Rossi Srl", "IsCliente", True, "IsFornitore", False, "IsAttivo", True)
@@ -26,8 +26,9 @@ Public Class Ledger
         Add(DataKeys.SchedeFornitori, "IdAnagrafica", IdFornitore, "Conto", "   27    1")
     End Sub
 
-    Private Sub Conto(code As String, name As String, sezione As Integer)
-        Add(DataKeys.Conti, "Conto", code, "Nome", name, "Sezione", sezione, "TipoConto", 1)
+    ''' <summary>An account of the chart: tipo 1 an ordinary account, 2 and 3 the masters of the clients' and suppliers' ledgers.</summary>
+    Private Sub Conto(code As String, name As String, sezione As Integer, Optional tipo As Integer = 1)
+        Add(DataKeys.Conti, "Conto", code, "Nome", name, "Sezione", sezione, "TipoConto", tipo)
     End Sub
 
     Friend Shared Function Add(key As DataKeys, ParamArray values() As Object) As Integer

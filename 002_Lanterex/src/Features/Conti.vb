@@ -7,8 +7,8 @@ Imports Lanterex.Forms
 
 Namespace Features
 ''' <summary>
-''' Chart of accounts. It also holds a section and an active id as plain values, with no logic
-''' attached here.
+''' Chart of accounts. It also holds the section and the id of the account chosen in the chart's
+''' tree, under which NewRow creates a new account.
 ''' </summary>
 Public Class Conti
     Inherits Feature
@@ -66,7 +66,24 @@ Public Class Conti
     End Sub
 
     ''' <summary>
-    ''' Stored as given. Nothing in this class reads it.
+    ''' A new account of the section, under the account ActiveId: its Conto is the parent's followed
+    ''' by five places, which the editor fills with the sub-account code (GetConto). The places hold
+    ''' dots meanwhile: no code has them, and spaces would make it equal the parent's (trailing
+    ''' spaces do not count in the table's unique Conto).
+    ''' </summary>
+    Public Overrides Function NewRow() As System.Data.DataRowView
+        Dim row As DataRowView = MyBase.NewRowCreate()
+        Dim padre As String = String.Empty
+        If mActiveId IsNot Nothing AndAlso CInt(mActiveId) <> -1 Then
+            padre = Tools.GenericTools.DataProvider.CompanyDataSet.Conti.FindById(CInt(mActiveId)).Conto
+        End If
+        row("Conto") = padre & New String("."c, 5)
+        row("Sezione") = mSezione
+        Return MyBase.NewRowEndEdit(row)
+    End Function
+
+    ''' <summary>
+    ''' The section of a new account (NewRow).
     ''' </summary>
     Public Property Section() As Enums.PianoDeiConti.Sezione
         Get
@@ -78,7 +95,7 @@ Public Class Conti
     End Property
 
     ''' <summary>
-    ''' Any object is accepted and stored as is.
+    ''' The Id of the account a new one goes under (NewRow); -1 for the root of a section.
     ''' </summary>
     Public Property ActiveId() As Object
         Get

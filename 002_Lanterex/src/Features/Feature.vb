@@ -68,8 +68,8 @@ Namespace Features
             ' Only these seven commands are switched off here. All other commands stay supported
             ' from the field initializer. A derived constructor runs after this one, so it can
             ' turn any of them back on.
-            Me.mSupportedCommands.Set(SupportedCommands.AddNew, False)
-            Me.mSupportedCommands.Set(SupportedCommands.Edit, False)
+            Me.mSupportedCommands.Set(SupportedCommands.GridAddNew, False)
+            Me.mSupportedCommands.Set(SupportedCommands.GridEdit, False)
             Me.mSupportedCommands.Set(SupportedCommands.Print, False)
             Me.mSupportedCommands.Set(SupportedCommands.Templates, False)
             Me.mSupportedCommands.Set(SupportedCommands.Export, False)
@@ -85,7 +85,7 @@ Namespace Features
         ''' Commands are indexed by their enum value, so any SupportedCommands value of 23 or more
         ''' makes Set and the indexer throw ArgumentOutOfRangeException.
         ''' </summary>
-        Protected mSupportedCommands As New BitArray(23, True)                              'Supported commands in the current feature
+        Protected mSupportedCommands As New BitArray(25, True)                              'Supported commands in the current feature
         Protected mQuickProperties As Hashtable
         Public Overridable ReadOnly Property Image() As Image
             Get
@@ -280,8 +280,8 @@ Namespace Features
                     Case SupportedCommands.Delete
                         Call Me.mSupportedCommands.Set(SupportedCommands.Delete, value)
                     Case SupportedCommands.GridEditing
-                        Call Me.mSupportedCommands.Set(SupportedCommands.AddNew, value)
-                        Call Me.mSupportedCommands.Set(SupportedCommands.Edit, value)
+                        Call Me.mSupportedCommands.Set(SupportedCommands.GridAddNew, value)
+                        Call Me.mSupportedCommands.Set(SupportedCommands.GridEdit, value)
                         Call Me.mSupportedCommands.Set(SupportedCommands.Delete, value)
                     Case SupportedCommands.Printing
                         Call Me.mSupportedCommands.Set(SupportedCommands.Preview, value)

@@ -1,6 +1,6 @@
 ' Written for part 002 from its callers (Feature, the Features, DataForm, AdvancedGridEx, part 001's main window):
-' the commands a Feature can support. Feature keeps one bit a command in a BitArray(23), so the distinct values
-' stay below 23; the other names the callers use are the same commands under another name.
+' the commands a Feature can support. Feature keeps one bit a command in a BitArray(25), so the distinct values
+' stay below 25; the other names the callers use are the same commands under another name.
 Namespace Features
 
     Public Enum SupportedCommands
@@ -27,15 +27,17 @@ Namespace Features
         Filters = 20
         ReadingPane = 21
         FatturaElettronicaExport = 22
+        ' The grid's in-place adding and editing (MainFormEx: separate from the toolbar's Inserimento/Modifica).
+        GridAddNew = 23
+        GridEdit = 24
 
         ' The same commands under the names other callers use.
         Inserimento = AddNew
-        Insert = AddNew
-        NewItem = AddNew
-        GridAddNew = AddNew
+        Insert = GridAddNew
+        ' Its callers (main window's Edit and Print) ask whether the feature shows a grid of records.
+        NewItem = GridArea
         Modifica = Edit
-        Modify = Edit
-        GridEdit = Edit
+        Modify = GridEdit
         Cancellazione = Delete
         GridDelete = Delete
         Clone = Clona

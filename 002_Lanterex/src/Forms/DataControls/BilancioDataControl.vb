@@ -55,7 +55,9 @@ Public Class BilancioDataControl
         Try
 
             ' The table behind Feature.DataSource is emptied so it holds only the row added below.
-            ' If the source is not a DataView, the cast throws and the catch shows the message.
+            ' If the source is not a DataView, the cast throws and the catch shows the message. Its
+            ' detail rows go first: the relation forbids clearing a parent table that has children.
+            Tools.GenericTools.DataProvider.CompanyDataSet.DettagliBilancio.Rows.Clear()
             CType(Feature.DataSource, DataView).Table.Rows.Clear()
 
             Dim rvNew As DataRowView = CType(Feature.DataSource, DataView).AddNew
@@ -63,6 +65,8 @@ Public Class BilancioDataControl
             rvNew.Item("Tipo") = cboTipo.Text
             rvNew.Item("Dettaglio") = cboDettaglio.Text
             rvNew.Item("FinoAl") = cboFinoAl.BindableValue
+            ' Committed before Elabora adds its detail rows under it.
+            rvNew.EndEdit()
 
             Dim Descrizione1 As String
             Dim Descrizione2 As String

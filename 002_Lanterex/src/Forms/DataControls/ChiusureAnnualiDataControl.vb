@@ -49,15 +49,15 @@ Public Class ChiusureAnnualiDataControl
         If MessageBox.Show("Attenzione! Confermi la chiusura amministrativa? Le informazioni dell'anno corrente relative al fatturato di ogni anagrafica verranno azzerate.", "Chiusura Amministrativa", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
             Try
                 GenericTools.ShowMessage("Chiusura amministrativa in corso...")
-                Dim dv As DataView = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Anagrafiche)
+                Dim dv As DataView = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.SchedeClienti)
                 ChiusuraAmministrativa(dv)
                 ' Changes are written per data key. The customer info is saved before the supplier
                 ' info is loaded.
-                GenericTools.DataProvider.UpdateCompany(Lanterex.Data.DataProvider.DataKeys.Anagrafiche, False)
+                GenericTools.DataProvider.UpdateCompany(Lanterex.Data.DataProvider.DataKeys.SchedeClienti, False)
 
-                dv = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Anagrafiche)
+                dv = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.SchedeFornitori)
                 ChiusuraAmministrativa(dv)
-                GenericTools.DataProvider.UpdateCompany(Lanterex.Data.DataProvider.DataKeys.Anagrafiche, False)
+                GenericTools.DataProvider.UpdateCompany(Lanterex.Data.DataProvider.DataKeys.SchedeFornitori, False)
 
                 MessageBox.Show("Chiusura amministrativa eseguita.")
 

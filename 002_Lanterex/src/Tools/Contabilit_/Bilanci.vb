@@ -15,8 +15,8 @@ Class Bilanci
 
   Shared Sub New()
 
-    ' The shared constructor runs only once. If ActiveCompanyId is zero then, m_giornale and
-    ' m_conti stay Nothing for the rest of the run.
+    ' The shared constructor runs only once; Elabora takes m_giornale and m_conti again from the
+    ' active company on every run.
     If GenericTools.DataProvider.ActiveCompanyId Then
       m_giornale = GenericTools.DataProvider.CompanyDataSet.RegistrazioniContabiliDettagli
       m_conti = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Conti)
@@ -57,6 +57,10 @@ Class Bilanci
 
     m_dettaglio = dettaglio
     m_selezione = selezione
+    ' The journal and the chart of the active company, which may have changed since the last run.
+    m_giornale = GenericTools.DataProvider.CompanyDataSet.RegistrazioniContabiliDettagli
+    m_conti = GenericTools.DataProvider.GetData(DataProvider.DataKeys.Conti)
+    m_conti.Sort = "ContoEsteso"
 
     Dim TotaleRicavi As Decimal
     Dim TotaleCosti As Decimal

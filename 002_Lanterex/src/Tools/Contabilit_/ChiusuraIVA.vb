@@ -336,9 +336,9 @@ Namespace Tools.Contabilità
         ''' Crea i righi del riepilogo IVA
         ''' </summary>
         Private Shared Sub ElaboraRegistroPerCassa(ByVal tipoRegistro As RegistriIVA.Registro, ByVal filtroDate As String)
-            ' The registry view is Static, so it is fetched once and reused across calls; its
-            ' RowFilter is reset on every call.
-            Static registroView As DataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.RegistriIva)
+            ' The registry view is fetched from the active company on every call; its RowFilter is
+            ' reset on every call.
+            Dim registroView As DataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.RegistriIva)
             Dim tabella As DataTable = Nothing
             Dim table As DataTable = Nothing
             Dim filter As String = String.Empty
@@ -553,9 +553,9 @@ Namespace Tools.Contabilità
             Next
         End Sub
         Private Shared Sub ElaboraRegistroPerCompetenza(ByVal tipoRegistro As RegistriIVA.Registro, ByVal filtroDate As String)
-            ' These Static lookups are fetched on the first call and reused afterwards.
-            Static registroView As DataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.RegistriIva)
-            Static riepilogoView As DataTable = CType(GenericTools.DataProvider.GetData(DataProvider.DataKeys.CastellettoIVA), DataView).Table
+            ' These lookups are fetched from the active company on every call.
+            Dim registroView As DataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.RegistriIva)
+            Dim riepilogoView As DataTable = CType(GenericTools.DataProvider.GetData(DataProvider.DataKeys.CastellettoIVA), DataView).Table
 
             Dim tabella As DataTable = Nothing
             Dim filter As String = Nothing

@@ -1,0 +1,37 @@
+Imports Janus.Windows.UI.CommandBars
+Imports Lanterex.Data.DataProvider
+Imports Lanterex.Features
+Imports Lanterex.Forms.DataControls
+Imports Lanterex.Tools
+
+''' <summary>F24 forms: a form saved from its editor and read back; a form without a name refused.</summary>
+<Collection("Company database")>
+Public Class F24Tests
+
+    Private ReadOnly mDb As CompanyDatabase
+
+    Public Sub New(db As CompanyDatabase)
+        mDb = db
+    End Sub
+
+    <Fact>
+    Public Sub AnF24FormIsSavedAndReadBackAFormWithoutANameIsRefused()
+        mDb.Open()
+        Dim f = PagamentiTests.Sezione(ExtendedList.ModelliF24)
+        Using u As New Ui(
+            Ui.On("ModelloF24DataForm", Sub(form) Ui.Field(Of UICommand)(form, "cmdSave").PerformClick()),
+            Ui.Answer("OK"),
+            Ui.On("ModelloF24DataForm", Sub(form)
+                                            Dim c = Ui.AllControls(form).OfType(Of ModelloF24DataControl)().Single()
+                                            Ui.Field(Of Object)(c, "editNome").Text = "F24 giugno"
+                                            Ui.Field(Of UICommand)(form, "cmdSave").PerformClick()
+                                        End Sub))
+            f.Edit(Nothing)
+            If u.Error IsNot Nothing Then Throw u.Error
+            Assert.Equal("E' necessario indicare un nome per questo elemento.", u.Seen.Single())
+        End Using
+        mDb.Open()
+        Assert.Contains(GenericTools.DataProvider.GetData(DataKeys.ModelliF24).Cast(Of DataRowView)(), Function(r) CStr(r("Nome")) = "F24 giugno")
+    End Sub
+
+End Class
