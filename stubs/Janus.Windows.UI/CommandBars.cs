@@ -984,6 +984,14 @@ namespace Janus.Windows.UI.CommandBars
             }
         }
 
+        /// <summary>Bars added before the rebar got its side follow it (the designer sets Dock after adding them).</summary>
+        protected override void OnDockChanged(EventArgs e)
+        {
+            base.OnDockChanged(e);
+            foreach (Control c in Controls)
+                if (c is UICommandBar) c.Dock = (Dock == DockStyle.Left || Dock == DockStyle.Right) ? DockStyle.Left : DockStyle.Top;
+        }
+
         public void BeginInit() { }
         public void EndInit() { }
     }

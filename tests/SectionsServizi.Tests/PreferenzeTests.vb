@@ -15,6 +15,9 @@ Public Class PreferenzeTests
 
     <Fact>
     Public Sub ThePreferencesAreSavedFromTheirEditor()
+        ' The program runs in Italian (LANG=it_IT.UTF-8): the special dates are day/month.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
         mDb.Open()
         Dim f = PagamentiTests.Sezione(ExtendedList.Preferenze)
         Using u As New Ui(
@@ -23,14 +26,27 @@ Public Class PreferenzeTests
                                             Dim nome = Ui.Field(Of Control)(c, "editRagione1")
                                             nome.Focus()
                                             nome.Text = "Officina Neri Snc"
+                                            ' The special due dates (day/month) a company must give before its preferences are saved.
+                                            For Each campo In {"editDataSpeciale1", "editDataSpeciale2"}
+                                                Dim data = Ui.Field(Of Control)(c, campo)
+                                                data.Focus()
+                                                data.Text = If(campo.EndsWith("1"), "31/08", "31/12")
+                                            Next
                                             Ui.Field(Of Control)(c, "editSedeLegaleTel1").Focus()
                                             Ui.Field(Of UICommand)(form, "cmdSave").PerformClick()
-                                        End Sub))
-            f.Edit(f.CurrentRow, TemplateEditMode.Normal, False, False)
+                                        End Sub),
+            Ui.Answer("Yes"))
+            Try
+                f.Edit(f.CurrentRow, Lanterex.TemplateEditMode.Normal, False, False)
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
             If u.Error IsNot Nothing Then Throw u.Error
         End Using
         mDb.Open()
-        Assert.Equal("Officina Neri Snc", GenericTools.DataProvider.CompanyDataSet.Preferenze(0).RagioneSociale1)
+        Dim p = GenericTools.DataProvider.CompanyDataSet.Preferenze(0)
+        Assert.Equal("Officina Neri Snc", p.RagioneSociale1)
+        Assert.Equal("31/12", p("DataSpeciale2"))
     End Sub
 
 End Class
