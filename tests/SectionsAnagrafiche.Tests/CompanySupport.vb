@@ -16,7 +16,7 @@ Public Class CompanyDatabase
 
     Public Sub New()
         Dim programFolder = Path.GetDirectoryName(GetType(DataProvider).Assembly.Location)
-        Dim target = Path.Combine(Path.GetTempPath(), "lanterex-anag-" & Guid.NewGuid().ToString("N"))
+        Dim target = Path.Combine(Path.GetTempPath(), "lanterex-sections-" & Guid.NewGuid().ToString("N"))
         File.WriteAllText(Path.Combine(programFolder, "DataConnection.xml"),
                           "<?xml version=""1.0""?><DataConnection><DataPath>" & target & "</DataPath></DataConnection>")
         Dim conn As New Connection()
