@@ -661,7 +661,7 @@ Public Class DataProvider
 
         Me.LoadCompanyTable(companyId, "Modelli", "Barcodes", "Magazzini", _
         "CausaliMagazzino", "GruppiMerceologici", "CategorieMerceologiche", _
-        "CausaliContabili", "CausaliIVA", "CausaliDocumenti", "Nazioni", _
+        "CausaliContabili", "CausaliIVA", "CausaliDocumenti", "CausaliPrimaNota", "Nazioni", _
         "ModalitàPagamento", "AreeGeografiche", "Spese", "ModelliF24", _
         "CategorieAnagrafiche", "Valute", "Taglie", "BilancioCEE", "Accessi", _
         "TipiDocumento", "RegistriIVA", "Tributi", "Anagrafiche", "Indirizzi", _
@@ -761,7 +761,7 @@ Public Class DataProvider
     End Sub
 
     ''' <summary>
-    ''' Progress is computed before each table loads. With 61 tables, the first shows 1 and the last
+    ''' Progress is computed before each table loads. With 62 tables, the first shows 1 and the last
     ''' shows 100.
     ''' </summary>
     Private Sub LoadCompanyTable(ByVal companyId As Integer, ByVal ParamArray tableName() As String)

@@ -1185,6 +1185,15 @@ Partial Public Class companyDataSet
         MyBase.Tables.Add(Me.tableCategorieMerceologiche)
         Me.tableCausaliDocumenti = New CausaliDocumentiDataTable()
         MyBase.Tables.Add(Me.tableCausaliDocumenti)
+        ' Journal reasons have no typed table: a plain one with the schema's columns.
+        Dim tableCausaliPrimaNota As New Global.System.Data.DataTable("CausaliPrimaNota")
+        Dim columnCausalePrimaNotaId As Global.System.Data.DataColumn = tableCausaliPrimaNota.Columns.Add("Id", GetType(Integer))
+        columnCausalePrimaNotaId.AutoIncrement = True
+        columnCausalePrimaNotaId.AutoIncrementSeed = 1
+        tableCausaliPrimaNota.PrimaryKey = New Global.System.Data.DataColumn() {columnCausalePrimaNotaId}
+        tableCausaliPrimaNota.Columns.Add("Nome", GetType(String)).MaxLength = 40
+        tableCausaliPrimaNota.Columns.Add("TimeStamp", GetType(Date)).ReadOnly = True
+        MyBase.Tables.Add(tableCausaliPrimaNota)
         Me.tableColori = New ColoriDataTable()
         MyBase.Tables.Add(Me.tableColori)
         Me.tableConti = New ContiDataTable(false)

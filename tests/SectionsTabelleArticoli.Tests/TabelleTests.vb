@@ -85,7 +85,7 @@ Public Class TabelleTests
                           ExtendedList.Pagamenti, ExtendedList.ModalitàPagamento, ExtendedList.Valuta, ExtendedList.Reparti, ExtendedList.CategorieMerceologiche,
                           ExtendedList.Gruppi, ExtendedList.Magazzini, ExtendedList.Marche, ExtendedList.Produttori, ExtendedList.Taglie, ExtendedList.Articolo,
                           ExtendedList.Prestazioni, ExtendedList.Spese, ExtendedList.Banche, ExtendedList.CausaliMagazzino, ExtendedList.ListiniCliente,
-                          ExtendedList.ListiniFornitori, ExtendedList.MovimentiMerce, ExtendedList.Inventari}
+                          ExtendedList.ListiniFornitori, ExtendedList.MovimentiMerce, ExtendedList.Inventari, ExtendedList.CausaliPrimaNota}
         Dim listOnly = {ExtendedList.Modelli, ExtendedList.PrezziVendita, ExtendedList.PrezziAcquisto, ExtendedList.GiornaleMagazzino, ExtendedList.Giacenze}
         Dim failed As New List(Of String)
         For Each tag In withEditor.Concat(listOnly)
