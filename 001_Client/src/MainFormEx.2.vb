@@ -436,7 +436,7 @@ Partial Friend Class MainFormEx
                 Operazioni.Commands(cmdFind.Key).Enabled = InheritableBoolean.False
             End If
 
-            If .Supports(SupportedCommands.Print) Then
+            If .Supports(SupportedCommands.Printing) Then
                 Operazioni.Commands(cmdPrint.Key).Enabled = InheritableBoolean.True
                 Operazioni.Commands(cmdPreview.Key).Enabled = InheritableBoolean.True
                 ' Print menus are rebuilt only when printing is supported. Otherwise the old
@@ -464,7 +464,7 @@ Partial Friend Class MainFormEx
 
         ' Print support is checked again because this method is Friend and can be called without
         ' going through SetupEditCommands.
-        If mCurrentFeature.Supports(SupportedCommands.Print) Then
+        If mCurrentFeature.Supports(SupportedCommands.Printing) Then
             cmdPrintSchede.Commands.Clear()
             If mCurrentFeature.Supports(SupportedCommands.StampaSchede) Then
                 GenericTools.BuildPrintMenu(cmdPrintSchede, PrintMode.SingleSheet, mCurrentFeature)

@@ -166,7 +166,7 @@ Public Class PrintEngine
             ' and the file name.
             If Not Me.mDS Is Nothing Then
                 If Me.ProjectFile <> "" Then
-                    Static provider As DataProvider = Me.mDP
+                    Dim provider As DataProvider = Me.mDP
                     ' The path is DatabasePath\<active company id>\<ProjectFilesDir
                     ' resource>\ProjectFile, so each company keeps its own layouts.
                     Return provider.DatabasePath & "\" & provider.ActiveCompanyId.ToString() & "\" & My.Resources.ProjectFilesDir & "\" & Me.ProjectFile

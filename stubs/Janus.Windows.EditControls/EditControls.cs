@@ -67,10 +67,17 @@ namespace Janus.Windows.EditControls
             }
         }
 
+        // Where the last mouse press landed: a DropDown (split) button opens its menu from its arrow part only.
+        private int mDownX = -1;
+
+        protected override void OnMouseDown(MouseEventArgs e) { mDownX = e.X; base.OnMouseDown(e); }
+
         protected override void OnClick(EventArgs e)
         {
             if (ButtonStyle == ButtonStyle.Check) Checked = !Checked;
-            if ((ButtonStyle == ButtonStyle.DropDown || ButtonStyle == ButtonStyle.DropDownButton) && DropDownContextMenu != null)
+            bool onArrow = mDownX >= Width - 16;
+            mDownX = -1;
+            if ((ButtonStyle == ButtonStyle.DropDownButton || (ButtonStyle == ButtonStyle.DropDown && onArrow)) && DropDownContextMenu != null)
             {
                 DropDownContextMenu.Show(this);
                 return;
@@ -161,6 +168,21 @@ namespace Janus.Windows.EditControls
         public void BeginInit() { }
         public void EndInit() { }
 
+        /// <summary>Takes its place in the parent's z-order once shown, as on .NET. Mono stacks each new window over its
+        /// siblings and restacks only windows already on screen: a sibling made later (a tab control the form adds,
+        /// docked Fill) stayed over this one and hid it.</summary>
+        protected override void OnVisibleChanged(EventArgs e)
+        {
+            base.OnVisibleChanged(e);
+            if (Visible && IsHandleCreated) BeginInvoke((Action)(() => { if (!IsDisposed) UpdateZOrder(); }));
+        }
+
+        protected override void OnParentBindingContextChanged(EventArgs e)
+        {
+            ParentBindingContext.Follow(this);
+            base.OnParentBindingContextChanged(e);
+        }
+
         public FrameStyle FrameStyle
         {
             get { return mFrameStyle; }
@@ -243,6 +265,8 @@ namespace Janus.Windows.EditControls
         /// <summary>Puts the items in the order of their text.</summary>
         public void Sort()
         {
+            // Bound, the items follow the bound list (SelectedIndex indexes it): sorting the shown items alone would desync them.
+            if (mOwner.DataSource != null) return;
             var list = new List<object>();
             foreach (object o in Inner) list.Add(o);
             list.Sort((a, b) => string.Compare(Convert.ToString(a), Convert.ToString(b), StringComparison.CurrentCulture));
@@ -278,12 +302,18 @@ namespace Janus.Windows.EditControls
         /// <summary>Bound, the list keeps the bound view's order (a sorted item list would no longer match the bound rows).</summary>
         protected override void OnDataSourceChanged(EventArgs e)
         {
-            if (DataSource != null && base.Sorted) base.Sorted = false;
+            // Turning Sorted off clears the selection: no SelectedIndexChanged for that half-bound moment.
+            if (DataSource != null && base.Sorted) { mUnsorting = true; try { base.Sorted = false; } finally { mUnsorting = false; } }
             // The items are there when DataSourceChanged handlers run (Mono's ComboBox fills them after the event).
             if (DataManager != null) { var rows = new object[DataManager.Count]; DataManager.List.CopyTo(rows, 0); SetItemsCore(rows); }
             base.OnDataSourceChanged(e);
         }
 
+        private bool mUnsorting;
+        protected override void OnSelectedIndexChanged(EventArgs e)
+        {
+            if (!mUnsorting) base.OnSelectedIndexChanged(e);
+        }
         internal UIComboBoxItem ItemAt(int index)
         {
             // Bound, the row comes from the bound list (its order is the one SelectedIndex follows; the items may lag a re-sort).
@@ -320,6 +350,8 @@ namespace Janus.Windows.EditControls
                 if (DataSource != null)
                 {
                     if (value == null || value is DBNull) SelectedIndex = -1;
+                    // Without a ValueMember the value is the bound item itself.
+                    else if (string.IsNullOrEmpty(ValueMember) && DataManager != null) SelectedIndex = DataManager.List.IndexOf(value);
                     else base.SelectedValue = value;
                     return;
                 }

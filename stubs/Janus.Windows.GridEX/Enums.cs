@@ -31,7 +31,7 @@ namespace Janus.Windows.GridEX
     public enum ComboStyle { Combo, DropDownList }
     public enum UpDownStyle { Default, VisualStudio2005, Office2007 }
     public enum GridLines { Default, None, Horizontal, Vertical, Both }
-    public enum ConditionOperator { Equal, NotEqual, GreaterThan, GreaterThanOrEqualTo, LessThan, LessThanOrEqualTo, Contains, NotContains, BeginsWith, EndsWith, Between, NotBetween, IsEmpty, NotIsEmpty, IsNull, NotIsNull, In, NotIn, Like }
+    public enum ConditionOperator { Equal = 0, NotEqual = 1, GreaterThan = 2, LessThan = 3, GreaterThanOrEqualTo = 4, LessThanOrEqualTo = 5, Between = 6, NotBetween = 7, Contains = 8, NotContains = 9, BeginsWith = 10, EndsWith = 11, IsEmpty = 12, NotIsEmpty = 13, IsNull = 14, NotIsNull = 15, In, NotIn, Like }
     public enum FormatMode { UseStringFormat, UseIFormattable }
     public enum LogicalOperator { None, And, Or }
     public enum RowType { Record, NewRecord, GroupHeader, GroupFooter, TotalRow, EmptyRow }

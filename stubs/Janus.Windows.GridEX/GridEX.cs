@@ -1027,6 +1027,7 @@ namespace Janus.Windows.GridEX
             // a layout bound to a list re-binds the grid; a name (string) only tags the layout
             if ((layout.DataSource is IList || layout.DataSource is IListSource) && !ReferenceEquals(layout.DataSource, dataSource)) SetDataBinding(layout.DataSource, layout.DataMember ?? dataMember);
             LayoutSerializer.Apply(this, layout.LayoutString);
+            if (list != null && rootTable != null) foreach (var c in rootTable.Columns) if (c.Type == null && !string.IsNullOrEmpty(c.DataMember)) c.Type = DataAccess.GetMemberType(list, c.DataMember);
             LayoutLoad?.Invoke(this, EventArgs.Empty);
         }
         public void LoadLayoutFile(Stream stream) { LoadLayout(GridEXLayout.FromStream(stream)); }

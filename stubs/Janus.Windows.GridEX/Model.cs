@@ -151,13 +151,16 @@ namespace Janus.Windows.GridEX
         public EditType EditType { get; set; }
         public ColumnType ColumnType { get; set; }
         public AggregateFunction AggregateFunction { get; set; }
-        public ColumnCompareTarget CompareTarget { get; set; }
+        ColumnCompareTarget compareTarget;
+        /// <summary>Default is read as the target the grid compares on: the text for value-list and drop-down columns, else the value.</summary>
+        public ColumnCompareTarget CompareTarget { get { return compareTarget != ColumnCompareTarget.Default ? compareTarget : (HasValueList || DropDown != null ? ColumnCompareTarget.Text : ColumnCompareTarget.Value); } set { compareTarget = value; } }
         public GroupInterval DefaultGroupInterval { get; set; }
         public object DefaultValue { get; set; }
         public GridEXDropDown DropDown { get; set; }
         public bool HasValueList { get; set; }
         GridEXValueListItemCollection valueList;
-        public GridEXValueListItemCollection ValueList { get { return valueList ?? (valueList = new GridEXValueListItemCollection()); } }
+        /// <summary>The column's value list; Nothing while HasValueList is off.</summary>
+        public GridEXValueListItemCollection ValueList { get { return HasValueList ? valueList ?? (valueList = new GridEXValueListItemCollection()) : null; } }
         public bool ActAsSelector { get; set; }
         public bool Selectable { get; set; } = true;
         public bool Bound { get; set; } = true;

@@ -4,6 +4,10 @@ using System;
 using System.ComponentModel;
 using System.Drawing;
 using System.Xml;
+using System.Collections;
+using System.Windows.Forms;
+
+[assembly: System.Runtime.CompilerServices.InternalsVisibleTo("Janus.Windows.EditControls")]
 
 namespace Janus.Windows.UI
 {
@@ -68,6 +72,40 @@ namespace Janus.Windows.UI
             var doc = new XmlDocument();
             doc.LoadXml(xml);
             return doc;
+        }
+    }
+
+    /// <summary>
+    /// A container follows its parent's BindingContext, as on .NET. Mono keeps the context a control read once
+    /// from its parent and, when the parent gets another, hands it only to children that read none yet: the bound
+    /// controls of an editor then stayed on the DataControl's first context (its CurrencyManager at row 0).
+    /// </summary>
+    internal static class ParentBindingContext
+    {
+        /// <summary>Gives the container its parent's context, and the same to every control under it (children
+        /// given, or its Controls) that held the one the container had.</summary>
+        public static void Follow(Control container, IEnumerable children = null)
+        {
+            if (container.Parent == null) return;
+            var old = container.BindingContext;
+            var now = container.Parent.BindingContext;
+            if (now == null || ReferenceEquals(old, now)) return;
+            container.BindingContext = now;
+            Replace(children ?? container.Controls, old, now);
+        }
+
+        private static void Replace(IEnumerable children, BindingContext old, BindingContext now)
+        {
+            foreach (Control c in children)
+            {
+                if (!ReferenceEquals(c.BindingContext, old)) continue;
+                // A combo not bound to the record takes its list from the new context: the item chosen in it stays chosen.
+                var combo = c.DataBindings.Count == 0 ? c as ComboBox : null;
+                int chosen = combo == null ? -1 : combo.SelectedIndex;
+                c.BindingContext = now;
+                if (chosen >= 0 && chosen < combo.Items.Count && combo.SelectedIndex != chosen) combo.SelectedIndex = chosen;
+                Replace(c.Controls, old, now);
+            }
         }
     }
 }

@@ -170,6 +170,14 @@ namespace Janus.Windows.UI.StatusBar
             LayoutStyle = ToolStripLayoutStyle.HorizontalStackWithOverflow;
         }
 
+        /// <summary>Takes its place in the parent's z-order once shown, as on .NET (Mono restacks only windows already on
+        /// screen: a sibling made later stayed over this one).</summary>
+        protected override void OnVisibleChanged(EventArgs e)
+        {
+            base.OnVisibleChanged(e);
+            if (Visible && IsHandleCreated) BeginInvoke((Action)(() => { if (!IsDisposed) UpdateZOrder(); }));
+        }
+
         private bool mSizing;
 
         protected override void OnLayout(LayoutEventArgs e)

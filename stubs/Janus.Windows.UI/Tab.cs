@@ -130,6 +130,15 @@ namespace Janus.Windows.UI.Tab
             if (p != null && !mPages.Contains(p)) { mPages.All.Add(p); p.Owner = this; }
         }
 
+        /// <summary>Follows the parent's context; the pages (hidden ones too) share this control's, so the controls on them follow it.</summary>
+        protected override void OnParentBindingContextChanged(EventArgs e)
+        {
+            var onPages = new List<Control>();
+            foreach (var p in mPages.All) foreach (Control c in p.Controls) onPages.Add(c);
+            ParentBindingContext.Follow(this, onPages);
+            base.OnParentBindingContextChanged(e);
+        }
+
         protected override void OnSelecting(TabControlCancelEventArgs e)
         {
             base.OnSelecting(e);
@@ -178,10 +187,10 @@ namespace Janus.Windows.UI.Tab
             }
         }
 
-        /// <summary>A hidden page (out of the strip, so without a parent) stays part of its tab control: it binds with the tab control's BindingContext.</summary>
+        /// <summary>A page, hidden too (out of the strip, so without a parent), stays part of its tab control: it binds with the tab control's BindingContext.</summary>
         public override BindingContext BindingContext
         {
-            get { return Parent == null && Owner != null ? Owner.BindingContext : base.BindingContext; }
+            get { return Owner != null ? Owner.BindingContext : base.BindingContext; }
             set { base.BindingContext = value; }
         }
 

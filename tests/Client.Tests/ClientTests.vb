@@ -79,6 +79,20 @@ Public Class SectionTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub PrintAndPreviewAreOfferedWhereTheSectionPrints()
+        Dim s = ClientSession.Current
+        Ui.Run(Sub()
+                   Choose(s, Lanterex.Features.ExtendedList.Anagrafiche)
+                   Assert.Equal(InheritableBoolean.True, s.Main.Operazioni.Commands(s.Main.cmdPrint.Key).Enabled)
+                   Assert.Equal(InheritableBoolean.True, s.Main.Operazioni.Commands(s.Main.cmdPreview.Key).Enabled)
+                   Assert.True(s.Main.cmdPrint.Commands.Contains(s.Main.cmdPrintLabels.Key))
+                   ' Valute prints nothing.
+                   ChooseValute(s)
+                   Assert.Equal(InheritableBoolean.False, s.Main.Operazioni.Commands(s.Main.cmdPrint.Key).Enabled)
+               End Sub)
+    End Sub
+
 End Class
 
 ''' <summary>The Preferiti folder: the section in view added and removed.</summary>

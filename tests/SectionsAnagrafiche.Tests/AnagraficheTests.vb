@@ -19,7 +19,7 @@ Public Class AnagraficheTests
     End Sub
 
     ''' <summary>The main window's list: a feature shown in the program's grid, sharing its binding context.</summary>
-    Private Shared Function ShowList(feature As Feature, host As Form) As Lanterex.Forms.AdvancedGridEx
+    Friend Shared Function ShowList(feature As Feature, host As Form) As Lanterex.Forms.AdvancedGridEx
         Dim grid As New Lanterex.Forms.AdvancedGridEx() With {.Dock = DockStyle.Fill}
         host.Controls.Add(grid)
         host.Show()

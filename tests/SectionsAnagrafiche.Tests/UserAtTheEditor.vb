@@ -11,6 +11,8 @@ Public Class UserAtTheEditor
     Public ReadOnly Messages As New List(Of String)
     ''' <summary>The answer to a Yes/No question.</summary>
     Public Property Answer As DialogResult = DialogResult.No
+    ''' <summary>Which window gets the steps: the program's editors, unless told otherwise (e.g. the list's dialogs).</summary>
+    Public Property Window As Func(Of Form, Boolean) = Function(f) TypeOf f Is Lanterex.Forms.DataForms.DataForm
 
     Private ReadOnly mSteps As New Queue(Of Action(Of Form))
     Private mBusy As Boolean
@@ -45,7 +47,7 @@ Public Class UserAtTheEditor
             box.DialogResult = If(question, Answer, DialogResult.OK)
             Return
         End If
-        Dim editor = forms.LastOrDefault(Function(f) TypeOf f Is Lanterex.Forms.DataForms.DataForm)
+        Dim editor = forms.LastOrDefault(Window)
         If editor Is Nothing OrElse mBusy Then Return
         mBusy = True
         ' Outside the tick, so the message boxes a step opens are answered by the next ticks.

@@ -93,6 +93,29 @@ Public Module Ui
     Public Answer As DialogResult = DialogResult.Yes
     ''' <summary>The texts of the message boxes answered.</summary>
     Public ReadOnly Messages As New List(Of String)
+    ''' <summary>What the user does in a dialog the editor opens (by the dialog's class name); other dialogs get Reply.</summary>
+    Public ReadOnly Dialogs As New Dictionary(Of String, Action(Of Form))
+    Private ReadOnly Handled As New HashSet(Of Form)
+    Private DialogFailure As Exception
+
+    ''' <summary>Answers a modal box or, for a dialog in Dialogs, runs the user's steps on it once (outside the tick).</summary>
+    Private Sub Attend(f As Form)
+        If Not f.Modal OrElse TypeOf f Is DataForm OrElse Handled.Contains(f) Then Exit Sub
+        Dim steps As Action(Of Form) = Nothing
+        If Dialogs.TryGetValue(f.GetType().Name, steps) Then
+            Handled.Add(f)
+            f.BeginInvoke(New Action(Sub()
+                                         Try
+                                             steps(f)
+                                         Catch ex As Exception
+                                             DialogFailure = ex
+                                             f.Close()
+                                         End Try
+                                     End Sub))
+        Else
+            Reply(f)
+        End If
+    End Sub
 
     ''' <summary>Runs an action answering the message boxes it opens.</summary>
     Public Sub WithAnswers(action As Action)
@@ -100,7 +123,7 @@ Public Module Ui
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick, Sub()
                                        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                                           If f.Modal AndAlso Not TypeOf f Is DataForm Then Reply(f)
+                                           Attend(f)
                                        Next
                                    End Sub
             timer.Start()
@@ -122,7 +145,7 @@ Public Module Ui
             AddHandler timer.Tick,
                 Sub()
                     For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                        If f.Modal AndAlso Not TypeOf f Is DataForm Then Reply(f)
+                        Attend(f)
                     Next
                     Dim form = Application.OpenForms.OfType(Of DocumentoDataForm)().FirstOrDefault(Function(f) f.Visible)
                     If Not done AndAlso form IsNot Nothing Then
@@ -146,6 +169,8 @@ Public Module Ui
             open()
             timer.Stop()
         End Using
+        If failure Is Nothing Then failure = DialogFailure
+        DialogFailure = Nothing
         If failure IsNot Nothing Then Throw New Exception("In the editor: " & failure.ToString(), failure)
     End Sub
 

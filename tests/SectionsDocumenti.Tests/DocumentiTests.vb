@@ -107,6 +107,11 @@ Public Class DocumentiTests
     ''' command (Emissione, Salva); returns the document's Id.
     ''' </summary>
     Private Function NewDocument(feature As Feature, party As Integer, command As String, ParamArray lines() As Object) As Integer
+        Return NewDocumentWith(feature, party, Nothing, command, lines)
+    End Function
+
+    ''' <summary>As NewDocument, with a further step of the user (e.g. an import button) after the lines.</summary>
+    Private Function NewDocumentWith(feature As Feature, party As Integer, extra As Action(Of DocumentoDataControl), command As String, ParamArray lines() As Object) As Integer
         Dim doc As DataRow = Nothing
         WithEditor(Sub() feature.Edit(Nothing, Lanterex.TemplateEditMode.Normal, True, True),
             Sub(form)
@@ -116,8 +121,9 @@ Public Class DocumentiTests
                 For i = 0 To lines.Length - 1 Step 3
                     AddLine(dc, CStr(lines(i)), CDbl(lines(i + 1)), CDec(lines(i + 2)))
                 Next
+                If extra IsNot Nothing Then extra(dc)
                 doc = feature.CurrentRow.Row
-                Member(Of Janus.Windows.UI.CommandBars.UICommand)(form, command).PerformClick()
+                If command IsNot Nothing Then Member(Of Janus.Windows.UI.CommandBars.UICommand)(form, command).PerformClick()
             End Sub)
         ' The Id the database gave the document when it was saved; 0 when it was not.
         Return If(doc.RowState = DataRowState.Detached OrElse doc.RowState = DataRowState.Deleted, 0, CInt(doc("Id")))
@@ -195,6 +201,134 @@ Public Class DocumentiTests
             Assert.Contains("E' necessario indicare un'anagrafica.", Messages)
             mDb.Open()
             Assert.Equal(count, GenericTools.DataProvider.GetData(DataKeys.Documenti).Table.Rows.Count)
+        End Using
+    End Sub
+
+    ''' <summary>Presses a button of the editor's lines page, as the user does once the page is shown.</summary>
+    Private Shared Sub Press(dc As DocumentoDataControl, button As String)
+        Dim tab = Member(Of Janus.Windows.UI.Tab.UITab)(dc, "tabDocumento")
+        tab.SelectedTab = Member(Of Janus.Windows.UI.Tab.UITabPage)(dc, "tabDettagli")
+        Member(Of Janus.Windows.EditControls.UIButton)(dc, button).PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' A purchase document carries the supplier's own number, which the user types (the program proposes the next
+    ''' sales number, and refuses a number the supplier already used); then the user's next step.
+    ''' </summary>
+    Private Shared Function Numbered(numero As Integer, Optional [then] As Action(Of DocumentoDataControl) = Nothing) As Action(Of DocumentoDataControl)
+        Return Sub(dc)
+                   Dim box = Member(Of Control)(dc, "editNumDoc_Numero")
+                   box.Focus()
+                   CType(box, Object).Value = numero
+                   Member(Of Control)(dc, "editNumDoc_Testo").Focus()
+                   If [then] IsNot Nothing Then [then](dc)
+               End Sub
+    End Function
+
+    ''' <summary>In the list of documents to import (ElencoDocumenti), checks the document and presses Importa.</summary>
+    Private Shared Sub Pick(dialog As Form, id As Integer)
+        Dim grid = Member(Of GridEX)(Member(Of Object)(dialog, "grdDocs"), "GridEX")
+        For Each r In grid.GetRows()
+            If CInt(r.DataRow("Id")) = id Then r.IsChecked = True
+        Next
+        Member(Of Janus.Windows.EditControls.UIButton)(dialog, "btnImporta").PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub ACreditNoteLinksAnIssuedInvoiceOfItsCustomer()
+        Using host As New Form()
+            Dim fattura = NewDocument(Open(ExtendedList.FattureAccompagnatorie, host), DocumentData.Cliente, "cmdEmetti", "A1", 1, 50D)
+            ' "Collega fatture" lists the customer's issued invoices; the one checked is deducted on the note.
+            Dialogs("ElencoDocumenti") = Sub(d) Pick(d, fattura)
+            Dim nota = NewDocumentWith(Open(ExtendedList.NoteCreditoClienti, host), DocumentData.Cliente, Sub(dc) Press(dc, "btnCollegaFatture"), "cmdSave")
+            Dialogs.Clear()
+
+            mDb.Open()
+            Dim documenti = GenericTools.DataProvider.GetData(DataKeys.Documenti).Table
+            Assert.Equal(CInt(Lanterex.Enums.Documenti.Tipo.NotaCredito), CInt(documenti.Select("Id = " & nota)(0)("IdTipoDocumento")))
+            Dim riga = Assert.Single(GenericTools.DataProvider.GetData(DataKeys.Righe).Table.Select("IdDocumento = " & nota))
+            Assert.StartsWith("a dedurre fattura n°", CStr(riga("Descrizione")))
+            Assert.Equal(-50.0, CDbl(riga("ImportoNetto")), 2)
+            Assert.Equal(DocumentData.Iva22, CInt(riga("IdCausaleIVA")))
+            ' The invoice linked is not offered again.
+            Assert.Equal(CInt(Lanterex.Enums.Documenti.Stato.Evaso), CInt(documenti.Select("Id = " & fattura)(0)("Stato")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LinkingInvoicesWithoutCustomerIsRefused()
+        Using host As New Form()
+            Dim opened = False
+            Dialogs("ElencoDocumenti") = Sub(d)
+                                             opened = True
+                                             d.Close()
+                                         End Sub
+            Messages.Clear()
+            NewDocumentWith(Open(ExtendedList.NoteCreditoClienti, host), 0, Sub(dc) Press(dc, "btnCollegaFatture"), Nothing)
+            Dialogs.Clear()
+            Assert.Contains(Messages, Function(m) m.StartsWith("E' necessario selezionare un destinatario del documento"))
+            Assert.False(opened)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub APurchaseInvoiceRecordsTheInvoiceItIsLinkedTo()
+        Using host As New Form()
+            ' Purchase side: "Collega fatture" asks the number and date of the supplier's invoice (CollegaFattura).
+            Dim data = New Date(2026, 3, 2)
+            Dialogs("CollegaFattura") = Sub(d)
+                                            Member(Of Control)(d, "Numero").Text = "F-77"
+                                            Member(Of DateTimePicker)(d, "Data").Value = data
+                                            Member(Of Janus.Windows.EditControls.UIButton)(d, "btnChiudi").PerformClick()
+                                        End Sub
+            Dim id = NewDocumentWith(Open(ExtendedList.FattureAccompagnatorieFornitori, host), DocumentData.Fornitore, Numbered(9077, Sub(dc) Press(dc, "btnCollegaFatture")), "cmdSave", "A1", 1, 10D)
+            Dialogs.Clear()
+
+            mDb.Open()
+            Dim righe = GenericTools.DataProvider.GetData(DataKeys.Righe).Table.Select("IdDocumento = " & id)
+            Assert.Equal(2, righe.Length)
+            Assert.Equal(9077, CInt(GenericTools.DataProvider.GetData(DataKeys.Documenti).Table.Select("Id = " & id)(0)("NumeroParteNumerica")))
+            Dim rif = righe.Single(Function(r) r("IdArticolo") Is DBNull.Value)
+            Assert.Equal(String.Format("Rif. fattura collegata n°F-77 del {0:d}", data), CStr(rif("Descrizione")))
+            Assert.Equal(10.0, CDbl(GenericTools.DataProvider.GetData(DataKeys.Documenti).Table.Select("Id = " & id)(0)("TotaleImponibile")), 2)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ASupplierDeliveryNoteIsMadeFromAnOrder()
+        Using host As New Form()
+            Dim ordine = NewDocumentWith(Open(ExtendedList.OrdiniFornitori, host), DocumentData.Fornitore, Numbered(9101), "cmdEmetti", "A1", 4, 20D)
+            ' "Ordini" in the supplier's delivery note lists his open orders; the checked one gives its lines.
+            Dialogs("ElencoDocumenti") = Sub(d) Pick(d, ordine)
+            Dim ddt = NewDocumentWith(Open(ExtendedList.DDTFornitori, host), DocumentData.Fornitore, Numbered(9102, Sub(dc) Press(dc, "btnOrdini")), "cmdEmetti")
+            Dialogs.Clear()
+
+            mDb.Open()
+            Dim righe = GenericTools.DataProvider.GetData(DataKeys.Righe).Table
+            Dim riga = Assert.Single(righe.Select("IdDocumento = " & ddt))
+            Assert.Equal(DocumentData.ArticoloA, CInt(riga("IdArticolo")))
+            Assert.Equal(4.0, CDbl(riga("Quantità")))
+            Assert.Equal(ordine, CInt(riga("IdOrdine")))
+            Assert.Equal(4.0, CDbl(righe.Select("IdDocumento = " & ordine)(0)("QuantitàEvasa")))
+            Dim documenti = GenericTools.DataProvider.GetData(DataKeys.Documenti).Table
+            Assert.Equal(CInt(Lanterex.Enums.Documenti.Stato.Evaso), CInt(documenti.Select("Id = " & ordine)(0)("Stato")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ACustomerOrderIsMadeFromAQuote()
+        Using host As New Form()
+            Dim preventivo = NewDocument(Open(ExtendedList.PreventiviClienti, host), DocumentData.Cliente, "cmdEmetti", "A1", 3, 15D, "B2", 1, 8D)
+            ' "Preventivi" in the order lists the customer's open quotes; the checked one gives its lines.
+            Dialogs("ElencoDocumenti") = Sub(d) Pick(d, preventivo)
+            Dim ordine = NewDocumentWith(Open(ExtendedList.OrdiniClienti, host), DocumentData.Cliente, Sub(dc) Press(dc, "btnPreventivi"), "cmdSave")
+            Dialogs.Clear()
+
+            mDb.Open()
+            Dim righe = GenericTools.DataProvider.GetData(DataKeys.Righe).Table.Select("IdDocumento = " & ordine, "Posizione")
+            Assert.Equal({DocumentData.ArticoloA, DocumentData.ArticoloB}, righe.Select(Function(r) CInt(r("IdArticolo"))).ToArray())
+            Assert.Equal(3.0, CDbl(righe(0)("Quantità")))
+            Assert.Equal(53.0, CDbl(GenericTools.DataProvider.GetData(DataKeys.Documenti).Table.Select("Id = " & ordine)(0)("TotaleImponibile")), 2)
         End Using
     End Sub
 

@@ -5,7 +5,7 @@ Imports Lanterex.Data.DataProvider
 Imports Lanterex.Features
 Imports Lanterex.Forms.DataControls
 
-''' <summary>Articles and price lists: an article through its editor (with the duplicate-code refusal) and its selling price in a customer price list.</summary>
+''' <summary>Articles and price lists: an article through its editor (with the duplicate-code refusal), its selling price in a customer price list, the price-list macro.</summary>
 <Collection("Company database")>
 Public Class ArticoliTests
 
@@ -87,6 +87,40 @@ Public Class ArticoliTests
         Using p As New Section(ExtendedList.PrezziVendita)
             Ui.Run(Sub() Assert.Contains(p.Feature.CurrencyManager.List.Cast(Of DataRowView), Function(r) Object.Equals(r("IdArticolo"), articolo) AndAlso CDbl(r("Prezzo")) = 12.5))
         End Using
+    End Sub
+
+
+    ''' <summary>Vendite > Listini: Modifica (MacroListini) raises every price of the list by the percentage given, as its form says.</summary>
+    <Fact>
+    Public Sub TheMacroRaisesThePricesOfAPriceListByAPercentage()
+        mDb.Open()
+        Using a As New Section(ExtendedList.Articolo)
+            a.NewItem(FillArticle("CH-200", "Chiodo 200", "8001234000042"))
+        End Using
+        Dim articolo = CInt(Rows(mDb.ReadBack(DataKeys.Articoli), "Codice", "CH-200").Single()("Id"))
+        Using s As New Section(ExtendedList.ListiniCliente)
+            s.NewItem(Sub(f)
+                          Dim c = Ui.EditorControl(Of ListinoDataControl)(f)
+                          Ui.Field(Of EditBox)(c, "editNome").Text = "Listino rincarato"
+                          Ui.EditorSteps.Enqueue(Sub(m) Ui.Field(Of UIButton)(m, "btnImporta").PerformClick())
+                          Ui.Field(Of UIButton)(c, "btnAggiungi").PerformClick()
+                          Dim grid = Ui.Field(Of GridEX)(Ui.Field(Of Control)(c, "Prezzi"), "GridEX")
+                          grid.Row = Enumerable.Range(0, grid.RowCount).Single(Function(i) Object.Equals(grid.GetRow(i).Cells("IdArticolo").Value, articolo))
+                          grid.SetValue("Prezzo", 20)
+                          grid.UpdateData()
+                          ' Modifica: "Aumenta" "del" 10 %, Applica.
+                          Ui.EditorSteps.Enqueue(Sub(m)
+                                                     Ui.Field(Of UIRadioButton)(m, "rbDel").Checked = True
+                                                     Ui.Field(Of NumericEditBox)(m, "editPercent").Value = 0.1
+                                                     Ui.Field(Of UIButton)(m, "btnApplica").PerformClick()
+                                                 End Sub)
+                          Ui.Field(Of UIButton)(c, "btnModifica").PerformClick()
+                          Ui.Press(f, "cmdSave")
+                      End Sub)
+        End Using
+        Dim listino = CInt(Rows(mDb.ReadBack(DataKeys.Listini), "Nome", "Listino rincarato").Single()("Id"))
+        Dim prezzo = Rows(mDb.ReadBack(DataKeys.ListiniArticoli), "IdListino", listino).Single(Function(r) Object.Equals(r("IdArticolo"), articolo))
+        Assert.Equal(22.0, CDbl(prezzo("Prezzo")), 6)
     End Sub
 
 End Class

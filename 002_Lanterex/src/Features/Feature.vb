@@ -82,10 +82,10 @@ Namespace Features
         Protected mTemplates As Data.DataProvider.ADataView                                 'Templates DataTable for this Feature (this depends on feature and can be initialized by feature itself
         ''' <summary>
         ''' Every command bit starts as True, and the constructor then clears a few of them.
-        ''' Commands are indexed by their enum value, so any SupportedCommands value of 23 or more
+        ''' Commands are indexed by their enum value, so any SupportedCommands value of 26 or more
         ''' makes Set and the indexer throw ArgumentOutOfRangeException.
         ''' </summary>
-        Protected mSupportedCommands As New BitArray(25, True)                              'Supported commands in the current feature
+        Protected mSupportedCommands As New BitArray(26, True)                              'Supported commands in the current feature
         Protected mQuickProperties As Hashtable
         Public Overridable ReadOnly Property Image() As Image
             Get

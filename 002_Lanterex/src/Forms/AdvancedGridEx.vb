@@ -121,7 +121,7 @@ Public Class AdvancedGridEx
     End Property
 
     Public Function ShowFiltersDialog() As DialogResult
-        Dim result As DialogResult = Me.GridEX.ShowFiltersDialog
+        Dim result As DialogResult = New Filters().ShowDialog(Me.GridEX.RootTable, Me.FindForm())
         ' Only an accepted dialog resets the quick filter panels; Cancel leaves them unchanged.
         If result = DialogResult.OK Then
             Me.ViewsManagerEx.QuickFilterPanelsReset()
@@ -130,7 +130,7 @@ Public Class AdvancedGridEx
     End Function
 
     Public Sub ShowFindDialog()
-        Me.GridEX.ShowFindDialog()
+        Call New Find().ShowDialog(Me.GridEX.RootTable, Me.FindForm())
     End Sub
 
     '----------------------------------------------------------------------------------------

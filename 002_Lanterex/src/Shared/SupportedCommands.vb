@@ -1,6 +1,6 @@
 ' Written for part 002 from its callers (Feature, the Features, DataForm, AdvancedGridEx, part 001's main window):
-' the commands a Feature can support. Feature keeps one bit a command in a BitArray(25), so the distinct values
-' stay below 25; the other names the callers use are the same commands under another name.
+' the commands a Feature can support. Feature keeps one bit a command in a BitArray(26), so the distinct values
+' stay below 26; the other names the callers use are the same commands under another name.
 Namespace Features
 
     Public Enum SupportedCommands
@@ -30,6 +30,9 @@ Namespace Features
         ' The grid's in-place adding and editing (MainFormEx: separate from the toolbar's Inserimento/Modifica).
         GridAddNew = 23
         GridEdit = 24
+        ' Its own bit: Feature.New switches it off and the Printing group sets it; the main window's Print/Preview
+        ' and the Stampe editor follow Printing, which the features that print nothing switch off.
+        Print = 25
 
         ' The same commands under the names other callers use.
         Inserimento = AddNew
@@ -42,7 +45,6 @@ Namespace Features
         GridDelete = Delete
         Clone = Clona
         Grid = GridArea
-        Print = Printing
         PrintItem = PrintForm
         StampaSchede = PrintForm
         CardPrint = PrintForm

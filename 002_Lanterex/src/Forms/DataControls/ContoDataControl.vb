@@ -132,6 +132,9 @@ Public Class ContoDataControl
                 f.TextControl = editNegativo
             End If
             f.ShowDialog()
+            ' The id travels in Tag, which raises no change event: it is written to the row here (Mono's
+            ' EndCurrentEdit pulls no binding values on saving).
+            f.IdControl.DataBindings("Tag").WriteValue()
         End If
     End Sub
     Private Sub btnScollegaPositivo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnScollegaPositivo.Click, btnScollegaNegativo.Click
@@ -143,6 +146,7 @@ Public Class ContoDataControl
                 editIdCEENegativo.Tag = DBNull.Value
                 editNegativo.Text = ""
             End If
+            editIdCEEPositivo.DataBindings("Tag").WriteValue() : editIdCEENegativo.DataBindings("Tag").WriteValue()
         End If
     End Sub
 

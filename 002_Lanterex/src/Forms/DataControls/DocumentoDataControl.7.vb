@@ -141,7 +141,7 @@ Partial Public Class DocumentoDataControl
             Dim tipo As Enums.Documenti.Tipo = CType(Me.cboTipo.SelectedValue, Enums.Documenti.Tipo)
 
             ' The type decides how wide the number series is. The first group is unique per type
-            ' alone. The second is unique per type and party. The third shares one series across
+            ' alone (sales DDTs, quotes and orders too: NewDocumentNumber numbers each in its own series). The second is unique per type and party. The third shares one series across
             ' every type except the six excluded below, limited to Classe Fatture. The fourth
             ' shares one series across the purchase types and the FattDiffFornitori filter, per
             ' party. For any unlisted type, filter stays Nothing; VB compares Nothing as equal to
@@ -152,7 +152,10 @@ Partial Public Class DocumentoDataControl
                      Enums.Documenti.Tipo.NotaDiCredito, _
                      Enums.Documenti.Tipo.NotaDiAddebito, _
                      Enums.Documenti.Tipo.ScontrinoFiscale, _
-                     Enums.Documenti.Tipo.ScaricoTicket
+                     Enums.Documenti.Tipo.ScaricoTicket, _
+                     Enums.Documenti.Tipo.DDTDiVendita, _
+                     Enums.Documenti.Tipo.PreventiviClienti, _
+                     Enums.Documenti.Tipo.Ordine
 
                     filter = "IdTipoDocumento = " & CInt(tipo)
                     filter2 = ""
@@ -167,17 +170,12 @@ Partial Public Class DocumentoDataControl
                 Case Enums.Documenti.Tipo.FatturaDiVenditaDifferita, _
                      Enums.Documenti.Tipo.FatturaPFDifferita, _
                      Enums.Documenti.Tipo.FatturaPFImmediata, _
-                     Enums.Documenti.Tipo.DDTDiVendita, _
                      Enums.Documenti.Tipo.NotaDiCreditoSuFatturaPFDifferita, _
                      Enums.Documenti.Tipo.DDTPF, _
                      Enums.Documenti.Tipo.OrdinePF, _
                      Enums.Documenti.Tipo.ControlloDiQualita, _
                      Enums.Documenti.Tipo.Buono, _
-                     Enums.Documenti.Tipo.RichiestaDiPreventivo, _
-                     Enums.Documenti.Tipo.PreventiviClienti, _
-                     Enums.Documenti.Tipo.OrdineDaCliente, _
                      Enums.Documenti.Tipo.ScaricoMerceSuCommessa, _
-                     Enums.Documenti.Tipo.Ordine, _
                      Enums.Documenti.Tipo.Comanda, _
                      Enums.Documenti.Tipo.VerificaPiano612012, _
                      Enums.Documenti.Tipo.FatturaRiepilogativa, _

@@ -105,6 +105,17 @@ Public Class InventarioDataControl : Inherits Lanterex.Forms.DataControls.DataCo
 
     End Sub
 
+    ''' <summary>
+    ''' Saves the inventory with its detail lines and the stock Elabora aligned (parent first).
+    ''' </summary>
+    Friend Overrides Sub UpdateChanges(ByVal deleting As Boolean)
+        If Not deleting Then
+            GenericTools.UpdateCompany(Data.DataProvider.DataKeys.Inventari, Data.DataProvider.DataKeys.DettagliInventario, Data.DataProvider.DataKeys.Giacenze)
+        Else
+            MyBase.UpdateChanges(deleting)
+        End If
+    End Sub
+
     Friend Overrides Sub UndoChanges()
 
         ' Stock levels are rolled back along with the detail rows, before the base undo. The grid

@@ -1,5 +1,6 @@
 ' Written for part 002 from its caller (BilancioDataControl): the dialog of the year-end closing, which hosts the
-' closing control; the control's accounting close ends the dialog with OK, Chiudi with Cancel.
+' closing control without persistence (the balance sheet counts the closing, then rejects its pending rows); the
+' control's accounting close ends the dialog with OK, Chiudi with Cancel.
 Namespace Forms.DataForms
 
     Public Class ChiusuraAnnualeDataForm
@@ -15,6 +16,7 @@ Namespace Forms.DataForms
             Me.ChiusureAnnualiDataControl1.Dock = DockStyle.Fill
             Me.ChiusureAnnualiDataControl1.Name = "ChiusureAnnualiDataControl1"
             Me.ChiusureAnnualiDataControl1.AllowEdit = True
+            Me.ChiusureAnnualiDataControl1.PersistData = False
             Me.btnChiudi.Dock = DockStyle.Bottom
             Me.btnChiudi.Text = "Chiudi"
             Me.btnChiudi.DialogResult = DialogResult.Cancel

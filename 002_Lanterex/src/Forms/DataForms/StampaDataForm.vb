@@ -140,7 +140,7 @@ Public Class StampaDataForm
     End Sub
 
     ''' <summary>
-    ''' Maps the print type to the layout file extension: scheda and elenco use .lst, etichetta .ll,
+    ''' Maps the print type to the layout file extension: scheda and elenco use .lst, etichetta .lbl (the names PrintManager opens),
     ''' modello .doc.
     ''' </summary>
     Private Function GetSuffix() As String
@@ -150,7 +150,7 @@ Public Class StampaDataForm
             Case PrintMode.scheda, PrintMode.elenco
                 suffix = ".lst"
             Case PrintMode.etichetta
-                suffix = ".ll"
+                suffix = ".lbl"
             Case PrintMode.modello
                 suffix = ".doc"
         End Select

@@ -2,7 +2,7 @@ Namespace Tools.Merci
 Friend Class Inventario
 
     Friend Sub AllineaGiacenze(inventario As DataRowView)
-        Dim vMovimenti As DataView = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Movimenti)
+        Dim vMovimenti As DataView = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.GiornaleMagazzino)
         ' Any movement dated on or after the inventory day, even the same day, means the stock has
         ' moved since the count, so nothing is copied back.
         vMovimenti.RowFilter = String.Format("DataMovimento >= #{0}# AND IdMagazzino = {1}", CDate(inventario.Item("Data")).ToString("MM/dd/yyyy"), inventario.Item("IdMagazzino"))
@@ -81,12 +81,12 @@ Friend Class Inventario
         If vInventari.Count > 0 Then
             'CERCO L'ULTIMO INVENTARIO
             vInventari.Sort = "Data DESC"
-            rifInventario = vInventari.Item(vInventari.Count - 1)
+            rifInventario = vInventari.Item(0)
             vGiacenzaInventarioPrecedente = rifInventario.CreateChildView("FK_Inventari_DettagliInventario")
             vGiacenzaInventarioPrecedente.Sort = "IdArticolo, Tag, Colore, TagExtra, TagData"
         End If
 
-        Dim vMovimenti As DataView = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.Movimenti)
+        Dim vMovimenti As DataView = GenericTools.DataProvider.GetData(Lanterex.Data.DataProvider.DataKeys.GiornaleMagazzino)
 
         Dim dataPartenza As Date
         Dim dataArrivo As Date
@@ -198,6 +198,10 @@ Friend Class Inventario
 
             rInventario.EndEdit()
         Next
+        ' The filtered view of the inventories is released here: left open, Mono's index behind its
+        ' filter kept an inventory removed unsaved (editor closed without saving) and the next new
+        ' inventory failed to be added.
+        vInventari.Dispose()
     End Sub
 
 End Class
