@@ -79,8 +79,8 @@ Public Class Connection
     ''' <summary>
     ''' Makes the data path usable for this run: the folder is created when missing, its empty
     ''' configuration database (Config\Config.tdbd) and import template (ImportDB\Company.tdbd)
-    ''' and the program's company template (Templates\Company.tdbd) are created where they do not
-    ''' exist yet, and the path is written to DataConnection.xml. DataProvider.DoMaintenance then
+    ''' and the program's company template (Templates\Company.tdbd and Templates\Print Projects, which NewCompany copies)
+    ''' are created where they do not exist yet, and the path is written to DataConnection.xml. DataProvider.DoMaintenance then
     ''' creates or updates their tables from maintenance.xml.
     ''' </summary>
     Public Sub EnableConnection()
@@ -92,6 +92,7 @@ Public Class Connection
         CreateEmptyDatabase(Path.Combine(Path.Combine(m_DataPath, "Config"), "Config.tdbd"))
         CreateEmptyDatabase(Path.Combine(Path.Combine(m_DataPath, "ImportDB"), "Company.tdbd"))
         CreateEmptyDatabase(Path.Combine(Path.Combine(My.Application.Info.DirectoryPath, "Templates"), "Company.tdbd"))
+        Directory.CreateDirectory(Path.Combine(Path.Combine(My.Application.Info.DirectoryPath, "Templates"), "Print Projects"))
 
         WriteConnectionFile(m_DataPath)
         s_DatabasePath = m_DataPath

@@ -306,13 +306,17 @@ namespace Janus.Windows.EditControls
             if (DataSource != null && base.Sorted) { mUnsorting = true; try { base.Sorted = false; } finally { mUnsorting = false; } }
             // The items are there when DataSourceChanged handlers run (Mono's ComboBox fills them after the event).
             if (DataManager != null) { var rows = new object[DataManager.Count]; DataManager.List.CopyTo(rows, 0); SetItemsCore(rows); }
-            base.OnDataSourceChanged(e);
+            // The row that binding selects raises no SelectedIndexChanged on a combo bound to no record (Filters/Find bind cboColumn, then set up and pick the column themselves).
+            mBinding = DataBindings.Count == 0;
+            try { base.OnDataSourceChanged(e); } finally { mBinding = false; }
         }
+
+        private bool mBinding;
 
         private bool mUnsorting;
         protected override void OnSelectedIndexChanged(EventArgs e)
         {
-            if (!mUnsorting) base.OnSelectedIndexChanged(e);
+            if (!mUnsorting && !mBinding) base.OnSelectedIndexChanged(e);
         }
         internal UIComboBoxItem ItemAt(int index)
         {

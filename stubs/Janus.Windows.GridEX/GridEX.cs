@@ -331,7 +331,10 @@ namespace Janus.Windows.GridEX
         void SyncFromCurrencyManager()
         {
             if (syncing || cm == null) return;
+            bool hadNone = currentIndex < 0;
             EnsureRows();
+            // A grid with no current row gets one from the position with its SelectionChanged, also when the rows came in the same change (Filters loads its first condition into the editors).
+            if (hadNone) currentIndex = -1;
             int pos = cm.Position;
             if (pos < 0 || pos >= cm.Count) { SetCurrentIndex(viewRows.Count > 0 && viewRows[0].RowType != RowType.NewRecord && viewRows[0].RowType != RowType.TotalRow ? 0 : -1, false); return; }
             var item = cm.List[pos];
@@ -466,7 +469,12 @@ namespace Janus.Windows.GridEX
             if (idx < 0 && viewRows.Count > 0 && viewRows[0].RowType != RowType.NewRecord && viewRows[0].RowType != RowType.TotalRow) idx = 0;
             currentIndex = idx;
             SyncGrid();
+            // RowCount is bindable (Filters binds its buttons' Enabled to it): tell when it changed.
+            int rowCount = viewRows.Count(r => r.RowType != RowType.TotalRow);
+            if (rowCount != lastRowCount) { lastRowCount = rowCount; RowCountChanged?.Invoke(this, EventArgs.Empty); }
         }
+        int lastRowCount;
+        public event EventHandler RowCountChanged;
 
         static void CopyRowState(GridEXRow from, GridEXRow to)
         {

@@ -83,6 +83,8 @@ namespace Janus.Windows.GridEX
                             // an empty list: the structure (columns and nested child tables) comes from the element type
                             if (elem != null) child.BuildColumns(Array.CreateInstance(elem, 0));
                         }
+                        // A relation's child view is made fresh to read its columns: closed here, else until collected it stays on the child table's events (under Mono a row's EndEdit there throws).
+                        if (sub is DataView probe && pd.GetType().Name == "DataRelationPropertyDescriptor") probe.Dispose();
                     }
                     continue;
                 }

@@ -65,6 +65,9 @@ Public Class ListCommandsTests
                     Field(Of Janus.Windows.EditControls.UIComboBox)(dialog, "cboColumn").SelectedValue = grid.GridEX.RootTable.Columns("RagioneSociale1")
                     Field(Of Control)(dialog, "txtValue1").Text = "Ross"
                     Field(Of Button)(dialog, "btnAdd").PerformClick()
+                    ' The condition shows its name, and Modifica/Rimuovi are offered as soon as there is one.
+                    Assert.Equal("comincia con", Field(Of Janus.Windows.GridEX.GridEX)(dialog, "GridEX").GetRow(0).Cells("Operator").Text)
+                    Assert.True(Field(Of Button)(dialog, "btnProperty").Enabled And Field(Of Button)(dialog, "btnRemove").Enabled)
                     Field(Of Button)(dialog, "btnOK").PerformClick()
                 End Sub) With {.Window = WindowTitled("Filtri")}
             Dim result As DialogResult
@@ -80,7 +83,17 @@ Public Class ListCommandsTests
             Dim column = Array.IndexOf(lines(0).Split(ControlChars.Tab), "RagioneSociale1")
             Assert.Equal({"Rossi Forniture Srl", "Rossini Mario"}, lines.Skip(1).Select(Function(l) l.Split(ControlChars.Tab)(column)).OrderBy(Function(n) n).ToArray())
 
-            ' The dialog opens again on the filter in force; removing its condition shows every client.
+            ' The dialog opens again on the filter in force; Modifica changes its condition and the list follows.
+            user = New UserAtTheEditor(
+                Sub(dialog)
+                    Field(Of Control)(dialog, "txtValue1").Text = "Rossin"
+                    Field(Of Button)(dialog, "btnProperty").PerformClick()
+                    Field(Of Button)(dialog, "btnOK").PerformClick()
+                End Sub) With {.Window = WindowTitled("Filtri")}
+            user.Run(Sub() grid.ShowFiltersDialog())
+            Assert.Equal({"Rossini Mario"}, Names(grid))
+
+            ' Removing the condition shows every client.
             user = New UserAtTheEditor(
                 Sub(dialog)
                     Assert.Equal(1, Field(Of Janus.Windows.GridEX.GridEX)(dialog, "GridEX").RecordCount)

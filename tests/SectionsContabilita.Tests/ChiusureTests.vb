@@ -202,7 +202,7 @@ Public Class ChiusureTests
     Public Sub TheOpenItemsListTheClientsInvoiceWithItsLines()
         Dim ui As New UiDriver()
         Dim features As New FeaturesCollection()
-        Sale(ui, features)
+        Dim tables = Sale(ui, features)
         ' Contabilità > Partite as the main window opens it: refetched, listed in the grid, read in the reading pane.
         Dim partite = features(ExtendedList.Partite)
         partite.Refetch()
@@ -222,6 +222,17 @@ Public Class ChiusureTests
         Assert.Equal("Rossi Srl", UiDriver.Ctl(Of Control)(pane, "editRagioneSociale").Text)
         Dim linee = CType(UiDriver.Ctl(Of Janus.Windows.GridEX.GridEX)(UiDriver.Ctl(Of Object)(pane, "Registrazioni"), "GridEX").DataSource, DataView)
         Assert.Equal(122.0, CDbl(linee.Cast(Of DataRowView)().Single()("Dare")))
+
+        ' The client pays: the collection entry as the entry editor saves it, the bank in Dare and the client's line in
+        ' Avere on the invoice's item. Refetched, the list keeps open items only: the settled one (amount 0) is gone.
+        Ledger.Add(DataKeys.Conti, "Conto", "   18", "Nome", "Banca c/c", "Sezione", 1, "TipoConto", 1)
+        Dim incasso = Ledger.Add(DataKeys.RegistrazioniContabili, "TipoRegistrazione", 3, "Data", Today, "IdAnagrafica", tables.IdCliente)
+        Ledger.Add(DataKeys.RegistrazioniContabiliDettagli, "IdRegistrazione", incasso, "Conto", "   18", "CodiceConto", "   18", "TipoConto", 1, "Dare", 122.0)
+        Ledger.Add(DataKeys.RegistrazioniContabiliDettagli, "IdRegistrazione", incasso, "Conto", "   12    1", "CodiceConto", partita("CodiceConto"),
+                   "TipoConto", 2, "PartitaAnno", Today.Year, "PartitaNumero", 1, "Avere", 122.0)
+        partite.Refetch()
+        Assert.Equal(0.0, CDbl(GenericTools.DataProvider.CompanyDataSet.Partite.Rows(0)("Importo")))
+        Assert.Equal(0, grid.GridEX.RecordCount)
     End Sub
 
     <Fact>
@@ -251,19 +262,20 @@ Public Class ChiusureTests
     <Fact>
     Public Sub AnAccountIsLinkedToAnItemOfTheEuScheme()
         mDb.Fresh()
-        Dim tables As New Ledger()
-        ' The company's EU scheme (its preferences pick scheme 1): an item of the assets with one below it.
-        Dim idCrediti = Ledger.Add(DataKeys.BilancioCEE, "Nome", "C) Attivo circolante", "Livello", 1, "Progressivo", 1, "TipoConto", 1, "TipoBilancio", 1)
-        Ledger.Add(DataKeys.BilancioCEE, "IdPadre", idCrediti, "Nome", "II - Crediti verso clienti", "Livello", 2, "Progressivo", 2, "TipoConto", 1, "TipoBilancio", 1)
         Ledger.Add(DataKeys.Conti, "Conto", "   13", "SottoConto", "13", "Nome", "Crediti diversi", "Sezione", 1, "TipoConto", 1)
         Dim features As New FeaturesCollection()
-        Assert.Equal(2, RegistrazioniTests.Section(features, ExtendedList.TAG_BilancioCEE).DataSource.Count)
+        ' A new company has the EU scheme (Contabilità > Bilancio CEE) of the scheme its preferences pick.
+        Dim schema = RegistrazioniTests.Section(features, ExtendedList.TAG_BilancioCEE).DataSource.Cast(Of DataRowView)().ToList()
+        Assert.True(schema.Count > 0)
+        Assert.All(schema, Sub(r) Assert.Equal(CInt(GenericTools.DataProvider.GetData(DataKeys.Preferenze)(0)("BilancioCEE")), CInt(r("TipoBilancio"))))
 
         ' Contabilità > Piano dei conti: an account of the assets, Modifica, "Collega" of the positive balance.
         Dim conti = RegistrazioniTests.Section(features, ExtendedList.TAG_Conti)
         Dim chart = CType(conti.DataSource, DataView).Cast(Of DataRowView)().ToList()
         conti.CurrencyManager.Position = chart.FindIndex(Function(r) CStr(r("Conto")) = "   13")   ' the account chosen in the chart
         Dim conto = chart(conti.CurrencyManager.Position)
+        Dim sezioni As New List(Of String)
+        Dim utileCollegabile As Boolean = True
         Dim ui As New UiDriver()
         ui.WhileShowing(Of Lanterex.Forms.DataForms.ContoDataForm)(
             Sub() conti.Edit(conto, Lanterex.TemplateEditMode.Edit, True, True),
@@ -274,16 +286,22 @@ Public Class ChiusureTests
                     Sub() UiDriver.Ctl(Of Button)(dc, "btnCollegaPositivo").PerformClick(),
                     Sub(dialog)
                         Dim tree = UiDriver.Ctl(Of TreeView)(dialog, "tvBilancio")
-                        tree.SelectedNode = tree.Nodes(0).Nodes(0).Nodes(0).Nodes(0)
-                        UiDriver.Ctl(Of Button)(dialog, "btnCollega").PerformClick()
+                        Dim collega = UiDriver.Ctl(Of Button)(dialog, "btnCollega")
+                        sezioni.AddRange(tree.Nodes(0).Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
+                        ' The year's result (passivo A) IX) is worked out, not linked.
+                        tree.SelectedNode = tree.Nodes(0).Nodes(1).Nodes(0).Nodes(8)
+                        utileCollegabile = collega.Enabled
+                        tree.SelectedNode = tree.Nodes(0).Nodes(0).Nodes(2).Nodes(1)
+                        collega.PerformClick()
                     End Sub, "BilancioCEE")
                 UiDriver.ClickCommand(form, "cmdSave")
             End Sub)
+        Assert.Equal({"Stato patrimoniale attivo", "Stato patrimoniale passivo", "Conto economico"}, sezioni)
+        Assert.False(utileCollegabile)
 
         mDb.Open()
         Dim salvato = GenericTools.DataProvider.GetData(DataKeys.Conti).Cast(Of DataRowView)().Single(Function(r) CStr(r("Conto")) = "   13")
-        Assert.Equal(idCrediti + 1, CInt(salvato("IdCeePositivo")))
-        Assert.Equal("C) Attivo circolante -> II - Crediti verso clienti", CStr(salvato("NomeCEEPositivo")))
+        Assert.Equal("C) Attivo circolante -> II - Crediti", CStr(salvato("NomeCEEPositivo")))
     End Sub
 
 End Class

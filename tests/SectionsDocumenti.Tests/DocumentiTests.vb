@@ -332,4 +332,75 @@ Public Class DocumentiTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ADeferredPurchaseInvoiceOffersItsOwnStatusesAndImports()
+        Using host As New Form()
+            ' The editor sets itself up by the feature's tag (SetupEditControls): a supplier's deferred invoice is
+            ' drafted or issued and is made from DDTs, orders and advances, or linked to the supplier's invoice.
+            NewDocumentWith(Open(ExtendedList.FattureDifferiteFornitori, host), DocumentData.Fornitore,
+                Sub(dc)
+                    Member(Of Janus.Windows.UI.Tab.UITab)(dc, "tabDocumento").SelectedTab = Member(Of Janus.Windows.UI.Tab.UITabPage)(dc, "tabDettagli")
+                    Dim stati = Member(Of Janus.Windows.EditControls.UIComboBox)(dc, "cboStato").Items.Cast(Of Janus.Windows.EditControls.UIComboBoxItem)()
+                    Assert.Equal({CInt(Lanterex.Enums.Documenti.Stato.Bozza), CInt(Lanterex.Enums.Documenti.Stato.Emesso)}, stati.Select(Function(i) CInt(i.Value)).ToArray())
+                    For Each shown In {"btnDDT", "btnOrdini", "btnAcconti", "btnCollegaFatture"}
+                        Assert.True(Member(Of Control)(dc, shown).Visible, shown)
+                    Next
+                    For Each hidden In {"btnPreventivi", "btnResi", "btnProForma"}
+                        Assert.False(Member(Of Control)(dc, hidden).Visible, hidden)
+                    Next
+                End Sub, Nothing)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ACreditNoteCreditsACustomerReturn()
+        Using host As New Form()
+            Dim reso = NewDocument(Open(ExtendedList.ResiCliente, host), DocumentData.Cliente, "cmdEmetti", "A1", 2, 30D)
+            ' "Resi cliente" lists the customer's issued returns; the checked one gives its lines to the note.
+            Dialogs("ElencoDocumenti") = Sub(d) Pick(d, reso)
+            Dim nota = NewDocumentWith(Open(ExtendedList.NoteCreditoClienti, host), DocumentData.Cliente, Sub(dc) Press(dc, "btnResi"), "cmdSave")
+            Dialogs.Clear()
+
+            mDb.Open()
+            Dim righe = GenericTools.DataProvider.GetData(DataKeys.Righe).Table.Select("IdDocumento = " & nota, "Posizione")
+            Assert.Equal(2, righe.Length)
+            Assert.StartsWith("Rif. vs. doc n°", CStr(righe(0)("Descrizione")))
+            Assert.Equal(DocumentData.ArticoloA, CInt(righe(1)("IdArticolo")))
+            Assert.Equal(60.0, CDbl(righe(1)("ImportoNetto")), 2)
+            ' The return credited is not offered again.
+            Dim documenti = GenericTools.DataProvider.GetData(DataKeys.Documenti).Table
+            Assert.Equal(CInt(Lanterex.Enums.Documenti.Stato.ResoAccreditato), CInt(documenti.Select("Id = " & reso)(0)("Stato")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnInvoiceDeductsAnAdvanceInvoiceOfItsCustomer()
+        Using host As New Form()
+            Dim acconto = NewDocument(Open(ExtendedList.FattureCorrispettivi, host), DocumentData.Cliente, "cmdEmetti", "A1", 1, 100D)
+            ' "Acconti" lists the customer's issued advance invoices; the checked one is deducted.
+            Dialogs("ElencoDocumenti") = Sub(d) Pick(d, acconto)
+            Dim fattura = NewDocumentWith(Open(ExtendedList.FattureAccompagnatorie, host), DocumentData.Cliente, Sub(dc) Press(dc, "btnAcconti"), "cmdSave", "A1", 3, 100D)
+            Dialogs.Clear()
+
+            mDb.Open()
+            Dim documenti = GenericTools.DataProvider.GetData(DataKeys.Documenti).Table
+            Assert.Equal(200.0, CDbl(documenti.Select("Id = " & fattura)(0)("TotaleImponibile")), 2)
+            Dim dedotta = GenericTools.DataProvider.GetData(DataKeys.Righe).Table.Select("IdDocumento = " & fattura & " AND ImportoNetto < 0")
+            Assert.StartsWith("a dedurre fattura n°", CStr(Assert.Single(dedotta)("Descrizione")))
+            Assert.Equal(CInt(Lanterex.Enums.Documenti.Stato.Evaso), CInt(documenti.Select("Id = " & acconto)(0)("Stato")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnEditorOpensAgainAtTheSizeItWasLeftAt()
+        ' Each list window makes its own editor, which restores the size saved when the last one closed.
+        Dim widths As New List(Of Integer)
+        For i = 1 To 2
+            Using host As New Form()
+                NewDocumentWith(Open(ExtendedList.FattureAccompagnatorie, host), 0, Sub(dc) widths.Add(dc.FindForm().Width), Nothing)
+            End Using
+        Next
+        Assert.Equal(widths(0), widths(1))
+    End Sub
+
 End Class

@@ -141,11 +141,13 @@ Public Class StampeTests
     <Fact>
     Public Sub ALabelLayoutImportedFromAFileIsTheOneThePrintManagerOpens()
         mDb.Open()
+        ' A company just made and opened (Aziende > Nuova): nothing has designed a layout in it yet.
+        Dim dp = GenericTools.DataProvider
+        dp.ActiveCompanyId = dp.NewCompany("Azienda senza stampe")
+        dp.LoadCompanyData()
         Dim etichetta = Aggiungi(DataKeys.Stampe, "Nome", "Etichetta scaffale", "FeatureTag", CInt(ExtendedList.Articolo), "Tipo", CInt(PrintMode.Etichette))
-        GenericTools.DataProvider.UpdateCompany(DataKeys.Stampe)
-        ' The company's layouts folder, as the installed company template brings it.
-        Dim progetti = Path.Combine(mDb.Folder, mDb.CompanyId.ToString(), "Print Projects")
-        Directory.CreateDirectory(progetti)
+        dp.UpdateCompany(DataKeys.Stampe)
+        Dim progetti = Path.Combine(mDb.Folder, dp.ActiveCompanyId.ToString(), "Print Projects")
         Dim esterno = Path.Combine(mDb.Folder, "scaffale.lbl")
         IO.File.WriteAllText(esterno, "Etichetta scaffale" & vbCrLf & "Articoli.Codice")
         Dim f = PagamentiTests.Sezione(ExtendedList.Stampe)
@@ -163,6 +165,7 @@ Public Class StampeTests
         End Using
         ' The layout the print manager opens for a label print: Id.lbl.
         Assert.Equal("Etichetta scaffale" & vbCrLf & "Articoli.Codice", IO.File.ReadAllText(Path.Combine(progetti, etichetta("Id") & ".lbl")))
+        mDb.Open()
     End Sub
 
 End Class

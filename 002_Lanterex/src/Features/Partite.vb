@@ -116,21 +116,13 @@ Namespace Features
 
     End Sub
 
-    Private mDataSource As DataView
     ''' <summary>
-    ''' This uses Shadows, not Overrides, so code that holds a Feature reference gets the base
-    ''' DataSource, not this filtered view.
+    ''' Open items only: the base DataSource applies this filter to the list the main window shows.
     ''' </summary>
-    Public Shadows ReadOnly Property DataSource() As DataView
+    Public Overrides ReadOnly Property RowFilter() As String
       Get
-        If mDataSource Is Nothing Then
-          mDataSource = New DataView
-          mDataSource.Table = Tools.GenericTools.DataProvider.CompanyDataSet.Partite
-          ' Hides items under one cent either way: 0.004 is hidden and -0.01 is shown.
-          mDataSource.RowFilter = "Importo >=0.01 or Importo <=-0.01"
-        End If
-
-        Return mDataSource
+        ' Hides items under one cent either way: 0.004 is hidden and -0.01 is shown.
+        Return "Importo >=0.01 or Importo <=-0.01"
       End Get
     End Property
 

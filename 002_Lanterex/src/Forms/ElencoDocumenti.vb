@@ -72,7 +72,7 @@ Friend Class ElencoDocumenti
                 Me.gbOpzioniReso.Visible = False
                 Me.grdDocs.Height = Me.gbOpzioniOrdine.Location.Y - 10
                 settings.SetDefaults(New Windows.Forms.Control() {chkOrdineCompleto, chkRifOrdine})
-            Case Tipo.NotaCredito, Tipo.NotaCreditoFornitore
+            Case Tipo.NotaCredito, Tipo.NotaCreditoFornitore, Tipo.FatturaAcconto, Tipo.FatturaAccontoFornitore
                 strViewName = "ImportAcconti"
                 Me.gbOpzioniOrdine.Visible = False
                 Me.gbOpzioniDDT.Visible = False
@@ -193,7 +193,7 @@ Friend Class ElencoDocumenti
                     mDataControl.ImportPreventivo(Me.grdDocs.GridEX.GetCheckedRows)
                 Case Enums.Documenti.Tipo.OrdineCliente, Enums.Documenti.Tipo.OrdineFornitore
                     mDataControl.ImportOrdine(Me.grdDocs.GridEX.GetCheckedRows, chkOrdineCompleto.Checked, chkRifOrdine.Checked)
-                Case Enums.Documenti.Tipo.NotaCredito, Enums.Documenti.Tipo.NotaCreditoFornitore
+                Case Enums.Documenti.Tipo.NotaCredito, Enums.Documenti.Tipo.NotaCreditoFornitore, Tipo.FatturaAcconto, Tipo.FatturaAccontoFornitore
                     mDataControl.ImportAcconto(Me.grdDocs.GridEX.GetCheckedRows)
                 Case Enums.Documenti.Tipo.ResoFornitore
                     mDataControl.ImportReso(Me.grdDocs.GridEX.GetCheckedRows, chkResoCompleto.Checked)

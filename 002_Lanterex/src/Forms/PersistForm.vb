@@ -99,6 +99,7 @@ Namespace Forms
 				mForm.Left = CInt(mDV(0)("FormLocationX"))
 				mForm.WindowState = CType(mDV(0)("FormWindowState"), FormWindowState)
 				mForm.StartPosition = FormStartPosition.Manual
+				mForm.AutoScale = False ' the saved size is already scaled: scaling it again at Load grew it each time
 
 				mPanelsLayout = mDV(0)("Layout").ToString
 				mCommandsLayout = mDV(0)("CommandsLayout").ToString

@@ -416,7 +416,7 @@ Namespace Forms.DataControls
                 Case Classe.Acquisti
                     ' Only down payments still to be invoiced are offered; other classes do
                     ' nothing.
-                    ImportDocument(Tipo.FatturaAcconto, New Stato() {Stato.DaFatturare})
+                    ImportDocument(Tipo.FatturaAccontoFornitore, New Stato() {Stato.DaFatturare})
                 Case Classe.Vendite
                     ImportDocument(Tipo.NotaCreditoAcconto, New Stato() {Stato.DaFatturare})
             End Select

@@ -551,8 +551,6 @@ Partial Class DocumentoDataControl
         'btnResi
         '
         Me.btnResi.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.btnResi.ButtonStyle = Janus.Windows.EditControls.ButtonStyle.DropDownButton
-        Me.btnResi.DropDownContextMenu = Me.mnuDDT
         Me.btnResi.Location = New System.Drawing.Point(8, 321)
         Me.btnResi.Name = "btnResi"
         Me.btnResi.Size = New System.Drawing.Size(80, 20)

@@ -28,12 +28,12 @@ Namespace Articoli
     Lots = 4
         ' Added for part 002 (additive): the names its files use for these values.
         Abbigliamento = SizesAndColors
-        Deposito = 100
+        Deposito = Lots
         Lotti = Lots
-        Magazzino = 101
+        Magazzino = SerialNumbers
         Normale = Standard
         Seriali = SerialNumbers
-        VenditaAbbigliamento = 102
+        VenditaAbbigliamento = SizesAndColors
         VenditaGenerica = Standard
   End Enum
 End Namespace
@@ -288,7 +288,7 @@ Namespace Documenti
         Accreditato = ResoAccreditato
         Annullato = OrdineAnnullato
         Aperto = Emesso
-        Archiviato = Emesso
+        Archiviato = ResoAccreditato
         Attivo = Emesso
         Chiuso = PreventivoChiuso
         Completato = Fatturato
@@ -637,8 +637,8 @@ Namespace Documenti
         PreventivoF = PreventivoFornitore
         Proforma = FatturaProForma
         RapportiniDiProduzione = 174
-        ReintegroMerce = 175
-        ResoFornitore = 176
+        ReintegroMerce = ResoCliente
+        ResoFornitore = ResoCliente
         RichiestaDiPreventivo = Preventivo
         SaldoDDT = 177
         ScaricoMerceSuCommessa = 178
@@ -653,8 +653,8 @@ Namespace Documenti
         TrasferimentoProduzione = 186
         VerificaPiano612012 = 187
         ' Added for part 002 (additive): the names its files use for these values.
-        Ncdd = 100
-        NotaCreditoAcconto = 101
+        Ncdd = DDT
+        NotaCreditoAcconto = FatturaAcconto
         ' Added for part 002 (additive): the names its files use for these values.
         DDTFornitori = DDTFornitore
         FattureAccompagnatorieFornitori = FatturaAccompagnatoriaFornitore
@@ -1008,12 +1008,12 @@ Namespace PianoDeiConti
     ''' </summary>
     Bancario = 4
         ' Added for part 002 (additive): the names its files use for these values.
-        Acquisti = 100
+        Acquisti = PartitarioFornitori
         Azienda = Bancario
         Banca = Bancario
         Cliente = PartitarioClienti
         ClienteAttivo = PartitarioClienti
-        ClienteFornitore = 102
+        ClienteFornitore = PartitarioClienti
         Conto = Contabile
         Fornitore = PartitarioFornitori
         FornitoreAttivo = PartitarioFornitori
@@ -1025,7 +1025,7 @@ Namespace PianoDeiConti
         PC_Fornitori = PartitarioFornitori
         PianoDeiConti = Contabile
         RegFondiTes = Bancario
-        Vendite = 105
+        Vendite = PartitarioClienti
   End Enum
 End Namespace
 
@@ -1113,7 +1113,7 @@ Namespace RegistrazioniContabili
     ''' </summary>
     Normale = 3
         ' Added for part 002 (additive): the names its files use for these values.
-        Distinta_RiBa = 100
+        Distinta_RiBa = Normale
         NoCosti = Normale
         OrdinariaAltresi = Normale
         PagamentoFornitore = Normale
@@ -1268,7 +1268,7 @@ Namespace Utenti
     User = 1
         ' Added for part 002 (additive): the names its files use for these values.
         Amministratore = Admin
-        NoAuth = 100
+        NoAuth = Admin
         Sviluppo = Admin
   End Enum
 End Namespace
