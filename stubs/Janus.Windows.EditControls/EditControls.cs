@@ -67,7 +67,7 @@ namespace Janus.Windows.EditControls
             }
         }
 
-        // Where the last mouse press landed: a DropDown (split) button opens its menu from its arrow part only.
+        // Where the last mouse press landed: a DropDown or SplitButton button opens its menu from its arrow part only.
         private int mDownX = -1;
 
         protected override void OnMouseDown(MouseEventArgs e) { mDownX = e.X; base.OnMouseDown(e); }
@@ -77,7 +77,7 @@ namespace Janus.Windows.EditControls
             if (ButtonStyle == ButtonStyle.Check) Checked = !Checked;
             bool onArrow = mDownX >= Width - 16;
             mDownX = -1;
-            if ((ButtonStyle == ButtonStyle.DropDownButton || (ButtonStyle == ButtonStyle.DropDown && onArrow)) && DropDownContextMenu != null)
+            if ((ButtonStyle == ButtonStyle.DropDownButton || ((ButtonStyle == ButtonStyle.DropDown || ButtonStyle == ButtonStyle.SplitButton) && onArrow)) && DropDownContextMenu != null)
             {
                 DropDownContextMenu.Show(this);
                 return;
@@ -313,6 +313,22 @@ namespace Janus.Windows.EditControls
 
         private bool mBinding;
 
+        // A combo bound to a record shows the record's value: when rows come or go in its lookup list, the list's
+        // currency position (Mono's ListControl selects it) selects nothing, or the binding writes that row's value into the record.
+        private int mListCount = -1;
+        private bool mByValue;
+        public override int SelectedIndex
+        {
+            get { return base.SelectedIndex; }
+            set
+            {
+                int count = DataManager != null ? DataManager.Count : -1;
+                bool listMoved = !mByValue && DataBindings.Count > 0 && DataManager != null && count != mListCount && value == DataManager.Position && value != base.SelectedIndex;
+                mListCount = count;
+                if (!listMoved) base.SelectedIndex = value;
+            }
+        }
+
         private bool mUnsorting;
         protected override void OnSelectedIndexChanged(EventArgs e)
         {
@@ -350,6 +366,14 @@ namespace Janus.Windows.EditControls
                 return item == null ? null : item.Value;
             }
             set
+            {
+                mByValue = true;
+                try { SetSelectedValue(value); } finally { mByValue = false; }
+            }
+        }
+
+        private void SetSelectedValue(object value)
+        {
             {
                 if (DataSource != null)
                 {
@@ -392,7 +416,8 @@ namespace Janus.Windows.EditControls
                 int i = base.Items.IndexOf(value);
                 if (i < 0 && value.DataRow != null) i = base.Items.IndexOf(value.DataRow);
                 if (i < 0) i = FindValue(value.Value);
-                SelectedIndex = i;
+                mByValue = true;
+                try { SelectedIndex = i; } finally { mByValue = false; }
             }
         }
 

@@ -83,10 +83,10 @@ Public Class SectionTests
     Public Sub PrintAndPreviewAreOfferedWhereTheSectionPrints()
         Dim s = ClientSession.Current
         Ui.Run(Sub()
-                   Choose(s, Lanterex.Features.ExtendedList.Anagrafiche)
+                   Choose(s, Lanterex.Features.ExtendedList.Assegni)
                    Assert.Equal(InheritableBoolean.True, s.Main.Operazioni.Commands(s.Main.cmdPrint.Key).Enabled)
                    Assert.Equal(InheritableBoolean.True, s.Main.Operazioni.Commands(s.Main.cmdPreview.Key).Enabled)
-                   Assert.True(s.Main.cmdPrint.Commands.Contains(s.Main.cmdPrintLabels.Key))
+                   Assert.True(s.Main.cmdPrint.Commands.Contains(s.Main.cmdPrintSchede.Key))
                    ' Valute prints nothing.
                    ChooseValute(s)
                    Assert.Equal(InheritableBoolean.False, s.Main.Operazioni.Commands(s.Main.cmdPrint.Key).Enabled)

@@ -119,6 +119,10 @@ Public Class RegistrazioniTests
         UiDriver.Ctl(Of Object)(mastrino, "cboTipoConto").SelectedValue = CShort(1)
         UiDriver.Ctl(Of Object)(mastrino, "cboConto").Value = "   40"
         UiDriver.Ctl(Of Object)(mastrino, "btnElabora").PerformClick()
+        ' Worked out again, it replaces the first result.
+        Dim primo = GenericTools.DataProvider.CompanyDataSet.DettagliMastrino.Select()(0)
+        UiDriver.Ctl(Of Object)(mastrino, "btnElabora").PerformClick()
+        Assert.Equal(DataRowState.Detached, primo.RowState)
         Dim movimenti = GenericTools.DataProvider.CompanyDataSet.DettagliMastrino.Select()
         Assert.Single(movimenti)
         Assert.Equal(100.0, CDbl(movimenti(0)("Avere")))

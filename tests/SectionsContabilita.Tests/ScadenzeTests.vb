@@ -35,9 +35,13 @@ Public Class ScadenzeTests
         Dim features As New FeaturesCollection()
         Assert.True(RegistrazioniTests.WriteInvoice(ui, RegistrazioniTests.Section(features, ExtendedList.RegistrazioniContabili), tables, 2, 100.0, 100.0))
         Dim fattura = dp.GetData(DataKeys.RegistrazioniContabili)(0)
+        ' The due date of the invoice, on the open item its entry's client line opened (as the issue of a sales
+        ' invoice makes its due dates: Documenti.CreaScadenze takes the entry's PartitaAnno/PartitaNumero).
+        Dim apertura = fattura.CreateChildView("FK_RegistrazioniContabili_RegistrazioniContabiliDettagli").Cast(Of DataRowView)().Single(Function(r) CInt(r("TipoConto")) = 2)
         Dim idScadenza = Ledger.Add(DataKeys.Scadenze, "IdAnagrafica", tables.IdCliente, "IdRegistrazioneContabile", fattura("Id"),
                                     "TipoScadenza", 1, "DocumentoNumeroParteNumerica", 7, "DocumentoData", Today,
-                                    "DataScadenza", Today, "DataPagamento", Today, "Importo", 122.0)
+                                    "DataScadenza", Today, "DataPagamento", Today, "Importo", 122.0,
+                                    "PartitaAnno", apertura("PartitaAnno"), "PartitaNumero", apertura("PartitaNumero"))
 
         ' "Pay and register" of the due date's editor makes this dialog on the section of the due dates, standing
         ' on the due date (the command is offered with the accounting module, which the licence does not grant).
@@ -74,8 +78,13 @@ Public Class ScadenzeTests
         Assert.Equal(122.0, CDbl(banca("Dare")))
         Assert.Equal(122.0, CDbl(cliente("Avere")))
         Assert.Equal(idScadenza, CInt(cliente("IdScadenza")))
-        ' The due date is settled by its collection.
+        ' The due date is settled by its collection, and so is the invoice's open item: the client's line closes the
+        ' item the invoice opened, and Contabilità > Partite lists no open item.
         Assert.Equal(0.0, CDbl(GenericTools.DataProvider.GetData(DataKeys.Scadenze)(0)("ImportoDaPagare")))
+        Assert.Equal(Today.Year & "/1", CStr(cliente("Partita")))
+        Dim partite = (New FeaturesCollection())(ExtendedList.Partite)
+        partite.Refetch()
+        Assert.Equal(0, CType(partite.DataSource, DataView).Count)
     End Sub
 
     ''' <summary>A balance of the section Bilanci, as its Elabora menu makes it: the rows of its two columns.</summary>

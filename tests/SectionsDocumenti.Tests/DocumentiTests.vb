@@ -4,6 +4,7 @@ Imports Lanterex.Features
 Imports Lanterex.Forms.DataForms
 Imports Lanterex.Forms.DataControls
 Imports Lanterex.Tools
+Imports Stato = Lanterex.Enums.Documenti.Stato
 
 ''' <summary>
 ''' Sales and purchase documents through their features as the main window makes them (FeaturesCollection, the
@@ -349,6 +350,40 @@ Public Class DocumentiTests
                         Assert.False(Member(Of Control)(dc, hidden).Visible, hidden)
                     Next
                 End Sub, Nothing)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeliveryNoteOrderAndReturnEditorsOfferTheirOwnStatusesAndImports()
+        Using host As New Form()
+            ' Each kind gets its own branch of SetupEditControls: the statuses its documents pass through and only
+            ' the import buttons it uses (the list shows the statuses sorted by name); an order's editor also offers manual
+            ' fulfilment and cancellation.
+            Dim check = Sub(tag As ExtendedList, party As Integer, stati As Stato(), shown As String(), hidden As String(), orderCommands As Boolean)
+                            NewDocumentWith(Open(tag, host), party,
+                                Sub(dc)
+                                    Member(Of Janus.Windows.UI.Tab.UITab)(dc, "tabDocumento").SelectedTab = Member(Of Janus.Windows.UI.Tab.UITabPage)(dc, "tabDettagli")
+                                    Dim items = Member(Of Janus.Windows.EditControls.UIComboBox)(dc, "cboStato").Items.Cast(Of Janus.Windows.EditControls.UIComboBoxItem)()
+                                    Assert.Equal(stati.Select(Function(x) CInt(x)).OrderBy(Function(x) x), items.Select(Function(i) CInt(i.Value)).OrderBy(Function(x) x))
+                                    For Each b In shown
+                                        Assert.True(Member(Of Control)(dc, b).Visible, tag.ToString() & " " & b)
+                                    Next
+                                    For Each b In hidden
+                                        Assert.False(Member(Of Control)(dc, b).Visible, tag.ToString() & " " & b)
+                                    Next
+                                    Dim print = Member(Of Janus.Windows.UI.CommandBars.UICommand)(dc.ParentForm, "cmdPrint")
+                                    Dim evadi = Member(Of Janus.Windows.UI.CommandBars.UICommand)(dc.ParentForm, "cmdEvadi")
+                                    Assert.Equal(orderCommands, print.Commands.Cast(Of Janus.Windows.UI.CommandBars.UICommand)().Any(Function(c) c.Key = evadi.Key))
+                                End Sub, Nothing)
+                        End Sub
+            check(ExtendedList.DDTClienti, DocumentData.Cliente, {Stato.Bozza, Stato.Emesso, Stato.Fatturato, Stato.DDTNonFatturare},
+                  {"btnOrdini", "btnPreventivi"}, {"btnDDT", "btnAcconti", "btnProForma", "btnResi", "btnCollegaFatture"}, False)
+            check(ExtendedList.OrdiniClienti, DocumentData.Cliente, {Stato.Bozza, Stato.OrdineParzialmenteEvaso, Stato.OrdineEvaso, Stato.OrdineAnnullato},
+                  {"btnPreventivi"}, {"btnDDT", "btnOrdini", "btnAcconti", "btnProForma", "btnResi", "btnCollegaFatture"}, True)
+            check(ExtendedList.OrdiniFornitori, DocumentData.Fornitore, {Stato.Bozza, Stato.OrdineParzialmenteEvaso, Stato.OrdineEvaso, Stato.OrdineAnnullato},
+                  {"btnPreventivi"}, {"btnDDT", "btnOrdini", "btnAcconti", "btnProForma", "btnResi", "btnCollegaFatture"}, True)
+            check(ExtendedList.ResoCliente, DocumentData.Cliente, {Stato.Bozza, Stato.Emesso, Stato.ResoAccreditato},
+                  New String() {}, {"btnDDT", "btnOrdini", "btnPreventivi", "btnAcconti", "btnProForma", "btnResi", "btnCollegaFatture"}, False)
         End Using
     End Sub
 

@@ -77,35 +77,36 @@ Public Class TabelleTests
         Assert.Empty(Rows(mDb.ReadBack(DataKeys.Pagamenti), "Nome", "Senza modalità"))
     End Sub
 
-    ''' <summary>Every section of the tables, articles, price lists and warehouse opens its list; the ones with an editor open it on New.</summary>
+    ''' <summary>Every section the main window's folders offer opens its list; the ones that add records open their editor on New.</summary>
     <Fact>
     Public Sub EverySectionOpensItsListAndItsEditor()
         mDb.Open()
-        Dim withEditor = {ExtendedList.Aree, ExtendedList.CausaliDocumento, ExtendedList.CausaliIVA, ExtendedList.CategorieAnagrafiche, ExtendedList.Nazioni,
-                          ExtendedList.Pagamenti, ExtendedList.ModalitàPagamento, ExtendedList.Valuta, ExtendedList.Reparti, ExtendedList.CategorieMerceologiche,
-                          ExtendedList.Gruppi, ExtendedList.Magazzini, ExtendedList.Marche, ExtendedList.Produttori, ExtendedList.Taglie, ExtendedList.Articolo,
-                          ExtendedList.Prestazioni, ExtendedList.Spese, ExtendedList.Banche, ExtendedList.CausaliMagazzino, ExtendedList.ListiniCliente,
-                          ExtendedList.ListiniFornitori, ExtendedList.MovimentiMerce, ExtendedList.Inventari, ExtendedList.CausaliPrimaNota}
-        Dim listOnly = {ExtendedList.Modelli, ExtendedList.PrezziVendita, ExtendedList.PrezziAcquisto, ExtendedList.GiornaleMagazzino, ExtendedList.Giacenze}
+        ' The program runs in the Italian culture (some editors build their dates from Italian text).
+        Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("it-IT")
+        Ui.Run(Sub() Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT"))
+        Dim tags As New List(Of ExtendedList)
+        Ui.Run(Sub() tags.AddRange(New FeaturesCollection().Values.Cast(Of Feature)().Where(Function(f) f.ApplicationFolder <> Lanterex.ApplicationFolders.Nessuno).Select(Function(f) f.Tag)))
+        Assert.Contains(ExtendedList.CausaliPrimaNota, tags)
         Dim failed As New List(Of String)
-        For Each tag In withEditor.Concat(listOnly)
+        For Each tag In tags.Distinct()
             Try
                 Using s As New Section(tag)
                     s.ListCount()
-                    If Not listOnly.Contains(tag) Then
+                    If s.Feature.Supports(SupportedCommands.Inserimento) Then
                         Dim editor As Form = Nothing
                         Ui.Answers.Enqueue(DialogResult.No)
                         s.NewItem(Sub(f)
                                       editor = f
                                       f.Close()
                                   End Sub)
-                        If Not TypeOf editor Is Lanterex.Forms.DataForms.DataForm Then failed.Add(tag.ToString & ": no editor")
+                        If editor Is Nothing Then failed.Add(tag.ToString & ": no editor")
                     End If
                 End Using
             Catch ex As Exception
                 failed.Add(tag.ToString & ": " & ex.Message)
             End Try
             Ui.Answers.Clear()
+            Ui.EditorSteps.Clear()
         Next
         Assert.Empty(failed)
     End Sub

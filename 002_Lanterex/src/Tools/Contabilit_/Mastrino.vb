@@ -23,11 +23,12 @@ Friend Class Mastrino
     dv.RowFilter = "conto >='" & dalconto & "' and conto <='" & alconto & "'"
     dvdettaglimastrino = GenericTools.DataProvider.GetData(DataProvider.DataKeys.RegistrazioniContabiliDettagli)
     Dim dtmastrino As DataTable = GenericTools.DataProvider.CompanyDataSet.Mastrini, dtdettaglimastrino As DataTable = GenericTools.DataProvider.CompanyDataSet.DettagliMastrino
-    dtmastrino.Rows.Clear()
-    dtdettaglimastrino.Rows.Clear()
     Dim dvdettaglicontomastrino As DataView = GenericTools.DataProvider.GetData(DataProvider.DataKeys.RegistrazioniContabiliDettagli)
     Dim dtControMastrini As DataTable = GenericTools.DataProvider.CompanyDataSet.ControMastrini
+    ' Children before parents: a table with child rows can't be cleared.
     dtControMastrini.Rows.Clear()
+    dtdettaglimastrino.Rows.Clear()
+    dtmastrino.Rows.Clear()
     dv.Sort = "conto"
     Dim contox As String = "", rowfilter As String = "", saldo As Decimal, sezioneConto As Sezione
     For Each dvRow As DataRowView In dv
