@@ -12,7 +12,7 @@ Public Class CompanyDatabase
     Implements IDisposable
 
     Public ReadOnly Folder As String
-    Public ReadOnly CompanyId As Integer
+    Public CompanyId As Integer
 
     Public Sub New()
         Dim programFolder = Path.GetDirectoryName(GetType(DataProvider).Assembly.Location)
@@ -25,6 +25,16 @@ Public Class CompanyDatabase
         Using dp As New DataProvider(Folder)
             AnsweringDialogs(Sub() dp.DoMaintenance(Nothing))
         End Using
+        Using dp As New DataProvider(Folder)
+            CompanyId = dp.NewCompany("Azienda di prova")
+        End Using
+        Open()
+    End Sub
+
+    ''' <summary>A new company of its own for a test, opened.</summary>
+    Public Sub Fresh()
+        GenericTools.DataProvider.Dispose()
+        GenericTools.DataProvider = Nothing
         Using dp As New DataProvider(Folder)
             CompanyId = dp.NewCompany("Azienda di prova")
         End Using
