@@ -15,6 +15,7 @@ Public Class Report
         Dim fullpath = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), nomefile)
 
         Cursor.Current = Cursors.WaitCursor
+        Directory.CreateDirectory(Path.GetDirectoryName(fullpath))
         ' Passing True appends, so repeated saves on the same day build up in one file.
         Using sw As New StreamWriter(fullpath, True)
             sw.WriteLine(String.Format("{0}", Now.ToLongTimeString))

@@ -53,7 +53,7 @@ Namespace Forms.DataControls
 
       'Caricamento della check list dei soggetti
       AddBinding(cboSoggetto, "Value", "IdAnagrafica")
-      cboSoggetto.Feature = Feature.Features(ExtendedList.PrimaNota)
+      cboSoggetto.Feature = Feature.Features(ExtendedList.Anagrafiche)
 
       AddBinding(cboRisorsa, "SelectedValue", "IdRisorsa")
       cboRisorsa.DisplayMember = "Nome"
