@@ -107,6 +107,9 @@ Public Class ContoDataControl
     End Sub
 
     Protected Overrides Sub CurrentRowChanged(ByVal row As System.Data.DataRowView)
+        ' The chart re-sorts the feature's view each time it is shown; Mono then leaves inactive the bindings of an editor
+        ' closed meanwhile (its handles gone) and binds them again only on a reset of the list, done here once they are back.
+        If editNome.IsHandleCreated AndAlso Not editNome.DataBindings("Text").IsBinding Then Me.Feature.CurrencyManager.Refresh()
         If Me.IsAddNew Then
             editConto.ReadOnly = False
         Else

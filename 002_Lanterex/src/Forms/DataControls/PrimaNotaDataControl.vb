@@ -356,8 +356,10 @@ Namespace Forms.DataControls
         If myScadenza.ModalitàPagamentoRow IsNot Nothing Then
           cboModalita.SelectedValue = myScadenza.ModalitàPagamentoRow.Id
         End If
-        ' Writing into the hidden box pushes IdScadenza into the bound row.
+        ' The hidden boxes show the Ids, and the row is given them here: Mono gives a hidden box no handle, so its
+        ' binding never writes to the row.
         editScadenzaId.Text = myScadenza.Id
+        Feature.CurrentRow("IdScadenza") = myScadenza.Id
 
         'documento riferimento
         If Not myScadenza.IsIdDocumentoNull() Then
@@ -365,6 +367,7 @@ Namespace Forms.DataControls
         Else
           editDocumentoId.Text = String.Empty
         End If
+        Feature.CurrentRow("IdDocumento") = myScadenza("IdDocumento")
 
         'numero
         If Not myScadenza.IsDocumentoNumeroParteNumericaNull Then

@@ -26,6 +26,9 @@ Class RegistroIVA
         ' January of da's year.
         If da.Year <> a.Year Then Throw New Exceptions.NotSameYearException
         Dim dr As DataRow, d2 As DataRow, filter As String
+        ' Children before parents: a table with child rows can't be cleared.
+        mDettagli.Rows.Clear()
+        mRiepilogo.Rows.Clear()
         mRegistroIVA.Rows.Clear()
         d2 = mRegistroIVA.NewRow
         d2("Nome") = registroIva("Nome")
@@ -63,7 +66,6 @@ Class RegistroIVA
 
         'Elaboro mDettagli
         Dim totaleImponibile, totaleImposta, totaleNonDetraibile, totaleDetraibile As Decimal
-        mDettagli.Rows.Clear()
         mDettagli.Merge(rowIva.ToTable)
         If mDettagli.Rows.Count > 0 Then
             idPrec = mDettagli.Rows(0)("IdRegistrazioneContabile")
@@ -103,7 +105,6 @@ Class RegistroIVA
         mDettagli.AcceptChanges()
 
         'Elaboro mRiepilogo
-        mRiepilogo.Rows.Clear()
         ' This gives one row for each distinct combination of VAT code columns.
         mRiepilogo.Merge(rowIva.ToTable(True, "IdCausaleIVA", "CausaleIVACodice", "CausaleIVAAliquota", "IsCEE", "CausaleIVADescrizione"))
         For Each dr In mRiepilogo.Rows
