@@ -1,4 +1,4 @@
-Option Explicit On
+﻿Option Explicit On
 Option Strict On
 
 Imports System.Data
@@ -74,9 +74,10 @@ Friend Class MovimentiMerce
         Dim row As System.Data.DataRowView = MyBase.NewRowCreate
         With row
             ' New movements start VAT-excluded and dated today at midnight (Now.Date), with
-            ' nothing paid yet.
+            ' no discount and nothing paid yet.
             .Item("IsIVAEsclusa") = True
             .Item("Data") = Now.Date
+            .Item("Sconto") = 0
             .Item("ImportoVersato") = 0
             ' The receipt flag, stock reason and payment mode are copied from the preferences when
             ' the row is created, so later changes to the preferences do not touch existing rows.

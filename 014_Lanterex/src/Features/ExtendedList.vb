@@ -233,7 +233,7 @@ Public Enum ExtendedList
     TAG_Scadenze = Scadenze
     TAG_Spesometro = Spesometro
     TipiIVA = CausaliIVA
-    TipoPagamenti = Pagamenti
+    TipoPagamenti = ModalitàPagamento
     Valuta = Valute
     __extAnagrafiche = Anagrafiche
     __extAssegni = Assegni

@@ -1055,12 +1055,12 @@ Public Class MovimentoMerceDataControl
             tabMovimento.SelectedTab = tabDettagli
             chkScontrino.Focus()
             Return False
-        ElseIf editTotaleScontrino.Value <= 0 Then
+        ElseIf IsDBNull(Feature.CurrentRow("TotaleNettoIvato")) OrElse Feature.CurrentRow("TotaleNettoIvato") <= 0 Then
             MessageBox.Show("Il totale scontrino deve essere superiore a zero.", "Stampa scontrino", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             tabMovimento.SelectedTab = tabDettagli
             editVersato.Focus()
             Return False
-        ElseIf editVersato.Value < editTotaleScontrino.Value Then
+        ElseIf editVersato.Value < Feature.CurrentRow("TotaleNettoIvato") Then
             MessageBox.Show("L'importo pagato non può essere inferiore al totale scontrino.", "Stampa scontrino", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             tabMovimento.SelectedTab = tabDettagli
             editVersato.Focus()
@@ -1212,7 +1212,7 @@ Public Class MovimentoMerceDataControl
                 If editSconto.Value <> 0 Then
                     ' The discount is a fraction of the goods total. Example: 200.00 at 0.05 gives
                     ' 10.00.
-                    Dim importoSconto As Single = Format(editTotaleMerce.Value * editSconto.Value, GenericTools.EuroFormato)
+                    Dim importoSconto As Single = Format(Feature.CurrentRow("TotaleMerceIvato") * editSconto.Value, GenericTools.EuroFormato)
                     ticket.Discount = New ECRManager.ECRManagerTicket.TicketDiscount("", importoSconto)
                 Else
                     ' A zero discount resets the amount on the reused ticket instead of keeping
@@ -1230,6 +1230,7 @@ Public Class MovimentoMerceDataControl
                 ticket = Nothing
 
                 GenericTools.ShowMessage("Stampa scontrino...")
+                GenericTools.ECRManager.CommPort = GenericTools.Preferenze.PortaECR
                 GenericTools.ECRManager.PrintTicketFiscal()
                 Return True
             Else
