@@ -9,10 +9,11 @@ flock /tmp/lanterex-build.lock dotnet build Lanterex.sln -nologo -v q 2>&1 | gre
 runner="$(find ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48 -name xunit.console.exe | head -1)"
 mapfile -t dlls < <(dotnet sln Lanterex.sln list | grep -E "^tests/.*\.Tests\.vbproj$" | sed -E "s#^(tests/[^/]+)/([^/]+)\.vbproj#\1/bin/\2.dll#")
 rm -rf /tmp/lanterex-tests && mkdir -p /tmp/lanterex-tests
-# One runner a test assembly, each under its own time limit, so that one stuck window can't hold up the rest.
+# One runner a test assembly, each under its own time limit, so that one stuck window can't hold up the rest;
+# under the README's locale (it_IT.UTF-8, which .ci/run generates), in whose encoding Mono keeps memo text.
 for dll in "${dlls[@]}"; do
   name="$(basename "$dll" .dll)"
-  timeout 900 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$dll" -noshadow -parallel none -xml "/tmp/lanterex-tests/$name.xml" \
+  LANG=it_IT.UTF-8 timeout 900 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$dll" -noshadow -parallel none -xml "/tmp/lanterex-tests/$name.xml" \
     || [ -s "/tmp/lanterex-tests/$name.xml" ] || echo "$name: no result (timed out or crashed)" | tee "/tmp/lanterex-tests/$name.missing"
 done
 python3 - <<'PY'

@@ -5792,6 +5792,7 @@ Partial Public Class companyDataSet
             Me.columnId.AutoIncrementSeed = 1
             Me.columnId.AllowDBNull = false
             Me.columnId.Unique = true
+            Me.columnIsComposto.DefaultValue = false
             Me.columnNomeCategoria.ReadOnly = true
             Me.columnNomeGruppo.ReadOnly = true
             Me.columnNomeMarca.ReadOnly = true

@@ -198,7 +198,7 @@ namespace FenviRia.TurboDB
                 if (sig[0].Is("CREATE") && sig.Count > 1 && sig[1].Is("TABLE"))
                     TranslateCreateTable(sig, tr);
                 else if (sig[0].Is("ALTER") && sig.Count > 1 && sig[1].Is("TABLE"))
-                    TranslateAlterTable(sig, tr);
+                    TranslateAlterTable(sig, tr, session);
                 else if (sig[0].Is("CREATE") && IndexKeywordAt(sig, 1) > 0)
                     TranslateCreateIndex(sig, tr);
                 else if (sig[0].Is("DROP") && sig.Count > 2 && sig[1].Is("INDEX"))
@@ -615,10 +615,11 @@ namespace FenviRia.TurboDB
 
         /// <summary>
         /// ALTER TABLE with a list of operations becomes one SQLite statement per operation.
-        /// MODIFY (changing a column's type) needs no work, as SQLite stores any type in any
-        /// column; a statement left with no operation does nothing.
+        /// MODIFY (changing a column's type) rewrites the column's declared type, which SQLite
+        /// keeps only in the table's CREATE TABLE text (the field's length is read from it); a
+        /// statement left with no operation does nothing.
         /// </summary>
-        private static void TranslateAlterTable(List<Tok> sig, Translation tr)
+        private static void TranslateAlterTable(List<Tok> sig, Translation tr, Session session)
         {
             List<Tok> all = RemovePasswordClauses(sig);
             if (all.Count < 3) throw new EngineException(ErrStatement, ReasonSyntax, "ALTER TABLE needs a table name");
@@ -659,12 +660,36 @@ namespace FenviRia.TurboDB
                         else if (rest.Count >= 3 && rest[1].Is("TO")) sb.Append("RENAME COLUMN ").Append(Bracket(Unquote(rest[0]))).Append(" TO ").Append(Bracket(Unquote(rest[2])));
                         else throw new EngineException(ErrStatement, ReasonSyntax, "RENAME needs TO");
                         break;
+                    case "MODIFY":
+                        ModifyColumnType(session, table, rest, tr);
+                        continue;
                     default:
                         continue;
                 }
                 ts.Sql = sb.ToString();
                 tr.Statements.Add(ts);
             }
+        }
+
+        /// <summary>
+        /// The column's type in the table's CREATE TABLE text becomes the new one, as SQLite's
+        /// documentation gives it for a change that leaves the stored rows as they are: schema
+        /// editing on, the text changed, the schema version raised, schema editing off.
+        /// </summary>
+        private static void ModifyColumnType(Session session, string table, List<Tok> rest, Translation tr)
+        {
+            StringBuilder def = new StringBuilder();
+            EmitColumnDefinition(rest, def, new TranslatedStatement(), false);
+            string column = Bracket(Unquote(rest[0]));
+            string name = RealTableName(session, table);
+            if (name == null) throw new EngineException(ErrExecute, ReasonUnknownTable, "Unknown table " + table);
+            string create = QueryStrings(session, "SELECT sql FROM sqlite_master WHERE type = 'table' AND name = " + SqlString(name), 0)[0];
+            create = Regex.Replace(create, @"(?<=[(,]\s*" + Regex.Escape(column) + @"\s+)\w+(\s*\([^)]*\))?", def.ToString().Substring(column.Length).Trim(), RegexOptions.IgnoreCase);
+            long version = Convert.ToInt64(QueryStrings(session, "PRAGMA schema_version", 0)[0], CultureInfo.InvariantCulture);
+            foreach (string sql in new[] { "SAVEPOINT modify_column", "PRAGMA writable_schema = ON",
+                "UPDATE sqlite_master SET sql = " + SqlString(create) + " WHERE type = 'table' AND name = " + SqlString(name),
+                "PRAGMA schema_version = " + (version + 1).ToString(CultureInfo.InvariantCulture), "PRAGMA writable_schema = OFF", "RELEASE modify_column" })
+                tr.Statements.Add(new TranslatedStatement { Sql = sql });
         }
 
         private static int IndexKeywordAt(List<Tok> sig, int i)
