@@ -43,7 +43,7 @@ Public Class AnagraficheTests
         For Each r In Parties()
             r.Delete()
         Next
-        GenericTools.UpdateCompany(DataKeys.Anagrafiche)
+        GenericTools.UpdateCompanyTree(DataKeys.Anagrafiche)
     End Sub
 
     ''' <summary>The editor's New: the user types code, name and VAT number and saves.</summary>

@@ -31,7 +31,7 @@ Public Class ListCommandsTests
             row("RagioneSociale1") = c(1)
             row.EndEdit()
         Next
-        GenericTools.UpdateCompany(DataKeys.Anagrafiche)
+        GenericTools.UpdateCompanyTree(DataKeys.Anagrafiche)
         Dim grid As New Lanterex.Forms.AdvancedGridEx() With {.Dock = DockStyle.Fill}
         host.Controls.Add(grid)
         host.Show()

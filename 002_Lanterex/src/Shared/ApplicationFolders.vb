@@ -24,7 +24,7 @@ Public Enum TemplateEditMode
     Edit = None
     ItemFromTemplate = 1
     Template = 2
-    NewTemplate = 3
+    NewTemplate = Template
 End Enum
 
 ''' <summary>

@@ -56,7 +56,7 @@ Namespace Features
         UtilizzoModelli = Templates
         GridExport = Export
         ExportToExcel = Export
-        ImportFatturaElettronica = Import
+        ImportFatturaElettronica = FatturaElettronicaExport
         Filtri = Filters
         Searching = Find
         ExportFatturaElettronica = FatturaElettronicaExport

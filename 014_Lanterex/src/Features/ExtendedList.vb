@@ -181,7 +181,7 @@ Public Enum ExtendedList
     DocumentiIncassi = Scontrini
     DocumentiNotaImporto = NoteCreditoClienti
     DocumentiNotaIva = NoteDebitoClienti
-    ElencoIVA = RegistriIva
+    ElencoIVA = CausaliIVA
     EsClienteList = Clienti
     EsFornitoreList = Fornitori
     FeatureAnagraficheFornitori = Fornitori
@@ -204,7 +204,7 @@ Public Enum ExtendedList
     ManageVatCausals = CausaliIVA
     ModalitaPagamento = ModalitàPagamento
     Modalità_Pagamento = ModalitàPagamento
-    ModelliFatture = Modelli
+    ModelliFatture = ModelliContabili
     Ordini = OrdiniClienti
     PianoDeiConti = Conti
     PianoDeiConti_CausaliContabili = CausaliContabili
@@ -235,7 +235,7 @@ Public Enum ExtendedList
     TipiIVA = CausaliIVA
     TipoPagamenti = Pagamenti
     Valuta = Valute
-    __extAnagrafiche = Anagrafiche
+    __extAnagrafiche = Preferenze
     __extAssegni = Assegni
     Carichi = 1000
     CorrispettiviNonInviati = 1001

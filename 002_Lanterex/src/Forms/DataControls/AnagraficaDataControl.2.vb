@@ -66,7 +66,7 @@ Partial Public Class AnagraficaDataControl
       With cboCategoria
          .DataBindings.Clear()
          .DataBindings.Add("SelectedValue", mDvVendite, "IdCategoria")
-         .Feature = Feature.Features(ExtendedList.Categorie)
+         .Feature = Feature.Features(ExtendedList.CategorieAnagrafiche)
          .DisplayMember = "Nome"
          .ValueMember = "Id"
       End With
@@ -190,7 +190,7 @@ Partial Public Class AnagraficaDataControl
       With cboCategoriaFornitore
          .DataBindings.Clear()
          .DataBindings.Add("SelectedValue", mDvAcquisti, "IdCategoria")
-         .Feature = Feature.Features(ExtendedList.Categorie)
+         .Feature = Feature.Features(ExtendedList.CategorieAnagrafiche)
          .DisplayMember = "Nome"
          .ValueMember = "Id"
       End With

@@ -161,6 +161,20 @@ Partial Public Class AnagraficaDataControl
         MyBase.UndoChanges()
     End Sub
 
+    ''' <summary>
+    ''' Saves the contact with its addresses (the rows of grdIndirizzi) and its sales and purchase sheets.
+    ''' </summary>
+    Friend Overrides Sub UpdateChanges(ByVal deleting As Boolean)
+        If Not deleting Then
+            grdIndirizzi.GridEX.UpdateData()
+            BindingContext(mDvVendite).EndCurrentEdit()
+            BindingContext(mDvAcquisti).EndCurrentEdit()
+            UpdateCompany(Lanterex.Data.DataProvider.DataKeys.Anagrafiche, Lanterex.Data.DataProvider.DataKeys.Indirizzi, Lanterex.Data.DataProvider.DataKeys.SchedeClienti, Lanterex.Data.DataProvider.DataKeys.SchedeFornitori)
+        Else
+            MyBase.UpdateChanges(deleting)
+        End If
+    End Sub
+
     Public Overrides ReadOnly Property DisplayField() As String
         Get
             Return "RagioneSociale1"

@@ -116,8 +116,7 @@ Namespace Forms.DataForms
                     rowBindingManager("DataEmissione") = Date.Today
                     rowBindingManager("IsNonTRasferibile") = True
 
-                    ' Località comes from the first row of the Anagrafiche view in its current
-                    ' order and filter.
+                    ' Località comes from the company's own data (the Preferenze row).
                     With CType(Feature.Features(Features.ExtendedList.__extAnagrafiche).DataSource, DataView).Item(0)
                         rowBindingManager("Località") = .Item("SedeLegaleLocalità")
                     End With
