@@ -53,9 +53,11 @@ Public Class RegistrazioniTests
     ''' <summary>
     ''' An invoice entry written in the entry editor and saved: tipo 2 a sale to the client (client in Dare, revenue and VAT
     ''' in Avere), tipo 1 a purchase from the supplier (supplier in Avere, cost and VAT in Dare), on the taxable amount
-    ''' given at 22%; the revenue or cost line carries lineAmount. Returns whether the editor closed saving.
+    ''' given at 22%; the revenue or cost line carries lineAmount; alsoType types more in the entry's control before saving.
+    ''' Returns whether the editor closed saving.
     ''' </summary>
-    Friend Shared Function WriteInvoice(ui As UiDriver, feature As Feature, ledger As Ledger, tipo As Short, imponibile As Double, lineAmount As Double) As Boolean
+    Friend Shared Function WriteInvoice(ui As UiDriver, feature As Feature, ledger As Ledger, tipo As Short, imponibile As Double, lineAmount As Double,
+                                        Optional alsoType As Action(Of Control) = Nothing) As Boolean
         Dim saved As Boolean
         Dim sale = (tipo = 2)
         Dim imposta = Math.Round(imponibile * 0.22, 2)
@@ -81,6 +83,7 @@ Public Class RegistrazioniTests
                 Next
                 Dim iva = UiDriver.Ctl(Of GridEX)(UiDriver.Ctl(Of Object)(dc, "IVA"), "GridEX")
                 TypeLine(iva, "IdCausaleIVA", ledger.IdIva22, "Imponibile", imponibile)
+                If alsoType IsNot Nothing Then alsoType(dc)
                 UiDriver.ClickCommand(form, "cmdSave")
                 saved = Not form.Visible OrElse form.DialogResult <> DialogResult.None
                 If Not saved Then

@@ -202,7 +202,7 @@ Public Enum ExtendedList
     ManageArticlesList = Articoli
     ManageMagazzini = Magazzini
     ManageVatCausals = CausaliIVA
-    ModalitaPagamento = ModalitàPagamento
+    ModalitaPagamento = Pagamenti
     Modalità_Pagamento = ModalitàPagamento
     ModelliFatture = ModelliContabili
     Ordini = OrdiniClienti
