@@ -420,10 +420,12 @@ Public Class Maintenance
 		End If
 
 		' The connections cached by UpdateCompany stay open across all statements and are
-		' closed only here. This also happens when nothing needed upgrading.
+		' closed only here, and dropped from the cache so a later run opens them again. This also
+		' happens when nothing needed upgrading.
 		For Each con As TurboDBConnection In m_DP.Connections.Values
 			con.Close()
 		Next
+		m_DP.Connections.Clear()
 
 	End Sub
 

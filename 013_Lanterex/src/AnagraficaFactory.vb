@@ -61,8 +61,7 @@ Friend Class AnagraficaFactory : Inherits Factory
                         Dim existingAccount As Data.companyDataSet.AnagraficheRow = Nothing
                         ' Matching order is PartitaIVA, then CodiceFiscale, then
                         ' RagioneSociale1. Each later search runs only when the earlier ones
-                        ' found nothing. An empty key is still searched and matches a record
-                        ' whose column is empty or null.
+                        ' found nothing. An empty key identifies nothing and matches no record.
                         If iPartitaIvaIndex <> -1 Then
                             existingAccount = Me.PerformSearch("PartitaIVA", importRow(iPartitaIvaIndex).ToString)
                         End If
@@ -173,9 +172,11 @@ Friend Class AnagraficaFactory : Inherits Factory
 
     ''' <summary>
     ''' Linear, case-insensitive scan that returns the first match in table order. ToUpper uses
-    ''' the current culture, and a null column value compares as an empty string.
+    ''' the current culture. An empty value matches nothing, so a null column value, which
+    ''' compares as an empty string, is never a match.
     ''' </summary>
     Private Function PerformSearch(column As String, value As String) As Data.companyDataSet.AnagraficheRow
+        If String.IsNullOrEmpty(value) Then Return Nothing
         For Each r As Data.companyDataSet.AnagraficheRow In ImportEngine.DataProvider.CompanyDataSet.Anagrafiche
             If r(column).ToString.ToUpper = value.ToUpper Then
                 Return r

@@ -781,7 +781,9 @@ Partial Class ImportWizard
             gridPreview.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.DisplayedCells
             gridPreview.ReadOnly = False
             gridPreview.Columns.Clear()
-            gridPreview.AutoSize = True
+            ' Not under Mono, whose grid, docked to fill and wider in its columns than its panel,
+            ' resizes and repaints itself without end.
+            gridPreview.AutoSize = Type.GetType("Mono.Runtime") Is Nothing
             gridPreview.AutoGenerateColumns = True
             BindingSource.DataSource = m_sourceTable
             ' Under Mono the grid makes its columns only when its own DataSource is set, not when

@@ -413,9 +413,9 @@ Namespace DataImport
                 ' Splits one source string into equal pieces, one per destination field. The
                 ' Double quotient is rounded to even when stored in an Integer. Length 10 over 3
                 ' fields gives 3, so the pieces are characters 1-3, 4-6 and 7-9, and the tenth is
-                ' dropped. Length 11 over 2 gives 6, so the pieces are 1-6 and 7-11. A length of
-                ' at most half the field count gives 0, and no field is set.
-                y = Len(x) / i
+                ' dropped. Length 11 over 2 gives 6, so the pieces are 1-6 and 7-11. A null, or a
+                ' length of at most half the field count, gives 0, and no field is set.
+                y = If(IsDBNull(x), 0, Len(x)) / i
 
                 If y > 0 Then
                   Dim idx As Short = 1
