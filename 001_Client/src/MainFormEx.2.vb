@@ -185,6 +185,8 @@ Partial Friend Class MainFormEx
         End If
         ' The collection is rebuilt on every call, after the first-call flag has been taken.
         mFeatures = New FeaturesCollection()
+        ' The year box starts at the year a new journal shows (LibroGiornale: the current year).
+        cmdYear.Value = Now.Year
         ' The reading-pane toggle mirrors whether the grid preview is currently open.
         cmdQuickReadingPane.IsChecked = Not advancedGrid.PreviewClosed
 
@@ -197,7 +199,7 @@ Partial Friend Class MainFormEx
         '--------------------------------------------------
         Dim initCommand As String = String.Empty
 
-        If created Then
+        If created OrElse mCurrentFeature Is Nothing Then
             If (GenericTools.Preferenze.RicordaPosizione) Then
                 If Not String.IsNullOrEmpty(ActiveUser.UltimaFeature) Then
                     initCommand = ActiveUser.UltimaFeature
@@ -212,8 +214,8 @@ Partial Friend Class MainFormEx
                 initCommand = ExtendedList.Clienti.ToString
             End If
         Else
-            ' On a repeat call this relies on mCurrentFeature having been set by the previous
-            ' OnCurrentFeatureChanged.
+            ' On a repeat call with a section shown (mCurrentFeature, set by OnCurrentFeatureChanged);
+            ' with none shown yet the start section is chosen as on the first call.
             initCommand = mCurrentFeature.Tag.ToString
         End If
 

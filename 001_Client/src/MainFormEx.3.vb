@@ -322,6 +322,8 @@ Partial Friend Class MainFormEx
                             Checked = e.Command
 
                             Me.OnCurrentFeatureChanged(selectedFeature)
+                            ' The year box shows the year of the journal in view.
+                            If TypeOf selectedFeature Is LibroGiornale Then cmdYear.Value = CType(selectedFeature, LibroGiornale).Year
 
                         End If
 

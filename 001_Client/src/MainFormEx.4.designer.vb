@@ -42,6 +42,7 @@ Partial Class MainFormEx
         Me.Preferenze1 = New Janus.Windows.UI.CommandBars.UICommand("cmdPreferenze")
         Me.Separator2 = New Janus.Windows.UI.CommandBars.UICommand("Separator")
         Me.cmdAziende1 = New Janus.Windows.UI.CommandBars.UICommand("cmdAziende")
+        Me.cmdSpecial1 = New Janus.Windows.UI.CommandBars.UICommand("cmdSpecial")
         Me.Separator3 = New Janus.Windows.UI.CommandBars.UICommand("Separator")
         Me.Sincronizza1 = New Janus.Windows.UI.CommandBars.UICommand("cmdSincronizza")
         Me.Separator4 = New Janus.Windows.UI.CommandBars.UICommand("Separator")
@@ -511,7 +512,7 @@ Partial Class MainFormEx
         '
         Me.Comandi.AllowClose = Janus.Windows.UI.InheritableBoolean.[False]
         Me.Comandi.CommandManager = Me.cmdManager
-        Me.Comandi.Commands.AddRange(New Janus.Windows.UI.CommandBars.UICommand() {Me.cmdPreferiti1, Me.Separator1, Me.Vendite1, Me.Acquisti1, Me.Magazzino1, Me.Contabilità1, Me.Tabelle1, Me.UiCommand2, Me.Preferenze1, Me.Separator2, Me.cmdAziende1, Me.Separator3, Me.Sincronizza1, Me.Separator4, Me.Informazioni1})
+        Me.Comandi.Commands.AddRange(New Janus.Windows.UI.CommandBars.UICommand() {Me.cmdPreferiti1, Me.Separator1, Me.Vendite1, Me.Acquisti1, Me.Magazzino1, Me.Contabilità1, Me.Tabelle1, Me.UiCommand2, Me.Preferenze1, Me.Separator2, Me.cmdAziende1, Me.cmdSpecial1, Me.Separator3, Me.Sincronizza1, Me.Separator4, Me.Informazioni1})
         Me.Comandi.FloatingLocation = New System.Drawing.Point(-91, 132)
         Me.Comandi.FloatingSize = New System.Drawing.Size(661, 53)
         Me.Comandi.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -585,6 +586,11 @@ Partial Class MainFormEx
         '
         Me.cmdAziende1.Key = "cmdAziende"
         Me.cmdAziende1.Name = "cmdAziende1"
+        '
+        'cmdSpecial1
+        '
+        Me.cmdSpecial1.Key = "cmdSpecial"
+        Me.cmdSpecial1.Name = "cmdSpecial1"
         '
         'Separator3
         '
@@ -800,7 +806,8 @@ Partial Class MainFormEx
         '
         'cmdSpecial
         '
-        Me.cmdSpecial.CommandType = Janus.Windows.UI.CommandBars.CommandType.DomainUpDown
+        Me.cmdSpecial.CommandType = Janus.Windows.UI.CommandBars.CommandType.ControlContainer
+        Me.cmdSpecial.Control = Me.cmdYear
         Me.cmdSpecial.ControlWidth = 50
         Me.cmdSpecial.IsEditableControl = Janus.Windows.UI.InheritableBoolean.[True]
         Me.cmdSpecial.Key = "cmdSpecial"

@@ -7,6 +7,7 @@ Partial Class MainFormEx
     Private mCurrentFeaturesList As Lanterex.Features.FeaturesList
     Private mPersistForm As Lanterex.Forms.PersistForm
     Friend WithEvents cmdAziende1 As Janus.Windows.UI.CommandBars.UICommand
+    Friend WithEvents cmdSpecial1 As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents Separator6 As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents Facebook1 As Janus.Windows.UI.CommandBars.UICommand
     Friend WithEvents Twitter1 As Janus.Windows.UI.CommandBars.UICommand

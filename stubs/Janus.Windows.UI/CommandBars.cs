@@ -739,9 +739,32 @@ namespace Janus.Windows.UI.CommandBars
     /// <summary>Builds ToolStrip items for commands and keeps them in step.</summary>
     internal static class CommandItems
     {
+        private static readonly System.Runtime.CompilerServices.ConditionalWeakTable<Control, ControlHost> Hosts = new System.Runtime.CompilerServices.ConditionalWeakTable<Control, ControlHost>();
+
+        /// <summary>
+        /// One host a control, never finalized (Mono's host disposes its control also from the finalizer thread),
+        /// as wide as its command asks (Mono sizes a host by its control's preferred size, an up-down's spinner only).
+        /// </summary>
+        private sealed class ControlHost : ToolStripControlHost
+        {
+            public int CommandWidth;
+            public ControlHost(Control c) : base(c) { GC.SuppressFinalize(this); }
+            public override Size GetPreferredSize(Size constrainingSize) { return new Size(CommandWidth > 0 ? CommandWidth : Control.Width, Control.Height); }
+        }
+
         public static ToolStripItem Create(UICommand link, UICommandManager m, bool inMenu, UIContextMenu menu)
         {
             if (link.CommandType == CommandType.Separator) return new ToolStripSeparator { Tag = link };
+            // A control container shows its command's control (Control) on the bar, ControlWidth wide.
+            var hosted = link.CommandType == CommandType.ControlContainer ? link.Control ?? link.BaseCommand.Control : null;
+            if (hosted != null)
+            {
+                var host = Hosts.GetValue(hosted, c => new ControlHost(c));
+                host.CommandWidth = link.ControlWidth > 0 ? link.ControlWidth : link.BaseCommand.ControlWidth;
+                host.Tag = link;
+                Sync(host, m);
+                return host;
+            }
             ToolStripItem item;
             var children = link.EffectiveCommands;
             bool container = children.Count > 0 || link.CommandType == CommandType.ContainerMenu || link.CommandType == CommandType.PopupContainer;
@@ -808,6 +831,7 @@ namespace Janus.Windows.UI.CommandBars
             item.Available = c.IsVisible;
             if (c.CommandType == CommandType.Separator) return;
             item.Enabled = c.IsEnabled;
+            if (item is ToolStripControlHost) return;
             item.Text = c.Text;
             item.ToolTipText = c.ToolTipText;
             var img = c.Image;
