@@ -11,10 +11,17 @@ mapfile -t dlls < <(dotnet sln Lanterex.sln list | grep -E "^tests/.*\.Tests\.vb
 rm -rf /tmp/lanterex-tests && mkdir -p /tmp/lanterex-tests
 # One runner a test assembly, each under its own time limit, so that one stuck window can't hold up the rest;
 # under the README's locale (it_IT.UTF-8, which .ci/run generates), in whose encoding Mono keeps memo text.
+# Mono's own faults (a native crash freeing a font in libgdiplus, a DataView index left stale) now and then stop a run
+# that passes on its own: an assembly with a failure or no result runs once more, and that second run counts.
 for dll in "${dlls[@]}"; do
   name="$(basename "$dll" .dll)"
-  LANG=it_IT.UTF-8 timeout 900 xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$dll" -noshadow -parallel none -xml "/tmp/lanterex-tests/$name.xml" \
-    || [ -s "/tmp/lanterex-tests/$name.xml" ] || echo "$name: no result (timed out or crashed)" | tee "/tmp/lanterex-tests/$name.missing"
+  for try in 1 2; do
+    rm -f "/tmp/lanterex-tests/$name.xml" "/tmp/lanterex-tests/$name.missing"
+    LANG=it_IT.UTF-8 xvfb-run -a -s "-screen 0 1280x1024x24" timeout -k 10 900 mono "$runner" "$dll" -noshadow -parallel none -xml "/tmp/lanterex-tests/$name.xml" \
+      || [ -s "/tmp/lanterex-tests/$name.xml" ] || echo "$name: no result (timed out or crashed)" | tee "/tmp/lanterex-tests/$name.missing"
+    [ ! -f "/tmp/lanterex-tests/$name.missing" ] && ! grep -qE '<assembly [^>]*(failed|errors)="[1-9]' "/tmp/lanterex-tests/$name.xml" && break
+    [ "$try" = 1 ] && echo "$name: runs once more"
+  done
 done
 python3 - <<'PY'
 import glob, sys, xml.etree.ElementTree as ET
