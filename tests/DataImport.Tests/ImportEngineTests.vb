@@ -55,18 +55,7 @@ Public Class ImportEngineTests
     ''' a new company, and puts in each source table the rows the read of the older database returns.
     ''' </summary>
     Private Function PrepareImport(companyName As String, ByRef companyId As Integer) As LanterexImport
-        Dim xmlPath = Path.Combine(mFolder, Guid.NewGuid().ToString("N") & ".xml")
-        File.WriteAllText(xmlPath, String.Format(Definition, Path.Combine(mFolder, "stampe-assenti")))
-
-        Using dp As New DataProvider(mFolder)
-            companyId = dp.NewCompany(companyName)
-        End Using
-
-        Dim ai As New LanterexImport()
-        ai.XmlPath = xmlPath
-        ai.ReadXml()
-        ai.ApplicationPath = mFolder
-        ai.DestinationCompanyId = companyId
+        Dim ai = ReadDefinition(String.Format(Definition, Path.Combine(mFolder, "stampe-assenti")), companyName, companyId)
 
         Dim app As Application = ai.Reader.Applications("Lanterex 3")
         Dim clienti = SourceOf(app, "Anagrafiche", "Clienti")
@@ -97,6 +86,23 @@ Public Class ImportEngineTests
         listini.Columns.Add("Codice", GetType(Integer))
         listini.Columns.Add("Nome", GetType(String))
         listini.Rows.Add(1, "Listino base")
+        Return ai
+    End Function
+
+    ''' <summary>Reads a definition through LanterexImport, pointed at the data folder and a new company.</summary>
+    Private Function ReadDefinition(definition As String, companyName As String, ByRef companyId As Integer) As LanterexImport
+        Dim xmlPath = Path.Combine(mFolder, Guid.NewGuid().ToString("N") & ".xml")
+        File.WriteAllText(xmlPath, definition)
+
+        Using dp As New DataProvider(mFolder)
+            companyId = dp.NewCompany(companyName)
+        End Using
+
+        Dim ai As New LanterexImport()
+        ai.XmlPath = xmlPath
+        ai.ReadXml()
+        ai.ApplicationPath = mFolder
+        ai.DestinationCompanyId = companyId
         Return ai
     End Function
 
@@ -165,6 +171,44 @@ Public Class ImportEngineTests
             listini.RowFilter = "Nome = 'Listino base'"
             Assert.Equal(0, listini.Count)
             Assert.Equal(2, dp.GetData(DataProvider.DataKeys.Anagrafiche).Count)
+        End Using
+    End Sub
+
+    ''' <summary>A source field the definition splits across two destination fields.</summary>
+    Private Const SplitDefinition As String =
+        "<Imports><Application Id=""1""><Name>Lanterex 3</Name><PrintsPath>{0}</PrintsPath>" &
+        "<ConnectionString>Provider=Microsoft.Jet.OLEDB.4.0;Data Source=1.mdb</ConnectionString><ConnectionType>OLEDB</ConnectionType>" &
+        "<Table><Name>Anagrafiche</Name><ShouldImport>True</ShouldImport>" &
+        "<SourceTable><Name>Clienti</Name><PrimaryKey>Codice</PrimaryKey><SelectCommand>SELECT * FROM Clienti</SelectCommand>" &
+        "<Mapping><SourceField>Ragione</SourceField><DestinationField>RagioneSociale1</DestinationField></Mapping>" &
+        "<Mapping><SourceField>Telefoni</SourceField><DestinationField>Telefono1</DestinationField><DestinationField>Telefono2</DestinationField></Mapping>" &
+        "</SourceTable></Table></Application></Imports>"
+
+    <Fact>
+    Public Sub ANullInASplitFieldGivesEmptyFieldsAndTheImportGoesOn()
+        Dim companyId As Integer
+        Dim ai = ReadDefinition(String.Format(SplitDefinition, mFolder), "Telefoni", companyId)
+        Dim app As Application = ai.Reader.Applications("Lanterex 3")
+        With SourceOf(app, "Anagrafiche", "Clienti")
+            .Columns.Add("Codice", GetType(Integer))
+            .Columns.Add("Ragione", GetType(String))
+            .Columns.Add("Telefoni", GetType(String))
+            .Rows.Add(1, "Senza Telefono Srl", DBNull.Value)
+            .Rows.Add(2, "Due Telefoni Snc", "0212340611")
+        End With
+
+        ai.Engine.Import(app)
+
+        Using dp As New DataProvider(mFolder, companyId)
+            Dim anagrafiche = dp.GetData(DataProvider.DataKeys.Anagrafiche)
+            anagrafiche.Sort = "RagioneSociale1"
+            Assert.Equal(2, anagrafiche.Count)
+            Assert.Equal("Due Telefoni Snc", anagrafiche(0)("RagioneSociale1"))
+            Assert.Equal("02123", anagrafiche(0)("Telefono1"))
+            Assert.Equal("40611", anagrafiche(0)("Telefono2"))
+            Assert.Equal("Senza Telefono Srl", anagrafiche(1)("RagioneSociale1"))
+            Assert.Equal("", anagrafiche(1)("Telefono1").ToString())
+            Assert.Equal("", anagrafiche(1)("Telefono2").ToString())
         End Using
     End Sub
 

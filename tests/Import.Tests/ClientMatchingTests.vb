@@ -25,17 +25,9 @@ Public Class ClientMatchingTests
         Map(mapping, source, "RagioneSociale1", "Ragione sociale")
         Map(mapping, source, "PartitaIVA", "Partita IVA")
         Map(mapping, source, "CodiceFiscale", "Codice fiscale")
-        ImportEngine.Settings.SourceType = ImportEngine.ImportSettings.SourceTypes.Clienti
-        ImportEngine.Settings.OperationType = ImportEngine.ImportSettings.OperationTypes.Both
-        ImportEngine.SourceTable = source
-        ImportEngine.Mapping = mapping
-        Dim done As ImportEngine.ImportDoneEventArgs = Nothing
-        Dim handler As ImportEngine.DoneEventHandler = Sub(s, e) done = e
-        AddHandler ImportEngine.Done, handler
 
-        AnsweringDialogs(Sub() ImportEngine.DoImport())
+        Dim done = ImportClients(source, mapping)
 
-        RemoveHandler ImportEngine.Done, handler
         Assert.Equal(2, done.Added)
         Assert.Equal(1, done.Updated)
         Assert.Equal({"Bianchi Mario", "Verdi Luca"}, anagrafiche.Where(Function(r) r.RowState = DataRowState.Added).Select(Function(r) r.RagioneSociale1).OrderBy(Function(n) n))

@@ -77,4 +77,21 @@ Friend Module ImportTestSupport
         Throw New ArgumentException(field)
     End Sub
 
+    ''' <summary>
+    ''' Imports the source as clients (new and existing) through ImportEngine.DoImport, as the wizard's last step
+    ''' does, and returns what its Done event reports.
+    ''' </summary>
+    Friend Function ImportClients(source As DataTable, mapping As MappingSchemaCollection) As ImportEngine.ImportDoneEventArgs
+        ImportEngine.Settings.SourceType = ImportEngine.ImportSettings.SourceTypes.Clienti
+        ImportEngine.Settings.OperationType = ImportEngine.ImportSettings.OperationTypes.Both
+        ImportEngine.SourceTable = source
+        ImportEngine.Mapping = mapping
+        Dim done As ImportEngine.ImportDoneEventArgs = Nothing
+        Dim handler As ImportEngine.DoneEventHandler = Sub(s, e) done = e
+        AddHandler ImportEngine.Done, handler
+        AnsweringDialogs(Sub() ImportEngine.DoImport())
+        RemoveHandler ImportEngine.Done, handler
+        Return done
+    End Function
+
 End Module

@@ -25,17 +25,9 @@ Public Class ImportTests
         Map(mapping, source, "Cap", "CAP")
         Map(mapping, source, "Telefono1", "Telefono")
         Map(mapping, source, "Email", "Email")
-        ImportEngine.Settings.SourceType = ImportEngine.ImportSettings.SourceTypes.Clienti
-        ImportEngine.Settings.OperationType = ImportEngine.ImportSettings.OperationTypes.Both
-        ImportEngine.SourceTable = source
-        ImportEngine.Mapping = mapping
-        Dim done As ImportEngine.ImportDoneEventArgs = Nothing
-        Dim handler As ImportEngine.DoneEventHandler = Sub(s, e) done = e
-        AddHandler ImportEngine.Done, handler
 
-        AnsweringDialogs(Sub() ImportEngine.DoImport())
+        Dim done = ImportClients(source, mapping)
 
-        RemoveHandler ImportEngine.Done, handler
         Assert.Equal(3, done.Imported)
         Assert.Equal(3, done.Added)
         Dim rows = dp.CompanyDataSet.Anagrafiche.Where(Function(r) r.RowState = DataRowState.Added).OrderBy(Function(r) r.Codice).ToList()
