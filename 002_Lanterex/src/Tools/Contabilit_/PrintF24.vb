@@ -23,6 +23,8 @@ Namespace Tools.Contabilità
         Private xPos As Single = 0
         Private yPos As Single = 0
         Private mPage As Short
+        ''' <summary>The page's printable area, or its bounds in points where Mono leaves that area empty.</summary>
+        Private mArea As RectangleF
 
         ''' <summary>
         ''' Loaded from the process's current directory when the object is built, not from the
@@ -43,8 +45,7 @@ Namespace Tools.Contabilità
             For i As Integer = 1 To 3
                 mPage = i
 
-                ' A new document for each copy, and p is replaced too, because CoordX, CoordY and
-                ' Piede read p.DefaultPageSettings during printing.
+                ' A new document for each copy.
                 p = New Printing.PrintDocument
                 p.PrinterSettings = printer
 
@@ -78,7 +79,11 @@ Namespace Tools.Contabilità
 
             ' The blank form is stretched to the printable area. This must come first so that
             ' every field is drawn on top of it.
-            ev.Graphics.DrawImage(mF24Img, 0, 0, ev.PageSettings.PrintableArea.Width, ev.PageSettings.PrintableArea.Height)
+            mArea = ev.PageSettings.PrintableArea
+            ' Mono leaves that area empty, and places text on its printer's page in points: there the
+            ' whole page is drawn, in points.
+            If mArea.IsEmpty Then ev.Graphics.PageUnit = GraphicsUnit.Point : mArea = New RectangleF(0, 0, ev.PageBounds.Width * 0.72F, ev.PageBounds.Height * 0.72F)
+            ev.Graphics.DrawImage(mF24Img, 0, 0, mArea.Width, mArea.Height)
 
             Intestazione(ev, font)
             Erario(ev, font)
@@ -129,7 +134,7 @@ Namespace Tools.Contabilità
                 Dim blackPen As New Pen(Color.White)
                 ' Whites out everything from the 279 mm line down on the bank copy, so the debit
                 ' account boxes are blank there. Only copy 1 fills them.
-                ev.Graphics.FillRectangle(Brushes.White, Convert(2), CoordY(Convert(279)), p.DefaultPageSettings.PrintableArea.Width, p.DefaultPageSettings.PrintableArea.Height)
+                ev.Graphics.FillRectangle(Brushes.White, Convert(2), CoordY(Convert(279)), mArea.Width, mArea.Height)
 
                 yPos = CoordY(Convert(281))
                 Dim txt As String = "2° COPIA PER LA BANCA/POSTE/CONCESSIONARIO"
@@ -140,7 +145,7 @@ Namespace Tools.Contabilità
 
             ElseIf mPage = 3 Then 'copia agente
 
-                ev.Graphics.FillRectangle(Brushes.White, Convert(2), CoordY(Convert(279)), p.DefaultPageSettings.PrintableArea.Width, p.DefaultPageSettings.PrintableArea.Height)
+                ev.Graphics.FillRectangle(Brushes.White, Convert(2), CoordY(Convert(279)), mArea.Width, mArea.Height)
 
 
                 yPos = CoordY(Convert(281))
@@ -948,9 +953,8 @@ Namespace Tools.Contabilità
             Dim sngTmp2 As Single
             Dim larghezza As Single = Convert(W96DPI_WORKING_WIDTH)
 
-            ' Reads p, so p must already be the document being printed when PrintPage runs. The
-            ' result is rounded to one decimal.
-            sngTmp1 = p.DefaultPageSettings.PrintableArea.Width / larghezza
+            ' Reads mArea, so PrintPage must set it first. The result is rounded to one decimal.
+            sngTmp1 = mArea.Width / larghezza
 
             sngTmp2 = CSng(Math.Round(sngX * sngTmp1, 1))
 
@@ -970,7 +974,7 @@ Namespace Tools.Contabilità
             Dim sngTmp2 As Single
             Dim altezza As Single = Convert(W96DPI_WORKING_HEIGHT)
 
-            sngTmp1 = p.DefaultPageSettings.PrintableArea.Height / altezza
+            sngTmp1 = mArea.Height / altezza
 
             sngTmp2 = CSng(Math.Round(sngY * sngTmp1, 1))
 
