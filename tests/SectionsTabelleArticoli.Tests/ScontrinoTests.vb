@@ -31,6 +31,9 @@ Public Class ScontrinoTests
         Return CInt(GenericTools.DataProvider.GetData(key).Table.Select(filter)(0)("Id"))
     End Function
 
+    ''' <summary>The receipt's total and change the editor shows before Scontrino, one pair a receipt.</summary>
+    Private Shared ReadOnly Shown As New List(Of String)
+
     ''' <summary>Nuovo: the sales reason, the two lines (barcode, quantity, price), the discount, the amount paid, the payment mode; Scontrino, then Salva.</summary>
     Private Shared Function Receipt(causale As Integer, pagamento As Integer, sconto As Decimal) As Action(Of Form)
         Return Sub(f)
@@ -38,7 +41,7 @@ Public Class ScontrinoTests
                    Ui.Field(Of MultiColumnDataBoundCombo)(c, "cboCausale").Value = causale
                    Ui.Field(Of Janus.Windows.UI.Tab.UITab)(c, "tabMovimento").SelectedTab = Ui.Field(Of Janus.Windows.UI.Tab.UITabPage)(c, "tabDettagli")
                    Dim grid = Ui.Field(Of GridEX)(Ui.Field(Of Control)(c, "grdRighe"), "GridEX")
-                   For Each line In {New Object() {"80000222", 1, 10}, New Object() {"80000044", 2, 5}}
+                   For Each line In {New Object() {"80000222", 2, 50}, New Object() {"80000044", 3, 5}}
                        grid.MoveToNewRecord()
                        grid.SetValue("IdArticolo", line(0))
                        grid.SetValue("Quantità", line(1))
@@ -47,8 +50,9 @@ Public Class ScontrinoTests
                    Next
                    Ui.Field(Of UICheckBox)(c, "chkScontrino").Checked = True
                    Ui.Field(Of NumericEditBox)(c, "editSconto").Value = sconto
-                   Ui.Field(Of NumericEditBox)(c, "editVersato").Value = 30
+                   Ui.Field(Of NumericEditBox)(c, "editVersato").Value = 150
                    Ui.Field(Of DataBoundCombo)(c, "cboPagamento").SelectedValue = pagamento
+                   Shown.AddRange({Ui.Field(Of NumericEditBox)(c, "editTotaleScontrino").Text, Ui.Field(Of NumericEditBox)(c, "editResto").Text})
                    Ui.Field(Of UIButton)(c, "btnScontrino").PerformClick()
                    Ui.Press(f, "cmdSave")
                End Sub
@@ -82,18 +86,19 @@ Public Class ScontrinoTests
                End Sub)
 
         Assert.Empty(Ui.Messages)
-        Dim ticket = {"DevOpen(COM3)", "Fisc_Apertura()", "CodiceCassa()", "CodiceCassiere()", "Vendita(12,2; VINO; 22)", "Vendita(10,4; LATTE; 4)"}
+        Assert.Equal({"137,60", "12,40", "130,72", "19,28"}, Shown)
+        Dim ticket = {"DevOpen(COM3)", "Fisc_Apertura()", "CodiceCassa()", "CodiceCassiere()", "Vendita(122; VINO; 22)", "Vendita(15,6; LATTE; 4)"}
         Dim printed As New List(Of String)
         Ui.Run(Sub() printed.AddRange(CType(GenericTools.ECRManager.Controls("f"), AxFISCntrl.AxFISControl).Commands))
-        Assert.Equal(ticket.Concat({"Pagamento(30; Bancomat)", "Fisc_Chiusura()", "DevClose()"}).
-                     Concat(ticket).Concat({"SubTotale()", "Sconto(1,13; )", "Pagamento(30; Bancomat)", "Fisc_Chiusura()", "DevClose()"}), printed)
+        Assert.Equal(ticket.Concat({"Pagamento(150; Bancomat)", "Fisc_Chiusura()", "DevClose()"}).
+                     Concat(ticket).Concat({"SubTotale()", "Sconto(6,88; )", "Pagamento(150; Bancomat)", "Fisc_Chiusura()", "DevClose()"}), printed)
 
         ' Both movements saved as receipts, with their lines, discount, amount paid and payment mode.
         Dim righe = mDb.ReadBack(DataKeys.GiornaleMagazzino)
         Dim saved = mDb.ReadBack(DataKeys.Movimenti).Cast(Of DataRowView).Where(Function(r) Object.Equals(r("Scontrino"), True)).ToList()
         Assert.Equal({0.0, 0.05}, saved.Select(Function(m) CDbl(m("Sconto"))))
         For Each m In saved
-            Assert.Equal(30.0, CDbl(m("ImportoVersato")))
+            Assert.Equal(150.0, CDbl(m("ImportoVersato")))
             Assert.Equal(bancomat, CInt(m("IdModalitaPagamento")))
             Assert.Equal(2, righe.Cast(Of DataRowView).Count(Function(r) Object.Equals(r("IdMovimento"), m("Id"))))
         Next

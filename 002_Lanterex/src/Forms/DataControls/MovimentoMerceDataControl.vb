@@ -205,6 +205,9 @@ Public Class MovimentoMerceDataControl
         AddBinding(editTotaleMerce, "Value", "TotaleMerceIvato")
         AddBinding(editTotaleScontrino, "Value", "TotaleNettoIvato")
         AddBinding(editResto, "Value", "Resto")
+        ' The totals are expressions of the row (lines, discount, amount paid): .NET shows them again at each change of the
+        ' row, Mono's CurrencyManager only while it edits the row, so under Mono they are read again at each change.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then AddHandler Feature.CurrencyManager.ListChanged, AddressOf Totali_ListChanged
 
         With cboNomeArticolo
             .DisplayMember = "Nome"
@@ -1256,6 +1259,14 @@ Public Class MovimentoMerceDataControl
 
     Private Sub editTotaleScontrino_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles editTotaleScontrino.ValueChanged
 
+    End Sub
+
+    Private Sub Totali_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+        If e.ListChangedType = ListChangedType.ItemChanged Then
+            editTotaleMerce.DataBindings("Value").ReadValue()
+            editTotaleScontrino.DataBindings("Value").ReadValue()
+            editResto.DataBindings("Value").ReadValue()
+        End If
     End Sub
 
     Private Sub GridEx_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboArticolo.KeyDown, cboNomeArticolo.KeyDown
