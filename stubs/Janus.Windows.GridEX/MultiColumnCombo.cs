@@ -100,8 +100,8 @@ namespace Janus.Windows.GridEX.EditControls
 
         void OnDataChanged()
         {
-            // keep the value, look its record up again in the new source
-            if (value != null && !(value is DBNull)) SelectItem(FindByValue(value), false, value);
+            // keep the value, look its record up again in the new source and show it
+            if (value != null && !(value is DBNull)) { var item = FindByValue(value); SelectItem(item, item != null, value); }
             else if (selectedItem != null) SelectItem(null, false, null);
         }
 
@@ -125,9 +125,10 @@ namespace Janus.Windows.GridEX.EditControls
             get { return value; }
             set
             {
-                // A bound field without a value stays DBNull, as the program's checks of bound combos expect.
+                // A bound field without a value stays DBNull, as the program's checks of bound combos expect;
+                // a value set before the list is there is kept, and its record shown once the list comes.
                 var item = value is DBNull ? null : FindByValue(value);
-                SelectItem(item, true, item == null ? (value is DBNull ? value : null) : value);
+                SelectItem(item, true, item == null && List != null && !(value is DBNull) ? null : value);
             }
         }
 

@@ -3,7 +3,7 @@ Imports Lanterex.Data.DataProvider
 Imports Lanterex.Features
 Imports Lanterex.Tools
 
-''' <summary>The due-date editor's "Assegno": a cheque made from a due date, written in the company's own town.</summary>
+''' <summary>The due-date editor's "Assegno": a cheque made from a due date, named after its contact (shown by the editor) and written in the company's own town.</summary>
 <Collection("Company database")>
 Public Class AssegnoDaScadenzaTests
 
@@ -14,7 +14,7 @@ Public Class AssegnoDaScadenzaTests
     End Sub
 
     <Fact>
-    Public Sub ACheckMadeFromADueDateIsWrittenInTheCompanysTown()
+    Public Sub ACheckMadeFromADueDateIsNamedAfterItsContactAndWrittenInTheCompanysTown()
         mDb.Fresh()
         Dim dp = GenericTools.DataProvider
         Dim preferenze = dp.GetData(DataKeys.Preferenze)(0)
@@ -32,6 +32,7 @@ Public Class AssegnoDaScadenzaTests
         ui.WhileShowing(Of Form)(
             Sub() scadenze.Edit(scadenze.CurrentRow, TemplateEditMode.Edit, True, True),
             Sub(editor)
+                Assert.Equal("Bianchi Spa", editor.Controls.Find("cboAnagrafica", True).OfType(Of Forms.AnagraficaMultiColumnCombo)().Single().Text)
                 ui.WhileShowing(Of Forms.DataForms.AssegnoDataForm)(
                     Sub() UiDriver.ClickCommand(editor, "cmdAssegno"),
                     Sub(assegno)
@@ -44,6 +45,7 @@ Public Class AssegnoDaScadenzaTests
         mDb.Open()
         Dim cheque = GenericTools.DataProvider.GetData(DataKeys.Assegni).Cast(Of DataRowView)().Single()
         Assert.Equal("Bologna", cheque("Località"))
+        Assert.Equal("Bianchi Spa", cheque("IntestatoA"))
     End Sub
 
 End Class
