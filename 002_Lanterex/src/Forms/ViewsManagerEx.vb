@@ -716,6 +716,8 @@ Public Class ViewsManagerEx
             Me.panelPeriodo.Closed = panelPeriodoClosed
             Me.panelStato.Closed = panelStatoIsClosed
             Me.panelRelation.Closed = panelRelationIsClosed
+            ' A section without a relation filter keeps no other section's contacts bound to the combo.
+            If panelRelationIsClosed Then Me.cboRelation.DataSource = Nothing
             Me.panelViste.Closed = panelVisteIsClosed
 
             QuickFilterToggleEventHandlers()
