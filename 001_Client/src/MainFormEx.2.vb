@@ -380,6 +380,8 @@ Partial Friend Class MainFormEx
                 Operazioni.Commands(cmdDelete.Key).Enabled = InheritableBoolean.False
             End If
 
+            ' Esporta/Importa, disabled by a start on a section without command, is offered in every section.
+            Operazioni.Commands(cmdExport.Key).Enabled = InheritableBoolean.True
             If .Supports(SupportedCommands.ExportToExcel) Then
                 Operazioni.Commands(cmdExport.Key).Commands(cmdExportToExcel.Key).Enabled = InheritableBoolean.True
             Else

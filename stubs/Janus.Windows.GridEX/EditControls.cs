@@ -282,7 +282,9 @@ namespace Janus.Windows.GridEX.EditControls
     /// <summary>An up-down box for whole numbers.</summary>
     public class IntegerUpDown : NumericUpDown
     {
-        public IntegerUpDown() { DecimalPlaces = 0; Minimum = int.MinValue; Maximum = int.MaxValue; base.Value = 0; }
+        // Mono docks its text box (Fill) before its spinner (Right), so the box runs under the spinner and a number aligned
+        // right loses its last digits there: the spinner docks first (Windows docks neither).
+        public IntegerUpDown() { DecimalPlaces = 0; Minimum = int.MinValue; Maximum = int.MaxValue; base.Value = 0; if (Controls.Count > 0 && Controls[0].Dock == DockStyle.Right) Controls[0].SendToBack(); }
         public VisualStyle VisualStyle { get; set; } = VisualStyle.Office2007;
         public UpDownStyle UpDownStyle { get; set; }
         public bool ControlStyle { get; set; }

@@ -147,6 +147,8 @@ namespace Janus.Windows.UI.CommandBars
         private object mTag;
         private Shortcut mShortcut = Shortcut.None;
         private InheritableBoolean mVisible, mEnabled, mChecked;
+        private static long sEnabledSettings;
+        private long mEnabledSetting;
         private CommandType? mCommandType;
         private CommandStyle mCommandStyle;
         private readonly UICommandCollection mCommands;
@@ -256,7 +258,7 @@ namespace Janus.Windows.UI.CommandBars
         public InheritableBoolean Enabled
         {
             get { return mEnabled; }
-            set { mEnabled = value; Changed(); }
+            set { mEnabled = value; mEnabledSetting = ++sEnabledSettings; Changed(); }
         }
 
         public InheritableBoolean Checked
@@ -279,10 +281,14 @@ namespace Janus.Windows.UI.CommandBars
             get { return Inherit.Resolve(mVisible, true) && (Base == null || Base.IsVisible); }
         }
 
+        /// <summary>
+        /// Enabled: a link follows its own setting unless its base command was set later (a setting of the manager's command
+        /// reaches all its links), and is never enabled while its base command is not.
+        /// </summary>
         [Browsable(false)]
         public bool IsEnabled
         {
-            get { return Inherit.Resolve(mEnabled, true) && (Base == null || Base.IsEnabled); }
+            get { var b = Base; return (b != null && b.mEnabledSetting > mEnabledSetting || Inherit.Resolve(mEnabled, true)) && (b == null || b.IsEnabled); }
         }
 
         /// <summary>The child commands (for a link: its base command's, when it has none of its own).</summary>
