@@ -204,7 +204,7 @@ Partial Friend Class MainFormEx
                 If Not String.IsNullOrEmpty(ActiveUser.UltimaFeature) Then
                     initCommand = ActiveUser.UltimaFeature
                     ' Preferences is never used as the starting area; it falls back to Clienti.
-                    If initCommand = "Preferenze" Then
+                    If initCommand = ExtendedList.Preferenze.ToString Then
                         initCommand = ExtendedList.Clienti.ToString
                     End If
                 Else

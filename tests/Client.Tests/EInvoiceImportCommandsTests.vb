@@ -1,4 +1,4 @@
-''' <summary>The e-invoice Importa and Scarica commands of the main window's Operazioni bar.</summary>
+''' <summary>The e-invoice Importa and Scarica commands of the main window's Operazioni bar, and its Excel export.</summary>
 Public Class EInvoiceImportCommandsTests
 
     <Fact>
@@ -11,6 +11,7 @@ Public Class EInvoiceImportCommandsTests
                        Assert.Equal(Janus.Windows.UI.InheritableBoolean.True, export(s.Main.cmdExportFatturaElettronica.Key).Enabled)
                        Assert.Equal(Janus.Windows.UI.InheritableBoolean.True, export(s.Main.cmdImportFatturaElettronica.Key).Enabled)
                        Assert.Equal(Janus.Windows.UI.InheritableBoolean.True, export(s.Main.cmdScaricaFatturaElettronica.Key).Enabled)
+                       Assert.Equal(Janus.Windows.UI.InheritableBoolean.True, export(s.Main.cmdExportToExcel.Key).Enabled)
                    Next
                End Sub)
     End Sub

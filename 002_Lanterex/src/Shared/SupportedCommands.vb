@@ -20,13 +20,15 @@ Namespace Features
         PrintLabels = 13
         PrintMerge = 14
         Templates = 15
+        ' The e-invoice export and import: Feature.New switches it off, the invoice features switch it on.
         Export = 16
         Import = 17
         Attachments = 18
         Find = 19
         Filters = 20
         ReadingPane = 21
-        FatturaElettronicaExport = 22
+        ' The list's export to Excel: on, unless a feature (Preferenze) switches it off.
+        GridExport = 22
         ' The grid's in-place adding and editing (MainFormEx: separate from the toolbar's Inserimento/Modifica).
         GridAddNew = 23
         GridEdit = 24
@@ -54,8 +56,8 @@ Namespace Features
         LabelsPrint = PrintLabels
         StampaUnione = PrintMerge
         UtilizzoModelli = Templates
-        GridExport = Export
-        ExportToExcel = Export
+        ExportToExcel = GridExport
+        FatturaElettronicaExport = Export
         ImportFatturaElettronica = FatturaElettronicaExport
         Filtri = Filters
         Searching = Find
