@@ -2,8 +2,20 @@ Imports Lanterex.Data
 Imports Lanterex.Data.DataProvider
 Imports Lanterex.Tools
 
-''' <summary>The e-invoice commands of the main window's Operazioni bar.</summary>
+''' <summary>The e-invoice commands of the main window's Operazioni bar, and its Excel export.</summary>
+<TestCaseOrderer("Client.Tests.EInvoiceTests+SendFirst", "Client.Tests")>
 Public Class EInvoiceTests
+
+    ''' <summary>
+    ''' The send test first: the commands test leaves the invoice lists' editors bound while the lists are empty, and under
+    ''' Mono a document added beside such a list, or changed by the send, is written into again by that editor midway.
+    ''' </summary>
+    Public Class SendFirst
+        Implements Xunit.Sdk.ITestCaseOrderer
+        Public Function OrderTestCases(Of T As Xunit.Abstractions.ITestCase)(ByVal cases As IEnumerable(Of T)) As IEnumerable(Of T) Implements Xunit.Sdk.ITestCaseOrderer.OrderTestCases
+            Return cases.OrderBy(Function(c) c.TestMethod.Method.Name <> NameOf(SendCommand_UploadsTheSelectedInvoiceWithAnEnabledKey)).ToList()
+        End Function
+    End Class
 
     <Fact>
     Public Sub SendCommand_UploadsTheSelectedInvoiceWithAnEnabledKey()
@@ -66,6 +78,21 @@ Public Class EInvoiceTests
             Assert.True(File.Exists(Path.Combine(sdiFolder, "inviate", doc.IdentificativoSdi & ".xml")))
             Assert.Equal(CInt(Global.FatturaElettronica.WebService.Core.SdiResultStatus.PresoInCarico), doc.StatoSdi)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceSectionsChosen_ImportaAndScaricaAreEnabledBesideTheExport()
+        Dim s = ClientSession.Current
+        Ui.Run(Sub()
+                   For Each section In {Lanterex.Features.ExtendedList.FattureAccompagnatorie, Lanterex.Features.ExtendedList.FattureDifferiteFornitori}
+                       SectionTests.Choose(s, section)
+                       Dim export = s.Main.Operazioni.Commands(s.Main.cmdExport.Key).Commands
+                       Assert.Equal(Janus.Windows.UI.InheritableBoolean.True, export(s.Main.cmdExportFatturaElettronica.Key).Enabled)
+                       Assert.Equal(Janus.Windows.UI.InheritableBoolean.True, export(s.Main.cmdImportFatturaElettronica.Key).Enabled)
+                       Assert.Equal(Janus.Windows.UI.InheritableBoolean.True, export(s.Main.cmdScaricaFatturaElettronica.Key).Enabled)
+                       Assert.Equal(Janus.Windows.UI.InheritableBoolean.True, export(s.Main.cmdExportToExcel.Key).Enabled)
+                   Next
+               End Sub)
     End Sub
 
 End Class
