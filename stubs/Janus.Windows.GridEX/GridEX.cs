@@ -320,7 +320,14 @@ namespace Janus.Windows.GridEX
         void Cm_ListChanged(object sender, ListChangedEventArgs e)
         {
             if (bindingSuspended > 0) { dirty = true; return; }
-            if (e.ListChangedType == ListChangedType.ItemChanged) { InvalidateRows(); return; }
+            if (e.ListChangedType == ListChangedType.ItemChanged)
+            {
+                // A hidden record that the filter takes now (a lookup filled in after its add) is shown.
+                var f = rootTable.FilterCondition; GridEXRow r;
+                if (f != null && !f.IsEmpty && e.NewIndex >= 0 && e.NewIndex < list.Count && rowCache.TryGetValue(KeyOf(list[e.NewIndex]), out r) && r.RowIndex < 0 && f.Evaluate(r)) OnDataShapeChanged();
+                else InvalidateRows();
+                return;
+            }
             if (e.ListChangedType == ListChangedType.PropertyDescriptorAdded || e.ListChangedType == ListChangedType.PropertyDescriptorDeleted || e.ListChangedType == ListChangedType.PropertyDescriptorChanged) return;
             if (e.ListChangedType == ListChangedType.Reset) { rowCache.Clear(); if (list != null && cm != null && !ReferenceEquals(list, cm.List)) { list = cm.List; bindingList = list as IBindingList; } }
             OnDataShapeChanged();

@@ -45,6 +45,7 @@ Friend NotInheritable Class ClientSession
                           "<item><title>Nuova versione</title><link>http://blog.software-house.example/nuova-versione</link>" &
                           "<description>Le novità della versione.</description><pubDate>Mon, 14 Dec 2026 09:00:00 +0100</pubDate></item></channel></rss>")
         Dim cleanUp As EventHandler = Sub()
+                                          Ui.Stop()
                                           File.Delete(FeedFile)
                                           If Directory.Exists(Folder) Then Directory.Delete(Folder, True)
                                       End Sub

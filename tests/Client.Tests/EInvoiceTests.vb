@@ -3,19 +3,7 @@ Imports Lanterex.Data.DataProvider
 Imports Lanterex.Tools
 
 ''' <summary>The e-invoice commands of the main window's Operazioni bar, and its Excel export.</summary>
-<TestCaseOrderer("Client.Tests.EInvoiceTests+SendFirst", "Client.Tests")>
 Public Class EInvoiceTests
-
-    ''' <summary>
-    ''' The send test first: the commands test leaves the invoice lists' editors bound while the lists are empty, and under
-    ''' Mono a document added beside such a list, or changed by the send, is written into again by that editor midway.
-    ''' </summary>
-    Public Class SendFirst
-        Implements Xunit.Sdk.ITestCaseOrderer
-        Public Function OrderTestCases(Of T As Xunit.Abstractions.ITestCase)(ByVal cases As IEnumerable(Of T)) As IEnumerable(Of T) Implements Xunit.Sdk.ITestCaseOrderer.OrderTestCases
-            Return cases.OrderBy(Function(c) c.TestMethod.Method.Name <> NameOf(SendCommand_UploadsTheSelectedInvoiceWithAnEnabledKey)).ToList()
-        End Function
-    End Class
 
     <Fact>
     Public Sub SendCommand_UploadsTheSelectedInvoiceWithAnEnabledKey()
@@ -26,6 +14,9 @@ Public Class EInvoiceTests
             sdi.EnableKey("chiave-client-0001")
             Dim doc As companyDataSet.DocumentiRow = Nothing
             Ui.Run(Sub()
+                       ' The sales invoices' list opened while empty, then the invoice comes in beside it.
+                       SectionTests.Choose(s, Lanterex.Features.ExtendedList.FattureAccompagnatorie)
+                       Assert.Equal(0, s.Main.GridEX.RowCount)
                        Dim dp = GenericTools.DataProvider
                        Dim p = GenericTools.Preferenze()
                        p.RagioneSociale1 = "Azienda di prova" : p.IsPersonaGiuridica = True : p.PartitaIVA = "01234567897" : p.CodiceFiscale = "01234567897"
@@ -74,7 +65,8 @@ Public Class EInvoiceTests
                        SectionTests.Choose(s, Lanterex.Features.ExtendedList.FattureAccompagnatorie)
                        s.Main.cmdInviaFatturaElettronica.InvokeOnClick()
                    End Sub)
-            Ui.WaitFor(Function() Not doc.IsIdentificativoSdiNull)
+            ' The send ends with its report, a modal window: the next steps come after it is closed.
+            Ui.WaitFor(Function() Not doc.IsIdentificativoSdiNull AndAlso Not Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Modal))
             Assert.True(File.Exists(Path.Combine(sdiFolder, "inviate", doc.IdentificativoSdi & ".xml")))
             Assert.Equal(CInt(Global.FatturaElettronica.WebService.Core.SdiResultStatus.PresoInCarico), doc.StatoSdi)
         End Using

@@ -21,6 +21,7 @@ Friend NotInheritable Class Ui
     Private Shared ReadOnly mReady As New ManualResetEvent(False)
     Private Shared ReadOnly mLock As New Object
     Private Shared mMarshal As Control
+    Private Shared mThread As Thread
     Private Shared ReadOnly mAnswered As New HashSet(Of Form)
 
     ''' <summary>Starts the windows' thread at the first step.</summary>
@@ -40,6 +41,20 @@ Friend NotInheritable Class Ui
             t.SetApartmentState(ApartmentState.STA)
             t.Start()
             mReady.WaitOne()
+            mThread = t
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' Ends the windows' thread (its windows closed, its message loop ended), so that the test domain's unload, which
+    ''' aborts the threads left, does not abort it midway and wait on the exit that its window's error then calls.
+    ''' </summary>
+    Friend Shared Sub [Stop]()
+        SyncLock mLock
+            If mThread Is Nothing Then Return
+            mMarshal.Invoke(New MethodInvoker(AddressOf Application.ExitThread))
+            mThread.Join()
+            mThread = Nothing
         End SyncLock
     End Sub
 
@@ -49,6 +64,9 @@ Friend NotInheritable Class Ui
         Dim failure As Exception = Nothing
         mMarshal.Invoke(New MethodInvoker(Sub()
                                               Try
+                                                  ' Under the windows' own context, as a click in the program (the invoke brings the test thread's), so
+                                                  ' that what the steps await goes on in this thread.
+                                                  SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
                                                   steps()
                                               Catch ex As TargetInvocationException
                                                   failure = ex.InnerException

@@ -122,6 +122,9 @@ Partial Public Class DataControl
         End Get
         Set(ByVal Value As Boolean)
             mAllowEdit = Value
+            ' Under Mono a binding writes back the value it has just shown, also while the list is still adding or
+            ' changing that row (a list opened while empty moves to the first row added): a read-only editor writes nothing.
+            If Not Value AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then StopWriting(Me)
             ' Raised on every assignment, even when the value does not change, unlike
             ' UseTabBackground.
             Me.OnAllowEditChanged()
@@ -129,6 +132,15 @@ Partial Public Class DataControl
     End Property
 
     Protected Overridable Sub OnAllowEditChanged()
+    End Sub
+
+    Private Shared Sub StopWriting(ByVal parent As Control)
+        For Each c As Control In parent.Controls
+            For Each bind As Binding In c.DataBindings
+                bind.DataSourceUpdateMode = DataSourceUpdateMode.Never
+            Next
+            StopWriting(c)
+        Next
     End Sub
 
     Protected Sub AddBinding(ByVal control As Control, ByVal propertyName As String, ByVal dataMember As String)
