@@ -772,8 +772,10 @@ namespace FenviRia.TurboDB
         /// <param name="dstSchemaTable"></param>
         private void CheckColumnMappingsWithSchemaTable(DataTable srcSchemaTable, DataTable dstSchemaTable )
         {
-            // Schema rows carry ColumnOrdinal counted from 1, so 1 is subtracted; for example, a
-            // ColumnOrdinal of 3 becomes mapping ordinal 2.
+            // TurboDB schema rows carry ColumnOrdinal counted from 1, so 1 is subtracted; for
+            // example, a ColumnOrdinal of 3 becomes mapping ordinal 2. Source schema rows from a
+            // standard data reader (one without the TurboDBType column) are already zero-based.
+            int sourceOrigin = srcSchemaTable != null && srcSchemaTable.Columns.Contains("TurboDBType") ? 1 : 0;
             foreach( TurboDBBulkCopyColumnMapping pair in this.columnMappings ) 
             {
                 // step1: we firstly validate the source column in our pair
@@ -794,7 +796,7 @@ namespace FenviRia.TurboDB
                         string columnName   =  (string)row["ColumnName"];
                         // The cast to int requires the schema column to hold a boxed Int32; any
                         // other numeric type throws InvalidCastException.
-                        int         ordinal =  (int) row["ColumnOrdinal"] - 1;
+                        int         ordinal =  (int) row["ColumnOrdinal"] - sourceOrigin;
 
                         // A name match fills a missing ordinal or must agree with the ordinal
                         // already given, and an ordinal match does the same for the name.
