@@ -255,7 +255,7 @@ namespace FenviRia.TurboDB {
                     throw new TurboDBException(connection.Implementation.Handle, handle, "Preparing statement: " + this.commandText, hResult);
                 }
             } catch {
-                TurboDBEngine.TdbStmtUnprepare(handle);
+                Unprepare();
                 throw;
             }
         }
