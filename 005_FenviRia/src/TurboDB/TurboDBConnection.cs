@@ -344,7 +344,10 @@ namespace FenviRia.TurboDB {
 						// Double quotes inside the table name are doubled before quoting. For
 						// example, My"Tab becomes "My""Tab". The column metadata is read from the
 						// reader's schema table for a select over the whole table.
-						DataTable tst = new TurboDBCommand (String.Format ("select * from \"{0}\"", tableName.Replace ("\"", "\"\"")), this).ExecuteReader ().GetSchemaTable ();
+						DataTable tst;
+						using (TurboDBCommand schemaCommand = new TurboDBCommand (String.Format ("select * from \"{0}\"", tableName.Replace ("\"", "\"\"")), this))
+						using (IDataReader schemaReader = schemaCommand.ExecuteReader ())
+							tst = schemaReader.GetSchemaTable ();
 						foreach (DataRow row in tst.Rows) {
 						    // ProviderType is cast back to TurboDBType, so data_type holds the
 						    // enum member name, such as "Integer". Column default is always null.
@@ -427,7 +430,7 @@ namespace FenviRia.TurboDB {
 								// Ordinals are 1-based. For the list "a,b", a gets 1 and b gets 2.
 								col++;
 								// KeyType is always written as 0 here.
-								AddSchemaIndexColumnsRow (dt, restrictionValues [0], restrictionValues [1], colName, col, 0);
+								AddSchemaIndexColumnsRow (dt, restrictionValues [0], name, colName, col, 0);
 							}
 						}
 					}
