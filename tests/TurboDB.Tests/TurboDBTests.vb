@@ -72,6 +72,20 @@ Public Class TurboDBTests
     End Sub
 
     <Fact>
+    Public Sub NullFlagIsReadAgainOnTheNextRow()
+        Insert("Senza note", 1, New Date(2001, 1, 1), True)
+        Execute("INSERT INTO [Clienti] ([Nome], [Note]) VALUES ('Con note', 'Da richiamare')")
+
+        Dim reader As TurboDBDataReader = New TurboDBCommand("SELECT [Nome], [Note] FROM [Clienti] ORDER BY [Id]", m_Connection).ExecuteReader()
+        Assert.True(reader.Read())
+        Assert.True(reader.IsDBNull(1))
+        Assert.True(reader.Read())
+        Assert.False(reader.IsDBNull(1))
+        Assert.Equal("Da richiamare", reader.GetString(1))
+        reader.Close()
+    End Sub
+
+    <Fact>
     Public Sub AdapterFillsAndWritesBackInsertsUpdatesAndDeletes()
         Insert("Rossi", 10, New Date(2001, 1, 1), True)
         Insert("Verdi", 20, New Date(2002, 2, 2), True)

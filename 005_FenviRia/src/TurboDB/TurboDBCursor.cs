@@ -88,6 +88,7 @@ namespace FenviRia.TurboDB {
 			for (int i=0; i<blobs.Length; i++){
 				blobs[i] = null;
 			}
+			lastField = -1;
 			Check(TurboDBEngine.TdbTableGetRecord(tableHdl, recordBuffer, recordSize), "Reading record");
 		}
 		
@@ -157,7 +158,7 @@ namespace FenviRia.TurboDB {
 		public void Close() {
 			TurboDBEngine.TdbTableDelete(tableHdl);
 			this.tableHdl = 0;
-			if ((commandBehavior & CommandBehavior.CloseConnection)==CommandBehavior.CloseConnection){
+			if (connection != null && (commandBehavior & CommandBehavior.CloseConnection)==CommandBehavior.CloseConnection){
 				connection.Close();
 			}
 			this.connection = null;
@@ -662,6 +663,8 @@ namespace FenviRia.TurboDB {
 					retval = GetGuid(i); break;
 				default: 
 					retval = null;
+					lastField = i;
+					wasNull = true;
 					break;
 			}
 			// Each typed getter above sets wasNull and lastField for column i, so this check reads
