@@ -306,7 +306,7 @@ namespace FenviRia.TurboDB {
           isNull = !TurboDBEngine.ReadDate(recordBuffer, recordSet.InternalPosition(i), recordSet.InternalSize(i), recordSet.HasUndefFlag(i), recordSet.TableLevel, out dateTimeVal);
           break;
         case TurboDBType.DateTime:
-          isNull = !TurboDBEngine.ReadDate(recordBuffer, recordSet.InternalPosition(i), recordSet.InternalSize(i), recordSet.HasUndefFlag(i), recordSet.TableLevel, out dateTimeVal);
+          isNull = !TurboDBEngine.ReadTimeStamp(recordBuffer, recordSet.InternalPosition(i), recordSet.InternalSize(i), recordSet.HasUndefFlag(i), recordSet.TableLevel, out dateTimeVal);
           break;
         // Fields that are not date or time types give DateTime.MinValue and are cached as null.
         default:
@@ -355,7 +355,7 @@ namespace FenviRia.TurboDB {
       CheckFieldIndex(i);
       AssertBlobLoaded(i);
       // A null buffer returns the field's total length in bytes, as IDataRecord callers expect.
-      if (buffer == null) return (blobs[i] as byte[]).Length;
+      if (buffer == null) return (blobs[i] is byte[]) ? (blobs[i] as byte[]).Length : 0;
       if (!(blobs[i] is byte[])) throw new InvalidCastException("GetBytes can only read fields of type Blob");
       // Copies at most what remains after fieldOffset. A 100-byte blob read at offset 90 with
       // length 20 copies 10 bytes and returns 10.
@@ -377,7 +377,7 @@ namespace FenviRia.TurboDB {
       CheckFieldIndex(i);
       AssertBlobLoaded(i);
       // A null buffer returns the field's total length in characters.
-      if (buffer == null) return (blobs[i] as string).Length;
+      if (buffer == null) return (blobs[i] is string) ? (blobs[i] as string).Length : 0;
       if (!(blobs[i] is string)) throw new InvalidCastException("GetChars can only read fields of type Memo or WideMemo");
       length = Math.Min(length, (blobs[i] as string).Length - (int)fieldOffset);
       (blobs[i] as string).CopyTo((int)fieldOffset, buffer, bufferOffset, length);
