@@ -204,8 +204,11 @@ namespace FenviRia.TurboDB {
 
 		public TurboDBParameterImpl(TurboDBParameterImpl source) {
 			Initialize(source.parameterName, source.type, source.direction, source.isNullable, source.sourceColumn, source.dataRowVersion, source.parameterValue);
-			// Initialize does not cover this flag, so it is copied separately.
+			// Initialize does not cover these fields, so they are copied separately.
 			sourceColumnNullMapping = source.sourceColumnNullMapping;
+			size = source.size;
+			precision = source.precision;
+			scale = source.scale;
 		}
 		public TurboDBParameterImpl(object value) {
 			Initialize("New Parameter", TurboDBType.String, ParameterDirection.Input, false, "", DataRowVersion.Current, value);
