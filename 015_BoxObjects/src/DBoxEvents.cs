@@ -86,28 +86,6 @@ namespace BoxObjects
         }
 
         /// <summary>
-        /// Called by Dispose: unadvises every sink still attached and lets go of the connection
-        /// point.
-        /// </summary>
-        private void Finalize()
-        {
-            lock (this)
-            {
-                if (this.m_ConnectionPoint == null)
-                {
-                    return;
-                }
-                foreach (DBoxEvents_SinkHelper sinkHelper in this.m_aEventSinkHelpers)
-                {
-                    this.m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
-                }
-                Marshal.ReleaseComObject(this.m_ConnectionPoint);
-                this.m_ConnectionPoint = null;
-                this.m_aEventSinkHelpers = null;
-            }
-        }
-
-        /// <summary>
         /// There is no COM here: the device's connection points are managed objects, which hold
         /// no COM reference count, so releasing one is a no-op (the framework's ReleaseComObject
         /// throws for them). A real COM connection point is still released.
