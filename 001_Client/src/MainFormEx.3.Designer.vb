@@ -1,4 +1,0 @@
-Partial Class MainFormEx
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,6 +1,0 @@
-Namespace Forms.DataControls
-Partial Public Class PreferenzeDataControl
-    Inherits DataControl
-
-End Class
-End Namespace
