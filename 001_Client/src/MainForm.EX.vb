@@ -469,6 +469,7 @@ Partial Friend Class MainFormEx
             browser = browserBlog
         End If
 
+        If browser Is Nothing Then Return
         browser.DocumentText = GetHtmlDocumentText(html).ToString()
 
         If counter > 1 Then
