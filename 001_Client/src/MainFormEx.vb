@@ -24,6 +24,7 @@ Partial Friend Class MainFormEx : Inherits Form
     ''' and nothing is saved.
     ''' </summary>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Dim configError As Exception = Nothing
         If disposing Then
 
             If mPersistForm IsNot Nothing Then
@@ -49,7 +50,7 @@ Partial Friend Class MainFormEx : Inherits Form
                     ' Only the users' table (holding the last section) is written back to the configuration.
                     GenericTools.DataProvider.UpdateConfig(Lanterex.Data.DataProvider.DataKeys.Utenti)
                 Catch ex As Exception
-                    Throw ex
+                    configError = ex
                 End Try
             End If
             ' components is released only after every layout above has been read from it.
@@ -63,6 +64,7 @@ Partial Friend Class MainFormEx : Inherits Form
         End If
         ' The base Dispose runs in both cases, whether disposing is true or false.
         MyBase.Dispose(disposing)
+        If configError IsNot Nothing Then Throw configError
     End Sub
 
     ''' <summary>
