@@ -274,7 +274,7 @@ Namespace Features
         '
       End If
       '
-      MyBase.NewRowEndEdit(row)
+      Return MyBase.NewRowEndEdit(row)
       '
     End Function
 
