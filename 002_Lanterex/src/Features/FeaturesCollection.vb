@@ -174,7 +174,12 @@ Public Class FeaturesCollection
     End Function
 
     Public Sub Remove(ByVal Key As String)
-        Dictionary.Remove(Key)
+        For Each k As Object In Dictionary.Keys
+            If k.ToString() = Key Then
+                Dictionary.Remove(k)
+                Exit For
+            End If
+        Next
     End Sub
 
 #End Region
