@@ -641,7 +641,8 @@ Namespace Features
                 ' The shared type chain is reused here, and the IdModello condition is appended
                 ' after it.
                 Dim sbFatt As Text.StringBuilder = FattDifClienti.GetFatturaDifferitaFilter()
-                sbFatt.Append(" AND Isnull(IdModello,'0') = '0'")
+                sbFatt.Insert(0, "(")
+                sbFatt.Append(") AND Isnull(IdModello,'0') = '0'")
                 Return sbFatt.ToString
             End Get
         End Property
