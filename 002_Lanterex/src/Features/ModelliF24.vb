@@ -67,20 +67,20 @@ Namespace Features
 			row("ProvinciaDomicilio") = az("SedeLegaleProvincia")
 			row("IndirizzoDomicilio") = az("SedeLegaleIndirizzo")
 			' In one branch the birth fields come from the profile; in the other they are set to
-			' DBNull, so no earlier value stays. CodiceFiscale takes PartitaIVA in the first
-			' branch and the profile's CodiceFiscale in the second.
-			If az("IsPersonaGiuridica") Then
+			' DBNull, so no earlier value stays. CodiceFiscale takes the profile's CodiceFiscale in the first
+			' branch and PartitaIVA in the second.
+			If Not az("IsPersonaGiuridica") Then
 				row("DataNascita") = az("DataNascita")
 				row("ComuneNascita") = az("LocalitàNascita")
 				row("ProvinciaNascita") = az("ProvinciaNascita")
         row("Sesso") = az("Sesso")
-        row("CodiceFiscale") = az("PartitaIVA")
+        row("CodiceFiscale") = az("CodiceFiscale")
       Else
         row("DataNascita") = DBNull.Value
 				row("ComuneNascita") = DBNull.Value
 				row("ProvinciaNascita") = DBNull.Value
 				row("Sesso") = DBNull.Value
-				row("CodiceFiscale") = az("CodiceFiscale")
+				row("CodiceFiscale") = az("PartitaIVA")
 			End If
 			' NewRowEndEdit finishes the row, so every field has to be set before this call.
 			Return MyBase.NewRowEndEdit(row)
