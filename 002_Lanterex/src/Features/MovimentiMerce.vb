@@ -91,12 +91,14 @@ Friend Class MovimentiMerce
     Public Overrides Function Delete(ByVal row As System.Data.DataRowView) As DeleteResult
         ' A failed delete is shown to the user and reported as NotDeleted. Stock levels are then
         ' left as they were.
+        Dim result As DeleteResult
         Try
-            MyBase.Delete(row)
+            result = MyBase.Delete(row)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Return DeleteResult.NotDeleted
         End Try
+        If result <> DeleteResult.Deleted Then Return result
         ' Allineo le giacenze
         Tools.Merci.Giacenze.Aggiorna(row, True, True)
         ' And escape
