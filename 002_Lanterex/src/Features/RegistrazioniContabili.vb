@@ -87,11 +87,11 @@ Friend Class RegistrazioniContabili
             ' the maximum.
             obj = DirectCast(DataSource, DataView).Table.Compute("Max(NumeroRegistrazione)+1", filter)
 
-            ' With no entry in that year, Max yields DBNull and 0 is returned.
+            ' With no entry in that year, Max yields DBNull and 1 is returned.
             If obj IsNot DBNull.Value Then
                 Return CType(obj, Integer)
             Else
-                Return 0
+                Return 1
             End If
         Else
             Throw New ApplicationException("Features|RegistrazioniContabili|GetNextNumeroRegistrazione: DataSource property not set or not available")
