@@ -677,7 +677,7 @@ Friend Class Filters
                     Dim val2 As String = String.Empty
                     ' For dropdown and value list columns the stored value itself is shown as text
                     ' here, not the matching display text.
-                    val1 = CType(conditionSingle.Value1, String)
+                    val1 = Convert.ToString(conditionSingle.Value1)
                     row("Valore1") = val1
                     If conditionSingle.Value2 IsNot Nothing Then
                         val2 = conditionSingle.Value2.ToString
@@ -735,8 +735,8 @@ Friend Class Filters
                 ' For value-compared columns the raw value picks the item. Otherwise the shown
                 ' text is matched.
                 If c.CompareTarget = ColumnCompareTarget.Value Then
-                    cboValue1.SelectedValue = row.Cells("Val1").Text
-                    cboValue2.SelectedValue = row.Cells("Val2").Text
+                    cboValue1.SelectedValue = row.Cells("Val1").Value
+                    cboValue2.SelectedValue = row.Cells("Val2").Value
                 Else
                     cboValue1.Text = row.Cells("Valore1").Text
                     cboValue2.Text = row.Cells("Valore2").Text
