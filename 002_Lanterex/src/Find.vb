@@ -92,7 +92,7 @@ Friend Class Find
         End With
         Me.cboDirezione.SelectedValue = 1
 
-        If Me.cboColumn.Items.Count Then Me.cboColumn.SelectedIndex = 0 ' selezione iniziale
+        If Me.cboColumn.Items.Count > 0 AndAlso Me.cboColumn.SelectedIndex < 0 Then Me.cboColumn.SelectedIndex = 0 ' selezione iniziale
         ' Called directly so the editors match the selected column even if setting the selection
         ' raised no SelectedIndexChanged event.
         Me.SetInputFields()
