@@ -125,7 +125,7 @@ Public Class AnagraficaDataPanel
                 End If
 
                 value = row("PartitaIVA").ToString
-                If Not IsDBNull(value) Then
+                If Not String.IsNullOrEmpty(CStr(value)) Then
                     txt &= vbLf & "P. IVA: " & value
                 End If
 
