@@ -47,11 +47,18 @@ Class DataBoundImage
         If Me.mReadOnly Then Exit Sub
         With OpenFileDialog
             .Filter = "Tutti i files|*.*|" & "file di immagine (*.bmp, *.gif, .jpg, *.jpeg, *.png, *.wmf)|*.bmp;*.gif;*.jpg;*.jpeg;*.png;*.wmf"
-            .FilterIndex = 3
+            .FilterIndex = 2
             If .ShowDialog = Windows.Forms.DialogResult.OK Then
-                picImage.Image = Image.FromFile(.FileName)
-                ' Set after the load, so a file that fails to load keeps the previous path.
-                m_currentImageFile = .FileName
+                Try
+                    Dim newImage As Image = LoadImageCopy(.FileName)
+                    Dim oldImage As Image = picImage.Image
+                    picImage.Image = newImage
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                    ' Set after the load, so a file that fails to load keeps the previous path.
+                    m_currentImageFile = .FileName
+                Catch ex As Exception
+                    Windows.Forms.MessageBox.Show(ex.Message)
+                End Try
             End If
         End With
 
@@ -59,9 +66,17 @@ Class DataBoundImage
 
     Private Sub btnClearPhoto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClearPhoto.Click
         If Me.mReadOnly Then Exit Sub
+        Dim oldImage As Image = picImage.Image
         picImage.Image = Nothing
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         m_currentImageFile = ""
     End Sub
+
+    Private Function LoadImageCopy(ByVal fileName As String) As Image
+        Using source As Image = Image.FromFile(fileName)
+            Return New Bitmap(source)
+        End Using
+    End Function
 
     Private Function EmptyBitmap() As Bitmap
         ' 32 bits ARGB: Mono's GDI+ makes no 16 bits ARGB bitmap.
@@ -74,10 +89,11 @@ Class DataBoundImage
     ''' picture box and resets the current path.
     ''' </summary>
     Private Sub m_PictureBinding_Format(ByVal sender As Object, ByVal e As System.Windows.Forms.ConvertEventArgs) Handles m_PictureBinding.Format
+        Dim oldImage As Image = picImage.Image
         If Not String.IsNullOrEmpty(e.Value.ToString) Then
             If File.Exists(e.Value.ToString) Then
                 m_currentImageFile = e.Value.ToString
-                e.Value = Image.FromFile(m_currentImageFile)
+                e.Value = LoadImageCopy(m_currentImageFile)
             Else
                 m_currentImageFile = ""
                 e.Value = EmptyBitmap()
@@ -86,6 +102,7 @@ Class DataBoundImage
             m_currentImageFile = ""
             e.Value = EmptyBitmap()
         End If
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
     ''' <summary>
     ''' Writes back the path, never the image.
