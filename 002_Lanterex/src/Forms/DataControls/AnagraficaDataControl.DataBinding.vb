@@ -356,6 +356,7 @@ Partial Public Class AnagraficaDataControl
 
       ' Combo
       cboAgente.ReadOnly = Not AllowEdit
+      cboCapoArea.ReadOnly = Not AllowEdit
       cboArea.ReadOnly = Not AllowEdit
       cboCategoria.ReadOnly = Not AllowEdit
       cboCategoriaFornitore.ReadOnly = Not AllowEdit
