@@ -210,7 +210,7 @@ Partial Public Class AnagraficaDataControl
     ''' are skipped, and Trim removes the trailing separator.
     ''' </summary>
     Private Sub BuildIndirizzoPredefinito(ByVal row As DataRow)
-        Dim indirizzo As String
+        Dim indirizzo As String = String.Empty
         If Not String.IsNullOrEmpty(row!RagioneSociale1.ToString) Then indirizzo = row!RagioneSociale1.ToString & Chr(10)
         If Not String.IsNullOrEmpty(row!Indirizzo.ToString) Then indirizzo &= row!Indirizzo.ToString & Chr(10)
         If Not String.IsNullOrEmpty(row!Cap.ToString) Then indirizzo &= row!Cap.ToString & Chr(32)
@@ -356,6 +356,7 @@ Partial Public Class AnagraficaDataControl
         Dim form As New Lanterex.AbiForm()
         Dim Banca As New BrameVan.AbiControl.AbiInfo()
         Banca = form.ShowDialog(Me, editABI.Text, editCAB.Text)
+        form.Dispose()
         ' An empty ABI means no bank was chosen, and the fields are left untouched. A chosen bank
         ' has an ABI/CAB pair, so the country is set to IT.
         If Not String.IsNullOrEmpty(Banca.Abi) Then

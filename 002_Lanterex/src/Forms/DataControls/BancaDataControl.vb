@@ -283,6 +283,7 @@ Namespace Forms.DataControls
             Dim frmAbi = New AbiForm()
             Dim abi As AbiInfo = New AbiInfo()
             abi = frmAbi.ShowDialog(Me, editABI.Text, editCAB.Text)
+            frmAbi.Dispose()
 
 
             ' An empty Abi in the returned info leaves every field as it was.

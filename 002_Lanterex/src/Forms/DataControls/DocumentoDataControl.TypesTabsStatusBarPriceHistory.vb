@@ -161,6 +161,7 @@ Namespace Forms.DataControls
             Dim info As BrameVan.AbiControl.AbiInfo
             info = New BrameVan.AbiControl.AbiInfo
             info = frm.ShowDialog(Me, editABI.Text, editCAB.Text)
+            frm.Dispose()
             ' An empty Abi leaves ABI, CAB, bank name and country unchanged.
             If Not String.IsNullOrEmpty(info.Abi) Then
                 editABI.Text = info.Abi
