@@ -331,6 +331,9 @@ Namespace Forms.DataControls
             Me.cboTaglia.ReadOnly = Not MyBase.AllowEdit
             Me.DataBoundImage.ReadOnly = Not MyBase.AllowEdit
             Me.grdGiacenze.GridEX.ReadOnly = Not MyBase.AllowEdit
+            Me.grdComponenti.GridEX.ReadOnly = Not MyBase.AllowEdit
+            Me.cboContoVendita.ReadOnly = Not MyBase.AllowEdit
+            Me.cboContoAcquisto.ReadOnly = Not MyBase.AllowEdit
         End Sub
 
         Protected Overrides Sub OnUseTabBackgroundChanged()
@@ -496,7 +499,7 @@ Namespace Forms.DataControls
                 ' A quantity of 0 or less does not cancel the edit. It only sets a row error, and
                 ' ValidateData then refuses to save while the components table has errors. A valid
                 ' value clears the error again.
-                If grid.GetValue("QuantitàNecessaria") <= 0 Then
+                If IsDBNull(grid.GetValue("QuantitàNecessaria")) OrElse grid.GetValue("QuantitàNecessaria") <= 0 Then
                     row.RowError = "è necessario indicare una quantità maggiore di 0."
                     Beep()
                 Else
