@@ -332,7 +332,7 @@ Partial Public Class AnagraficaDataControl
     ''' </summary>
     Private Sub OnKeyDownEvent(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles editABI.KeyDown, editCAB.KeyDown
         nonNumberEntered = False
-        If e.KeyCode < 48 OrElse e.KeyCode > 57 Then
+        If e.KeyCode < 48 OrElse e.KeyCode > 57 OrElse e.Shift Then
             If e.KeyCode < 96 OrElse e.KeyCode > 105 Then
                 If e.KeyCode <> Keys.Back Then
                     nonNumberEntered = True

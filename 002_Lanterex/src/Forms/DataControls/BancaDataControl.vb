@@ -261,9 +261,9 @@ Namespace Forms.DataControls
         Private Sub OnKeyDownEvent(ByVal sender As Object, ByVal e As KeyEventArgs) Handles editCAB.KeyDown, editABI.KeyDown
             ' The flag is reset on every key, so a refused key never blocks the next one.
             nonNumberEntered = False
-            ' Only top-row digits, keypad digits and Backspace leave the flag clear. Any other key
-            ' marks the character for discarding in OnKeyPressEvent.
-            If (Not e.KeyCode >= Keys.D0 OrElse Not e.KeyCode <= Keys.D9) AndAlso (Not e.KeyCode >= Keys.NumPad0 OrElse Not e.KeyCode <= Keys.NumPad9) AndAlso e.KeyCode <> Keys.Back Then
+            ' Only unshifted top-row digits, keypad digits and Backspace leave the flag clear. Any
+            ' other key marks the character for discarding in OnKeyPressEvent.
+            If ((Not e.KeyCode >= Keys.D0 OrElse Not e.KeyCode <= Keys.D9) AndAlso (Not e.KeyCode >= Keys.NumPad0 OrElse Not e.KeyCode <= Keys.NumPad9) AndAlso e.KeyCode <> Keys.Back) OrElse (e.Shift AndAlso e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9) Then
                 nonNumberEntered = True
             End If
         End Sub

@@ -228,7 +228,7 @@ Partial Public Class DocumentoDataControl
     Private Sub OnKeyDownEvent(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles editCAB.KeyDown, editABI.KeyDown
         'Indica non solo se il tasto premuto è un Backspace, ma anche se è un tasto appartenente a una delle due righe della fila di numeri sulla tastiera
         nonNumberEntered = False
-        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 Then
+        If e.KeyCode < Keys.D0 OrElse e.KeyCode > Keys.D9 OrElse e.Shift Then
             If e.KeyCode < Keys.NumPad0 OrElse e.KeyCode > Keys.NumPad9 Then
                 If e.KeyCode <> Keys.Back Then nonNumberEntered = True
             End If
