@@ -80,8 +80,8 @@ Public Class CausaleIVADataControl
 
     ''' <summary>
     ''' While the type is in use, the rate, non-deductible share and all four flags are frozen,
-    ''' regardless of AllowEdit. When it is not in use, the rate, share and three of the flags are
-    ''' unlocked, but split payment's AutoCheck is left unchanged.
+    ''' regardless of AllowEdit. When it is not in use, the rate, share and all four flags are
+    ''' unlocked.
     ''' </summary>
     Protected Overrides Sub CurrentRowChanged(ByVal row As DataRowView)
         If CheckUso() Then
@@ -96,6 +96,7 @@ Public Class CausaleIVADataControl
             editIndeducibilità.ReadOnly = False
             chkIntracomunitaria.AutoCheck = True
             chkNonImponibile.AutoCheck = True
+            chkSplitPayment.AutoCheck = True
             chkFatturaElettronica.AutoCheck = True
         End If
     End Sub
