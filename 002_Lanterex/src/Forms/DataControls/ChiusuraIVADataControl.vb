@@ -354,7 +354,7 @@ Public Class ChiusuraIVADataControl
                 Case PeriodoCombo.Periodi.Trimestre2 : Return "01/04/"
                 Case PeriodoCombo.Periodi.Trimestre3 : Return "01/07/"
                 Case PeriodoCombo.Periodi.Trimestre4 : Return "01/10/"
-                Case Else : Return "01/" & periodo.ToString & "/"
+                Case Else : Return "01/" & CInt(periodo).ToString("00") & "/"
             End Select
         ElseIf data = InizioFinePeriodo.Fine Then
             Select Case periodo
