@@ -571,6 +571,9 @@ Public Class ChiusureAnnualiDataControl
                                 'Se non sono state create registrazioni per questo conto le rimuoviamo
                                 drCh.Delete()
                             End If
+                            If drx.Count = 0 Then
+                                drAp.Delete()
+                            End If
                             ' Clearing both headers makes the next group create fresh
                             ' registrations below.
                             drCh = Nothing
@@ -642,6 +645,7 @@ Public Class ChiusureAnnualiDataControl
                             dRow.Item("Dare") = dTmp * -1
                             dSaldoC -= dRow.Item("Dare")
                         End If
+                        dRow.EndEdit()
 
                         'Inseriamo la registrazione di riapertura del conto
                         dRow = drx.AddNew
@@ -659,13 +663,15 @@ Public Class ChiusureAnnualiDataControl
                             dRow.Item("Dare") = 0
                             dRow.Item("Avere") = dTmp * -1
                         End If
+                        dRow.EndEdit()
 
                     End If
 
                 Loop While i < dwc.Count
 
                 'Creiamo la registrazione di chiusura dell'ultimo conto
-                If String.IsNullOrEmpty(cRif) = False AndAlso dSaldoC <> 0 Then
+                If String.IsNullOrEmpty(cRif) = False Then
+                    If dSaldoC <> 0 Then
                     dRow = drv.AddNew
                     dRow.BeginEdit()
                     dRow.Item("Conto") = drCh_.Item("Conto")
@@ -700,10 +706,14 @@ Public Class ChiusureAnnualiDataControl
                     End If
 
                     dRow.EndEdit()
+                    End If
 
                     If drv.Count = 0 Then
                         'Se non sono state create registrazioni per questo conto le rimuoviamo
                         drCh.Delete()
+                    End If
+                    If drx.Count = 0 Then
+                        drAp.Delete()
                     End If
 
                     drCh = Nothing
