@@ -50,6 +50,11 @@ Partial Public Class DataControl
             ' Assigning the same feature again does nothing, so the handlers below are never added
             ' twice for it.
             If value IsNot mFeature Then
+                If mFeature IsNot Nothing AndAlso mFeature.DataSource IsNot Nothing Then
+                    RemoveHandler mFeature.CurrencyManager.PositionChanged, AddressOf Feature_PositionChanged
+                    RemoveHandler mFeature.CurrencyManager.CurrentChanged, AddressOf Feature_CurrentChanged
+                    RemoveHandler mFeature.CurrencyManager.ItemChanged, AddressOf Feature_ItemChanged
+                End If
                 mFeature = value
                 ' Imposto l'ereditarietà del BindingContext
                 Me.BindingContext = mFeature.BindingContext
@@ -279,7 +284,7 @@ Partial Public Class DataControl
 
         If alternateFieldName Is Nothing Then
             ' Se il valore e cambiato lo trasferisco alla griglia
-            If cbo.Value IsNot e.Value Then
+            If Not Object.Equals(cbo.Value, e.Value) Then
                 If (TypeOf cbo Is NumericMultiColumnCombo) Then
                     Dim d As String = CType(cbo.Value, String)
                     ' A value that does not parse as a decimal, including no value at all, is
