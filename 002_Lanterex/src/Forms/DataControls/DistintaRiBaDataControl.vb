@@ -346,6 +346,7 @@ Public Class DistintaRiBaDataControl
                 'visualizzo gli elementi della RiBa
                 .ShowDialog()
             End With
+            f.Dispose()
 
         Else
             GenericTools.ShowMessage("Per aggiungere una scadenza, occorre non accorpare la distinta ri.ba.", Lanterex.Tools.GenericTools.MessageType.WarningMessage, True)
