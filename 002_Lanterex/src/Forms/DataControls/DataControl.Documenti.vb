@@ -266,8 +266,8 @@ Namespace Forms.DataControls
           newLine.Codice = ivaRow("Codice")
           newLine.ImponibileLordo = CDec(cassa)
           newLine.Imponibile = cassa
-          newLine.ImportoIvato = CSng(cassa) + CSng(cassa) * newLine.Aliquota
-          newLine.Imposta = CSng(newLine.Imponibile) * newLine.Aliquota
+          newLine.ImportoIvato = cassa + cassa * CDec(newLine.Aliquota)
+          newLine.Imposta = newLine.Imponibile * CDec(newLine.Aliquota)
 
           Dim found As Boolean
           Dim foundIndex As Short

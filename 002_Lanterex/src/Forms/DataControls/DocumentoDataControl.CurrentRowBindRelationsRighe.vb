@@ -473,7 +473,7 @@ Partial Class DocumentoDataControl
                     iva.Imponibile = CDec(row.Cells("ImportoNetto").Value)
                     ' With ImportoNetto 100 and Aliquota 0.22, Imposta is 22 and ImportoIvato is
                     ' 122.
-                    iva.Imposta = CType(System.Convert.ToSingle(iva.Imponibile) * iva.Aliquota, Decimal)
+                    iva.Imposta = iva.Imponibile * CDec(iva.Aliquota)
                     iva.ImportoIvato = iva.Imponibile + iva.Imposta
                 End If
                 iva.ImponibileLordo = CDec(row.Cells("ImportoNetto").Value)

@@ -14,7 +14,7 @@ Namespace Forms.DataControls
         Inherits DataControl
 
         Friend Sub ImportProforma(ByVal Rows() As GridEXRow)
-            If Rows Is Nothing Then Exit Sub
+            If Rows Is Nothing OrElse Rows.Length = 0 Then Exit Sub
 
             Dim drv As System.Data.DataRowView
             Dim DetailView As System.Data.DataView
@@ -38,9 +38,9 @@ Namespace Forms.DataControls
                     drv.BeginEdit()
                     drv("Stato") = Stato.Completato
                     drv.EndEdit()
+                    'importo la spese
+                    ImportSpese(drv)
                 Next
-                'importo la spese
-                ImportSpese(drv)
                 'importo i dati del documento
                 chkDestinazione.Checked = drv("IsDestinazioneDiversa")
                 cboIndirizzi.Value = drv("IdDestinazione")
@@ -226,9 +226,8 @@ Namespace Forms.DataControls
         End Function
 
         Private Function PrezzoIvato(ByVal prezzo As Decimal, ByVal aliquota As Single) As Decimal
-            ' aliquota is a fraction, e.g. 100 with 0.22 gives 122; the sum is computed in Single
-            ' and converted back to Decimal.
-            Return CSng(prezzo) + (CSng(prezzo) * aliquota)
+            ' aliquota is a fraction, e.g. 100 with 0.22 gives 122; the sum is computed in Decimal.
+            Return prezzo + (prezzo * CDec(aliquota))
         End Function
 
         Private Sub cboPagamento_ValueChanged1(sender As Object, e As EventArgs) Handles cboPagamento.ValueChanged
@@ -489,11 +488,11 @@ Namespace Forms.DataControls
                 Dim currentRow As System.Data.DataRow = CType(.GetRow.DataRow, System.Data.DataRowView).Row
 
                 'verifico se c'è l'ID della spesa
-                If .GetValue("IdSpesa") Is DBNull.Value AndAlso .GetValue("ImportoNetto") <> 0 Then
+                If .GetValue("IdSpesa") Is DBNull.Value AndAlso .GetValue("ImportoNetto") IsNot DBNull.Value AndAlso .GetValue("ImportoNetto") <> 0 Then
                     currentRow.RowError = "è necessario indicare una spesa valida."
                     Beep()
                     Exit Sub
-                ElseIf .GetValue("IdCausaleIva") Is DBNull.Value AndAlso .GetValue("ImportoNetto") <> 0 Then
+                ElseIf .GetValue("IdCausaleIva") Is DBNull.Value AndAlso .GetValue("ImportoNetto") IsNot DBNull.Value AndAlso .GetValue("ImportoNetto") <> 0 Then
                     currentRow.RowError = "è necessario indicare la causale IVA."
                     Beep()
                     Exit Sub

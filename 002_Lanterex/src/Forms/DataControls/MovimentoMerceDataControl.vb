@@ -522,7 +522,7 @@ Public Class MovimentoMerceDataControl
     ''' rate 0.22 gives an IVA amount of 22 and a result of 122.
     ''' </summary>
     Private Function PrezzoIvato(ByVal prezzo As Decimal, ByVal aliquota As Single) As Decimal
-        Dim importoIva As Decimal = CSng(prezzo) * aliquota
+        Dim importoIva As Decimal = prezzo * CDec(aliquota)
         Return prezzo + importoIva
     End Function
 
