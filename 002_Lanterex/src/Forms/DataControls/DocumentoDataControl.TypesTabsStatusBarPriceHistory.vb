@@ -221,9 +221,10 @@ Namespace Forms.DataControls
         ''' lists of the type matching the sales or purchase folder.
         ''' </summary>
         Private Sub GetPrezziDaListino()
-            ' Keeps its value between calls, so the list is rebuilt only when the id of the
-            ' current row changes; -1 forces the first build.
+            ' Keep their values between calls, so the list is rebuilt only when the id of the
+            ' current row or its kind (article or service) changes; -1 forces the first build.
             Static ultimaIdGrigliato As Integer = -1
+            Static ultimoFiltroGrigliato As String = Nothing
             Dim idGrigliato As Integer
             Dim tipoGrigliato As Integer
 
@@ -242,7 +243,8 @@ Namespace Forms.DataControls
                 filter = "IdPrestazione = " & idGrigliato
             End If
 
-            If idGrigliato = ultimaIdGrigliato Then Exit Sub 'Non ho cambiato riga
+            If idGrigliato = ultimaIdGrigliato AndAlso filter = ultimoFiltroGrigliato Then Exit Sub 'Non ho cambiato riga
+            ultimoFiltroGrigliato = filter
 
             ' Cleared before the filter check, so a row with no article or service ends with an
             ' empty list.
@@ -377,15 +379,17 @@ Namespace Forms.DataControls
             Dim GetPrice As String
 
             ' The price column shown follows cboIva: Prezzo when it is True, PrezzoIvato
-            ' otherwise. Only the other column is hidden here.
+            ' otherwise. That column is shown and the other one hidden.
             If cboIva.SelectedValue = True Then
                 ' Prezzo
                 GetPrice = "Prezzo"
+                cboStoricoPrezzi.DropDownList.Columns("Prezzo").Visible = True
                 ' nascondo la colonna
                 cboStoricoPrezzi.DropDownList.Columns("PrezzoIvato").Visible = False
             Else
                 ' PrezzoIvato
                 GetPrice = ("PrezzoIvato")
+                cboStoricoPrezzi.DropDownList.Columns("PrezzoIvato").Visible = True
                 ' nascondo la colonna
                 cboStoricoPrezzi.DropDownList.Columns("Prezzo").Visible = False
             End If
