@@ -325,6 +325,7 @@ Namespace Forms.DataControls
                     column.Key = "Codice"
                     column.Caption = "Codice"
                     column.DataMember = "Codice"
+                    .Columns.Add(column)
                     column = New GridEXColumn()
                     column.Key = "Nome"
                     column.Caption = "Nome"
@@ -334,6 +335,7 @@ Namespace Forms.DataControls
                     column.Key = "Aliquota"
                     column.Caption = "Aliquota"
                     column.DataMember = "Aliquota"
+                    .Columns.Add(column)
                     .AutoSizeColumns()
                 End With
             End With
