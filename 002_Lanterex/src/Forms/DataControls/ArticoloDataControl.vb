@@ -472,7 +472,7 @@ Namespace Forms.DataControls
                         If dv.Count = 1 Then Exit For
                         ' The cell value is put inside single quotes, so the match is a text
                         ' comparison against the key field.
-                        dv.RowFilter = String.Format("{0} = '{1}'", Me.mKeyFields(keyIndex), idArticolo)
+                        dv.RowFilter = String.Format("{0} = '{1}'", Me.mKeyFields(keyIndex), idArticolo.ToString().Replace("'", "''"))
                     Next
                     If dv.Count = 1 Then
                         ShowArticle(dv(0))

@@ -154,7 +154,7 @@ Namespace Forms.DataControls
             ' in.
             For i As Int16 = 1 To 3
               If v.Count = 1 Then Exit For
-              v.RowFilter = String.Format("{0} = '{1}'", Me.mKeyFields(i), articoloId)
+              v.RowFilter = String.Format("{0} = '{1}'", Me.mKeyFields(i), articoloId.ToString().Replace("'", "''"))
 
             Next
             If v.Count = 1 Then
