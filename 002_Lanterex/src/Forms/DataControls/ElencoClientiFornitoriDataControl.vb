@@ -507,14 +507,14 @@ Public Class ElencoClientiFornitoriDataControl
     End Sub
 
     ''' <summary>
-    ''' Flags repeated VAT numbers. It runs only when there are more than two distinct values (the
-    ''' empty one included) and some value repeats. Rows with an empty VAT number are never
+    ''' Flags repeated VAT numbers. It runs only when some value, the empty one included,
+    ''' repeats. Rows with an empty VAT number are never
     ''' compared. After sorting, each row equal to the one before is marked, so in A, A, A the first
     ''' stays clean and the other two are flagged.
     ''' </summary>
     Private Function CheckIvaDupes(ByVal elenco As DataTable) As Boolean
         Dim unique As DataTable = elenco.DefaultView.ToTable(True, "PartitaIVA")
-        If unique.Rows.Count > 2 AndAlso unique.Rows.Count <> elenco.Rows.Count Then
+        If unique.Rows.Count <> elenco.Rows.Count Then
             Dim sortedelenco() As DataRow = elenco.Select("PartitaIVA <> ''", "PartitaIVA")
             For i As Integer = 0 To sortedelenco.Length - 2
                 If sortedelenco(i)("PartitaIVA") = sortedelenco(i + 1)("PartitaIVA") Then
@@ -684,7 +684,7 @@ Public Class ElencoClientiFornitoriDataControl
                 ' not flagged again.
                 Dim check As Boolean = False
                 For Each dupe In duplicates
-                    If dupe.RowError.Contains("Partita IVA duplicata.") Then
+                    If dupe IsNot soggetto AndAlso dupe.RowError.Contains("Partita IVA duplicata.") Then
                         check = True
                         Exit For
                     End If
@@ -699,6 +699,13 @@ Public Class ElencoClientiFornitoriDataControl
             If Not ControllaCodiceFiscale(grid.GetValue("CodiceFiscale").ToString, True) AndAlso Not ControllaPartitaIVA(grid.GetValue("CodiceFiscale").ToString, False) Then
                 errors &= m_codiceFiscaleError
             End If
+        End If
+
+        If grid.GetValue("Imponibile") = 0 AndAlso _
+            grid.GetValue("Imposta") = 0 AndAlso _
+            grid.GetValue("Esente") = 0 AndAlso _
+            grid.GetValue("NonImponibile") = 0 Then
+            errors &= " Almeno un importo è necessario. Cancellare la riga se non ci sono valorizzazioni utili da aggiornare."
         End If
 
         If Not String.IsNullOrEmpty(errors) Then
@@ -1174,7 +1181,7 @@ Public Class ElencoClientiFornitoriDataControl
             If .ShowDialog() = DialogResult.OK Then
                 Try
                     ShowMessage("Apertura elenco clienti e fornitori in corso...")
-                    Dim sr As New StreamReader(.FileName)
+                    Using sr As New StreamReader(.FileName)
                     If m_DS IsNot Nothing Then
                         m_DS.Dispose()
                     End If
@@ -1185,9 +1192,12 @@ Public Class ElencoClientiFornitoriDataControl
                     settings.XmlResolver = Nothing
                     ' IgnoreSchema reads the data into the existing tables, and elements that do
                     ' not match them are skipped.
-                    m_DS.ReadXml(System.Xml.XmlReader.Create(sr, settings), XmlReadMode.IgnoreSchema)
+                    Using xr As System.Xml.XmlReader = System.Xml.XmlReader.Create(sr, settings)
+                        m_DS.ReadXml(xr, XmlReadMode.IgnoreSchema)
+                    End Using
                     sr.Close()
                     sr.Dispose()
+                    End Using
                     ' The file must contain a settings row. Without one this throws, and the catch
                     ' below reports it.
                     With CType(m_DS.Impostazioni.Rows(0), ElencoClientiFornitoriDataSet.ImpostazioniRow)
@@ -1218,9 +1228,11 @@ Public Class ElencoClientiFornitoriDataControl
                     ShowMessage(etoOpen)
                     ShowMessage()
                 End Try
-                InitElenco(m_DS.Clienti, m_DS.Fornitori)
-                cmdSalva.Enabled = Janus.Windows.UI.InheritableBoolean.True
-                cmdEsporta.Enabled = Janus.Windows.UI.InheritableBoolean.True
+                If m_DS IsNot Nothing Then
+                    InitElenco(m_DS.Clienti, m_DS.Fornitori)
+                    cmdSalva.Enabled = Janus.Windows.UI.InheritableBoolean.True
+                    cmdEsporta.Enabled = Janus.Windows.UI.InheritableBoolean.True
+                End If
             End If
         End With
     End Sub
@@ -1239,10 +1251,11 @@ Public Class ElencoClientiFornitoriDataControl
                     ' Stores the current settings in the dataset so they are saved with the lists
                     ' and restored by Apri.
                     UpdateImpostazioni()
-                    Dim sw As New StreamWriter(.FileName)
+                    Using sw As New StreamWriter(.FileName)
                     m_DS.WriteXml(sw, XmlWriteMode.IgnoreSchema)
                     sw.Close()
                     sw.Dispose()
+                    End Using
                     ShowMessage("Salvataggio elenco clienti e fornitori completato.")
                 Catch etoSave As Exception
                     ShowMessage(etoSave)
