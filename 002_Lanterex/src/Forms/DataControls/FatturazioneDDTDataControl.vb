@@ -241,7 +241,7 @@ Public Class FatturazioneDDTDataControl
             For Each rigaFat In righefat
                 ' Se la riga del DDT è uguale a quella della fattura allora sommo il
                 ' netto e la quantità.
-                If rigaFat("IdArticolo").ToString = rigaDDT("IdArticolo").ToString AndAlso rigaFat("IdCausaleIVA").ToString = rigaDDT("IdCausaleIVA").ToString AndAlso rigaFat("Prezzo").ToString = rigaDDT("Prezzo").ToString Then
+                If Not rigaDDT.IsIdCausaleIVANull AndAlso rigaFat("IdArticolo").ToString = rigaDDT("IdArticolo").ToString AndAlso rigaFat("IdCausaleIVA").ToString = rigaDDT("IdCausaleIVA").ToString AndAlso rigaFat("Prezzo").ToString = rigaDDT("Prezzo").ToString Then
                     trovato = True
 
                     ' Accorpa l'elemento
