@@ -181,7 +181,11 @@ Namespace Forms.DataControls
     End Sub
 
     Protected Overrides Sub OnAllowEditChanged()
-      editRicarico.ReadOnly = Not AllowEdit
+      Dim calcolo As Object = cboPrezzo.SelectedValue
+      editRicarico.ReadOnly = Not AllowEdit OrElse (calcolo IsNot Nothing AndAlso calcolo IsNot DBNull.Value AndAlso _
+        (CType(calcolo, Listini.CalcoloPrezzi) = Listini.CalcoloPrezzi.Manuale _
+        OrElse CType(calcolo, Listini.CalcoloPrezzi) = Listini.CalcoloPrezzi.CostoUltimoArticolo _
+        OrElse CType(calcolo, Listini.CalcoloPrezzi) = Listini.CalcoloPrezzi.CostoMedioArticolo))
       editNote.ReadOnly = Not AllowEdit
       editNome.ReadOnly = Not AllowEdit
       cboValuta.ReadOnly = Not AllowEdit
@@ -442,11 +446,13 @@ OnExit:
       ' on its data.
       If Me.AllowEdit() Then
         Cursor.Current = Cursors.WaitCursor
-        With New MacroListini
-          .DataControl = Me
-          .SetMacro(Lanterex.MacroListini.Macro.Aggiungi)
-          .ShowDialog()
-        End With
+        Using dlg As New MacroListini
+          With dlg
+            .DataControl = Me
+            .SetMacro(Lanterex.MacroListini.Macro.Aggiungi)
+            .ShowDialog()
+          End With
+        End Using
         Cursor.Current = Cursors.Default
       End If
     End Sub
@@ -454,11 +460,13 @@ OnExit:
     Private Sub btnModifica_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnModifica.Click
       If Me.AllowEdit() Then
         Cursor.Current = Cursors.WaitCursor
-        With New MacroListini
-          .DataControl = Me
-          .SetMacro(Lanterex.MacroListini.Macro.Modifica)
-          .ShowDialog()
-        End With
+        Using dlg As New MacroListini
+          With dlg
+            .DataControl = Me
+            .SetMacro(Lanterex.MacroListini.Macro.Modifica)
+            .ShowDialog()
+          End With
+        End Using
         Cursor.Current = Cursors.Default
       End If
     End Sub
@@ -466,11 +474,13 @@ OnExit:
     Private Sub btnDuplica_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDuplica.Click
       If Me.AllowEdit() Then
         Cursor.Current = Cursors.WaitCursor
-        With New MacroListini
-          .DataControl = Me
-          .SetMacro(Lanterex.MacroListini.Macro.Duplica)
-          .ShowDialog()
-        End With
+        Using dlg As New MacroListini
+          With dlg
+            .DataControl = Me
+            .SetMacro(Lanterex.MacroListini.Macro.Duplica)
+            .ShowDialog()
+          End With
+        End Using
         Cursor.Current = Cursors.Default
       End If
     End Sub
