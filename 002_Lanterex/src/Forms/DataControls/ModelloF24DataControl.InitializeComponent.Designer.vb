@@ -1816,7 +1816,7 @@ Partial Public Class ModelloF24DataControl
         '
         'dlgSaveFile
         '
-        Me.dlgSaveFile.CheckFileExists = True
+        Me.dlgSaveFile.CheckFileExists = False
         Me.dlgSaveFile.DefaultExt = "AF24"
         Me.dlgSaveFile.Filter = "File AF24|*.AF24"
         Me.dlgSaveFile.InitialDirectory = "c:\"
