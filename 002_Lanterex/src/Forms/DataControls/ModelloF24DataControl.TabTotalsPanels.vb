@@ -112,7 +112,7 @@ Partial Public Class ModelloF24DataControl
                     gbErario.Location = New Point(1, tabErario.Height + 71)
                 Case tabICI.Key
                     gbICI.Size = New Size(tabICI.Width - 1, 45)
-                    gbICI.Location = New Point(2, tabICI.Height + 71)
+                    gbICI.Location = New Point(1, tabICI.Height + 71)
                 Case tabINAIL.Key
                     gbINAIL.Size = New Size(tabINAIL.Width - 1, 54)
                     gbINAIL.Location = New Point(1, tabINAIL.Height + 61)
