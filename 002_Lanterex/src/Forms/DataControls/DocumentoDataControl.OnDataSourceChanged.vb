@@ -572,40 +572,30 @@ Namespace Forms.DataControls
                     column.DataMember = "Nome"
                     .Columns.Add(column)
 
-                    ' These exclusions reuse mKeyFields(0) from the cboArticolo setup, so that
-                    ' block must run first. This list adds no column for the key field itself, so
-                    ' when the key field is Codice, for instance, no Codice column appears here.
-                    If (mKeyFields(0) <> "Codice") Then
-                        column = New GridEXColumn()
-                        column.Key = "Codice"
-                        column.Caption = "Codice"
-                        column.DataMember = "Codice"
-                        .Columns.Add(column)
-                    End If
+                    ' Nome is this list's own column, so every code column is listed.
+                    column = New GridEXColumn()
+                    column.Key = "Codice"
+                    column.Caption = "Codice"
+                    column.DataMember = "Codice"
+                    .Columns.Add(column)
 
-                    If (mKeyFields(0) <> "Barcode") Then
-                        column = New GridEXColumn()
-                        column.Key = "Barcode"
-                        column.Caption = "Barcode"
-                        column.DataMember = "Barcode"
-                        .Columns.Add(column)
-                    End If
+                    column = New GridEXColumn()
+                    column.Key = "Barcode"
+                    column.Caption = "Barcode"
+                    column.DataMember = "Barcode"
+                    .Columns.Add(column)
 
-                    If (mKeyFields(0) <> "CodiceProduttore") Then
-                        column = New GridEXColumn()
-                        column.Key = "CodiceProduttore"
-                        column.Caption = "CodiceProduttore"
-                        column.DataMember = "CodiceProduttore"
-                        .Columns.Add(column)
-                    End If
+                    column = New GridEXColumn()
+                    column.Key = "CodiceProduttore"
+                    column.Caption = "CodiceProduttore"
+                    column.DataMember = "CodiceProduttore"
+                    .Columns.Add(column)
 
-                    If (mKeyFields(0) <> "CodiceFornitore") Then
-                        column = New GridEXColumn()
-                        column.Key = "CodiceFornitore"
-                        column.Caption = "CodiceFornitore"
-                        column.DataMember = "CodiceFornitore"
-                        .Columns.Add(column)
-                    End If
+                    column = New GridEXColumn()
+                    column.Key = "CodiceFornitore"
+                    column.Caption = "CodiceFornitore"
+                    column.DataMember = "CodiceFornitore"
+                    .Columns.Add(column)
 
                     column = New GridEXColumn()
                     column.Key = "Giacenza"

@@ -226,37 +226,29 @@ Public Class MovimentoMerceDataControl
                 .Columns.Add(column)
 
                 ' Codice.
-                If mKeyFields(0) <> "Codice" Then
-                    column = New GridEXColumn
-                    column.Key = "Codice"
-                    column.Caption = "Codice"
-                    column.DataMember = "Codice"
-                    .Columns.Add(column)
-                End If
+                column = New GridEXColumn
+                column.Key = "Codice"
+                column.Caption = "Codice"
+                column.DataMember = "Codice"
+                .Columns.Add(column)
                 ' Barcode.
-                If mKeyFields(0) <> "Barcode" Then
-                    column = New GridEXColumn
-                    column.Key = "Barcode"
-                    column.Caption = "Barcode"
-                    column.DataMember = "Barcode"
-                    .Columns.Add(column)
-                End If
+                column = New GridEXColumn
+                column.Key = "Barcode"
+                column.Caption = "Barcode"
+                column.DataMember = "Barcode"
+                .Columns.Add(column)
                 ' CodiceProduttore.
-                If mKeyFields(0) <> "CodiceProduttore" Then
-                    column = New GridEXColumn
-                    column.Key = "CodiceProduttore"
-                    column.Caption = "CodiceProduttore"
-                    column.DataMember = "CodiceProduttore"
-                    .Columns.Add(column)
-                End If
+                column = New GridEXColumn
+                column.Key = "CodiceProduttore"
+                column.Caption = "CodiceProduttore"
+                column.DataMember = "CodiceProduttore"
+                .Columns.Add(column)
                 ' CodiceFornitore.
-                If mKeyFields(0) <> "CodiceFornitore" Then
-                    column = New GridEXColumn
-                    column.Key = "CodiceFornitore"
-                    column.Caption = "CodiceFornitore"
-                    column.DataMember = "CodiceFornitore"
-                    .Columns.Add(column)
-                End If
+                column = New GridEXColumn
+                column.Key = "CodiceFornitore"
+                column.Caption = "CodiceFornitore"
+                column.DataMember = "CodiceFornitore"
+                .Columns.Add(column)
                 ' Giacenza.
                 column = New GridEXColumn
                 column.Key = "Giacenza"
@@ -621,6 +613,7 @@ Public Class MovimentoMerceDataControl
                     ' price as it is.
                     If newPrezzo <> Nothing Then
                         .SetValue("Prezzo", newPrezzo)
+                        .SetValue("PrezzoIvato", PrezzoIvato(newPrezzo, CType(GetIva(idIva)("Aliquota"), Single)))
                     End If
 
                     Dim newSconto As Object = reparto("Sconto")
@@ -667,7 +660,7 @@ Public Class MovimentoMerceDataControl
             ' IVA is chosen in this order: the customer or supplier card, then the article, then
             ' the sole IVA code when only one exists. With IsCarico False the customer list and
             ' card are used; with True, the supplier ones.
-            If cboAnagrafica.CurrentRow IsNot Nothing Then
+            If cboAnagrafica.CurrentRow IsNot Nothing AndAlso cboCausale.CurrentRow IsNot Nothing Then
                 If cboCausale.CurrentRow("Iscarico") = False Then
                     ' Leggo l'idListino del cliente selezionato.
                     idListino = cboAnagrafica.CurrentRow("IdListinoCliente")
@@ -756,7 +749,7 @@ Public Class MovimentoMerceDataControl
                 ' A price is taken only when exactly one row matches the article and list. With no
                 ' match or several matches, both prices become 0 and the IdListinoArticolo link is
                 ' dropped.
-                If dvListini.Count = 1 Then
+                If dvListini.Count = 1 AndAlso Not idArticolo Is DBNull.Value AndAlso Not idListino Is DBNull.Value AndAlso Not idListino Is Nothing Then
                     Dim aliquota As Single
                     If (Not .GetValue("IdCausaleIVA") Is DBNull.Value) Then
                         aliquota = CSng(GetIva(.GetValue("IdCausaleIVA"))("Aliquota"))
