@@ -66,6 +66,8 @@ Public Class PagamentoDataControl
         Me.cboSpese.ReadOnly = Not AllowEdit
         Me.cboBanca.ReadOnly = Not AllowEdit
         Me.chkGiorniEsatti.AutoCheck = AllowEdit
+        Me.chkFineMese.AutoCheck = AllowEdit
+        Me.editGiorniExtra.ReadOnly = Not AllowEdit
 
     End Sub
 
@@ -109,7 +111,7 @@ Public Class PagamentoDataControl
             ' argument.
             Me.editSconto.ReadOnly = True
         Else
-            Me.editSconto.ReadOnly = False
+            Me.editSconto.ReadOnly = Not AllowEdit
         End If
 
     End Sub
