@@ -123,7 +123,7 @@ Namespace Forms.DataControls
         Dim ControlloFocus As Control
         With myScadenza
           Dim tipo As Enums.Scadenze.Tipo = .TipoScadenza
-          If Not .IdAnagrafica = cboSoggetto.Value Then
+          If cboSoggetto.Value Is Nothing OrElse cboSoggetto.Value Is DBNull.Value OrElse Not .IdAnagrafica = cboSoggetto.Value Then
             Campo = "Soggetto"
             ControlloFocus = cboSoggetto
           ElseIf Not .IsIdModalitàPagamentoNull AndAlso Not .IdModalitàPagamento = cboModalita.SelectedValue Then
@@ -135,7 +135,7 @@ Namespace Forms.DataControls
           ElseIf (tipo = Enums.Scadenze.Tipo.Fornitore OrElse tipo = Enums.Scadenze.Tipo.AltroFornitore) AndAlso Not .ImportoDaPagare = editImportoUscita.Value Then
             Campo = "Importo da pagare"
             ControlloFocus = editImportoUscita
-          ElseIf Not cboData.BindableValue = myScadenza.DataScadenza Then
+          ElseIf cboData.BindableValue Is Nothing OrElse cboData.BindableValue Is DBNull.Value OrElse Not cboData.BindableValue = myScadenza.DataScadenza Then
             Campo = "Data scadenza"
             ControlloFocus = cboData
           End If
@@ -325,6 +325,8 @@ Namespace Forms.DataControls
           ImportaScadenza(CInt(frm.cboScadenze.Value))
         End If
       End If
+
+      frm.Dispose()
 
     End Sub
 
