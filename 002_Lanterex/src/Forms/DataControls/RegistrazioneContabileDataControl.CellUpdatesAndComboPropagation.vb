@@ -370,7 +370,7 @@ Partial Public Class RegistrazioneContabileDataControl
                 key = Data.DataProvider.DataKeys.SchedeFornitori
             End If
             Dim dv As DataView = Lanterex.Tools.GenericTools.DataProvider.GetData(key)
-            dv.RowFilter = "Conto is not null OR Conto <> ''"
+            dv.RowFilter = "Conto is not null AND Conto <> ''"
             gdd.SetDataBinding(dv, "")
             gdd.RetrieveStructure()
             ' c1 and c2 stay Nothing unless the PianoDeiConti list is used, and the check below
@@ -424,7 +424,8 @@ Partial Public Class RegistrazioneContabileDataControl
 
     Private Sub OnImponibileUpdated(ByVal ImpostaManuale As CalcolaImposta)
         If Me.IVA.GridEX.GetValue("IdCausaleIVA") IsNot DBNull.Value Then
-            Dim current As Decimal = CDec(Me.IVA.GridEX.GetValue("Imponibile"))
+            Dim current As Decimal = 0D
+            If Me.IVA.GridEX.GetValue("Imponibile") IsNot DBNull.Value Then current = CDec(Me.IVA.GridEX.GetValue("Imponibile"))
 
             Dim r As Janus.Windows.GridEX.GridEXRow = Me.IVA.GridEX.GetRow
             Dim r2 As DataRowView = GetIva(r.Cells("IdCausaleIVA").Value)
