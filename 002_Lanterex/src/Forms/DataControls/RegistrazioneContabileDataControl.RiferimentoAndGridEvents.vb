@@ -56,7 +56,7 @@ Partial Public Class RegistrazioneContabileDataControl
                             If String.IsNullOrEmpty(editNumDoc_Testo.Text) = False Then
                                 numeroDocumento &= String.Format("/{0}", editNumDoc_Testo.Text)
                             End If
-                            sb.Append(String.Format(" AND DocumentoNumero = '{0}'", numeroDocumento))
+                            sb.Append(String.Format(" AND DocumentoNumero = '{0}'", numeroDocumento.Replace("'", "''")))
                             ' RowFilter date literals go between # signs in month/day/year order,
                             ' whatever the user's date format.
                             sb.Append(String.Format(" AND DocumentoData = #{0}#", CDate(Me.cboDataDocumento.Value).ToString("MM/dd/yyyy")))
@@ -262,6 +262,9 @@ Partial Public Class RegistrazioneContabileDataControl
         Me.ComputeIVA()
     End Sub
 
+    Private Shared ReadOnly mFontGrassetto As New Drawing.Font("Verdana", 8.25!, Drawing.FontStyle.Bold, Drawing.GraphicsUnit.Point, CType(0, Byte))
+    Private Shared ReadOnly mFontNormale As New Drawing.Font("Verdana", 8.25!, Drawing.FontStyle.Regular, Drawing.GraphicsUnit.Point, CType(0, Byte))
+
     Private Sub Compute()
         Dim columnDare As Janus.Windows.GridEX.GridEXColumn = Me.Dettagli.GridEX.RootTable.Columns("Dare")
         Dim columnAvere As Janus.Windows.GridEX.GridEXColumn = Me.Dettagli.GridEX.RootTable.Columns("Avere")
@@ -277,13 +280,13 @@ Partial Public Class RegistrazioneContabileDataControl
         ' counts as balanced, and 0.01 gives 1. Tiny floating-point leftovers from summing Double
         ' values are ignored too.
         If CInt(editScoDare.Value * 100) <> 0 Then
-            Me.editScoAvere.Font = New Drawing.Font("Verdana", 8.25!, Drawing.FontStyle.Bold, Drawing.GraphicsUnit.Point, CType(0, Byte))
-            Me.editScoDare.Font = New Drawing.Font("Verdana", 8.25!, Drawing.FontStyle.Bold, Drawing.GraphicsUnit.Point, CType(0, Byte))
+            Me.editScoAvere.Font = mFontGrassetto
+            Me.editScoDare.Font = mFontGrassetto
             ' mfScostamenti records whether the entry is unbalanced.
             mfScostamenti = True
         Else
-            Me.editScoAvere.Font = New Drawing.Font("Verdana", 8.25!, Drawing.FontStyle.Regular, Drawing.GraphicsUnit.Point, CType(0, Byte))
-            Me.editScoDare.Font = New Drawing.Font("Verdana", 8.25!, Drawing.FontStyle.Regular, Drawing.GraphicsUnit.Point, CType(0, Byte))
+            Me.editScoAvere.Font = mFontNormale
+            Me.editScoDare.Font = mFontNormale
             mfScostamenti = False
         End If
         editTotaleDare.Value = dare
@@ -437,11 +440,9 @@ Partial Public Class RegistrazioneContabileDataControl
             If g.GetValue("IdCausaleIVA") Is DBNull.Value Then
                 r.RowError = "è necessario indicare una causale iva."
                 Beep()
-            ElseIf g.GetValue("Imponibile") = 0 Then
-                If MessageBox.Show("Non è stato indicato un imponibile. Continuare lo stesso?", "Imponibile non presente", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
-                    r.RowError = "è necessario indicare un imponibile."
-                    Beep()
-                End If
+            ElseIf g.GetValue("Imponibile") = 0 AndAlso MessageBox.Show("Non è stato indicato un imponibile. Continuare lo stesso?", "Imponibile non presente", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then
+                r.RowError = "è necessario indicare un imponibile."
+                Beep()
             ElseIf g.GetValue("Detraibile") = 0 AndAlso g.GetValue("NonDetraibile") = 0 AndAlso g.GetValue("Imposta") <> 0 Then
                 r.RowError = "i campi 'Detraibile' e 'Non detraibile' non possono essere entrambi a zero."
                 Beep()
