@@ -95,7 +95,7 @@ Public Class ScadenzaDataControl
     End Sub
     Protected Overrides Sub OnUseTabBackgroundChanged()
         If UseTabBackground Then
-            gbBackground.BackgroundStyle = Janus.Windows.EditControls.BackgroundStyle.PanelInner
+            gbBackground.BackgroundStyle = Janus.Windows.EditControls.BackgroundStyle.TabPage
         Else
             gbBackground.BackgroundStyle = Janus.Windows.EditControls.BackgroundStyle.Panel
         End If
