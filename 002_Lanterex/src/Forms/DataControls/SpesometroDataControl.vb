@@ -242,12 +242,12 @@ Partial Public Class SpesometroDataControl
             If (anagrafica.IsPersonaGiuridica) Then
                 .Denominazione = doc.RagioneSociale
             Else
-                ' For a natural person the first word becomes Cognome and only the second word
-                ' becomes Nome: "A B C" gives Cognome "A" and Nome "B".
+                ' For a natural person the first word becomes Cognome and all remaining words
+                ' become Nome: "A B C" gives Cognome "A" and Nome "B C".
                 names = doc.RagioneSociale.Split(" ")
                 .Cognome = names(0)
                 If names.Length > 1 Then
-                    .Nome = names(1)
+                    .Nome = String.Join(" ", names.Skip(1))
                 End If
             End If
 
@@ -448,12 +448,13 @@ Partial Public Class SpesometroDataControl
 
             ' The file is read into a new instance, so nothing from the previous report is merged
             ' into it.
-            _comunicazione = New Spesometro.Spesometro
+            Dim nuova = New Spesometro.Spesometro
             Dim f = openFileDialog1.FileName
             Dim s = New System.Xml.XmlReaderSettings With {.IgnoreWhitespace = True, .IgnoreComments = True}
             Using r = System.Xml.XmlReader.Create(f, s)
-                _comunicazione.ReadXml(r)
+                nuova.ReadXml(r)
             End Using
+            _comunicazione = nuova
 
             ValidateSpesometro()
 
@@ -796,7 +797,7 @@ Partial Public Class SpesometroDataControl
     End Function
 
     Private Sub SyncUI()
-        Dim data As Date
+        Dim data As Date = Now
         Dim record
         Dim tipologiaComunicazione As TipologiaComunicazioneEnum
 
@@ -817,7 +818,7 @@ Partial Public Class SpesometroDataControl
                                     .FirstOrDefault
             If (record IsNot Nothing) Then
                 Dim dfb As Spesometro.FattureRicevute.CedentePrestatore = record
-                data = dfb.DatiFatturaBody(0).DatiGenerali.DataRegistrazione.Value
+                data = If(dfb.DatiFatturaBody(0).DatiGenerali.DataRegistrazione, dfb.DatiFatturaBody(0).DatiGenerali.Data)
             End If
         End If
 
@@ -876,7 +877,9 @@ Partial Public Class SpesometroDataControl
 
         ' Elabora lo Spesometro
         '
+        Dim precedente = _comunicazione
         ElaboraSpesometro(tipologia)
+        If _comunicazione Is precedente Then Exit Sub
 
         '
         ' Aggiorna la griglia
