@@ -58,6 +58,10 @@ Public Class StampaDataControl
             MessageBox.Show("E' necessario indicare il tipo di stampa.", "Impossibile continuare", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Me.cboTipo.Focus()
             Return False
+        ElseIf Me.cboFeature.SelectedItem Is Nothing Then
+            MessageBox.Show("E' necessario indicare la voce associata a questa stampa.", "Impossibile continuare", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Me.cboFeature.Focus()
+            Return False
         Else
             'verifica che il tipo di stampa indicato
             'sia supportato dalla feature associata
