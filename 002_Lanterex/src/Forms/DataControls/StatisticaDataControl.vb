@@ -474,9 +474,9 @@ Public Class StatisticaDataControl
 
     Private Sub SaveLayouts(grd As Janus.Windows.GridEX.GridEX)
 
-        ' The check is on grdStatFiltri for both grids. Nothing is saved while the filter grid is
-        ' unbound, as after CurrentRowChanged.
-        If grdStatFiltri.DataSource Is Nothing Then Return
+        ' The check is on the grid being saved. Nothing is saved while that grid is unbound, as
+        ' after CurrentRowChanged.
+        If grd.DataSource Is Nothing Then Return
         Dim ly As Janus.Windows.GridEX.GridEXLayout = grd.GetLayout
         ' The layout key is the record Id; the XML goes into the same column LoadLayouts reads.
         ly.Key = Me.Feature.CurrentRow("Id")
@@ -570,8 +570,8 @@ Public Class StatisticaDataControl
 
         Me.tabElaborazione.Enabled = False
 
-        ' 13 is free choice. Dates are recomputed only when cboAnno changes, and this change sets
-        ' the year only for new rows.
+        ' 13 is free choice. For it dates are recomputed only when cboAnno changes, and this change
+        ' sets the year only for new rows.
         Me.cboPeriodo.SelectedValue = 13
 
 
@@ -869,6 +869,13 @@ Public Class StatisticaDataControl
         If Me.Feature.CurrentRow.Row.RowState = DataRowState.Added Then
             ' The year is set as text, matching the item values built in the constructor.
             Me.cboAnno.SelectedValue = Now.Year.ToString
+        End If
+        ' Any period but 13 recomputes the dates; 13 keeps the record's dates and only unlocks them.
+        If CInt(cboPeriodo.SelectedValue) <> 13 Then
+            If Me.cboAnno.SelectedValue IsNot Nothing Then Me.SetDataCombo(Me.cboAnno.SelectedValue)
+        Else
+            cboDataDal.ReadOnly = Not Me.AllowEdit
+            cboDataAl.ReadOnly = Not Me.AllowEdit
         End If
     End Sub
 
