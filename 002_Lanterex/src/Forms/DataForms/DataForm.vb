@@ -483,7 +483,7 @@ Public Class DataForm
 
             ' The Tag flags tell PrintItem which action was chosen; only one is True at a time.
             Case cmdPrintOnly.Key : cmdPrintOnly.Tag = True : cmdPreview.Tag = False : cmdEmettiPrint.Tag = False
-                If cmdPrintOnly.Commands.Count > 0 AndAlso Not cmdPreview.Commands(0).Key = "np" Then
+                If cmdPrintOnly.Commands.Count > 0 AndAlso Not cmdPrintOnly.Commands(0).Key = "np" Then
                     ' Print menu command keys are report ids, so they are parsed with CInt.
                     PrintItem(CInt(cmdPrintOnly.Commands(0).Key))
                 End If
@@ -494,8 +494,8 @@ Public Class DataForm
                 End If
 
             Case cmdEmettiPrint.Key : cmdEmettiPrint.Tag = True : cmdPreview.Tag = False : cmdPrintOnly.Tag = False
-                If cmdPreview.Commands.Count > 0 AndAlso Not cmdPreview.Commands(0).Key = "np" Then
-                    PrintItem(CInt(cmdPreview.Commands(0).Key))
+                If cmdEmettiPrint.Commands.Count > 0 AndAlso Not cmdEmettiPrint.Commands(0).Key = "np" Then
+                    PrintItem(CInt(cmdEmettiPrint.Commands(0).Key))
                 End If
 
         End Select
