@@ -237,13 +237,13 @@ Public Class DocumentoDataForm
                     Lanterex.Tools.Merci.Giacenze.AnnullaImpegni(Me.mFeature.CurrentRow)
                     ' This second save stores the fulfilled quantities set above. It runs only if
                     ' AnnullaImpegni returns without throwing.
-                    UpdateChanges()
+                    If UpdateChanges() Then
+                        Commited = True
+                        Close()
+                    End If
                 Catch ex As Exception
                     Lanterex.Tools.GenericTools.ShowMessage(ex)
                 End Try
-
-                Commited = True
-                Close()
             End If
         End If
 
