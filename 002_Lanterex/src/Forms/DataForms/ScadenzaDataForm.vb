@@ -86,6 +86,7 @@ Namespace Forms.DataForms
                     ' Marked paid only when the dialog reports success; the manual flag is left as
                     ' it was.
                     If formScadenzaInContabilità.mIsOk Then mDataControl.chkPagata.Checked = True
+                    formScadenzaInContabilità.Dispose()
 
 
                 Case Me.cmdAssegno.Key
@@ -158,7 +159,7 @@ Namespace Forms.DataForms
 
         Protected Overrides Sub cmdManager_CommandPopup(ByVal sender As Object, ByVal e As Janus.Windows.UI.CommandBars.CommandEventArgs)
             ' Enablement is recomputed each time the payment menu opens. Once paid, pay and
-            ' register are disabled and remove-payment keeps its previous state. Registering needs
+            ' register are disabled; remove-payment follows the manual flag. Registering needs
             ' either accounting module licensed; the cheque is always offered.
             If e.Command.Key = Me.cmdPagamento.Key Then
                 Dim dataControl As ScadenzaDataControl = CType(Me.mDataControl, ScadenzaDataControl)
@@ -172,8 +173,8 @@ Namespace Forms.DataForms
                     Else
                         Me.cmdPagaRegistra.Enabled = Janus.Windows.UI.InheritableBoolean.False
                     End If
-                    If dataControl.chkPagataManuale.Checked Then Me.cmdRimuoviPagamento.Enabled = Janus.Windows.UI.InheritableBoolean.True Else Me.cmdRimuoviPagamento.Enabled = Janus.Windows.UI.InheritableBoolean.False
                 End If
+                If dataControl.chkPagataManuale.Checked Then Me.cmdRimuoviPagamento.Enabled = Janus.Windows.UI.InheritableBoolean.True Else Me.cmdRimuoviPagamento.Enabled = Janus.Windows.UI.InheritableBoolean.False
                 Me.cmdAssegno.Enabled = Janus.Windows.UI.InheritableBoolean.True
             End If
         End Sub
