@@ -7,7 +7,7 @@ Namespace Forms.DataForms
 Public Class StampaDataForm
 	Inherits DataForm
 
-	Private Shared mStampaControl As DataControls.StampaDataControl
+	Private mStampaControl As DataControls.StampaDataControl
 	Private Shared mPrintEngine As New PrintEngine
     Private mPrintManager As PrintManager
 
@@ -57,7 +57,7 @@ Public Class StampaDataForm
 
         'Required by the Windows Form Designer
 		InitializeComponent()
-		' The field is Shared, so each new form replaces the control seen by every instance; the
+		' The field holds this form's own control; the
 		' handlers below depend on it.
 		mStampaControl = StampaDataControl1
 
