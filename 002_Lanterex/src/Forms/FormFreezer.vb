@@ -48,6 +48,7 @@ Namespace Forms
 			If force Then FreezeCount = 0
 			If FreezeCount > 0 Then Exit Sub
 			Form.Controls.Remove(PictureBox)
+			If PictureBox.Image IsNot Nothing Then PictureBox.Image.Dispose()
 			PictureBox.Dispose()
 			PictureBox = Nothing
 		End Sub
