@@ -8,7 +8,13 @@ Namespace Forms
 		Private mUserId As Short
 
 		Public Sub New()
-			mLanterexSubKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\\Ixsalia Software\\Lanterex 2006\\", True)
+			Try
+				mLanterexSubKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\\Ixsalia Software\\Lanterex 2006\\", True)
+			Catch ex As System.Security.SecurityException
+				mLanterexSubKey = Nothing
+			Catch ex As UnauthorizedAccessException
+				mLanterexSubKey = Nothing
+			End Try
 			' If the key is missing, the id starts at 0. The setter then keeps the value only in
 			' memory.
 			If mLanterexSubKey Is Nothing Then
