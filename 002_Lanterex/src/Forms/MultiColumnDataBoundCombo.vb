@@ -28,6 +28,7 @@ Namespace Forms
 		' Proprietà che mostrano o meno il bordo del controllo e delle singole parti
 		Private mShowBorder As Boolean = True
 		Private mShowEditButton As Boolean = True
+		Private mEditButtonHidden As Boolean = False
 		Private WithEvents mButton As New Janus.Windows.EditControls.UIButton
 		Private mTextBox As TextBox
 		' Stabilisce se sulla base di dati debbano o meno essere scaricate le modifiche apportate
@@ -150,11 +151,11 @@ Namespace Forms
 
 							' A separate view over the same table keeps the feature's own filter
 							' untouched. Any existing filter is kept and the active clause is
-							' appended, e.g. "X = 1" becomes "X = 1 AND IsAttivo = True".
+							' appended, e.g. "X = 1" becomes "(X = 1) AND IsAttivo = True".
 							If CType(mFeature.DataSource, DataView).RowFilter = "" Then
 								CType(MyBase.DataSource, DataView).RowFilter = "IsAttivo = True"
 							Else
-								CType(MyBase.DataSource, DataView).RowFilter = CType(mFeature.DataSource, DataView).RowFilter & " AND IsAttivo = True"
+								CType(MyBase.DataSource, DataView).RowFilter = "(" & CType(mFeature.DataSource, DataView).RowFilter & ") AND IsAttivo = True"
 							End If
 
 						Else
@@ -179,6 +180,7 @@ Namespace Forms
 					' Features that cannot add entries hide the button. Setting ShowEditButton to
 					' True shows it again.
 					mButton.Visible = False
+					mEditButtonHidden = True
 					ResizeChildControls()
 				End If
 			End Set
@@ -275,6 +277,7 @@ Namespace Forms
 			End Get
 			Set(ByVal Value As Boolean)
 				mShowEditButton = Value
+				mEditButtonHidden = Not Value
 				If mShowEditButton Then
 					ResizeChildControls()
 					mButton.Visible = True
@@ -292,7 +295,11 @@ Namespace Forms
 		Private Sub ResizeChildControls()
 			' Leaves room for the drop-down arrow and the edit button. For example, a 200-pixel
 			' control with a 15-pixel button gives a textbox 200 - 15 - 15 = 170 wide.
-			mTextBox.Width = Me.Width - MultiColumnDataBoundCombo.ArrowButtonWidth - mButton.Width
+			If mEditButtonHidden Then
+				mTextBox.Width = Me.Width - MultiColumnDataBoundCombo.ArrowButtonWidth - 1
+			Else
+				mTextBox.Width = Me.Width - MultiColumnDataBoundCombo.ArrowButtonWidth - mButton.Width
+			End If
 
 			' Effettua la correzione nel caso in cui venga rimosso il bordo
 			Dim mBordoCorrezione As Short = 0
