@@ -57,7 +57,7 @@ Public Class PianoContiControl
 
     Public ReadOnly Property SelectedNodeDepth() As Short
         Get
-            If mActiveTreeView.SelectedNode IsNot Nothing Then
+            If mActiveTreeView IsNot Nothing AndAlso mActiveTreeView.SelectedNode IsNot Nothing Then
                 If mFeature.CurrencyManager.Position <> -1 Then
                     ' Reads the current row, which AlignDatasource keeps in step with the selected
                     ' node.
@@ -113,7 +113,7 @@ Public Class PianoContiControl
 
     Public Function DeleteAllowed() As Boolean
         ' Restituisce True se il nodo attivo può essere cancellato
-        If mActiveTreeView.SelectedNode IsNot Nothing AndAlso Not mActiveTreeView.SelectedNode.Tag = -1 Then
+        If mActiveTreeView IsNot Nothing AndAlso mActiveTreeView.SelectedNode IsNot Nothing AndAlso Not mActiveTreeView.SelectedNode.Tag = -1 Then
             ' Only leaf accounts can be deleted.
             If mActiveTreeView.SelectedNode.Nodes.Count = 0 Then
                 Return True
