@@ -38,8 +38,11 @@ Namespace Forms
 			Dim c As Control = Nothing
 			Do
 				c = container.GetNextControl(c, True)
-				If TypeOf c Is UIGroupBox Then c = GetFirstControl(c)
-			Loop While c IsNot Nothing AndAlso c.Enabled = False
+				If TypeOf c Is UIGroupBox Then
+					Dim inner As Control = GetFirstControl(c)
+					If inner IsNot Nothing Then Return inner
+				End If
+			Loop While c IsNot Nothing AndAlso (c.Enabled = False OrElse TypeOf c Is UIGroupBox)
 			Return c
 		End Function
 
