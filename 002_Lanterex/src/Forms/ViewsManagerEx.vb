@@ -798,12 +798,12 @@ Public Class ViewsManagerEx
 
             End If
             If cboStato.SelectedValue IsNot Nothing Then
-                ' Compares the column with the item's displayed text, not its value.
-                fc = New GridEXFilterCondition(Me.mGridEX.RootTable.Columns(cboStato.Tag.ToString), ConditionOperator.Equal, cboStato.Text)
+                ' Compares the column with the item's stored value, not its displayed text.
+                fc = New GridEXFilterCondition(Me.mGridEX.RootTable.Columns(cboStato.Tag.ToString), ConditionOperator.Equal, cboStato.SelectedValue)
                 If logicOp = LogicalOperator.None Then
                     logicOp = LogicalOperator.And
                 Else
-                    logicOp = LogicalOperator.Or
+                    logicOp = LogicalOperator.And
                 End If
                 fg.AddCondition(logicOp, fc)
             End If
@@ -812,7 +812,7 @@ Public Class ViewsManagerEx
                 If logicOp = LogicalOperator.None Then
                     logicOp = LogicalOperator.And
                 Else
-                    logicOp = LogicalOperator.Or
+                    logicOp = LogicalOperator.And
                 End If
                 fg.AddCondition(logicOp, fc)
             End If
