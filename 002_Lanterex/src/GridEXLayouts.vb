@@ -229,14 +229,14 @@ Friend Module GridEXLayouts
                 Dim item As GridEXValueListItem
                 item = New GridEXValueListItem
                 With item
-                    .Text = "Costo medio"
+                    .Text = "Bilancio"
                     .Value = Data.TipoModelloContabile.Bilancio
                 End With
                 .Add(item)
 
                 item = New GridEXValueListItem
                 With item
-                    .Text = "Costo ultimo"
+                    .Text = "Conto economico"
                     .Value = Data.TipoModelloContabile.Conto_economico
                 End With
                 .Add(item)
