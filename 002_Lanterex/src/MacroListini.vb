@@ -287,12 +287,14 @@ Public Class MacroListini
     ''' or percentage, can be edited.
     ''' </summary>
     Private Sub rbDi_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbDi.CheckedChanged
+        If Not rbDi.Checked Then Exit Sub
         rbDel.Checked = False
         editImporto.ReadOnly = False
         editPercent.ReadOnly = True
     End Sub
 
     Private Sub rbDel_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbDel.CheckedChanged
+        If Not rbDel.Checked Then Exit Sub
         rbDi.Checked = False
         editImporto.ReadOnly = True
         editPercent.ReadOnly = False
