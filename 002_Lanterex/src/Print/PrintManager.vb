@@ -372,36 +372,36 @@ Namespace Print
 
         Case Lanterex.Features.ExtendedList.Anagrafiche
           ' Variabili PrintEngine nella stampa delle Schede sia Clienti che Fornitore
-          Dim Categoria As String = ""
-          Dim Pagamento As String = ""
-          Dim Listino As String = ""
-          Dim Agente As String = ""
-          Dim Conto As String = ""
-          Dim Fido As Double
-          Dim Sconto As Double
-          Dim FatturatoAnnoCorrente As Double
-          Dim FatturatoAnnoPrecedente As Double
-          Dim FattureAnnoPrecedente As Integer
-          Dim FattureAnnoCorrente As Integer
-          Dim DataUltimoPagamento As Object = DBNull.Value
-          Dim DataUltimaFattura As Object = DBNull.Value
-          Dim CategoriaF As String = ""
-          Dim PagamentoF As String = ""
-          Dim ListinoF As String = ""
-          Dim ContoF As String = ""
-          Dim FatturatoAnnoCorrenteF As Double
-          Dim FatturatoAnnoPrecedenteF As Double
-          Dim FattureAnnoPrecedenteF As Integer
-          Dim FattureAnnoCorrenteF As Integer
-          Dim DataUltimoPagamentoF As Object = DBNull.Value
-          Dim DataUltimaFatturaF As Object = DBNull.Value
-          Dim CapoArea As String = ""
-          Dim IscrizioneRuolo As String = ""
-          Dim Enasarco As String = ""
 
           If rows IsNot Nothing Then
             For Each row In rows
               variables = New PrintEngine.PrintVariables
+              Dim Categoria As String = ""
+              Dim Pagamento As String = ""
+              Dim Listino As String = ""
+              Dim Agente As String = ""
+              Dim Conto As String = ""
+              Dim Fido As Double = 0.0#
+              Dim Sconto As Double = 0.0#
+              Dim FatturatoAnnoCorrente As Double = 0.0#
+              Dim FatturatoAnnoPrecedente As Double = 0.0#
+              Dim FattureAnnoPrecedente As Integer = 0
+              Dim FattureAnnoCorrente As Integer = 0
+              Dim DataUltimoPagamento As Object = DBNull.Value
+              Dim DataUltimaFattura As Object = DBNull.Value
+              Dim CategoriaF As String = ""
+              Dim PagamentoF As String = ""
+              Dim ListinoF As String = ""
+              Dim ContoF As String = ""
+              Dim FatturatoAnnoCorrenteF As Double = 0.0#
+              Dim FatturatoAnnoPrecedenteF As Double = 0.0#
+              Dim FattureAnnoPrecedenteF As Integer = 0
+              Dim FattureAnnoCorrenteF As Integer = 0
+              Dim DataUltimoPagamentoF As Object = DBNull.Value
+              Dim DataUltimaFatturaF As Object = DBNull.Value
+              Dim CapoArea As String = ""
+              Dim IscrizioneRuolo As String = ""
+              Dim Enasarco As String = ""
               Dim childrenRow = row.GetChildRows("fk_anagrafiche_schedeclienti")
               If childrenRow.Length > 0 Then
                 Categoria = childrenRow(0)("CategoriaNome").ToString
@@ -429,7 +429,7 @@ Namespace Print
                 FattureAnnoPrecedenteF = CInt(childrenRowF(0)("FattureAnnoPrecedente"))
                 FattureAnnoCorrenteF = CInt(childrenRowF(0)("FattureAnnoCorrente"))
                 DataUltimoPagamentoF = childrenRowF(0)("UltimoPagamento")
-                DataUltimaFatturaF = childrenRowF(0)("UltimaFattura").ToString
+                DataUltimaFatturaF = childrenRowF(0)("UltimaFattura")
                 CapoArea = childrenRowF(0)("CapoAreaNome").ToString
                 IscrizioneRuolo = childrenRowF(0)("IscrizioneRuolo").ToString
                 Enasarco = childrenRowF(0)("Enasarco").ToString
