@@ -244,6 +244,16 @@ Namespace Statistiche
             table2.ChildRelations.Add("Table2_Table3", table2.Columns("Id"), table3.Columns("IdTable2"), False)
         End Sub
 
+        Private Shared Function Somma(ByVal totale As Object, ByVal valore As Object) As Object
+            If IsDBNull(valore) Then
+                Return totale
+            End If
+            If IsDBNull(totale) Then
+                Return valore
+            End If
+            Return totale + valore
+        End Function
+
         Private Shared Function NewIdCol() As DataColumn
             Dim pk As New DataColumn
 
@@ -430,25 +440,28 @@ Namespace Statistiche
                     table1.Rows(index1).BeginEdit()
 
                     If Not IsDBNull(row1("Quantità")) Then
-                        table1.Rows(index1)("Quantità") += row1("Quantità")
+                        table1.Rows(index1)("Quantità") = Somma(table1.Rows(index1)("Quantità"), row1("Quantità"))
                     End If
                     If Not IsDBNull(row1("QuantitàEvasa")) Then
-                        table1.Rows(index1)("QuantitàEvasa") += row1("QuantitàEvasa")
+                        table1.Rows(index1)("QuantitàEvasa") = Somma(table1.Rows(index1)("QuantitàEvasa"), row1("QuantitàEvasa"))
                     End If
                     If Not IsDBNull(row1("QuantitàNonEvasa")) Then
-                        table1.Rows(index1)("QuantitàNonEvasa") += row1("QuantitàNonEvasa")
+                        table1.Rows(index1)("QuantitàNonEvasa") = Somma(table1.Rows(index1)("QuantitàNonEvasa"), row1("QuantitàNonEvasa"))
                     End If
 
                     If Not IsDBNull(row1("ImportoNetto")) Then
-                        table1.Rows(index1)("ImportoNetto") += row1("ImportoNetto")
+                        table1.Rows(index1)("ImportoNetto") = Somma(table1.Rows(index1)("ImportoNetto"), row1("ImportoNetto"))
+                    End If
+                    If Not IsDBNull(row1("ImportoEvaso")) Then
+                        table1.Rows(index1)("ImportoEvaso") = Somma(table1.Rows(index1)("ImportoEvaso"), row1("ImportoEvaso"))
                     End If
                     If Not IsDBNull(row1("ImportoNonEvaso")) Then
-                        table1.Rows(index1)("ImportoNonEvaso") += row1("ImportoNonEvaso")
+                        table1.Rows(index1)("ImportoNonEvaso") = Somma(table1.Rows(index1)("ImportoNonEvaso"), row1("ImportoNonEvaso"))
                     End If
 
                     If Not IsDBNull(row1("ImportoProvvigione")) Then
-                        table1.Rows(index1)("ImportoProvvigione") += row1("ImportoProvvigione")
-                        table1.Rows(index1)("ImportoProvvigioneCapo") += row1("ImportoProvvigioneCapo")
+                        table1.Rows(index1)("ImportoProvvigione") = Somma(table1.Rows(index1)("ImportoProvvigione"), row1("ImportoProvvigione"))
+                        table1.Rows(index1)("ImportoProvvigioneCapo") = Somma(table1.Rows(index1)("ImportoProvvigioneCapo"), row1("ImportoProvvigioneCapo"))
                     End If
 
                     table1.Rows(index1).EndEdit()
@@ -474,25 +487,28 @@ Namespace Statistiche
                         table2.Rows(index2).BeginEdit()
 
                         If Not IsDBNull(row1("Quantità")) Then
-                            table2.Rows(index2)("Quantità") += row1("Quantità")
+                            table2.Rows(index2)("Quantità") = Somma(table2.Rows(index2)("Quantità"), row1("Quantità"))
                         End If
                         If Not IsDBNull(row1("QuantitàEvasa")) Then
-                            table2.Rows(index2)("QuantitàEvasa") += row1("QuantitàEvasa")
+                            table2.Rows(index2)("QuantitàEvasa") = Somma(table2.Rows(index2)("QuantitàEvasa"), row1("QuantitàEvasa"))
                         End If
                         If Not IsDBNull(row1("QuantitàNonEvasa")) Then
-                            table2.Rows(index2)("QuantitàNonEvasa") += row1("QuantitàNonEvasa")
+                            table2.Rows(index2)("QuantitàNonEvasa") = Somma(table2.Rows(index2)("QuantitàNonEvasa"), row1("QuantitàNonEvasa"))
                         End If
 
                         If Not IsDBNull(row1("ImportoNetto")) Then
-                            table2.Rows(index2)("ImportoNetto") += row1("ImportoNetto")
+                            table2.Rows(index2)("ImportoNetto") = Somma(table2.Rows(index2)("ImportoNetto"), row1("ImportoNetto"))
+                        End If
+                        If Not IsDBNull(row1("ImportoEvaso")) Then
+                            table2.Rows(index2)("ImportoEvaso") = Somma(table2.Rows(index2)("ImportoEvaso"), row1("ImportoEvaso"))
                         End If
                         If Not IsDBNull(row1("ImportoNonEvaso")) Then
-                            table2.Rows(index2)("ImportoNonEvaso") += row1("ImportoNonEvaso")
+                            table2.Rows(index2)("ImportoNonEvaso") = Somma(table2.Rows(index2)("ImportoNonEvaso"), row1("ImportoNonEvaso"))
                         End If
 
                         If Not IsDBNull(row1("ImportoProvvigione")) Then
-                            table2.Rows(index2)("ImportoProvvigione") += row1("ImportoProvvigione")
-                            table2.Rows(index2)("ImportoProvvigioneCapo") += row1("ImportoProvvigioneCapo")
+                            table2.Rows(index2)("ImportoProvvigione") = Somma(table2.Rows(index2)("ImportoProvvigione"), row1("ImportoProvvigione"))
+                            table2.Rows(index2)("ImportoProvvigioneCapo") = Somma(table2.Rows(index2)("ImportoProvvigioneCapo"), row1("ImportoProvvigioneCapo"))
                         End If
 
                         table2.Rows(index2).EndEdit()
@@ -517,25 +533,28 @@ Namespace Statistiche
                         table3.Rows(index3).BeginEdit()
 
                         If Not IsDBNull(row1("Quantità")) Then
-                            table3.Rows(index3)("Quantità") += row1("Quantità")
+                            table3.Rows(index3)("Quantità") = Somma(table3.Rows(index3)("Quantità"), row1("Quantità"))
                         End If
                         If Not IsDBNull(row1("QuantitàEvasa")) Then
-                            table3.Rows(index3)("QuantitàEvasa") += row1("QuantitàEvasa")
+                            table3.Rows(index3)("QuantitàEvasa") = Somma(table3.Rows(index3)("QuantitàEvasa"), row1("QuantitàEvasa"))
                         End If
                         If Not IsDBNull(row1("QuantitàNonEvasa")) Then
-                            table3.Rows(index3)("QuantitàNonEvasa") += row1("QuantitàNonEvasa")
+                            table3.Rows(index3)("QuantitàNonEvasa") = Somma(table3.Rows(index3)("QuantitàNonEvasa"), row1("QuantitàNonEvasa"))
                         End If
 
                         If Not IsDBNull(row1("ImportoNetto")) Then
-                            table3.Rows(index3)("ImportoNetto") += row1("ImportoNetto")
+                            table3.Rows(index3)("ImportoNetto") = Somma(table3.Rows(index3)("ImportoNetto"), row1("ImportoNetto"))
+                        End If
+                        If Not IsDBNull(row1("ImportoEvaso")) Then
+                            table3.Rows(index3)("ImportoEvaso") = Somma(table3.Rows(index3)("ImportoEvaso"), row1("ImportoEvaso"))
                         End If
                         If Not IsDBNull(row1("ImportoNonEvaso")) Then
-                            table3.Rows(index3)("ImportoNonEvaso") += row1("ImportoNonEvaso")
+                            table3.Rows(index3)("ImportoNonEvaso") = Somma(table3.Rows(index3)("ImportoNonEvaso"), row1("ImportoNonEvaso"))
                         End If
 
                         If Not IsDBNull(row1("ImportoProvvigione")) Then
-                            table3.Rows(index3)("ImportoProvvigione") += row1("ImportoProvvigione")
-                            table3.Rows(index3)("ImportoProvvigioneCapo") += row1("ImportoProvvigioneCapo")
+                            table3.Rows(index3)("ImportoProvvigione") = Somma(table3.Rows(index3)("ImportoProvvigione"), row1("ImportoProvvigione"))
+                            table3.Rows(index3)("ImportoProvvigioneCapo") = Somma(table3.Rows(index3)("ImportoProvvigioneCapo"), row1("ImportoProvvigioneCapo"))
                         End If
 
                         table3.Rows(index3).EndEdit()
