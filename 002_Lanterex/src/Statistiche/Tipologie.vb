@@ -41,7 +41,7 @@ Friend Class Tipologie
         filter = "TipoDocumento = " & TipoDocumento.Fattura
         Me.InnerList.Add(New Tipologia("Vendite: fatture accompagnatorie", categoria, filter, dataKey))
 
-        filter = "TipoDocumento = " & Features.FattDifClienti.GetFatturaDifferitaFilter(False).ToString
+        filter = Features.FattDifClienti.GetFatturaDifferitaFilter(False).ToString
         Me.InnerList.Add(New Tipologia("Vendite: fatture differite", categoria, filter, dataKey))
 
         filter = "TipoDocumento = " & TipoDocumento.Professionisti
@@ -68,7 +68,7 @@ Friend Class Tipologie
         filter = "TipoDocumento = " & TipoDocumento.FatturaAcquisto
         Me.InnerList.Add(New Tipologia("Acquisti: fatture accompagnatorie", categoria, filter, dataKey))
 
-        filter = "TipoDocumento = " & Features.FattDiffFornitori.GetFatturaDifferitaFornitoriFilter(False).ToString
+        filter = Features.FattDiffFornitori.GetFatturaDifferitaFornitoriFilter(False).ToString
         Me.InnerList.Add(New Tipologia("Acquisti: fatture differite", categoria, filter, dataKey))
 
         filter = "TipoDocumento = " & TipoDocumento.FatturaProfessionistaAcquisto
@@ -120,7 +120,7 @@ Friend Class Tipologie
         ' The parentheses make IsPagato = True apply to every document type in the list, not only
         ' the last one.
         filter = "(TipoDocumento = " & TipoDocumento.Fattura _
-            & " OR" & Features.FattDifClienti.GetFatturaDifferitaFilter(False).ToString _
+            & " OR " & Features.FattDifClienti.GetFatturaDifferitaFilter(False).ToString _
             & " OR TipoDocumento = " & TipoDocumento.Professionisti _
             & " OR TipoDocumento = " & TipoDocumento.NotaDiCredito _
             & " OR TipoDocumento = " & TipoDocumento.NotaDiDebito _
