@@ -405,13 +405,13 @@ Class Bilanci
         newRow("Valore") = valore * -1
         mDataSet.Tables("Ricavi").Rows.Add(newRow)
 
-        newRow = mDataSet.Tables("Costi").NewRow
+        newRow = mDataSet.Tables("Ricavi").NewRow
 
         newRow("Livello") = 0
         newRow("Utilizzato") = True
         newRow("Conto") = "Totale a pareggio"
         newRow("Valore") = totaleCostiPassività * -1
-        mDataSet.Tables("Costi").Rows.Add(newRow)
+        mDataSet.Tables("Ricavi").Rows.Add(newRow)
       End If
     ElseIf tipo = Enums.Bilanci.Tipo.Stato Then
       ' STATO PATRIMONIALE
