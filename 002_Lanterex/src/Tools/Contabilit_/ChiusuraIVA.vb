@@ -490,11 +490,14 @@ Namespace Tools.Contabilità
                     ' quotaDetraibile here holds the share of the taxable amount, not of the VAT.
                     quotaDetraibile = imponibileDocumento - totalePercentuale
                     For Each idReg As Integer In idRegistroTemp.Keys
-                        quotaNoDetraibile += totaleObiettivoDetraibile - idRegistroIvaTemp(idReg)
-                        quotasc += imponibiliImposteDoc - idRegistroIvaTempSC(idReg)
+                        Dim quotaReg As Decimal = idRegistroTemp(idReg) - idRegistroIvaTemp(idReg)
+                        Dim quotaRegSC As Decimal = idRegistroTempSC(idReg) - idRegistroIvaTempSC(idReg)
 
-                        idRegistroTotale(idReg) += quotaNoDetraibile
-                        idRegistroTotaleSC(idReg) += quotasc
+                        quotaNoDetraibile += quotaReg
+                        quotasc += quotaRegSC
+
+                        idRegistroTotale(idReg) += quotaReg
+                        idRegistroTotaleSC(idReg) += quotaRegSC
                     Next
                 Else
                     ' For a partial payment, the share is the amount paid over the document total
@@ -503,14 +506,16 @@ Namespace Tools.Contabilità
                     ' zero, and Decimal division throws.
                     Dim quotaPercentuale As Decimal = (rigo.Dare + rigo.Avere) / (totaleDocumento - ritenutaAcconto)
 
+                    quotaDetraibile = imponibileDocumento * quotaPercentuale
                     For Each idReg As Integer In idRegistroTemp.Keys
-                        quotaDetraibile += imponibileDocumento * quotaPercentuale
+                        Dim quotaReg As Decimal = idRegistroTemp(idReg) * quotaPercentuale
+                        Dim quotaRegSC As Decimal = idRegistroTempSC(idReg) * quotaPercentuale
 
-                        quotaNoDetraibile += idRegistroTemp(idReg) * quotaPercentuale
-                        quotasc += idRegistroTempSC(idReg) * quotaPercentuale
+                        quotaNoDetraibile += quotaReg
+                        quotasc += quotaRegSC
 
-                        idRegistroTotale(idReg) += quotaNoDetraibile
-                        idRegistroTotaleSC(idReg) += quotasc
+                        idRegistroTotale(idReg) += quotaReg
+                        idRegistroTotaleSC(idReg) += quotaRegSC
                     Next
                 End If
                 If (Not (emissione Is Nothing)) Then
