@@ -105,6 +105,13 @@ Friend Class DistinteRiBa
     End Sub
     Public Shared Sub Reject()
         mDistinte.RejectChanges()
+        mNumeroDisposizioni = mDistinte.Rows.Count
+        mTotaleDistinta = 0D
+        For Each Riga As DataRow In mDistinte.Rows
+            mTotaleDistinta += Riga("Importo")
+        Next
+        mIsDeleted = False
+        If mIsAccorpamento Then AccorpaRiBa()
     End Sub
     Public Shared Sub Accept()
         mDistinte.AcceptChanges()
@@ -154,7 +161,7 @@ Friend Class DistinteRiBa
         ' can receive a merge.
         dwDistint.Sort = "Accorpamento"
         For Each r As DataRowView In dwDistint
-            If r("Accorpamento") = str Then
+            If i > 0 AndAlso r("Accorpamento") = str Then
                 ' i equals mAcc.Rows.Count after every pass, so i - 1 is the last added row.
                 i -= 1
                 mAcc.Rows(i).BeginEdit()
