@@ -99,6 +99,8 @@ Namespace Tools.Contabilità
             ' of the page, covering anything already drawn there.
             Piede(ev, font)
 
+            font.Dispose()
+
 
         End Sub
 
@@ -210,7 +212,7 @@ Namespace Tools.Contabilità
             End If
 
             'parte intera
-            txt = Format(valoreIntero, "###,###,##0")
+            txt = Format(Math.Abs(valoreIntero), "###,###,##0")
 
             Dim w2 As Integer = ev.Graphics.MeasureString(txt, font).Width
 
