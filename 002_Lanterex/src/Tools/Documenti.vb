@@ -132,7 +132,11 @@ Namespace Tools
                             ' An empty result means no deadline was built, for example a supplier
                             ' document with no payment or a missing start date. In that case the
                             ' table is not saved.
-                            If Not String.IsNullOrEmpty(Documenti.CreaScadenze(doc.Row, registrazione)) Then updateScadenzeTable = True
+                            Try
+                                If Not String.IsNullOrEmpty(Documenti.CreaScadenze(doc.Row, registrazione)) Then updateScadenzeTable = True
+                            Catch ex As PagamentoNonImpostatoException
+                                GenericTools.ShowMessage(ex)
+                            End Try
                         Else
                             If registrazione IsNot Nothing Then
                                 For Each scadenza As companyDataSet.ScadenzeRow In scadenze
@@ -674,9 +678,9 @@ Namespace Tools
                     Else
                         importo = 0
                     End If
-                    importo = ImportoScontato(importo, scontoDocumento, scontoPagamento) * 100 / 100
+                    importo = Math.Round(ImportoScontato(importo, scontoDocumento, scontoPagamento), 2, MidpointRounding.AwayFromZero)
                     If incondizionatoDoc > 0 Then
-                        importo -= ((importo * incondizionatoDoc / importoCalcoloScontoPagamento) * 100) / 100
+                        importo -= Int((importo * incondizionatoDoc / importoCalcoloScontoPagamento) * 100) / 100
                     End If
                     SetImporto(dettagliModelloRow, registrazione, importo)
                     registrazione.EndEdit()
