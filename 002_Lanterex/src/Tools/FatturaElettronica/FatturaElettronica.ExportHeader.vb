@@ -371,7 +371,11 @@ Namespace Tools.FatturaElettronica
 		Private Shared Function EditHeader(ByRef fattura As Global.FatturaElettronica.Ordinaria.FatturaOrdinaria) As Boolean
 			Dim form As New Global.FatturaElettronica.Forms.FatturaElettronicaForm() With {
 					.FatturaElettronica = fattura}
-			Return (form.ShowDialog() = DialogResult.OK)
+			Try
+				Return (form.ShowDialog() = DialogResult.OK)
+			Finally
+				form.Dispose()
+			End Try
 		End Function
 
 		''' <summary>
