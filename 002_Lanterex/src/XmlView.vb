@@ -32,7 +32,12 @@ Public Class XmlView
             Else
                 fattura.WriteXml(tempFile)
             End If
-            webBrowser.DocumentText = File.ReadAllText(tempFile)
+            Dim contenuto As String = File.ReadAllText(tempFile)
+            File.Delete(tempFile)
+            If String.IsNullOrEmpty(foglioStile) Then
+                contenuto = "<pre>" & System.Net.WebUtility.HtmlEncode(contenuto) & "</pre>"
+            End If
+            webBrowser.DocumentText = contenuto
 
             'se visualizzo XML non posso stampare
             If CInt(stile.SelectedValue) = Stili.Xml Then
