@@ -114,7 +114,7 @@ Namespace DataImport
               With t
                 ' Case-insensitive; any text other than "true" leaves the table marked not to
                 ' import.
-                If xGet.GetText("ShouldImport").ToUpper = "TRUE" Then
+                If UCase(xGet.GetText("ShouldImport")) = "TRUE" Then
                   .ShouldImport = True
                 Else
                   .ShouldImport = False
@@ -223,8 +223,8 @@ Namespace DataImport
                   Next 'next source table
                 End If
               End If
+              RaiseEvent TableReadComplete(Me, New TableEventArgs(t))
             End If
-            RaiseEvent TableReadComplete(Me, New TableEventArgs(t))
           Next 'next app table
           xPrints = xApp.SelectNodes("Print")
           For Each xPrint In xPrints
