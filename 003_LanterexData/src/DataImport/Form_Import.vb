@@ -110,6 +110,7 @@ Namespace DataImport
 				.open()
 			End With
 
+			Try
 			For Each source As SourceTable In SourceTables
 				' Raised for every source, embedded or not, so listeners see one start and one
 				' finish event per source.
@@ -129,6 +130,9 @@ Namespace DataImport
 				End If
 				RaiseEvent SourceTableDataReadComplete(Me, New SourceTableEventArgs(source))
 			Next
+			Finally
+				conn.Dispose()
+			End Try
 
 		End Sub
 
