@@ -96,6 +96,7 @@ Namespace DataImport
       ' Constraint checking is suspended before any merge, so rows can be added while their
       ' related rows are not yet in the dataset. Reading CompanyDataSet also loads the company,
       ' which the save of the print rows below needs even when no print file was found.
+      Dim enforceConstraints As Boolean = mProvider.CompanyDataSet.EnforceConstraints
       mProvider.CompanyDataSet.EnforceConstraints = False
 
       If Me.ImportPrints Then
@@ -132,6 +133,11 @@ Namespace DataImport
           RaiseEvent TableSkipped(Me, e)
         End If
       Next table
+      ' Without write the checking stays suspended, since LanterexImport repairs links in the
+      ' merged rows before it writes them.
+      If write Then
+        mProvider.CompanyDataSet.EnforceConstraints = enforceConstraints
+      End If
       RaiseEvent ImportComplete(Me, New EventArgs)
 
     End Sub
@@ -377,9 +383,8 @@ Namespace DataImport
                       For Each s As SourceTable In t.SourceTables
                         If s.Key = mapping.ParentTable Then
                           mapped = True
-                          ' A mapped source value that is not a string is looked up directly. For
-                          ' a string, the lookup uses this row's value in the column named by the
-                          ' parent's PrimaryKey instead of the mapped field. A key missing from
+                          ' The mapped source value is looked up directly, whether or not it is a
+                          ' string. A key missing from
                           ' the hashtable, including one whose parent has not been imported yet,
                           ' gives DBNull.
                           If Not TypeOf (sourceRow(mapping.SourceField)) Is String Then
@@ -389,8 +394,8 @@ Namespace DataImport
                               lanterexRow(col.ColumnName) = DBNull.Value
                             End If
                           Else
-                            If s.Hashtable(sourceRow(s.PrimaryKey)) IsNot Nothing Then
-                              lanterexRow(col.ColumnName) = s.Hashtable(sourceRow(s.PrimaryKey))
+                            If s.Hashtable(sourceRow(mapping.SourceField)) IsNot Nothing Then
+                              lanterexRow(col.ColumnName) = s.Hashtable(sourceRow(mapping.SourceField))
                             Else
                               lanterexRow(col.ColumnName) = DBNull.Value
                             End If
@@ -455,7 +460,7 @@ Namespace DataImport
       sourceTable.Hashtable(sourceRow(sourceTable.PrimaryKey)) = lanterexRow("Id")
 
       ' Only an InvalidConstraintException on ModelliContabiliDettagli is retried, once, with
-      ' Conto cleared. Other exceptions are caught here and not retried. The hashtable entry is
+      ' Conto cleared. Other exceptions are rethrown and not retried. The hashtable entry is
       ' already written either way.
       Try
         lanterexRow.EndEdit()
@@ -465,6 +470,8 @@ Namespace DataImport
             ex.GetType Is GetType(InvalidConstraintException) Then
           lanterexRow("Conto") = DBNull.Value
           lanterexRow.EndEdit()
+        Else
+          Throw
         End If
       End Try
     End Sub
@@ -771,7 +778,9 @@ Namespace DataImport
                   table = param
                 End If
 
-                buffer = Me.CReplace(buffer, table, "HURU!HURU!" + idx.ToString(), 1)
+                If table <> "" Then
+                  buffer = Me.CReplace(buffer, table, "HURU!HURU!" + idx.ToString(), 1)
+                End If
                 idx += 1
               Next param
 
@@ -783,7 +792,7 @@ Namespace DataImport
 
             If d.Ignore <> "" Then
 
-              For i = 0 To tables.Length - 1
+              For i = tables.Length - 1 To 0 Step -1
 
                 If tables(i).IndexOf("'") >= 0 Then
                   table = tables(i).Replace("'", """")
