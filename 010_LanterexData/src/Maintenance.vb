@@ -94,7 +94,7 @@ Public Class Maintenance
 			Return m_LogEnabled
 		End Get
 		Set(value As Boolean)
-			m_LogEnabled = True
+			m_LogEnabled = value
 		End Set
 	End Property
 

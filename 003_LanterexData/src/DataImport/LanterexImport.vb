@@ -28,6 +28,7 @@ Namespace DataImport
         Public Event ApplicationReadComplete(ByVal sender As Object, ByVal e As ApplicationEventArgs)
         Public Event PrintReadComplete(ByVal sender As Object, ByVal e As PrintEventArgs)
         Public Event XmlReadComplete(ByVal sender As Object, ByVal e As System.EventArgs)
+        Public Event XmlReadStart(ByVal sender As Object, ByVal e As System.EventArgs)
 
         Public Event ImportingTable(ByVal sender As Object, ByVal e As TableEventArgs)
         Public Event TableSkipped(ByVal sender As Object, ByVal e As TableEventArgs)
@@ -102,7 +103,7 @@ Namespace DataImport
                 Return Me.m_LogEnabled
             End Get
             Set(ByVal Value As Boolean)
-                Me.m_LogEnabled = True
+                Me.m_LogEnabled = Value
             End Set
         End Property
 
@@ -452,7 +453,9 @@ Namespace DataImport
         Private Sub UpdateRigheOrdini(ByVal application As Application, ByVal tipo As TipoOrdine)
             Try
                 LogEntry("Updating 'RigheOrdini'.")
-                If application.Tables.Contains("RigheClienti") Then
+                Dim righeTableKey As String = "RigheClienti"
+                If tipo = TipoOrdine.Fornitore Then righeTableKey = "RigheFornitori"
+                If application.Tables.Contains(righeTableKey) Then
                     Dim righeView As DataView
                     Dim documentiView As DataView
                     Dim righeOrdiniView As DataView
@@ -948,7 +951,7 @@ Namespace DataImport
 
         Private Sub m_Reader_XmlReadStarte(ByVal sender As Object, ByVal e As XmlReadEventArgs) Handles m_Reader.XmlReadStart
             LogEntry(String.Format("Xml read started: {0}", e.XmlPath))
-            RaiseEvent XmlReadComplete(sender, e)
+            RaiseEvent XmlReadStart(sender, e)
         End Sub
 
         Private Sub m_Engine_ImportComplete(ByVal sender As Object, ByVal e As System.EventArgs) Handles m_Engine.ImportComplete
