@@ -174,7 +174,10 @@ Partial Public Class ECRManager
                     Return Me.InnerList.Item(index)
                 End Get
                 Set(ByVal value As TicketRow)
+                    Dim oldRow As TicketRow = CType(Me.InnerList.Item(index), TicketRow)
                     Me.InnerList.Item(index) = value
+                    m_Total -= oldRow.Price
+                    m_Total += value.Price
                 End Set
             End Property
 
@@ -188,6 +191,11 @@ Partial Public Class ECRManager
             Protected Overrides Sub OnRemoveComplete(ByVal index As Integer, ByVal value As Object)
                 MyBase.OnRemoveComplete(index, value)
                 m_Total -= CType(value, TicketRow).Price
+            End Sub
+
+            Protected Overrides Sub OnClearComplete()
+                MyBase.OnClearComplete()
+                m_Total = 0.0
             End Sub
 
             Friend ReadOnly Property Total() As Single
