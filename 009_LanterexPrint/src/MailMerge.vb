@@ -57,6 +57,7 @@ Public Class MailMerge
             ' install apart from a bad template.
             Throw New WordNotSet
         End Try
+        Try
         WrdApp.Visible = False
         ' The fourth argument is AddToRecentFiles, so templates opened for merging stay out of
         ' Word's recent list.
@@ -73,12 +74,18 @@ Public Class MailMerge
             wrdMailMerge.Destination = Microsoft.Office.Interop.Word.WdMailMergeDestination.wdSendToNewDocument
         ElseIf destinazione = PrintAction.Print Then
             'stampa diretta
-            wrdMailMerge.Destination = WdMailMergeDestination.wdSendToPrinter
+            wrdMailMerge.Destination = WdMailMergeDestination.wdSendToNewDocument
 
             Dim Ps As New System.Windows.Forms.PrintDialog
-            Ps.ShowDialog()
-            ' The printer picked in the dialog becomes Word's active printer before the merge is
-            ' sent.
+            If Ps.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
+                WrdDoc.Saved = True
+                WrdDoc.Close(False)
+                WrdApp.Quit(False)
+                WordObjectDispose()
+                Return False
+            End If
+            ' The printer picked in the dialog becomes Word's active printer, used when the merged
+            ' letters are printed below.
             WrdApp.ActivePrinter = Ps.PrinterSettings.PrinterName
         End If
 
@@ -89,6 +96,10 @@ Public Class MailMerge
             ' This works on Word's active document, so it must follow Execute, which produces the
             ' merged result.
             CreateTableMailMerge()
+        End If
+
+        If destinazione = PrintAction.Print Then
+            WrdApp.ActiveDocument.PrintOut(Background:=False)
         End If
 
 
@@ -107,6 +118,14 @@ Public Class MailMerge
 
         ' This also deletes the temporary data file.
         WordObjectDispose()
+        Catch
+            Try
+                WrdApp.Quit(False)
+            Catch
+            End Try
+            WordObjectDispose()
+            Throw
+        End Try
     End Function
 
     ''' <summary>
@@ -395,7 +414,7 @@ Public Class MailMerge
             Next
 
             'togliecaratteri finali
-            columnsData = Stringa.Substring(0, Stringa.Length - 1)
+            columnsData = Stringa.TrimEnd(";"c)
             'andrà rimosso tabella e tabella scadenze
             If columnsData.Contains("TabellaScadenze") Then m_IsTableMerge = True Else m_IsTableMerge = False
 
@@ -464,7 +483,7 @@ Public Class MailMerge
                 ' each letter, where CreateTableMailMerge finds it.
                 If hs(i - 1) = "TabellaScadenze" Then
                     .Cell(row, i).Range.InsertAfter(TableId)
-                Else
+                ElseIf hs(i - 1).Length > 0 Then
                     .Cell(row, i).Range.InsertAfter(Converter(r.Item(hs(i - 1))))
                 End If
 

@@ -222,6 +222,11 @@ namespace Microsoft.Office.Interop.Word
             this.application.Remove(this);
         }
 
+        public void PrintOut(object Background = null)
+        {
+            MailMerge.Print(this.application.ActivePrinter, this.Name, DocFormat.Serialize(this.Blocks));
+        }
+
         internal void ShowWindow(bool show)
         {
             if (show && this.window == null)

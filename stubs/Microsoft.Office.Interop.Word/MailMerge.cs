@@ -106,7 +106,7 @@ namespace Microsoft.Office.Interop.Word
             return table;
         }
 
-        private static void Print(string printer, string name, string text)
+        internal static void Print(string printer, string name, string text)
         {
             string[] lines = text.Split('\n');
             using (var document = new PrintDocument { DocumentName = name })
