@@ -481,7 +481,7 @@ Public Class DataProvider
     Public ReadOnly Property ConfigDatSet() As configDataSet
         Get
 
-            If Me.m_DSConfig Is Nothing Then
+            If Not Me.m_Connections.Contains(0) Then
                 Me.InitializeConfigDataObjects()
             End If
 
@@ -1060,9 +1060,11 @@ Public Class DataProvider
 
                     ' Listeners receive the old and new Id so they can repoint anything still
                     ' holding the old key.
-                    RaiseEvent UpdateConflictResolved(Me, New UpdateConflictEventArgs(resolvedConflict.tablename, resolvedConflict.conflictId, resolvedConflict.Id))
+                    If resolvedConflict.tablename IsNot Nothing Then
+                        RaiseEvent UpdateConflictResolved(Me, New UpdateConflictEventArgs(resolvedConflict.tablename, resolvedConflict.conflictId, resolvedConflict.Id))
 
-                    args.Status = UpdateStatus.Continue
+                        args.Status = UpdateStatus.Continue
+                    End If
             End Select
         End If
         ' Errors still standing get a message on the row and keep ErrorsOccurred. With
@@ -1270,12 +1272,14 @@ Public Class DataProvider
 
                     If r Is Nothing Then
                         'Refetch della tabella accessi
-                        Me.m_Companies(companyId).Tables("Accessi").Rows.Clear()
+                        Dim daAccessi As TurboDBDataAdapter = Me.m_CompaniesDataAdapters(companyId).Item("Accessi")
+                        daAccessi.FillLoadOption = LoadOption.PreserveChanges
 
                         ' Reloading Accessi does not rebuild the shared list returned by
                         ' GetRelationsTree, since RemoveDeletedRows returns early for Accessi. The
                         ' tablesArray being walked therefore stays intact.
                         Me.LoadCompanyTable(companyId, "Accessi")
+                        daAccessi.ResetFillLoadOption()
 
                         'Verifica la presenza del record nella tabella accessi
                         r = t.Rows.Find(table.TableName)
@@ -1353,6 +1357,7 @@ Public Class DataProvider
 
         Else
             Me.mDa_Delete.SelectCommand.Connection = connection
+            Me.mDa_Delete.InsertCommand.Connection = connection
         End If
 
         'Apre la connessione se non è già aperta
@@ -1487,13 +1492,13 @@ Public Class DataProvider
     ''' minutes before now once that is later than the time of the first call on this instance, and
     ''' now otherwise. For example, with a first call at 10:00, a call at 10:03 returns 10:03 and a
     ''' call at 10:20 returns 10:15. This makes each refetch window overlap the last five minutes.
-    ''' In Server mode nothing is returned, so the result is Date's default value.
+    ''' Server mode follows the same rule.
     ''' </summary>
     Private Function FixDate(ByVal [date] As Date) As Date
         Static ecfEndDate As Date = Now
 
         Select Case ConnectionType
-            Case DatabaseConnectionType.Direct
+            Case DatabaseConnectionType.Direct, DatabaseConnectionType.Server
                 Dim liveDate As Date = Now.Subtract(New TimeSpan(0, 5, 0))
 
                 If liveDate > ecfEndDate Then
@@ -1501,8 +1506,6 @@ Public Class DataProvider
                 Else
                     Return Now
                 End If
-
-            Case DatabaseConnectionType.Server
 
         End Select
 
@@ -1523,7 +1526,10 @@ Public Class DataProvider
     Public Sub DoMaintenance(ByVal ownerForm As System.Windows.Forms.Form)
         ' Runs on a separate DataProvider for the same path, so this instance's cached data and
         ' connections are not used. Progress events are forwarded while it runs.
-        Dim maint As Maintenance = New Maintenance(New DataProvider(Me.DatabasePath))
+        Dim maintProvider As DataProvider = New DataProvider()
+        maintProvider.ConnectionType = Me.ConnectionType
+        maintProvider.DatabasePath = Me.DatabasePath
+        Dim maint As Maintenance = New Maintenance(maintProvider)
         maint.OwnerForm = ownerForm
 
         AddHandler maint.RepairProgress, AddressOf RepairProgressHandler
@@ -2040,6 +2046,9 @@ Public Class DataProvider
         Do While r.Read()
             tablePassword = r.GetString(0)
         Loop
+
+        r.Close()
+        comm.Dispose()
 
         Return tablePassword
 
