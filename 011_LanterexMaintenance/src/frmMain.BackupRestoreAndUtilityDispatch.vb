@@ -173,14 +173,15 @@ Partial Public Class frmMain
     Dim line As String
     Dim message As String
 
-    Me.Cursor = Cursors.WaitCursor
-
     ' Releases the previously opened zip before another one is opened.
     If archive IsNot Nothing Then
       archive.Close()
     End If
 
+    ' Opened outside the Try, so a file that is not an archive throws to the caller; the wait
+    ' cursor is set only once it has opened.
     archive = New ZipFile(NomePercorsoRipristino)
+    Me.Cursor = Cursors.WaitCursor
     dir = Path.Combine(My.Application.Info.DirectoryPath, "Temp")
     Try
       CheckDir()
@@ -245,6 +246,7 @@ Partial Public Class frmMain
 
     Catch ex As Exception
 
+      Me.Cursor = Cursors.Default
       ' Removes the table password from the error text before it is shown.
       If ex.Message.Contains(m_TablePassword) Then
         message = ex.Message.Replace(m_TablePassword, "")
@@ -311,7 +313,7 @@ Partial Public Class frmMain
     Application.DoEvents()
     For Each sFile In FilesName
       ' Print project files overwrite existing ones of the same name.
-      If sFile.IndexOf(".lbl") > 0 OrElse sFile.IndexOf(".lst") > 0 OrElse sFile.IndexOf(".doc") > 0 Then
+      If (sFile.IndexOf(".lbl") > 0 OrElse sFile.IndexOf(".lst") > 0 OrElse sFile.IndexOf(".doc") > 0) AndAlso sFile.IndexOf("_FE_allegati") < 0 Then
         If File.Exists(Azienda & "\Print Projects\" & Path.GetFileName(sFile)) Then
           File.Delete(Azienda & "\Print Projects\" & Path.GetFileName(sFile))
         End If
