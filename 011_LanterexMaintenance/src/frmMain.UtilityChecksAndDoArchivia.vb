@@ -265,7 +265,7 @@ Partial Public Class frmMain
                 For Each Riga As companyDataSet.GiornaleMagazzinoRow In rows
                     ' Rows with a null Importo or Quantità are left out of both totals.
                     If Not Riga.IsImportoNull AndAlso Not Riga.IsQuantitàNull Then
-                        TotImporto += Riga.Quantità * Riga.Prezzo
+                        TotImporto += Riga.Importo
                         TotQuantità += Riga.Quantità
                     End If
                 Next
