@@ -364,6 +364,7 @@ Partial Public Class frmMain
                 ' These characters cannot appear in a Windows file name, and the archive name
                 ' starts with the company name.
                 If NomeAzienda.IndexOfAny(":""\""/""?") <> -1 Then
+                    NomeSalvataggio = Nothing
                     MessageBox.Show("Attenzione: eliminare dal nome dell'azienda i caratteri "": / \ ? """, "Errore")
                     Exit Sub
                 End If
@@ -387,6 +388,8 @@ Partial Public Class frmMain
                                         Now.Hour.ToString & _
                                         Now.Minute.ToString
         NomeSalvataggio = Me.lblNomeFile.Text
+        ' The same characters refused in clAziende_SelectedValueChanged leave no save name.
+        If Me.edtNome.Text.IndexOfAny(":""\""/""?") <> -1 Then NomeSalvataggio = Nothing
     End Sub
 
     Private Sub btnSalva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSalva.Click
