@@ -83,6 +83,7 @@ Public Class ExcelDataReader
         Catch ex As Exception
             ' Provider errors, such as a bad range or a missing sheet, are wrapped in
             ' ImportFailedException.
+            conn.Close()
             Throw New DataReader.ImportFailedException(ex)
         End Try
 
