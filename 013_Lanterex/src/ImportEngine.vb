@@ -97,9 +97,10 @@ Public Class ImportEngine
         Lanterex.ImportEngine.m_dp = DataProvider
         Lanterex.ImportEngine.m_user = User
 
-        Dim wzrView As New ImportWizard
+        Using wzrView As New ImportWizard
 
-        wzrView.ShowDialog(owner)
+            wzrView.ShowDialog(owner)
+        End Using
     End Sub
 
     ''' <summary>
@@ -201,9 +202,10 @@ Public Class ImportEngine
         Dim bf As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
         bf.Binder = New RestrictedBinder()
         Try
-            Dim fs As New FileStream(Path.Combine(Lanterex.ImportEngine.DataProvider.DatabasePath, "ImportMapping.bin"), FileMode.Open, FileAccess.Read, FileShare.Read)
-            m_mapping = DirectCast(bf.Deserialize(fs), MappingSchemaCollection)
-            fs.Close()
+            Using fs As New FileStream(Path.Combine(Lanterex.ImportEngine.DataProvider.DatabasePath, "ImportMapping.bin"), FileMode.Open, FileAccess.Read, FileShare.Read)
+                m_mapping = DirectCast(bf.Deserialize(fs), MappingSchemaCollection)
+                fs.Close()
+            End Using
         Catch ex As Exception
             m_mapping = Nothing
         End Try
@@ -240,9 +242,10 @@ Public Class ImportEngine
         End With
 
         Try
-            Dim fs As New FileStream(Path.Combine(Lanterex.ImportEngine.DataProvider.DatabasePath, "ImportSettings.bin"), FileMode.Open, FileAccess.Read, FileShare.Read)
-            m_settings = DirectCast(bf.Deserialize(fs), ImportSettings)
-            fs.Close()
+            Using fs As New FileStream(Path.Combine(Lanterex.ImportEngine.DataProvider.DatabasePath, "ImportSettings.bin"), FileMode.Open, FileAccess.Read, FileShare.Read)
+                m_settings = DirectCast(bf.Deserialize(fs), ImportSettings)
+                fs.Close()
+            End Using
         Catch ex As Exception
 
         End Try
@@ -369,11 +372,13 @@ Public Class ImportEngine
     ''' </summary>
     Public Shared ReadOnly Property IsProviderInstalled() As Boolean
         Get
-            If My.Computer.Registry.ClassesRoot.OpenSubKey("Microsoft.ACE.OLEDB.12.0", False) IsNot Nothing Then
-                Return True
-            Else
-                Return False
-            End If
+            Using key As Microsoft.Win32.RegistryKey = My.Computer.Registry.ClassesRoot.OpenSubKey("Microsoft.ACE.OLEDB.12.0", False)
+                If key IsNot Nothing Then
+                    Return True
+                Else
+                    Return False
+                End If
+            End Using
         End Get
     End Property
 
