@@ -325,6 +325,7 @@ Partial Class ImportWizard
                     ImportEngine.LogException.Log(ex)
                     MessageBox.Show("Si è verificato un problema durante il tentativo di lettura del file " & editFileName.Text & vbCrLf & vbCrLf & ex.Message, "Problema di lettura", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     btnNext.Enabled = False
+                    cLastFileName = String.Empty
                 End Try
             End If
         Else
@@ -503,6 +504,7 @@ Partial Class ImportWizard
                     cMessage.AppendLine(cExc.Message)
                     cExc = cExc.InnerException
                 Loop Until cExc Is Nothing
+                m_sourceTable = Nothing
                 MessageBox.Show("Si è verificato un problema durante l'accesso in lettura al file di origine " & editFileName.Text & vbCrLf & vbCrLf & cMessage.ToString, "Anteprima fallita", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Finally
                 Cursor.Current = Cursors.Default
@@ -544,6 +546,8 @@ Partial Class ImportWizard
             cText.AppendLine("Articoli")
         ElseIf optListinoClienti.Checked Then
             cText.AppendLine("Listino prezzi")
+        ElseIf optListinoFornitori.Checked Then
+            cText.AppendLine("Listino prezzi fornitori")
         End If
         cText.Append("Operazione: ")
         If optAggiungi.Checked Then
