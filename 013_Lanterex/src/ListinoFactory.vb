@@ -118,7 +118,7 @@ Friend Class ListinoFactory : Inherits Factory
                             ' O'Neil becomes O''Neil. A code longer than the Codice MaxLength
                             ' is cut before matching.
                             If importRow(iCodiceIndex).ToString.Length > articoli.CodiceColumn.MaxLength Then
-                                existingArticles = articoli.Select(String.Format("Codice = '{0}'", importRow(iCodiceIndex).ToString.Replace("'", "''").Substring(0, articoli.CodiceColumn.MaxLength)))
+                                existingArticles = articoli.Select(String.Format("Codice = '{0}'", importRow(iCodiceIndex).ToString.Substring(0, articoli.CodiceColumn.MaxLength).Replace("'", "''")))
                             Else
                                 existingArticles = articoli.Select(String.Format("Codice = '{0}'", importRow(iCodiceIndex).ToString.Replace("'", "''")))
                             End If
