@@ -83,7 +83,7 @@ Friend Class ListinoMetelFactory : Inherits ListinoFactory
                     Dim existingArticles() As Data.companyDataSet.ArticoliRow = Nothing
                     If iCodiceIndex <> -1 Then
                         If importRow(iCodiceIndex).ToString.Length > articoli.CodiceColumn.MaxLength Then
-                            existingArticles = articoli.Select(String.Format("Codice = '{0}'", importRow(iCodiceIndex).ToString.Replace("'", "''").Substring(0, articoli.CodiceColumn.MaxLength)))
+                            existingArticles = articoli.Select(String.Format("Codice = '{0}'", importRow(iCodiceIndex).ToString.Substring(0, articoli.CodiceColumn.MaxLength).Replace("'", "''")))
                         Else
                             existingArticles = articoli.Select(String.Format("Codice = '{0}'", importRow(iCodiceIndex).ToString.Replace("'", "''")))
                         End If
@@ -136,7 +136,7 @@ Friend Class ListinoMetelFactory : Inherits ListinoFactory
                         rowsSuccess += 1
                         If listinoId <> -1 AndAlso listinoArticoli IsNot Nothing Then
                             Dim listinoArticolo As Data.companyDataSet.ListiniArticoliRow
-                            Dim listinoArticoli_ As Data.companyDataSet.ListiniArticoliRow() = listinoArticoli.Select("IdArticolo = " & article.Id)
+                            Dim listinoArticoli_ As Data.companyDataSet.ListiniArticoliRow() = listinoArticoli.Select("IdArticolo = " & article.Id & " AND IdListino = " & listinoId)
                             If listinoArticoli_.Length > 0 Then
                                 listinoArticolo = listinoArticoli_(0)
                             Else
