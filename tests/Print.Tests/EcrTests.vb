@@ -53,4 +53,17 @@ Public Class EcrTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub NextTicketAfterClearingTheRowsTotalsOnlyItsOwnRows()
+        Using ecr As New ECRManager
+            TicketOfTwoRows(ecr)
+            ' The goods movement form clears the rows before building each new ticket.
+            Dim ticket = ecr.Ticket
+            ticket.Rows.Clear()
+            ticket.Rows.Add(New ECRManager.ECRManagerTicket.TicketRow("Latte", 1.5, 4))
+
+            Assert.Equal(1.5F, ticket.RowsTotal)
+        End Using
+    End Sub
+
 End Class

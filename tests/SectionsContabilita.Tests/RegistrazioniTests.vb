@@ -158,6 +158,21 @@ Public Class RegistrazioniTests
     End Sub
 
     <Fact>
+    Public Sub TheFirstEntryOfAYearIsNumberedOneAndTheNextTwo()
+        mDb.Fresh()
+        Dim ledger As New Ledger()
+        Dim registrazioni = Section(New FeaturesCollection(), ExtendedList.RegistrazioniContabili)
+        Dim ui As New UiDriver()
+        Assert.True(WriteInvoice(ui, registrazioni, ledger, 2, 100.0, 100.0))
+        Assert.True(WriteInvoice(ui, registrazioni, ledger, 1, 50.0, 50.0))
+
+        mDb.Open()
+        Dim numeri = GenericTools.DataProvider.GetData(DataKeys.RegistrazioniContabili).Cast(Of DataRowView)().
+            OrderBy(Function(r) CInt(r("Id"))).Select(Function(r) CInt(r("NumeroRegistrazione"))).ToArray()
+        Assert.Equal({1, 2}, numeri)
+    End Sub
+
+    <Fact>
     Public Sub TheVatSettlementOfAMonthIsTheSalesVatLessThePurchaseVat()
         mDb.Fresh()
         Dim ledger As New Ledger()
@@ -181,6 +196,45 @@ Public Class RegistrazioniTests
         Assert.True(esito("IsCredito") IsNot DBNull.Value, String.Join(" | ", ui.Messages))
         Assert.False(CBool(esito("IsCredito")))
         Assert.Equal(11.0, CDbl(esito("Importo")))
+    End Sub
+
+    <Fact>
+    Public Sub TheCashBasisSettlementCountsEachVatRegisterItsOwnShareOfAPaidInvoice()
+        mDb.Fresh()
+        Dim ledger As New Ledger()
+        Dim features As New FeaturesCollection()
+        Dim ui As New UiDriver()
+        Assert.True(WriteInvoice(ui, Section(features, ExtendedList.RegistrazioniContabili), ledger, 2, 100.0, 100.0))   ' 22 of VAT on "Vendite"
+        ' The same invoice has a second VAT line, 50 plus 11, on a second sales register.
+        Dim fattura = CInt(GenericTools.DataProvider.GetData(DataKeys.RegistrazioniContabili)(0)("Id"))
+        Dim idRegV2 = Ledger.Add(DataKeys.RegistriIva, "Codice", "V2", "Nome", "Vendite 2", "Tipo", 1, "IsIntracomunitaria", False)
+        Ledger.Add(DataKeys.CastellettoIVA, "IdRegistrazioneContabile", fattura, "IdCausaleIVA", ledger.IdIva22, "IdRegistroIVA", idRegV2,
+                   "Imponibile", 50.0, "Imposta", 11.0, "Detraibile", 11.0, "NonDetraibile", 0.0)
+        ' The company settles its VAT monthly and by cash (its preferences): the collections of the month count.
+        Dim idIncasso = Ledger.Add(DataKeys.CausaliContabili, "Codice", "IN", "Nome", "Incasso")
+        Dim preferenze = GenericTools.DataProvider.GetData(DataKeys.Preferenze)(0)
+        preferenze("PeriodoIVA") = 1
+        preferenze("LiquidazioneIVA") = 2
+        preferenze("IdCausaleIncasso") = idIncasso
+        preferenze("IdCausalePagamento") = Ledger.Add(DataKeys.CausaliContabili, "Codice", "PA", "Nome", "Pagamento")
+        preferenze.EndEdit()
+        GenericTools.DataProvider.UpdateCompany({DataKeys.Preferenze})
+        ' The client pays the whole invoice, 183, today.
+        Dim incasso = Ledger.Add(DataKeys.RegistrazioniContabili, "TipoRegistrazione", 3, "Data", Today, "IdAnagrafica", ledger.IdCliente)
+        Ledger.Add(DataKeys.RegistrazioniContabiliDettagli, "IdRegistrazione", incasso, "IdCausaleContabile", idIncasso, "IdEmissione", fattura,
+                   "Conto", "   12    1", "TipoConto", 2, "Dare", 0.0, "Avere", 183.0)
+
+        Dim chiusura = Section(features, ExtendedList.ChiusuraIVA)
+        Dim control = Shown(chiusura)
+        UiDriver.Ctl(Of Object)(control, "cboPeriodo").SelectedValue = Today.Month
+        UiDriver.Ctl(Of Object)(control, "editAnno").Text = Today.Year.ToString()
+        ui.Answering(Sub() UiDriver.Ctl(Of Object)(control, "btnElabora").PerformClick())
+        Dim esito = chiusura.DataSource(0)
+        Dim righe = esito.CreateChildView("FK_ChiusuraIVA_DettagliChiusuraIVA").Cast(Of DataRowView)()
+        Dim registro = Function(nome As String) CDbl(righe.Single(Function(r) CStr(r("VenditeRegistro")) = nome)("VenditeImposta"))
+        Assert.Equal(22.0, registro("Vendite"))
+        Assert.Equal(11.0, registro("Vendite 2"))
+        Assert.Equal(33.0, CDbl(esito("Importo")))
     End Sub
 
 End Class

@@ -166,6 +166,38 @@ Public Class DocumentiTests
     End Sub
 
     <Fact>
+    Public Sub ALineInsertedAboveInADeliveryNoteKeepsItsPlaceInTheDeferredInvoice()
+        Using host As New Form()
+            Dim ddt = Open(ExtendedList.DdtCliente, host)
+            ' The article line, then Ins on it: a note line goes in above it.
+            NewDocumentWith(ddt, DocumentData.Cliente,
+                Sub(dc)
+                    Dim grid = Member(Of GridEX)(Member(Of Object)(dc, "grdRighe"), "GridEX")
+                    grid.Row = 0
+                    Dim ins = Message.Create(grid.Handle, &H100, New IntPtr(Keys.Insert), IntPtr.Zero)
+                    grid.PreProcessMessage(ins)
+                    grid.SetValue("Descrizione", "Consegna al piano")
+                    grid.UpdateData()
+                End Sub, "cmdEmetti", "A1", 1, 100D)
+
+            Dim fatturazione = ddt.Features(ExtendedList.GeneraFattureDDT)
+            fatturazione.BindingContext = host.BindingContext
+            Dim control = fatturazione.EditControl
+            host.Controls.Add(control)
+            host.Show()
+            WithAnswers(Sub() Member(Of Janus.Windows.EditControls.UIButton)(control, "elabora").PerformClick())
+
+            mDb.Open()
+            Dim fattura = GenericTools.DataProvider.GetData(DataKeys.Documenti).Table.Select("IdTipoDocumento = 4").OrderBy(Function(r) CInt(r("Id"))).Last()
+            Dim righe = GenericTools.DataProvider.GetData(DataKeys.Righe).Table.Select("IdDocumento = " & CInt(fattura("Id")), "Posizione")
+            Assert.Equal(3, righe.Length)
+            Assert.StartsWith("Rif. ns. DDT", righe(0)("Descrizione").ToString())
+            Assert.Equal("Consegna al piano", righe(1)("Descrizione").ToString())
+            Assert.Equal(100.0, CDbl(righe(2)("ImportoNetto")), 2)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub APurchaseInvoiceIsSavedWithItsLinesAndDeleted()
         Using host As New Form()
             Dim feature = Open(ExtendedList.FattureAccompagnatorieFornitori, host)

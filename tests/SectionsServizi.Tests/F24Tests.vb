@@ -34,4 +34,34 @@ Public Class F24Tests
         Assert.Contains(GenericTools.DataProvider.GetData(DataKeys.ModelliF24).Cast(Of DataRowView)(), Function(r) CStr(r("Nome")) = "F24 giugno")
     End Sub
 
+    <Fact>
+    Public Sub ANewF24FormOfANaturalPersonTakesTheBirthDataFromTheCompany()
+        mDb.Fresh()
+        Dim p = GenericTools.DataProvider.CompanyDataSet.Preferenze(0)
+        p.RagioneSociale1 = "Rossi Mario"
+        p.IsPersonaGiuridica = False
+        p.CodiceFiscale = "RSSMRA70A01A944I"
+        p.PartitaIVA = "01234567897"
+        p.DataNascita = New Date(1970, 1, 1)
+        p.LocalitàNascita = "Bologna"
+        p.ProvinciaNascita = "BO"
+        p.Sesso = "M"
+        GenericTools.DataProvider.UpdateCompany(New DataKeys() {DataKeys.Preferenze})
+        Using u As New Ui(
+            Ui.On("ModelloF24DataForm", Sub(form)
+                                            Dim c = Ui.AllControls(form).OfType(Of ModelloF24DataControl)().Single()
+                                            Ui.Field(Of Object)(c, "editNome").Text = "F24 agosto"
+                                            Ui.Field(Of UICommand)(form, "cmdSave").PerformClick()
+                                        End Sub))
+            PagamentiTests.Sezione(ExtendedList.ModelliF24).Edit(Nothing)
+            If u.Error IsNot Nothing Then Throw u.Error
+        End Using
+        mDb.Open()
+        Dim f24 = GenericTools.DataProvider.GetData(DataKeys.ModelliF24).Cast(Of DataRowView)().Single(Function(r) CStr(r("Nome")) = "F24 agosto")
+        Assert.Equal(Of Object)(New Date(1970, 1, 1), f24("DataNascita"))
+        Assert.Equal(Of Object)("Bologna", f24("ComuneNascita"))
+        Assert.Equal(Of Object)("M", f24("Sesso"))
+        Assert.Equal(Of Object)("RSSMRA70A01A944I", f24("CodiceFiscale"))
+    End Sub
+
 End Class

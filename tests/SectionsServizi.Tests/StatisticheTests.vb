@@ -60,4 +60,20 @@ Public Class StatisticheTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub TheStatisticOfDeferredInvoicesSelectsTheLinesOfADeferredInvoice()
+        mDb.Open()
+        Dim cliente = Dati.Anagrafiche()
+        Dim doc = Aggiungi(DataKeys.Documenti, "IdTipoDocumento", 4, "Classe", 1, "Data", New Date(2025, 6, 12),
+                           "IdAnagrafica", cliente("Id"), "NumeroParteNumerica", 1, "IdValuta", 1)
+        Dim riga = Aggiungi(DataKeys.Righe, "IdDocumento", doc("Id"), "Descrizione", "Consulenza", "Quantità", 1, "PrezzoNetto", 480D, "ImportoNetto", 480D)
+        GenericTools.DataProvider.UpdateCompany(New DataKeys() {DataKeys.Documenti, DataKeys.Righe})
+        ' The statistic types the editor offers; Elabora puts the type's filter on the document lines.
+        ' (The statistic itself keeps the lines of the first provider it ran on, shared: the other test runs it.)
+        Dim tipologie = DirectCast(Activator.CreateInstance(GetType(Feature).Assembly.GetType("Lanterex.Statistiche.Tipologie"), True), Collections.IEnumerable)
+        Dim differite = tipologie.Cast(Of Object)().Single(Function(t) Ui.Field(Of String)(t, "Nome") = "Vendite: fatture differite")
+        Dim righe As New DataView(GenericTools.DataProvider.GetData(DataKeys.Righe).Table) With {.RowFilter = Ui.Field(Of String)(differite, "RowFilter")}
+        Assert.Contains(riga("Id"), righe.Cast(Of DataRowView)().Select(Function(r) r("Id")))
+    End Sub
+
 End Class
