@@ -800,20 +800,12 @@ Public Class ViewsManagerEx
             If cboStato.SelectedValue IsNot Nothing Then
                 ' Compares the column with the item's stored value, not its displayed text.
                 fc = New GridEXFilterCondition(Me.mGridEX.RootTable.Columns(cboStato.Tag.ToString), ConditionOperator.Equal, cboStato.SelectedValue)
-                If logicOp = LogicalOperator.None Then
-                    logicOp = LogicalOperator.And
-                Else
-                    logicOp = LogicalOperator.And
-                End If
+                logicOp = LogicalOperator.And
                 fg.AddCondition(logicOp, fc)
             End If
             If cboRelation.SelectedValue IsNot Nothing Then
                 fc = New GridEXFilterCondition(Me.mGridEX.RootTable.Columns(CType(cboRelation.Tag, Feature.QuickProperty).MappedMember), ConditionOperator.Equal, cboRelation.SelectedValue)
-                If logicOp = LogicalOperator.None Then
-                    logicOp = LogicalOperator.And
-                Else
-                    logicOp = LogicalOperator.And
-                End If
+                logicOp = LogicalOperator.And
                 fg.AddCondition(logicOp, fc)
             End If
             Cursor.Current = Cursors.WaitCursor
