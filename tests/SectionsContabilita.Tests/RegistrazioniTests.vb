@@ -172,6 +172,16 @@ Public Class RegistrazioniTests
         Assert.Equal({1, 2}, numeri)
     End Sub
 
+    ''' <summary>Runs the VAT settlement section (Elabora) for this month and returns its result row.</summary>
+    Private Shared Function SettleThisMonth(features As FeaturesCollection, ui As UiDriver) As DataRowView
+        Dim chiusura = Section(features, ExtendedList.ChiusuraIVA)
+        Dim control = Shown(chiusura)
+        UiDriver.Ctl(Of Object)(control, "cboPeriodo").SelectedValue = Today.Month
+        UiDriver.Ctl(Of Object)(control, "editAnno").Text = Today.Year.ToString()
+        ui.Answering(Sub() UiDriver.Ctl(Of Object)(control, "btnElabora").PerformClick())
+        Return chiusura.DataSource(0)
+    End Function
+
     <Fact>
     Public Sub TheVatSettlementOfAMonthIsTheSalesVatLessThePurchaseVat()
         mDb.Fresh()
@@ -187,12 +197,7 @@ Public Class RegistrazioniTests
         Assert.True(WriteInvoice(ui, registrazioni, ledger, 2, 100.0, 100.0))   ' VAT on sales 22
         Assert.True(WriteInvoice(ui, registrazioni, ledger, 1, 50.0, 50.0))     ' VAT on purchases 11
 
-        Dim chiusura = Section(features, ExtendedList.ChiusuraIVA)
-        Dim control = Shown(chiusura)
-        UiDriver.Ctl(Of Object)(control, "cboPeriodo").SelectedValue = Today.Month
-        UiDriver.Ctl(Of Object)(control, "editAnno").Text = Today.Year.ToString()
-        ui.Answering(Sub() UiDriver.Ctl(Of Object)(control, "btnElabora").PerformClick())
-        Dim esito = chiusura.DataSource(0)
+        Dim esito = SettleThisMonth(features, ui)
         Assert.True(esito("IsCredito") IsNot DBNull.Value, String.Join(" | ", ui.Messages))
         Assert.False(CBool(esito("IsCredito")))
         Assert.Equal(11.0, CDbl(esito("Importo")))
@@ -224,12 +229,7 @@ Public Class RegistrazioniTests
         Ledger.Add(DataKeys.RegistrazioniContabiliDettagli, "IdRegistrazione", incasso, "IdCausaleContabile", idIncasso, "IdEmissione", fattura,
                    "Conto", "   12    1", "TipoConto", 2, "Dare", 0.0, "Avere", 183.0)
 
-        Dim chiusura = Section(features, ExtendedList.ChiusuraIVA)
-        Dim control = Shown(chiusura)
-        UiDriver.Ctl(Of Object)(control, "cboPeriodo").SelectedValue = Today.Month
-        UiDriver.Ctl(Of Object)(control, "editAnno").Text = Today.Year.ToString()
-        ui.Answering(Sub() UiDriver.Ctl(Of Object)(control, "btnElabora").PerformClick())
-        Dim esito = chiusura.DataSource(0)
+        Dim esito = SettleThisMonth(features, ui)
         Dim righe = esito.CreateChildView("FK_ChiusuraIVA_DettagliChiusuraIVA").Cast(Of DataRowView)()
         Dim registro = Function(nome As String) CDbl(righe.Single(Function(r) CStr(r("VenditeRegistro")) = nome)("VenditeImposta"))
         Assert.Equal(22.0, registro("Vendite"))

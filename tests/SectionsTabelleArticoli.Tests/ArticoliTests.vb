@@ -90,70 +90,59 @@ Public Class ArticoliTests
     End Sub
 
 
-    ''' <summary>Vendite > Listini: Modifica (MacroListini) raises every price of the list by the percentage given, as its form says.</summary>
-    <Fact>
-    Public Sub TheMacroRaisesThePricesOfAPriceListByAPercentage()
+    ''' <summary>
+    ''' Vendite > Listini: a new customer price list with the article at 20, then Modifica (MacroListini)
+    ''' with the given choices and Applica; returns the article's price stored in the list.
+    ''' </summary>
+    Private Function PriceAfterTheMacro(codice As String, nome As String, barcode As String, listino As String, scelte As Action(Of Form)) As Double
         mDb.Open()
         Using a As New Section(ExtendedList.Articolo)
-            a.NewItem(FillArticle("CH-200", "Chiodo 200", "8001234000042"))
+            a.NewItem(FillArticle(codice, nome, barcode))
         End Using
-        Dim articolo = CInt(Rows(mDb.ReadBack(DataKeys.Articoli), "Codice", "CH-200").Single()("Id"))
+        Dim articolo = CInt(Rows(mDb.ReadBack(DataKeys.Articoli), "Codice", codice).Single()("Id"))
         Using s As New Section(ExtendedList.ListiniCliente)
             s.NewItem(Sub(f)
                           Dim c = Ui.EditorControl(Of ListinoDataControl)(f)
-                          Ui.Field(Of EditBox)(c, "editNome").Text = "Listino rincarato"
+                          Ui.Field(Of EditBox)(c, "editNome").Text = listino
                           Ui.EditorSteps.Enqueue(Sub(m) Ui.Field(Of UIButton)(m, "btnImporta").PerformClick())
                           Ui.Field(Of UIButton)(c, "btnAggiungi").PerformClick()
                           Dim grid = Ui.Field(Of GridEX)(Ui.Field(Of Control)(c, "Prezzi"), "GridEX")
                           grid.Row = Enumerable.Range(0, grid.RowCount).Single(Function(i) Object.Equals(grid.GetRow(i).Cells("IdArticolo").Value, articolo))
                           grid.SetValue("Prezzo", 20)
                           grid.UpdateData()
-                          ' Modifica: "Aumenta" "del" 10 %, Applica.
                           Ui.EditorSteps.Enqueue(Sub(m)
-                                                     Ui.Field(Of UIRadioButton)(m, "rbDel").Checked = True
-                                                     Ui.Field(Of NumericEditBox)(m, "editPercent").Value = 0.1
+                                                     scelte(m)
                                                      Ui.Field(Of UIButton)(m, "btnApplica").PerformClick()
                                                  End Sub)
                           Ui.Field(Of UIButton)(c, "btnModifica").PerformClick()
                           Ui.Press(f, "cmdSave")
                       End Sub)
         End Using
-        Dim listino = CInt(Rows(mDb.ReadBack(DataKeys.Listini), "Nome", "Listino rincarato").Single()("Id"))
-        Dim prezzo = Rows(mDb.ReadBack(DataKeys.ListiniArticoli), "IdListino", listino).Single(Function(r) Object.Equals(r("IdArticolo"), articolo))
-        Assert.Equal(22.0, CDbl(prezzo("Prezzo")), 6)
+        Dim idListino = CInt(Rows(mDb.ReadBack(DataKeys.Listini), "Nome", listino).Single()("Id"))
+        Dim prezzo = Rows(mDb.ReadBack(DataKeys.ListiniArticoli), "IdListino", idListino).Single(Function(r) Object.Equals(r("IdArticolo"), articolo))
+        Return CDbl(prezzo("Prezzo"))
+    End Function
+
+    ''' <summary>Vendite > Listini: Modifica (MacroListini) raises every price of the list by the percentage given, as its form says.</summary>
+    <Fact>
+    Public Sub TheMacroRaisesThePricesOfAPriceListByAPercentage()
+        ' Modifica: "Aumenta" "del" 10 %.
+        Assert.Equal(22.0, PriceAfterTheMacro("CH-200", "Chiodo 200", "8001234000042", "Listino rincarato",
+                                              Sub(m)
+                                                  Ui.Field(Of UIRadioButton)(m, "rbDel").Checked = True
+                                                  Ui.Field(Of NumericEditBox)(m, "editPercent").Value = 0.1
+                                              End Sub), 6)
     End Sub
 
     ''' <summary>Vendite > Listini: Modifica (MacroListini) with "di" raises every price of the list by the amount given.</summary>
     <Fact>
     Public Sub TheMacroRaisesThePricesOfAPriceListByAnAmount()
-        mDb.Open()
-        Using a As New Section(ExtendedList.Articolo)
-            a.NewItem(FillArticle("CH-300", "Chiodo 300", "8001234000059"))
-        End Using
-        Dim articolo = CInt(Rows(mDb.ReadBack(DataKeys.Articoli), "Codice", "CH-300").Single()("Id"))
-        Using s As New Section(ExtendedList.ListiniCliente)
-            s.NewItem(Sub(f)
-                          Dim c = Ui.EditorControl(Of ListinoDataControl)(f)
-                          Ui.Field(Of EditBox)(c, "editNome").Text = "Listino maggiorato"
-                          Ui.EditorSteps.Enqueue(Sub(m) Ui.Field(Of UIButton)(m, "btnImporta").PerformClick())
-                          Ui.Field(Of UIButton)(c, "btnAggiungi").PerformClick()
-                          Dim grid = Ui.Field(Of GridEX)(Ui.Field(Of Control)(c, "Prezzi"), "GridEX")
-                          grid.Row = Enumerable.Range(0, grid.RowCount).Single(Function(i) Object.Equals(grid.GetRow(i).Cells("IdArticolo").Value, articolo))
-                          grid.SetValue("Prezzo", 20)
-                          grid.UpdateData()
-                          ' Modifica: "Aumenta" "di" 5, Applica.
-                          Ui.EditorSteps.Enqueue(Sub(m)
-                                                     Ui.Field(Of UIRadioButton)(m, "rbDi").Checked = True
-                                                     Ui.Field(Of NumericEditBox)(m, "editImporto").Value = 5
-                                                     Ui.Field(Of UIButton)(m, "btnApplica").PerformClick()
-                                                 End Sub)
-                          Ui.Field(Of UIButton)(c, "btnModifica").PerformClick()
-                          Ui.Press(f, "cmdSave")
-                      End Sub)
-        End Using
-        Dim listino = CInt(Rows(mDb.ReadBack(DataKeys.Listini), "Nome", "Listino maggiorato").Single()("Id"))
-        Dim prezzo = Rows(mDb.ReadBack(DataKeys.ListiniArticoli), "IdListino", listino).Single(Function(r) Object.Equals(r("IdArticolo"), articolo))
-        Assert.Equal(25.0, CDbl(prezzo("Prezzo")), 6)
+        ' Modifica: "Aumenta" "di" 5.
+        Assert.Equal(25.0, PriceAfterTheMacro("CH-300", "Chiodo 300", "8001234000059", "Listino maggiorato",
+                                              Sub(m)
+                                                  Ui.Field(Of UIRadioButton)(m, "rbDi").Checked = True
+                                                  Ui.Field(Of NumericEditBox)(m, "editImporto").Value = 5
+                                              End Sub), 6)
     End Sub
 
 End Class
