@@ -1195,8 +1195,6 @@ Public Class ElencoClientiFornitoriDataControl
                     Using xr As System.Xml.XmlReader = System.Xml.XmlReader.Create(sr, settings)
                         m_DS.ReadXml(xr, XmlReadMode.IgnoreSchema)
                     End Using
-                    sr.Close()
-                    sr.Dispose()
                     End Using
                     ' The file must contain a settings row. Without one this throws, and the catch
                     ' below reports it.
@@ -1253,8 +1251,6 @@ Public Class ElencoClientiFornitoriDataControl
                     UpdateImpostazioni()
                     Using sw As New StreamWriter(.FileName)
                     m_DS.WriteXml(sw, XmlWriteMode.IgnoreSchema)
-                    sw.Close()
-                    sw.Dispose()
                     End Using
                     ShowMessage("Salvataggio elenco clienti e fornitori completato.")
                 Catch etoSave As Exception

@@ -111,7 +111,6 @@ Friend Class DistinteRiBa
             mTotaleDistinta += Riga("Importo")
         Next
         mIsDeleted = False
-        If mIsAccorpamento Then AccorpaRiBa()
     End Sub
     Public Shared Sub Accept()
         mDistinte.AcceptChanges()
