@@ -204,7 +204,6 @@ Public Class ImportEngine
         Try
             Using fs As New FileStream(Path.Combine(Lanterex.ImportEngine.DataProvider.DatabasePath, "ImportMapping.bin"), FileMode.Open, FileAccess.Read, FileShare.Read)
                 m_mapping = DirectCast(bf.Deserialize(fs), MappingSchemaCollection)
-                fs.Close()
             End Using
         Catch ex As Exception
             m_mapping = Nothing
@@ -244,7 +243,6 @@ Public Class ImportEngine
         Try
             Using fs As New FileStream(Path.Combine(Lanterex.ImportEngine.DataProvider.DatabasePath, "ImportSettings.bin"), FileMode.Open, FileAccess.Read, FileShare.Read)
                 m_settings = DirectCast(bf.Deserialize(fs), ImportSettings)
-                fs.Close()
             End Using
         Catch ex As Exception
 
