@@ -349,6 +349,46 @@ Public Class DocumentiTests
     End Sub
 
     <Fact>
+    Public Sub ADeliveryNoteFromTwoCompleteOrdersTakesTheExpensesOfBoth()
+        Using host As New Form()
+            Dim ordini = Open(ExtendedList.OrdiniClienti, host)
+            Dim spese = GenericTools.DataProvider.GetData(DataKeys.Spese)
+            Dim nuova = spese.AddNew()
+            nuova("Nome") = "Trasporto ordini"
+            nuova("IdCausaleIVA") = DocumentData.Iva22
+            nuova.EndEdit()
+            GenericTools.UpdateCompany(DataKeys.Spese)
+            Dim idSpesa = CInt(spese.Table.Select("Nome = 'Trasporto ordini'")(0)("Id"))
+            ' Each order carries a transport expense of 5, entered on its Spese page.
+            Dim trasporto = Sub(dc As DocumentoDataControl)
+                                Member(Of Janus.Windows.UI.Tab.UITab)(dc, "tabDocumento").SelectedTab = Member(Of Janus.Windows.UI.Tab.UITabPage)(dc, "tabSpese")
+                                Dim grid = Member(Of GridEX)(Member(Of Object)(dc, "grdSpese"), "GridEX")
+                                grid.MoveToNewRecord()
+                                grid.SetValue("IdSpesa", idSpesa)
+                                grid.SetValue("IdCausaleIVA", DocumentData.Iva22)
+                                grid.SetValue("ImportoNetto", 5.0)
+                                grid.UpdateData()
+                            End Sub
+            Dim ordine1 = NewDocumentWith(ordini, DocumentData.Cliente, trasporto, "cmdEmetti", "A1", 1, 10D)
+            Dim ordine2 = NewDocumentWith(Open(ExtendedList.OrdiniClienti, host), DocumentData.Cliente, trasporto, "cmdEmetti", "B2", 1, 10D)
+            ' Both orders are checked with "richiama tutti i dettagli dell'ordine".
+            Dialogs("ElencoDocumenti") = Sub(d)
+                                             Member(Of Janus.Windows.EditControls.UICheckBox)(d, "chkOrdineCompleto").Checked = True
+                                             For Each r In Member(Of GridEX)(Member(Of Object)(d, "grdDocs"), "GridEX").GetRows()
+                                                 If CInt(r.DataRow("Id")) = ordine1 Then r.IsChecked = True
+                                             Next
+                                             Pick(d, ordine2)
+                                         End Sub
+            Dim ddt = NewDocumentWith(Open(ExtendedList.DDTClienti, host), DocumentData.Cliente, Sub(dc) Press(dc, "btnOrdini"), "cmdEmetti")
+            Dialogs.Clear()
+
+            mDb.Open()
+            Dim spesa = Assert.Single(GenericTools.DataProvider.GetData(DataKeys.SpeseDocumenti).Table.Select("IdDocumento = " & ddt))
+            Assert.Equal(10.0, CDbl(spesa("ImportoNetto")), 2)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ACustomerOrderIsMadeFromAQuote()
         Using host As New Form()
             Dim preventivo = NewDocument(Open(ExtendedList.PreventiviClienti, host), DocumentData.Cliente, "cmdEmetti", "A1", 3, 15D, "B2", 1, 8D)

@@ -356,13 +356,14 @@ Namespace Forms.DataControls
                         End If
                     Next
                 End If
+
+                ' With completo each order's expenses are imported with it.
+                If completo Then Me.ImportSpese(ordView)
             Next
             ' Header, transport and bank data are copied from ordView, which at this point is the
-            ' last order in Rows. Spese are imported only for that order, and only when completo
-            ' is set.
+            ' last order in Rows, and only when completo is set.
             If completo Then
                 'accorciatoria gradita qui ma imprescindibile da attuare con cura perché il nome delle proprietà non cambi
-                Me.ImportSpese(ordView)
 
                 ' Setting Checked here raises chkDestinazione_CheckedChanged before IdDestinazione
                 ' is assigned on the next line.
