@@ -1,10 +1,11 @@
+Imports System.Reflection
 Imports Janus.Windows.UI.CommandBars
 Imports Lanterex.Data.DataProvider
 Imports Lanterex.Features
 Imports Lanterex.Forms.DataControls
 Imports Lanterex.Tools
 
-''' <summary>F24 forms: a form saved from its editor and read back; a form without a name refused.</summary>
+''' <summary>F24 forms: a form saved from its editor and read back; a form without a name refused; records of its export file.</summary>
 <Collection("Company database")>
 Public Class F24Tests
 
@@ -63,5 +64,20 @@ Public Class F24Tests
         Assert.Equal(Of Object)("M", f24("Sesso"))
         Assert.Equal(Of Object)("RSSMRA70A01A944I", f24("CodiceFiscale"))
     End Sub
+
+    <Fact>
+    Public Sub ThePaymentRecordKeepsItsWidthWhenTheDelegatedBankIsNotInTheList()
+        mDb.Open()
+        Dim f24 = New DataView(New Lanterex.Data.companyDataSet().ModelliF24).AddNew()
+        f24("DelegaSoggetto") = "Banca non in elenco" : f24("DataVersamento") = Today
+        Assert.Equal(120, Record(f24, "Crea5001").Length)
+    End Sub
+
+    ''' <summary>One record of the export file of the form, written by the exporter's function of that name.</summary>
+    Private Shared Function Record(f24 As DataRowView, crea As String) As String
+        Dim t = GetType(Feature).Assembly.GetType("Lanterex.Tools.Contabilità.ExportF24")
+        Dim export = Activator.CreateInstance(t, f24, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "")
+        Return CStr(t.GetMethod(crea, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(export, Nothing))
+    End Function
 
 End Class

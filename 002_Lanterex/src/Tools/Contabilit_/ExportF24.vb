@@ -659,10 +659,11 @@ Namespace Tools.Contabilità
             ' the lookup.
             c.Sort = "Nome"
             Dim i As Integer = c.Find(F24.Item("DelegaSoggetto"))
-            ' When no row matches DelegaSoggetto, nothing is appended here, and every later field
-            ' starts one character earlier.
+            ' When no row matches DelegaSoggetto, the one-character field is left blank.
             If i >= 0 Then
                 a.Append(Stringa(c.Item(i).Item("CIN"), 1))
+            Else
+                a.Append(Space(1))
             End If
             ' Writes the total to debit. The credit total written further on is the sum of the six
             ' section credit totals.
