@@ -73,6 +73,14 @@ Public Class F24Tests
         Assert.Equal(120, Record(f24, "Crea5001").Length)
     End Sub
 
+    <Fact>
+    Public Sub TheTaxpayerRecordFillsAShortNameWithSpaces()
+        mDb.Open()
+        Dim f24 = New DataView(New Lanterex.Data.companyDataSet().ModelliF24).AddNew()
+        f24("CodiceFiscale") = "01234567897" : f24("RagioneSociale") = "Verdi Srl"
+        Assert.Equal(" 100000001" & "01234567897     " & "Verdi Srl".PadRight(44), Record(f24, "Crea10").Substring(0, 70))
+    End Sub
+
     ''' <summary>One record of the export file of the form, written by the exporter's function of that name.</summary>
     Private Shared Function Record(f24 As DataRowView, crea As String) As String
         Dim t = GetType(Feature).Assembly.GetType("Lanterex.Tools.Contabilità.ExportF24")

@@ -288,11 +288,11 @@ Namespace Tools.Contabilità
             ' field is left blank. A longer name is split after character 24, and anything past
             ' character 44 is dropped.
             If F24.Item("RagioneSociale").ToString.Length <= 24 Then
-                a.Append(Stringa(F24.Item("RagioneSociale"), 24))
+                a.Append(F24.Item("RagioneSociale").ToString.PadRight(24))
                 a.Append(Space(20))
             Else
                 a.Append(F24.Item("RagioneSociale").ToString.Substring(0, 24))
-                a.Append(Stringa(F24.Item("RagioneSociale").ToString.Substring(24, F24.Item("RagioneSociale").ToString.Length - 24), 20))
+                a.Append(Stringa(F24.Item("RagioneSociale").ToString.Substring(24, F24.Item("RagioneSociale").ToString.Length - 24).PadRight(20), 20))
             End If
             a.Append(Space(1))
             a.Append(Stringa(F24.Item("ComuneNascita"), 25, True))
