@@ -81,6 +81,14 @@ Public Class F24Tests
         Assert.Equal(" 100000001" & "01234567897     " & "Verdi Srl".PadRight(44), Record(f24, "Crea10").Substring(0, 70))
     End Sub
 
+    <Fact>
+    Public Sub ThePayerRecordFillsAShortCompanyNameWithSpaces()
+        mDb.Open()
+        GenericTools.DataProvider.CompanyDataSet.Preferenze(0).RagioneSociale1 = "Verdi Srl"
+        Dim f24 = New DataView(New Lanterex.Data.companyDataSet().ModelliF24).AddNew()
+        Assert.Equal("1" & "Verdi Srl".PadRight(45) & Space(12), Record(f24, "Crea5002").Substring(62))
+    End Sub
+
     ''' <summary>One record of the export file of the form, written by the exporter's function of that name.</summary>
     Private Shared Function Record(f24 As DataRowView, crea As String) As String
         Dim t = GetType(Feature).Assembly.GetType("Lanterex.Tools.Contabilità.ExportF24")

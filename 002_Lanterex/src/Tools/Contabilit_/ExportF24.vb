@@ -715,7 +715,7 @@ Namespace Tools.Contabilità
             a.Append(Stringa(F24.Item("CABVersamento"), 5))
             a.Append(Space(20))
             a.Append("1")
-            a.Append(Stringa(GenericTools.Preferenze.RagioneSociale1, 45))
+            a.Append(Stringa(GenericTools.Preferenze.RagioneSociale1.PadRight(45), 45))
             a.Append(Space(12))
 
             Crea5002 = a.ToString
