@@ -73,4 +73,32 @@ Public Class UtentiTests
         Assert.Equal(prima, GenericTools.DataProvider.GetData(DataKeys.Utenti).Count)
     End Sub
 
+    <Fact>
+    Public Sub AVerificationMistypedAfterTheNewPasswordReachedTheRowIsRefused()
+        mDb.Open()
+        Dim f = PagamentiTests.Sezione(ExtendedList.Utenti)
+        Using u As New Ui(
+            Ui.On("UtenteDataForm", Sub(form)
+                                        Dim c = Ui.AllControls(form).OfType(Of UtenteDataControl)().Single()
+                                        ' A field typed reaches the row, whose value is then shown again in every field bound to it (on Windows the binding manager does it at once).
+                                        Dim digita = Sub(campo As String, testo As String)
+                                                         Ui.Field(Of Control)(c, campo).Text = testo
+                                                         For Each b As Binding In Ui.AllControls(c).SelectMany(Function(x) x.DataBindings.Cast(Of Binding)())
+                                                             b.ReadValue()
+                                                         Next
+                                                     End Sub
+                                        digita("editNome", "Cassiere")
+                                        digita("editPassword", "partita")
+                                        digita("editVerifica", "partite")
+                                        Ui.Field(Of UICommand)(form, "cmdSave").PerformClick()
+                                    End Sub),
+            Ui.Answer("OK"),
+            Ui.On("UtenteDataForm", Sub(form) form.Close()),
+            Ui.Answer("No"))
+            f.Edit(Nothing)
+            If u.Error IsNot Nothing Then Throw u.Error
+            Assert.Equal({"Password e password di verifica devono corrispondere.", "Si desidera salvare le modifiche?"}, u.Seen)
+        End Using
+    End Sub
+
 End Class

@@ -13,8 +13,6 @@ Public Class UtenteDataControl
     Protected Overrides Sub OnDataSourceChanged()
         AddBinding(editNome, "Text", "Nome")
         AddBinding(editPassword, "Text", "Password")
-        ' Both fields show the stored password, so an unchanged record passes the match check.
-        AddBinding(editVerifica, "Text", "Password")
 
 
         AddBinding(cboLivello, "SelectedValue", "Livello")
@@ -26,6 +24,9 @@ Public Class UtenteDataControl
 
     Protected Overrides Sub CurrentRowChanged(ByVal row As System.Data.DataRowView)
         MyBase.CurrentRowChanged(row)
+        ' The verification shows the stored password only when a record is loaded, so an unchanged record passes
+        ' the match check; not bound, a password typed afterwards does not reach it.
+        editVerifica.Text = row("Password").ToString()
 
 
         SetAccessi(row("Autorizzazioni"))
