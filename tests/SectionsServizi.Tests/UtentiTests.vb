@@ -101,4 +101,25 @@ Public Class UtentiTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TheOnlyAdministratorAmongOtherUsersKeepsItsLevel()
+        mDb.Open()
+        Dati.Aggiungi(DataKeys.Utenti, "Nome", "Cassiere", "Livello", CInt(Lanterex.Enums.Utenti.Livello.User))
+        GenericTools.DataProvider.UpdateConfig(DataKeys.Utenti)
+        Dim f = PagamentiTests.Sezione(ExtendedList.Utenti)
+        Using u As New Ui(
+            Ui.On("UtenteDataForm", Sub(form)
+                                        Dim c = Ui.AllControls(form).OfType(Of UtenteDataControl)().Single()
+                                        Ui.Field(Of Object)(c, "cboLivello").SelectedValue = CShort(Lanterex.Enums.Utenti.Livello.User)
+                                        Ui.Field(Of UICommand)(form, "cmdSave").PerformClick()
+                                    End Sub),
+            Ui.Answer("OK"),
+            Ui.On("UtenteDataForm", Sub(form) form.Close()),
+            Ui.Answer("No"))
+            f.Edit(f.CurrentRow)
+            If u.Error IsNot Nothing Then Throw u.Error
+            Assert.Equal({"Almeno un utente deve avere accesso a livello di Amministratore.", "Si desidera salvare le modifiche?"}, u.Seen)
+        End Using
+    End Sub
+
 End Class

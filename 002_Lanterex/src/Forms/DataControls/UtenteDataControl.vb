@@ -174,9 +174,9 @@ Public Class UtenteDataControl
             Return False
         End If
 
-        ' Only blocks the change when this view holds a single user, so that user cannot lose
-        ' administrator level.
-        If cboLivello.SelectedValue <> Enums.Utenti.Livello.Amministratore AndAlso CType(Me.Feature.DataSource, DataView).Count = 1 Then
+        ' Blocks the change when no other user of this view has administrator level, so the last
+        ' administrator cannot lose it.
+        If cboLivello.SelectedValue <> Enums.Utenti.Livello.Amministratore AndAlso Not CType(Me.Feature.DataSource, DataView).Cast(Of DataRowView)().Any(Function(r) r.Row IsNot Feature.CurrentRow.Row AndAlso Equals(r("Livello"), CInt(Enums.Utenti.Livello.Amministratore))) Then
             MessageBox.Show("Almeno un utente deve avere accesso a livello di Amministratore.", "Impossibile continuare", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             cboLivello.Focus()
             Return False
