@@ -396,7 +396,9 @@ Public Class PrintEngine
                 ' With no explicit rows, every row of the view is printed, in view order.
                 If Me.mRows Is Nothing Then
                     ReDim Me.mRows(Me.mDS.Count - 1)
-                    Me.mDS.ToTable.Rows.CopyTo(Me.mRows, 0)
+                    For i As Integer = 0 To Me.mRows.Length - 1
+                        Me.mRows(i) = Me.mDS(i).Row
+                    Next
                 End If
 
                 EraseData()

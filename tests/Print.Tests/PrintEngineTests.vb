@@ -59,6 +59,28 @@ Public Class PrintEngineTests
     End Sub
 
     <Fact>
+    Public Sub FormPreviewWithoutRowsPrintsEachRecordsChildRows()
+        File.WriteAllText(Path.Combine(mCompany.ProjectsFolder, "3.lst"), "Scheda cliente")
+        Dim customers = Clienti()
+        Dim contatti As New DataTable("Contatti")
+        contatti.Columns.Add("IdCliente", GetType(Integer))
+        contatti.Columns.Add("Telefono", GetType(String))
+        contatti.Rows.Add(2, "0547 123456")
+        Dim data As New DataSet
+        data.Tables.AddRange({customers, contatti})
+        data.Relations.Add("ClientiContatti", customers.Columns("Id"), contatti.Columns("IdCliente"))
+        Using form As New Form, preview As New ListLabelPreviewControl
+            Dim sheet = NewEngine("3.lst", PrintMode.Forms, form)
+            sheet.DataSource = customers.DefaultView
+            sheet.ChildRelation1 = "ClientiContatti"
+            sheet.PreviewControl = preview
+            sheet.Preview()
+
+            Assert.Contains("0547 123456 | Verdi Anna", File.ReadAllText(preview.FileName))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MissingProjectFileStopsThePrint()
         Using form As New Form
             Dim engine = NewEngine("99.lst", PrintMode.List, form)
