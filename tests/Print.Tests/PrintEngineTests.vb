@@ -81,6 +81,30 @@ Public Class PrintEngineTests
     End Sub
 
     <Fact>
+    Public Sub LabelPreviewWithoutRowsCarriesEachRecordsParentFields()
+        File.WriteAllText(Path.Combine(mCompany.ProjectsFolder, "4.lbl"), "Etichette clienti")
+        Dim customers = Clienti()
+        Dim towns As New DataTable("Città")
+        towns.Columns.Add("Nome", GetType(String))
+        towns.Columns.Add("Cap", GetType(String))
+        towns.Rows.Add("Forlì", "47121")
+        towns.Rows.Add("Cesena", "47521")
+        Dim data As New DataSet
+        data.Tables.AddRange({customers, towns})
+        data.Relations.Add(towns.Columns("Nome"), customers.Columns("Città"))
+        Using form As New Form, preview As New ListLabelPreviewControl
+            Dim labels = NewEngine("4.lbl", PrintMode.Labels, form)
+            labels.DataSource = customers.DefaultView
+            labels.PreviewControl = preview
+            labels.Preview()
+
+            Dim previewText = File.ReadAllText(preview.FileName)
+            Assert.Contains("Clienti.Città.Cap: 47121", previewText)
+            Assert.Contains("Clienti.Città.Cap: 47521", previewText)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MissingProjectFileStopsThePrint()
         Using form As New Form
             Dim engine = NewEngine("99.lst", PrintMode.List, form)
