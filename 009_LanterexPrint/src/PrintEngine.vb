@@ -623,7 +623,9 @@ Public Class PrintEngine
 
                 If Me.mRows Is Nothing Then
                     ReDim Me.mRows(Me.mDS.Count - 1)
-                    Me.mDS.ToTable.Rows.CopyTo(Me.mRows, 0)
+                    For i As Integer = 0 To Me.mRows.Length - 1
+                        Me.mRows(i) = Me.mDS(i).Row
+                    Next
                 End If
 
                 EraseData()
