@@ -1023,6 +1023,8 @@ Public Class Maintenance
 
 						If ds.Rows.Count > 0 Then
 							dt.Merge(ds)
+							' Emptied so the next read's Fill does not bring these rows to dt again.
+							ds.Clear()
 						End If
 
 
