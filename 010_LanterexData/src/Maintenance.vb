@@ -1103,7 +1103,7 @@ Public Class Maintenance
 
 
 				Dim conn1 As New TurboDBConnection
-				conn1.ConnectionString = "Datasource=" & Path.Combine(newTableFolder, table + ".tdbd")
+				conn1.ConnectionString = "Datasource=" & Path.Combine(newTableFolder, "Company.tdbd")
 
 				' add password
 				AddHandler conn1.PasswordNeeded, AddressOf PasswordNeeded
