@@ -1181,10 +1181,10 @@ Public Class Maintenance
 				' ===============================================================
 
 				' files .dat del database repair
-				CopyFile2(companyPath, Path.Combine(newTableFolder, table + ".dat"), table + ".dat")
-				CopyFile2(companyPath, Path.Combine(newTableFolder, table + ".mmo"), table + ".mmo")
-				CopyFile2(companyPath, Path.Combine(newTableFolder, table + "!Primary.ind"), table + "!Primary.ind")
-				CopyFile2(companyPath, Path.Combine(newTableFolder, table + "!Idx_TimeStamp.ind"), table + "!Idx_TimeStamp.ind")
+				File.Copy(Path.Combine(newTableFolder, table + ".dat"), Path.Combine(companyPath, table + ".dat"), True)
+				File.Copy(Path.Combine(newTableFolder, table + ".mmo"), Path.Combine(companyPath, table + ".mmo"), True)
+				File.Copy(Path.Combine(newTableFolder, table + "!Primary.ind"), Path.Combine(companyPath, table + "!Primary.ind"), True)
+				File.Copy(Path.Combine(newTableFolder, table + "!Idx_TimeStamp.ind"), Path.Combine(companyPath, table + "!Idx_TimeStamp.ind"), True)
 
 
 				' riapre la connessione 
