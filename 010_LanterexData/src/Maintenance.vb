@@ -1059,7 +1059,7 @@ Public Class Maintenance
 								' in questo caso aumenterò il valore di calcolo per tentare di ricomprendere 
 								' tutte le righe nella ricerca , evitando che si fermi prima. 
 								' ====================================================================
-								If startId - dt.Rows(dt.Rows.Count - 1)("Id") > gapId Then
+								If startId - If(dt.Rows.Count <> 0, dt.Rows(dt.Rows.Count - 1)("Id"), 0) > gapId Then
 									fillAgain = False
 								End If
 							End If
