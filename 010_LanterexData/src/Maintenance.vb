@@ -1025,13 +1025,14 @@ Public Class Maintenance
 							dt.Merge(ds)
 							' Emptied so the next read's Fill does not bring these rows to dt again.
 							ds.Clear()
+							copiedRows = 0
 						End If
 
 
 						If fillAgain Then
 
-							' copiedRows counts the failed reads for this table, and the next
-							' read starts past the last recovered Id plus that count. Example:
+							' copiedRows counts the failed reads since the last recovered row, and the
+							' next read starts past the last recovered Id plus that count. Example:
 							' rows up to Id 57 were read, so the first failure gives startId
 							' 58 and a second failure with no new rows gives 59.
 							copiedRows += 1
