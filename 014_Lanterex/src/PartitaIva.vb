@@ -20,7 +20,7 @@ Public Class PartitaIva
 
         'Controlla che sia un numero
 
-        If Not Double.TryParse(sz_Codice, Globalization.NumberStyles.Integer, Globalization.NumberFormatInfo.InvariantInfo, Temp) Then
+        If Not Double.TryParse(sz_Codice, Globalization.NumberStyles.None, Globalization.NumberFormatInfo.InvariantInfo, Temp) Then
             Return False
         End If
 

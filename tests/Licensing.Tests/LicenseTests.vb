@@ -38,6 +38,7 @@ Public Class PartitaIvaTests
     <InlineData("1234567890", False)>
     <InlineData("1234567890A", False)>
     <InlineData("-1234567890", False)>
+    <InlineData("+1234567890", False)>
     Public Sub ControllaPartitaIVA_ChecksLengthDigitsAndCheckDigit(code As String, expected As Boolean)
         Assert.Equal(expected, Lanterex.PartitaIva.ControllaPartitaIVA(code))
     End Sub
