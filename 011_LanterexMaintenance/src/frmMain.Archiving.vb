@@ -342,6 +342,12 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub SetArchiviaLabelsText()
+        ' With no year in the list (every document falls in one year), there is no year to show.
+        If cboAnni.SelectedValue Is Nothing Then
+            lblNomeCopia.Text = String.Empty
+            lblArchiviaDati.Text = String.Empty
+            Return
+        End If
         lblNomeCopia.Text = cboAzienda.Text & " - Copia pre " & cboAnni.SelectedValue.ToString()
         ' The year is taken from the item text, for example "2020 e successivi" gives "2020". This
         ' requires a four-digit year at the start of the text.

@@ -112,6 +112,20 @@ Public Class MaintenanceTests
     End Sub
 
     <Fact>
+    Public Sub ACompanyWhoseDocumentsFallInOneYearOpensWithNoYearToArchive()
+        Using c As New Company()
+            AddDocument(c, 1, New Date(2024, 3, 1))
+
+            Dim ui As New Ui()
+            Dim years As Integer = -1
+            WithForm(ui, Sub(form) years = Ui.Ctl(Of Janus.Windows.EditControls.UIComboBox)(form, "cboAnni").Items.Count)
+
+            Assert.Equal(0, years)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AverageCostIsTheWeightedMeanOfTheLoadsOnly()
         Using c As New Company()
             c.Execute("INSERT INTO [CausaliMagazzino] ([Id], [IsCarico], [Nome]) VALUES (:p0, :p1, :p2)", 901, True, "Carico")
