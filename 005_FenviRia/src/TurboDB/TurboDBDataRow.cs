@@ -716,7 +716,8 @@ namespace FenviRia.TurboDB {
     {
       // DBNull is written as the type's default value with isDBNull set. The other casts unbox, so
       // value must already be the exact CLR type: a boxed int written to a Float field fails the
-      // cast. SmallInt and Byte accept any convertible value through Convert.ToInt32.
+      // cast. SmallInt and Byte accept any convertible value through Convert.ToInt16 and
+      // Convert.ToByte, and are written at their own width.
       try {
         switch (GetTurboDBType(i)) {
           case TurboDBType.String:
@@ -729,8 +730,10 @@ namespace FenviRia.TurboDB {
             SetString(i, Convert.IsDBNull(value) ? "" : (string)value, Convert.IsDBNull(value));
             break;
           case TurboDBType.SmallInt:
+            SetInt16(i, Convert.IsDBNull(value) ? (short)0 : Convert.ToInt16(value), Convert.IsDBNull(value));
+            break;
           case TurboDBType.Byte:
-            SetInt32(i, Convert.IsDBNull(value) ? 0 : Convert.ToInt32(value), Convert.IsDBNull(value));
+            SetByte(i, Convert.IsDBNull(value) ? (byte)0 : Convert.ToByte(value), Convert.IsDBNull(value));
             break;
           case TurboDBType.Float:
             SetDouble(i, Convert.IsDBNull(value) ? 0D : (double)value, Convert.IsDBNull(value));
