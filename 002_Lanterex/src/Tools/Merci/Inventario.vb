@@ -147,9 +147,9 @@ Friend Class Inventario
             If rGiacenza.Item("TagData") Is DBNull.Value Then
                 ' A null TagData is passed as the same Date.MinValue string used as the IsNull
                 ' default in b, so the filter still matches.
-                vMovimenti.RowFilter = String.Format(b & " AND IdMagazzino = {5} And DataMovimento >= #{6}# And DataMovimento <= #{7}#", rGiacenza.Item("IdArticolo"), rGiacenza.Item("Tag"), rGiacenza.Item("Colore"), rGiacenza.Item("TagExtra"), Date.MinValue.ToShortDateString, rGiacenza.Item("IdMagazzino"), Format(dataArrivo, "MM/dd/yyyy"), Format(inventario.Item("Data"), "MM/dd/yyyy"))
+                vMovimenti.RowFilter = String.Format(b & " AND IdMagazzino = {5} And DataMovimento >= #{6}# And DataMovimento <= #{7}#", rGiacenza.Item("IdArticolo"), rGiacenza.Item("Tag").ToString.Replace("'", "''"), rGiacenza.Item("Colore").ToString.Replace("'", "''"), rGiacenza.Item("TagExtra").ToString.Replace("'", "''"), Date.MinValue.ToShortDateString, rGiacenza.Item("IdMagazzino"), Format(dataArrivo, "MM/dd/yyyy"), Format(inventario.Item("Data"), "MM/dd/yyyy"))
             Else
-                vMovimenti.RowFilter = String.Format(b & " AND IdMagazzino = {5} And DataMovimento >= #{6}# And DataMovimento <= #{7}#", rGiacenza.Item("IdArticolo"), rGiacenza.Item("Tag"), rGiacenza.Item("Colore"), rGiacenza.Item("TagExtra"), rGiacenza.Item("TagData"), rGiacenza.Item("IdMagazzino"), Format(dataArrivo, "MM/dd/yyyy"), Format(inventario.Item("Data"), "MM/dd/yyyy"))
+                vMovimenti.RowFilter = String.Format(b & " AND IdMagazzino = {5} And DataMovimento >= #{6}# And DataMovimento <= #{7}#", rGiacenza.Item("IdArticolo"), rGiacenza.Item("Tag").ToString.Replace("'", "''"), rGiacenza.Item("Colore").ToString.Replace("'", "''"), rGiacenza.Item("TagExtra").ToString.Replace("'", "''"), rGiacenza.Item("TagData"), rGiacenza.Item("IdMagazzino"), Format(dataArrivo, "MM/dd/yyyy"), Format(inventario.Item("Data"), "MM/dd/yyyy"))
             End If
             If vMovimenti.Count > 0 Then
                 Dim movimentoAdValue As Short
