@@ -5,6 +5,7 @@ Imports Lanterex.Data.DataProvider
 Imports Lanterex.Features
 Imports Lanterex.Forms
 Imports Lanterex.Forms.DataControls
+Imports Lanterex.Tools
 
 ''' <summary>Warehouse (Magazzino): a goods movement that loads an article, its journal lines and the stock they make; an inventory made from that stock; the articles below their minimum stock.</summary>
 <Collection("Company database")>

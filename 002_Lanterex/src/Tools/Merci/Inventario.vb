@@ -12,12 +12,14 @@ Friend Class Inventario
             vGiacenze.Sort = "IdArticolo, Tag, Colore, TagExtra, TagData"
             Dim vDettagliGiacenza As DataView = inventario.CreateChildView("FK_Inventari_DettagliInventario")
             vDettagliGiacenza.Sort = "IdArticolo, Tag, Colore, TagExtra, TagData"
-            Dim r As DataRowView, g As DataRowView
-            ' Rows are paired by position because both views use the same five-field sort. A pair
-            ' is written only when all five key fields match, and a mismatched pair is skipped.
+            Dim r As DataRowView, g As DataRowView, idx As Integer
+            ' Each detail row is looked up in the stock by its five key fields (the stock view's sort);
+            ' a detail row with no stock row is skipped.
             For i As Integer = 0 To vDettagliGiacenza.Count - 1
                 r = vDettagliGiacenza.Item(i)
-                g = vGiacenze.Item(i)
+                idx = vGiacenze.Find(New Object() {r.Item("IdArticolo"), r.Item("Tag"), r.Item("Colore"), r.Item("TagExtra"), r.Item("TagData")})
+                If idx = -1 Then Continue For
+                g = vGiacenze.Item(idx)
                 If r.Item("IdArticolo") = g.Item("IdArticolo") AndAlso
                     r.Item("Tag").ToString = g.Item("Tag").ToString AndAlso
                     r.Item("Colore").ToString = g.Item("Colore").ToString AndAlso
