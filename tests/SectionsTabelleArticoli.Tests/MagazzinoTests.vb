@@ -155,6 +155,32 @@ Public Class MagazzinoTests
         End Using
     End Sub
 
+    ''' <summary>Elabora with a lot in the warehouse's stock whose name has an apostrophe: the lot gets its line.</summary>
+    <Fact>
+    Public Sub AnInventoryIsProcessedWithALotWhoseNameHasAnApostrophe()
+        mDb.Open()
+        Dim magazzino = Warehouse()
+        Dim articolo = LoadNewArticle("AP-001", "77777775", 1, 1)
+        Ui.Run(Sub()
+                   Dim giacenza = GenericTools.DataProvider.GetData(DataKeys.Giacenze).AddNew()
+                   giacenza("IdArticolo") = articolo : giacenza("IdMagazzino") = magazzino : giacenza("Tag") = "Lotto dell'anno" : giacenza("Giacenza") = 4.0
+                   giacenza.EndEdit()
+                   GenericTools.DataProvider.UpdateCompany(DataKeys.Giacenze)
+               End Sub)
+        Dim righe As New List(Of Integer)
+        Using s As New Section(ExtendedList.Inventari)
+            Ui.Answers.Enqueue(DialogResult.No)
+            s.NewItem(Sub(f)
+                          Dim c = Ui.EditorControl(Of InventarioDataControl)(f)
+                          Ui.Field(Of UIComboBox)(c, "cboMagazzino").SelectedValue = magazzino
+                          Ui.Field(Of UIButton)(c, "btnElabora").PerformClick()
+                          righe.AddRange(Rows(GenericTools.DataProvider.GetData(DataKeys.DettagliInventario), "Tag", "Lotto dell'anno").Select(Function(r) CInt(r("IdArticolo"))))
+                          f.Close()
+                      End Sub)
+        End Using
+        Assert.Equal({articolo}, righe)
+    End Sub
+
     ''' <summary>
     ''' The minimum stock set in the article's Giacenze page; the next goods movement shows the articles below it
     ''' (SottoscortaForm): the one loaded under its minimum, not the one above.
