@@ -302,7 +302,7 @@ Partial Friend Class MainFormEx
 
                             ' For Aziende, Utenti and Tutte the grid is hidden while the import
                             ' wizard runs. It is shown again once ShowWizard returns.
-                            If Me.mCurrentFeature.DataKey = DataProvider.DataKeys.Aziende Or Me.mCurrentFeature.DataKey = DataProvider.DataKeys.Utenti Or Me.mCurrentFeature.DataKey = DataProvider.DataKeys.Tutte Then
+                            If Me.mCurrentFeature IsNot Nothing AndAlso (Me.mCurrentFeature.DataKey = DataProvider.DataKeys.Aziende Or Me.mCurrentFeature.DataKey = DataProvider.DataKeys.Utenti Or Me.mCurrentFeature.DataKey = DataProvider.DataKeys.Tutte) Then
                                 ' L'avvio dell'importazione, può avvenire senza alcun dato caricato o preventivamente selezionato...
                                 Me.GridEX.Visible = False
                             End If
@@ -381,9 +381,8 @@ Partial Friend Class MainFormEx
     End Sub
 
     Private Sub GridEX_CurrentLayoutChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridEX.CurrentLayoutChanged
-        ' mCurrentFeature must be set whenever the layout changes, since its DataSource is read
-        ' with no null check.
-        GridEX.DataSource = mCurrentFeature.DataSource
+        ' With no current feature there is no data source to rebind, so the grid is left as it is.
+        If mCurrentFeature IsNot Nothing Then GridEX.DataSource = mCurrentFeature.DataSource
     End Sub
 
     Private Sub GridEX_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridEX.DoubleClick

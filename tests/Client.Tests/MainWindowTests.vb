@@ -64,6 +64,22 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub GridLayoutChangedWithNoSectionCurrent_TheGridKeepsItsData()
+        Dim s = ClientSession.Current
+        Ui.Run(Sub()
+                   Dim current = Ui.Field(Of Feature)(s.Main, "mCurrentFeature")
+                   Dim shown = s.Main.GridEX.DataSource
+                   s.Main.GetType().GetField("mCurrentFeature", Ui.Flags).SetValue(s.Main, Nothing)
+                   Try
+                       s.Main.GridEX.CurrentLayout = s.Main.GridEX.CurrentLayout
+                       Assert.Same(shown, s.Main.GridEX.DataSource)
+                   Finally
+                       s.Main.GetType().GetField("mCurrentFeature", Ui.Flags).SetValue(s.Main, current)
+                   End Try
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub YearBox_InTheWindowAtTheJournalsYear_ChangedFiltersTheJournal()
         Dim s = ClientSession.Current
         Ui.Run(Sub()
