@@ -158,6 +158,19 @@ Public Class RegistrazioniTests
     End Sub
 
     <Fact>
+    Public Sub AnEntryOnAClientCardWithoutAnAccountIsRefusedWithItsLineMarked()
+        mDb.Fresh()
+        Dim ledger As New Ledger()
+        Dim scheda = GenericTools.DataProvider.GetData(DataKeys.SchedeClienti)(0)
+        scheda("Conto") = DBNull.Value
+        scheda.EndEdit()
+        GenericTools.DataProvider.UpdateCompany({DataKeys.SchedeClienti})
+        Dim ui As New UiDriver()
+        Assert.False(WriteInvoice(ui, Section(New FeaturesCollection(), ExtendedList.RegistrazioniContabili), ledger, 2, 100.0, 100.0))
+        Assert.Contains(ui.Messages, Function(m) m.Contains("errori non risolti"))
+    End Sub
+
+    <Fact>
     Public Sub TheFirstEntryOfAYearIsNumberedOneAndTheNextTwo()
         mDb.Fresh()
         Dim ledger As New Ledger()

@@ -444,7 +444,7 @@ Partial Public Class RegistrazioneContabileDataControl
             For Each drv As DataRowView In dv
                 If Not drv.Item("TipoConto") Is DBNull.Value Then
                     Dim TipoConto As PianoDeiConti.TipoConto = CType(drv.Item("TipoConto"), PianoDeiConti.TipoConto)
-                    Dim Conto As String = CType(drv.Item("Conto"), String)
+                    Dim Conto As String = drv.Item("Conto").ToString.Replace("'", "''")
                     If TipoConto = PianoDeiConti.TipoConto.Azienda OrElse TipoConto = PianoDeiConti.TipoConto.PianoDeiConti Then
                         If GenericTools.DataProvider.CompanyDataSet.Conti.Select("Conto = '" & Conto & "'").Length = 0 Then
                             drv.Row.RowError = "Il Tipo Conto impostato non combacia col numero di conto indicato nella colonna Conto."

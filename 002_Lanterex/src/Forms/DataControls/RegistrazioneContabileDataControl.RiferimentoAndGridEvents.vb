@@ -93,7 +93,7 @@ Partial Public Class RegistrazioneContabileDataControl
     Private Function GetIdAnagrafica(ByVal key As DataKeys, ByVal conto As String) As Integer
         Dim ok As Integer
         Dim dvAll As DataView = GenericTools.DataProvider.GetData(key)
-        dvAll.RowFilter = String.Format("Conto = '{0}'", conto)
+        dvAll.RowFilter = String.Format("Conto = '{0}'", Replace(conto, "'", "''"))
         If dvAll.Count = 1 AndAlso dvAll.Table.Columns.Contains("IdAnagrafica") Then
             ok = CInt(dvAll(0).Item("IdAnagrafica"))
         Else
