@@ -926,13 +926,15 @@ Handles salva.Click
         End If
 
         ' Positions are read before Refetch because Refetch rebuilds every grid row and collapses
-        ' the tree. They are then used to re-expand the branch the new record was added under.
+        ' the tree. They are then used to re-expand the branch the new record was added under:
+        ' the subject's position among the root rows and the invoice's among the subject's child
+        ' rows, both counted from 1 and found by the bound item.
         If (table.DataMember = "DatiFatturaBody") Then
-            rootRowIndex = row.Parent.AbsolutePosition
+            rootRowIndex = Array.FindIndex(Me.grdDocumenti.GetRows(), Function(r) r.DataRow Is row.Parent.DataRow) + 1
             rowIndex = -1
         ElseIf (table.DataMember = "DatiRiepilogo") Then
-            rootRowIndex = row.Parent.Parent.AbsolutePosition
-            rowIndex = row.Parent.AbsolutePosition
+            rootRowIndex = Array.FindIndex(Me.grdDocumenti.GetRows(), Function(r) r.DataRow Is row.Parent.Parent.DataRow) + 1
+            rowIndex = Array.FindIndex(CType(row.Parent.Parent.GetChildRows(), Windows.GridEX.GridEXRow()), Function(r) r.DataRow Is row.Parent.DataRow) + 1
         Else
             Exit Sub
         End If
