@@ -1023,13 +1023,16 @@ Public Class Maintenance
 
 						If ds.Rows.Count > 0 Then
 							dt.Merge(ds)
+							' Emptied so the next read's Fill does not bring these rows to dt again.
+							ds.Clear()
+							copiedRows = 0
 						End If
 
 
 						If fillAgain Then
 
-							' copiedRows counts the failed reads for this table, and the next
-							' read starts past the last recovered Id plus that count. Example:
+							' copiedRows counts the failed reads since the last recovered row, and the
+							' next read starts past the last recovered Id plus that count. Example:
 							' rows up to Id 57 were read, so the first failure gives startId
 							' 58 and a second failure with no new rows gives 59.
 							copiedRows += 1
@@ -1057,7 +1060,7 @@ Public Class Maintenance
 								' in questo caso aumenterò il valore di calcolo per tentare di ricomprendere 
 								' tutte le righe nella ricerca , evitando che si fermi prima. 
 								' ====================================================================
-								If startId - dt.Rows(dt.Rows.Count - 1)("Id") > gapId Then
+								If startId - If(dt.Rows.Count <> 0, dt.Rows(dt.Rows.Count - 1)("Id"), 0) > gapId Then
 									fillAgain = False
 								End If
 							End If
@@ -1101,7 +1104,7 @@ Public Class Maintenance
 
 
 				Dim conn1 As New TurboDBConnection
-				conn1.ConnectionString = "Datasource=" & Path.Combine(newTableFolder, table + ".tdbd")
+				conn1.ConnectionString = "Datasource=" & Path.Combine(newTableFolder, "Company.tdbd")
 
 				' add password
 				AddHandler conn1.PasswordNeeded, AddressOf PasswordNeeded
@@ -1179,10 +1182,10 @@ Public Class Maintenance
 				' ===============================================================
 
 				' files .dat del database repair
-				CopyFile2(companyPath, Path.Combine(newTableFolder, table + ".dat"), table + ".dat")
-				CopyFile2(companyPath, Path.Combine(newTableFolder, table + ".mmo"), table + ".mmo")
-				CopyFile2(companyPath, Path.Combine(newTableFolder, table + "!Primary.ind"), table + "!Primary.ind")
-				CopyFile2(companyPath, Path.Combine(newTableFolder, table + "!Idx_TimeStamp.ind"), table + "!Idx_TimeStamp.ind")
+				File.Copy(Path.Combine(newTableFolder, table + ".dat"), Path.Combine(companyPath, table + ".dat"), True)
+				File.Copy(Path.Combine(newTableFolder, table + ".mmo"), Path.Combine(companyPath, table + ".mmo"), True)
+				File.Copy(Path.Combine(newTableFolder, table + "!Primary.ind"), Path.Combine(companyPath, table + "!Primary.ind"), True)
+				File.Copy(Path.Combine(newTableFolder, table + "!Idx_TimeStamp.ind"), Path.Combine(companyPath, table + "!Idx_TimeStamp.ind"), True)
 
 
 				' riapre la connessione 

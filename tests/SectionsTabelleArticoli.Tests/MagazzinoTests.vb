@@ -5,6 +5,7 @@ Imports Lanterex.Data.DataProvider
 Imports Lanterex.Features
 Imports Lanterex.Forms
 Imports Lanterex.Forms.DataControls
+Imports Lanterex.Tools
 
 ''' <summary>Warehouse (Magazzino): a goods movement that loads an article, its journal lines and the stock they make; an inventory made from that stock; the articles below their minimum stock.</summary>
 <Collection("Company database")>
@@ -152,6 +153,32 @@ Public Class MagazzinoTests
             Assert.Empty(Rows(mDb.ReadBack(DataKeys.Inventari), "Nome", "Inventario di prova"))
             Assert.Empty(Rows(mDb.ReadBack(DataKeys.DettagliInventario), "IdInventario", CInt(inventario("Id"))))
         End Using
+    End Sub
+
+    ''' <summary>Elabora with a lot in the warehouse's stock whose name has an apostrophe: the lot gets its line.</summary>
+    <Fact>
+    Public Sub AnInventoryIsProcessedWithALotWhoseNameHasAnApostrophe()
+        mDb.Open()
+        Dim magazzino = Warehouse()
+        Dim articolo = LoadNewArticle("AP-001", "77777775", 1, 1)
+        Ui.Run(Sub()
+                   Dim giacenza = GenericTools.DataProvider.GetData(DataKeys.Giacenze).AddNew()
+                   giacenza("IdArticolo") = articolo : giacenza("IdMagazzino") = magazzino : giacenza("Tag") = "Lotto dell'anno" : giacenza("Giacenza") = 4.0
+                   giacenza.EndEdit()
+                   GenericTools.DataProvider.UpdateCompany(DataKeys.Giacenze)
+               End Sub)
+        Dim righe As New List(Of Integer)
+        Using s As New Section(ExtendedList.Inventari)
+            Ui.Answers.Enqueue(DialogResult.No)
+            s.NewItem(Sub(f)
+                          Dim c = Ui.EditorControl(Of InventarioDataControl)(f)
+                          Ui.Field(Of UIComboBox)(c, "cboMagazzino").SelectedValue = magazzino
+                          Ui.Field(Of UIButton)(c, "btnElabora").PerformClick()
+                          righe.AddRange(Rows(GenericTools.DataProvider.GetData(DataKeys.DettagliInventario), "Tag", "Lotto dell'anno").Select(Function(r) CInt(r("IdArticolo"))))
+                          f.Close()
+                      End Sub)
+        End Using
+        Assert.Equal({articolo}, righe)
     End Sub
 
     ''' <summary>

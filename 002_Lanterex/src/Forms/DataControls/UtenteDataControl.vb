@@ -13,8 +13,6 @@ Public Class UtenteDataControl
     Protected Overrides Sub OnDataSourceChanged()
         AddBinding(editNome, "Text", "Nome")
         AddBinding(editPassword, "Text", "Password")
-        ' Both fields show the stored password, so an unchanged record passes the match check.
-        AddBinding(editVerifica, "Text", "Password")
 
 
         AddBinding(cboLivello, "SelectedValue", "Livello")
@@ -26,6 +24,9 @@ Public Class UtenteDataControl
 
     Protected Overrides Sub CurrentRowChanged(ByVal row As System.Data.DataRowView)
         MyBase.CurrentRowChanged(row)
+        ' The verification shows the stored password only when a record is loaded, so an unchanged record passes
+        ' the match check; not bound, a password typed afterwards does not reach it.
+        editVerifica.Text = row("Password").ToString()
 
 
         SetAccessi(row("Autorizzazioni"))
@@ -173,9 +174,9 @@ Public Class UtenteDataControl
             Return False
         End If
 
-        ' Only blocks the change when this view holds a single user, so that user cannot lose
-        ' administrator level.
-        If cboLivello.SelectedValue <> Enums.Utenti.Livello.Amministratore AndAlso CType(Me.Feature.DataSource, DataView).Count = 1 Then
+        ' Blocks the change when no other user of this view has administrator level, so the last
+        ' administrator cannot lose it.
+        If cboLivello.SelectedValue <> Enums.Utenti.Livello.Amministratore AndAlso Not CType(Me.Feature.DataSource, DataView).Cast(Of DataRowView)().Any(Function(r) r.Row IsNot Feature.CurrentRow.Row AndAlso Equals(r("Livello"), CInt(Enums.Utenti.Livello.Amministratore))) Then
             MessageBox.Show("Almeno un utente deve avere accesso a livello di Amministratore.", "Impossibile continuare", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             cboLivello.Focus()
             Return False

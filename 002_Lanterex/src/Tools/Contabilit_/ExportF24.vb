@@ -288,11 +288,11 @@ Namespace Tools.Contabilità
             ' field is left blank. A longer name is split after character 24, and anything past
             ' character 44 is dropped.
             If F24.Item("RagioneSociale").ToString.Length <= 24 Then
-                a.Append(Stringa(F24.Item("RagioneSociale"), 24))
+                a.Append(F24.Item("RagioneSociale").ToString.PadRight(24))
                 a.Append(Space(20))
             Else
                 a.Append(F24.Item("RagioneSociale").ToString.Substring(0, 24))
-                a.Append(Stringa(F24.Item("RagioneSociale").ToString.Substring(24, F24.Item("RagioneSociale").ToString.Length - 24), 20))
+                a.Append(Stringa(F24.Item("RagioneSociale").ToString.Substring(24, F24.Item("RagioneSociale").ToString.Length - 24).PadRight(20), 20))
             End If
             a.Append(Space(1))
             a.Append(Stringa(F24.Item("ComuneNascita"), 25, True))
@@ -659,10 +659,11 @@ Namespace Tools.Contabilità
             ' the lookup.
             c.Sort = "Nome"
             Dim i As Integer = c.Find(F24.Item("DelegaSoggetto"))
-            ' When no row matches DelegaSoggetto, nothing is appended here, and every later field
-            ' starts one character earlier.
+            ' When no row matches DelegaSoggetto, the one-character field is left blank.
             If i >= 0 Then
                 a.Append(Stringa(c.Item(i).Item("CIN"), 1))
+            Else
+                a.Append(Space(1))
             End If
             ' Writes the total to debit. The credit total written further on is the sum of the six
             ' section credit totals.
@@ -714,7 +715,7 @@ Namespace Tools.Contabilità
             a.Append(Stringa(F24.Item("CABVersamento"), 5))
             a.Append(Space(20))
             a.Append("1")
-            a.Append(Stringa(GenericTools.Preferenze.RagioneSociale1, 45))
+            a.Append(Stringa(GenericTools.Preferenze.RagioneSociale1.PadRight(45), 45))
             a.Append(Space(12))
 
             Crea5002 = a.ToString

@@ -12,12 +12,14 @@ Friend Class Inventario
             vGiacenze.Sort = "IdArticolo, Tag, Colore, TagExtra, TagData"
             Dim vDettagliGiacenza As DataView = inventario.CreateChildView("FK_Inventari_DettagliInventario")
             vDettagliGiacenza.Sort = "IdArticolo, Tag, Colore, TagExtra, TagData"
-            Dim r As DataRowView, g As DataRowView
-            ' Rows are paired by position because both views use the same five-field sort. A pair
-            ' is written only when all five key fields match, and a mismatched pair is skipped.
+            Dim r As DataRowView, g As DataRowView, idx As Integer
+            ' Each detail row is looked up in the stock by its five key fields (the stock view's sort);
+            ' a detail row with no stock row is skipped.
             For i As Integer = 0 To vDettagliGiacenza.Count - 1
                 r = vDettagliGiacenza.Item(i)
-                g = vGiacenze.Item(i)
+                idx = vGiacenze.Find(New Object() {r.Item("IdArticolo"), r.Item("Tag"), r.Item("Colore"), r.Item("TagExtra"), r.Item("TagData")})
+                If idx = -1 Then Continue For
+                g = vGiacenze.Item(idx)
                 If r.Item("IdArticolo") = g.Item("IdArticolo") AndAlso
                     r.Item("Tag").ToString = g.Item("Tag").ToString AndAlso
                     r.Item("Colore").ToString = g.Item("Colore").ToString AndAlso
@@ -147,9 +149,9 @@ Friend Class Inventario
             If rGiacenza.Item("TagData") Is DBNull.Value Then
                 ' A null TagData is passed as the same Date.MinValue string used as the IsNull
                 ' default in b, so the filter still matches.
-                vMovimenti.RowFilter = String.Format(b & " AND IdMagazzino = {5} And DataMovimento >= #{6}# And DataMovimento <= #{7}#", rGiacenza.Item("IdArticolo"), rGiacenza.Item("Tag"), rGiacenza.Item("Colore"), rGiacenza.Item("TagExtra"), Date.MinValue.ToShortDateString, rGiacenza.Item("IdMagazzino"), Format(dataArrivo, "MM/dd/yyyy"), Format(inventario.Item("Data"), "MM/dd/yyyy"))
+                vMovimenti.RowFilter = String.Format(b & " AND IdMagazzino = {5} And DataMovimento >= #{6}# And DataMovimento <= #{7}#", rGiacenza.Item("IdArticolo"), rGiacenza.Item("Tag").ToString.Replace("'", "''"), rGiacenza.Item("Colore").ToString.Replace("'", "''"), rGiacenza.Item("TagExtra").ToString.Replace("'", "''"), Date.MinValue.ToShortDateString, rGiacenza.Item("IdMagazzino"), Format(dataArrivo, "MM/dd/yyyy"), Format(inventario.Item("Data"), "MM/dd/yyyy"))
             Else
-                vMovimenti.RowFilter = String.Format(b & " AND IdMagazzino = {5} And DataMovimento >= #{6}# And DataMovimento <= #{7}#", rGiacenza.Item("IdArticolo"), rGiacenza.Item("Tag"), rGiacenza.Item("Colore"), rGiacenza.Item("TagExtra"), rGiacenza.Item("TagData"), rGiacenza.Item("IdMagazzino"), Format(dataArrivo, "MM/dd/yyyy"), Format(inventario.Item("Data"), "MM/dd/yyyy"))
+                vMovimenti.RowFilter = String.Format(b & " AND IdMagazzino = {5} And DataMovimento >= #{6}# And DataMovimento <= #{7}#", rGiacenza.Item("IdArticolo"), rGiacenza.Item("Tag").ToString.Replace("'", "''"), rGiacenza.Item("Colore").ToString.Replace("'", "''"), rGiacenza.Item("TagExtra").ToString.Replace("'", "''"), rGiacenza.Item("TagData"), rGiacenza.Item("IdMagazzino"), Format(dataArrivo, "MM/dd/yyyy"), Format(inventario.Item("Data"), "MM/dd/yyyy"))
             End If
             If vMovimenti.Count > 0 Then
                 Dim movimentoAdValue As Short
