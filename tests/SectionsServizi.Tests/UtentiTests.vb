@@ -54,21 +54,12 @@ Public Class UtentiTests
         mDb.Open()
         Dim f = PagamentiTests.Sezione(ExtendedList.Utenti)
         Dim prima = f.DataSource.Count
-        Using u As New Ui(
-            Ui.On("UtenteDataForm", Sub(form)
-                                        Dim c = Ui.AllControls(form).OfType(Of UtenteDataControl)().Single()
-                                        Ui.Field(Of Control)(c, "editNome").Text = "Contabile"
-                                        Ui.Field(Of Control)(c, "editPassword").Text = "partita"
-                                        Ui.Field(Of Control)(c, "editVerifica").Text = "partite"
-                                        Ui.Field(Of UICommand)(form, "cmdSave").PerformClick()
-                                    End Sub),
-            Ui.Answer("OK"),
-            Ui.On("UtenteDataForm", Sub(form) form.Close()),
-            Ui.Answer("No"))
-            f.Edit(Nothing)
-            If u.Error IsNot Nothing Then Throw u.Error
-            Assert.Equal({"Password e password di verifica devono corrispondere.", "Si desidera salvare le modifiche?"}, u.Seen)
-        End Using
+        Assert.Equal({"Password e password di verifica devono corrispondere.", "Si desidera salvare le modifiche?"},
+                     MessagesOnSave(f, Nothing, Sub(c)
+                                                    Ui.Field(Of Control)(c, "editNome").Text = "Contabile"
+                                                    Ui.Field(Of Control)(c, "editPassword").Text = "partita"
+                                                    Ui.Field(Of Control)(c, "editVerifica").Text = "partite"
+                                                End Sub))
         mDb.Open()
         Assert.Equal(prima, GenericTools.DataProvider.GetData(DataKeys.Utenti).Count)
     End Sub
@@ -76,10 +67,9 @@ Public Class UtentiTests
     <Fact>
     Public Sub AVerificationMistypedAfterTheNewPasswordReachedTheRowIsRefused()
         mDb.Open()
-        Dim f = PagamentiTests.Sezione(ExtendedList.Utenti)
-        Using u As New Ui(
-            Ui.On("UtenteDataForm", Sub(form)
-                                        Dim c = Ui.AllControls(form).OfType(Of UtenteDataControl)().Single()
+        Assert.Equal({"Password e password di verifica devono corrispondere.", "Si desidera salvare le modifiche?"},
+                     MessagesOnSave(PagamentiTests.Sezione(ExtendedList.Utenti), Nothing,
+                                    Sub(c)
                                         ' A field typed reaches the row, whose value is then shown again in every field bound to it (on Windows the binding manager does it at once).
                                         Dim digita = Sub(campo As String, testo As String)
                                                          Ui.Field(Of Control)(c, campo).Text = testo
@@ -90,15 +80,7 @@ Public Class UtentiTests
                                         digita("editNome", "Cassiere")
                                         digita("editPassword", "partita")
                                         digita("editVerifica", "partite")
-                                        Ui.Field(Of UICommand)(form, "cmdSave").PerformClick()
-                                    End Sub),
-            Ui.Answer("OK"),
-            Ui.On("UtenteDataForm", Sub(form) form.Close()),
-            Ui.Answer("No"))
-            f.Edit(Nothing)
-            If u.Error IsNot Nothing Then Throw u.Error
-            Assert.Equal({"Password e password di verifica devono corrispondere.", "Si desidera salvare le modifiche?"}, u.Seen)
-        End Using
+                                    End Sub))
     End Sub
 
     <Fact>
@@ -107,19 +89,25 @@ Public Class UtentiTests
         Dati.Aggiungi(DataKeys.Utenti, "Nome", "Cassiere", "Livello", CInt(Lanterex.Enums.Utenti.Livello.User))
         GenericTools.DataProvider.UpdateConfig(DataKeys.Utenti)
         Dim f = PagamentiTests.Sezione(ExtendedList.Utenti)
+        Assert.Equal({"Almeno un utente deve avere accesso a livello di Amministratore.", "Si desidera salvare le modifiche?"},
+                     MessagesOnSave(f, f.CurrentRow, Sub(c) Ui.Field(Of Object)(c, "cboLivello").SelectedValue = CShort(Lanterex.Enums.Utenti.Livello.User)))
+    End Sub
+
+    ''' <summary>The messages shown when the user editor, opened on row (Nothing for a new user), is filled by fill and
+    ''' saved, its refusal accepted, and the editor closed without saving.</summary>
+    Private Shared Function MessagesOnSave(f As Feature, row As DataRowView, fill As Action(Of UtenteDataControl)) As List(Of String)
         Using u As New Ui(
             Ui.On("UtenteDataForm", Sub(form)
-                                        Dim c = Ui.AllControls(form).OfType(Of UtenteDataControl)().Single()
-                                        Ui.Field(Of Object)(c, "cboLivello").SelectedValue = CShort(Lanterex.Enums.Utenti.Livello.User)
+                                        fill(Ui.AllControls(form).OfType(Of UtenteDataControl)().Single())
                                         Ui.Field(Of UICommand)(form, "cmdSave").PerformClick()
                                     End Sub),
             Ui.Answer("OK"),
             Ui.On("UtenteDataForm", Sub(form) form.Close()),
             Ui.Answer("No"))
-            f.Edit(f.CurrentRow)
+            f.Edit(row)
             If u.Error IsNot Nothing Then Throw u.Error
-            Assert.Equal({"Almeno un utente deve avere accesso a livello di Amministratore.", "Si desidera salvare le modifiche?"}, u.Seen)
+            Return u.Seen
         End Using
-    End Sub
+    End Function
 
 End Class
