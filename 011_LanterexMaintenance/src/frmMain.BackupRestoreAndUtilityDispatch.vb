@@ -178,12 +178,12 @@ Partial Public Class frmMain
       archive.Close()
     End If
 
-    ' Opened outside the Try, so a file that is not an archive throws to the caller; the wait
-    ' cursor is set only once it has opened.
-    archive = New ZipFile(NomePercorsoRipristino)
     Me.Cursor = Cursors.WaitCursor
     dir = Path.Combine(My.Application.Info.DirectoryPath, "Temp")
     Try
+      ' Opened inside the Try, so a file that is not an archive is shown by the Catch, which
+      ' also resets the wait cursor.
+      archive = New ZipFile(NomePercorsoRipristino)
       CheckDir()
 
       lblStatus.Visible = True

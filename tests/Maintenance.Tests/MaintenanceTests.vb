@@ -181,8 +181,9 @@ Public Class MaintenanceTests
                              refused = Record.Exception(Sub() Ui.Click(form, "btnRipristino_Click"))
                          End Sub)
 
-            Assert.IsType(Of InvalidDataException)(refused)
-            Assert.Equal("fattura is not a bszip archive.", refused.Message)
+            ' Shown as an error message, not thrown out of the click.
+            Assert.Null(refused)
+            Assert.Contains("fattura is not a bszip archive.", ui.Messages)
             Assert.DoesNotContain("Ripristino effettuato con successo.", ui.Messages)
             Assert.Equal(before, Directory.GetFiles(c.DataPath, "*", SearchOption.AllDirectories).Length)
             Assert.Single(c.Rows("Documenti"))
