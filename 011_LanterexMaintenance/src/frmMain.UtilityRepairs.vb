@@ -84,6 +84,7 @@ Partial Public Class frmMain
         Try
             Dim anagrafiche As DataView = DataProvider.GetData(DataProvider.DataKeys.anagrafiche)
             pbUtility.Minimum = 0
+            pbUtility.Value = 0
             pbUtility.Maximum = anagrafiche.Count
             pbUtility.Visible = True
 
@@ -205,6 +206,7 @@ Partial Public Class frmMain
 
             Dim CA As DataView = DataProvider.GetData(DataProvider.DataKeys.CastellettoIVA)
             pbUtility.Minimum = 0
+            pbUtility.Value = 0
             pbUtility.Maximum = CA.Count
             pbUtility.Visible = True
 

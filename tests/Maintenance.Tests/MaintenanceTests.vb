@@ -189,4 +189,29 @@ Public Class MaintenanceTests
             Assert.Single(c.Rows("Documenti"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub RoundingTwiceAndThenUpdatingTheTurnoversInOneSessionSucceedEachTime()
+        Using c As New Company()
+            c.Execute("INSERT INTO [RegistrazioniContabili] ([Id], [Data]) VALUES (:p0, :p1)", 1, New Date(2024, 4, 1))
+            c.Execute("INSERT INTO [CastellettoIVA] ([IdRegistrazioneContabile], [Imponibile], [Imposta], [Detraibile], [NonDetraibile]) VALUES (:p0, :p1, :p2, :p3, :p4)",
+                      1, 100.004, 22.0009, 0.0, 0.0)
+            c.Execute("INSERT INTO [RegistrazioniContabiliDettagli] ([IdRegistrazione], [Dare], [Avere]) VALUES (:p0, :p1, :p2)", 1, 122.0049, 0.0)
+            c.Execute("INSERT INTO [Anagrafiche] ([Id], [Codice]) VALUES (:p0, :p1)", 1, "C1")
+
+            Dim ui As New Ui()
+            WithForm(ui, Sub(form)
+                             Ui.Ctl(Of Janus.Windows.EditControls.UIRadioButton)(form, "rbUtility").Checked = True
+                             Ui.Ctl(Of CheckedListBox)(form, "clAziendeUtility").SetItemChecked(0, True)
+                             Dim operazione = Ui.Ctl(Of Janus.Windows.EditControls.UIComboBox)(form, "cboOperazione")
+                             For Each index In {0, 0, 2}
+                                 operazione.SelectedIndex = index
+                                 Ui.Click(form, "btnUtility_Click")
+                             Next
+                         End Sub)
+
+            Assert.Equal(3, ui.Messages.Where(Function(m) m = "Aggiornamento archivi concluso con successo").Count())
+            Assert.Contains("|100|22|", c.Rows("CastellettoIVA").Single())
+        End Using
+    End Sub
 End Class
