@@ -594,7 +594,8 @@ Public Class PrintEngine
 
                 End If
             Catch err As LL_User_Aborted_Exception
-                ' A user abort is rethrown as UserAbortException.
+                ' A user abort ends the started job and is rethrown as UserAbortException.
+                mLL.Core.LlPrintEnd(0)
                 Throw New UserAbortException
             Catch ex As Exception
                 ' LlPrintEnd is called on failure only once at least one record has been
@@ -691,7 +692,7 @@ Public Class PrintEngine
 
             Catch ex As Exception
 
-                If pageCounter Then
+                If pageCounter OrElse TypeOf ex Is LL_User_Aborted_Exception Then
                     mLL.Core.LlPrintEnd(0)
                 End If
 

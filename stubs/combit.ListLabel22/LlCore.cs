@@ -91,8 +91,13 @@ namespace combit.ListLabel22
             return 0;
         }
 
+        /// <summary>Starts a job; refused while another job is still open (not yet ended by LlPrintEnd).</summary>
         public int LlPrintStart(LlProject project, string projectFile, LlPrintMode printMode)
         {
+            if (this.job != null)
+            {
+                throw new ListLabelException("Un lavoro di stampa è già in corso.");
+            }
             this.job = new Job(project, projectFile, printMode);
             return 0;
         }
@@ -112,6 +117,7 @@ namespace combit.ListLabel22
             int copies = j.Copies;
             if (!Dialogs.PrintOptions(parentHandle, text, ref target, ref copies))
             {
+                j.Aborted = true;
                 throw new LL_User_Aborted_Exception();
             }
             j.Target = target;
@@ -195,15 +201,15 @@ namespace combit.ListLabel22
             return this.LlPrintEnd(0);
         }
 
-        /// <summary>Writes the job to its output: preview file, PDF or printer.</summary>
+        /// <summary>Writes the job to its output: preview file, PDF or printer. An aborted job is discarded.</summary>
         public int LlPrintEnd(int pages)
         {
             Job j = this.job;
-            if (j == null)
+            this.job = null;
+            if (j == null || j.Aborted)
             {
                 return 0;
             }
-            this.job = null;
             List<string> lines = j.Render();
             if (j.Mode == LlPrintMode.Preview || string.Equals(j.Target, "PRV", StringComparison.OrdinalIgnoreCase))
             {
@@ -282,6 +288,7 @@ namespace combit.ListLabel22
             public Page Current;
             public string Target = "PRN";
             public int Copies = 1;
+            public bool Aborted;
             public string BoxText;
             private readonly List<string> layout;
 

@@ -104,6 +104,21 @@ Public Class PrintEngineTests
         End Using
     End Sub
 
+    <Theory>
+    <InlineData(PrintMode.Forms, "5.lst")>
+    <InlineData(PrintMode.List, "6.lst")>
+    Public Sub APrintCancelledInItsOptionsLeavesTheEngineFreeForTheNextPrint(mode As PrintMode, projectFile As String)
+        File.WriteAllText(Path.Combine(mCompany.ProjectsFolder, projectFile), "Clienti")
+        Using form As New Form, preview As New ListLabelPreviewControl
+            Dim engine = NewEngine(projectFile, mode, form)
+            engine.PreviewControl = preview
+            Assert.Equal({"Opzioni di stampa: "}, AnsweringDialogs(Sub() Assert.ThrowsAny(Of Exception)(Sub() engine.Print())))
+
+            engine.Preview()
+            Assert.Contains("Verdi Anna", File.ReadAllText(preview.FileName))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub MissingProjectFileStopsThePrint()
         Using form As New Form
