@@ -778,6 +778,7 @@ Public Class PrintEngine
                 End If
 
             Catch err As LL_User_Aborted_Exception
+                mLL.Core.LlPrintEnd(0)
                 Throw New UserAbortException
             Catch ex As Exception
                 If pageCounter Then

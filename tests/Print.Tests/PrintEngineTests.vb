@@ -107,6 +107,7 @@ Public Class PrintEngineTests
     <Theory>
     <InlineData(PrintMode.Forms, "5.lst")>
     <InlineData(PrintMode.List, "6.lst")>
+    <InlineData(PrintMode.Labels, "7.lbl")>
     Public Sub APrintCancelledInItsOptionsLeavesTheEngineFreeForTheNextPrint(mode As PrintMode, projectFile As String)
         File.WriteAllText(Path.Combine(mCompany.ProjectsFolder, projectFile), "Clienti")
         Using form As New Form, preview As New ListLabelPreviewControl
