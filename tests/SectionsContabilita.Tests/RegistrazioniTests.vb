@@ -185,6 +185,33 @@ Public Class RegistrazioniTests
         Assert.Equal({1, 2}, numeri)
     End Sub
 
+    <Fact>
+    Public Sub ChangingTheClientOfAnEntryRewritesItsClientLineAndLeavesALineWithoutAnAccountAlone()
+        mDb.Fresh()
+        Dim ledger As New Ledger()
+        Dim idVerdi = Ledger.Add(DataKeys.Anagrafiche, "Codice", "C2", "RagioneSociale1", "Verdi Snc", "IsCliente", True, "IsFornitore", False, "IsAttivo", True)
+        Ledger.Add(DataKeys.SchedeClienti, "IdAnagrafica", idVerdi, "Conto", "   12    2")
+        Dim ui As New UiDriver()
+        ui.WhileShowing(Of RegistrazioneContabileDataForm)(
+            Sub() Section(New FeaturesCollection(), ExtendedList.RegistrazioniContabili).Edit(Nothing, Lanterex.TemplateEditMode.Normal, True, True),
+            Sub(form)
+                Dim dc = form.Controls.OfType(Of Lanterex.Forms.DataControls.RegistrazioneContabileDataControl)().Single()
+                UiDriver.Ctl(Of Object)(dc, "cboTipoRegistrazione").SelectedValue = CShort(2)
+                Dim anagrafica = UiDriver.Ctl(Of Object)(UiDriver.Ctl(Of Object)(dc, "cboAnagrafica"), "cboAnagrafica")
+                anagrafica.Value = ledger.IdCliente
+                Dim righe = UiDriver.Ctl(Of GridEX)(UiDriver.Ctl(Of Object)(dc, "Dettagli"), "GridEX")
+                TypeLine(righe, "IdCausaleContabile", ledger.IdCausale, "TipoConto", 2, "Dare", 122.0)
+                ' A line of the chart whose account is not picked yet.
+                TypeLine(righe, "IdCausaleContabile", ledger.IdCausale, "TipoConto", 1, "Avere", 122.0)
+                anagrafica.Value = idVerdi
+                Dim linee = CType(righe.DataSource, DataView).Cast(Of DataRowView)()
+                Assert.Equal("   12    2", CStr(linee.Single(Function(r) CInt(r("TipoConto")) = 2)("Conto")))
+                Assert.Equal(DBNull.Value, linee.Single(Function(r) CInt(r("TipoConto")) = 1)("CodiceConto"))
+                ui.Answer = Function(text) DialogResult.No
+                form.Close()
+            End Sub)
+    End Sub
+
     ''' <summary>Runs the VAT settlement section (Elabora) for this month and returns its result row.</summary>
     Private Shared Function SettleThisMonth(features As FeaturesCollection, ui As UiDriver) As DataRowView
         Dim chiusura = Section(features, ExtendedList.ChiusuraIVA)

@@ -54,9 +54,9 @@ Partial Public Class RegistrazioneContabileDataControl
                     End If
 
                     ' OTTIMO BENE: a questo punto dobbiamo aggiornare(cancellare/creare) il piano dei conti!
-                    If Not datoAnagrafico("Contoesteso") Is DBNull.Value Then
-                        ' This runs for every row that has a TipoConto, not only the rewritten
-                        ' ones. The scadenza uses the row's own CodiceConto.
+                    If (rigaDettaglio.Item("TipoConto") = PianoDeiConti.TipoConto.Cliente OrElse rigaDettaglio.Item("TipoConto") = PianoDeiConti.TipoConto.Fornitore) AndAlso Not datoAnagrafico("Contoesteso") Is DBNull.Value Then
+                        ' This runs only for the rewritten customer and supplier rows. The
+                        ' scadenza uses the row's own CodiceConto.
                         Me.BindingPartita(CStr(datoAnagrafico("Contoesteso")))
                         Me.BindingScadenza(CStr(rigaDettaglio("CodiceConto")), CType(rigaDettaglio("tipoconto"), PianoDeiConti.TipoConto), "")
                     End If
