@@ -212,6 +212,47 @@ Public Class RegistrazioniTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ChangingOnlyTheDocumentDateWorksOutTheReferencesOfTheLinesAgain()
+        mDb.Fresh()
+        Dim ledger As New Ledger()
+        Dim ui As New UiDriver()
+        Assert.True(WriteInvoice(ui, Section(New FeaturesCollection(), ExtendedList.RegistrazioniContabili), ledger, 2, 100.0, 100.0))
+        Dim fattura = CInt(GenericTools.DataProvider.GetData(DataKeys.RegistrazioniContabili)(0)("Id"))
+        ' The company settles its VAT by cash (its preferences): a collection line refers to the invoice it collects.
+        Dim idIncasso = Ledger.Add(DataKeys.CausaliContabili, "Codice", "IN", "Nome", "Incasso")
+        Dim preferenze = GenericTools.DataProvider.GetData(DataKeys.Preferenze)(0)
+        preferenze("LiquidazioneIVA") = 2
+        preferenze("IdCausaleIncasso") = idIncasso
+        preferenze.EndEdit()
+        GenericTools.DataProvider.UpdateCompany({DataKeys.Preferenze})
+        ui.WhileShowing(Of RegistrazioneContabileDataForm)(
+            Sub() Section(New FeaturesCollection(), ExtendedList.RegistrazioniContabili).Edit(Nothing, Lanterex.TemplateEditMode.Normal, True, True),
+            Sub(form)
+                Dim dc = form.Controls.OfType(Of Lanterex.Forms.DataControls.RegistrazioneContabileDataControl)().Single()
+                UiDriver.Ctl(Of Object)(dc, "cboTipoRegistrazione").SelectedValue = CShort(3)
+                Dim data = UiDriver.Ctl(Of Control)(dc, "cboDataDocumento")
+                Dim numero = UiDriver.Ctl(Of Control)(dc, "editNumDoc_Numero")
+                Dim righe = UiDriver.Ctl(Of GridEX)(UiDriver.Ctl(Of Object)(dc, "Dettagli"), "GridEX")
+                data.Focus()
+                CType(data, Object).Value = Today
+                numero.Focus()
+                CType(numero, Object).Value = 7
+                righe.Focus()
+                ' A client line, no client chosen yet, on which the user picks the invoice.
+                TypeLine(righe, "TipoConto", 2, "IdCausaleContabile", idIncasso, "Avere", 122.0, "IdEmissione", fattura)
+                ' Back through the number to the date, which alone is corrected.
+                numero.Focus()
+                data.Focus()
+                CType(data, Object).Value = Today.AddDays(-1)
+                numero.Focus()
+                ' Worked out again: a line without an account refers to no invoice.
+                Assert.Equal(DBNull.Value, CType(righe.DataSource, DataView)(0)("IdEmissione"))
+                ui.Answer = Function(text) DialogResult.No
+                form.Close()
+            End Sub)
+    End Sub
+
     ''' <summary>Runs the VAT settlement section (Elabora) for this month and returns its result row.</summary>
     Private Shared Function SettleThisMonth(features As FeaturesCollection, ui As UiDriver) As DataRowView
         Dim chiusura = Section(features, ExtendedList.ChiusuraIVA)

@@ -497,16 +497,17 @@ Partial Public Class RegistrazioneContabileDataControl
     End Sub
 
     ''' <summary>
-    ''' Viene impostato il tag con il corrente valore di NumDoc_Numero,
+    ''' Viene impostato il tag con il corrente valore di NumDoc_Numero e di DataDocumento,
     ''' usato all'update per il controllo
     ''' </summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub editNumDoc_Numero_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles editNumDoc_Numero.GotFocus
-        ' The value at focus time is the baseline that UpdateRiferimenti compares against on
+    Private Sub editNumDoc_Numero_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles editNumDoc_Numero.GotFocus, cboDataDocumento.GotFocus
+        ' The values at focus time are the baselines that UpdateRiferimenti compares against on
         ' Leave.
         editNumDoc_Numero.Tag = Me.editNumDoc_Numero.Value
+        cboDataDocumento.Tag = Me.cboDataDocumento.Value
     End Sub
 
     ''' <summary>
@@ -521,9 +522,9 @@ Partial Public Class RegistrazioneContabileDataControl
     Private Sub UpdateRiferimenti(sender As System.Object, e As System.EventArgs) Handles cboDataDocumento.Leave, editNumDoc_Numero.Leave
 
         ' References are rewritten only inside a DataForm with a bound grid, and only when the
-        ' document number changed since it got focus.
+        ' document number or date changed since it got focus.
         If TypeOf (Me.ParentForm) Is DataForm AndAlso Not Me.Dettagli.GridEX.DataSource Is Nothing Then
-            If Me.editNumDoc_Numero.Value <> Me.editNumDoc_Numero.Tag Then
+            If Me.editNumDoc_Numero.Value <> Me.editNumDoc_Numero.Tag OrElse Not Object.Equals(Me.cboDataDocumento.Value, Me.cboDataDocumento.Tag) Then
                 ' Qualcosa Ã¨ stata cambiata, riporto tutto
                 For Each drv As DataRowView In DirectCast(Me.Dettagli.GridEX.DataSource, DataView)
                     Me.SetRiferimento(drv)
