@@ -89,11 +89,20 @@ Public Class F24Tests
         Assert.Equal("1" & "Verdi Srl".PadRight(45) & Space(12), Record(f24, "Crea5002").Substring(62))
     End Sub
 
+    <Fact>
+    Public Sub TheICIRecordWritesTheDeductionWithTwoImpliedDecimals()
+        mDb.Open()
+        Dim f24 = New DataView(New Lanterex.Data.companyDataSet().ModelliF24).AddNew()
+        f24("DetrazionePrimaCasaICI") = 103.29
+        Dim ici = New DataView(New Lanterex.Data.companyDataSet().Tributi).AddNew()
+        Assert.Equal("000000000010329" & Space(38), Record(f24, "Crea4007", ici, 1).Substring(67))
+    End Sub
+
     ''' <summary>One record of the export file of the form, written by the exporter's function of that name.</summary>
-    Private Shared Function Record(f24 As DataRowView, crea As String) As String
+    Private Shared Function Record(f24 As DataRowView, crea As String, ParamArray args As Object()) As String
         Dim t = GetType(Feature).Assembly.GetType("Lanterex.Tools.Contabilità.ExportF24")
         Dim export = Activator.CreateInstance(t, f24, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "")
-        Return CStr(t.GetMethod(crea, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(export, Nothing))
+        Return CStr(t.GetMethod(crea, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(export, args))
     End Function
 
 End Class

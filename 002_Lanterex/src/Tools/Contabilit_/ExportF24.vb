@@ -523,7 +523,7 @@ Namespace Tools.Contabilità
                 a.Append("0")
             End If
             a.Append(Stringa(r.Item("NumeroImmobiliICI").ToString, 3))
-            a.Append(Stringa(F24.Item("DetrazionePrimaCasaICI").ToString, 15))
+            a.Append(CreaImporto(If(F24.Item("DetrazionePrimaCasaICI") Is DBNull.Value, 0, F24.Item("DetrazionePrimaCasaICI")), 15))
             a.Append(Space(38))
 
             Crea4007 = a.ToString
