@@ -101,6 +101,25 @@ Public Class ElencoClientiFornitoriTests
     End Sub
 
     <Fact>
+    Public Sub AShortCAFNumberIsPaddedWithZerosOnTheLeft()
+        mDb.Open()
+        Dati.Anagrafiche()
+        Dim file = Path.Combine(mDb.Folder, "caf.ecf")
+        Using window As New Form
+            Dim c = Apri(window)
+            Ui.Field(Of Control)(c, "editAnno").Text = "2025"
+            Ui.Field(Of Control)(c, "editCAF").Text = "12"
+            Ui.Field(Of UICommand)(c, "cmdElabora").PerformClick()
+            Using u As New Ui(Ui.ChooseFile(file))
+                Ui.Field(Of UICommand)(c, "cmdEsporta").PerformClick()
+                If u.Error IsNot Nothing Then Throw u.Error
+            End Using
+        End Using
+        ' The CAF number follows 293 characters of the heading record.
+        Assert.Equal("00012", IO.File.ReadAllLines(file)(0).Substring(293, 5))
+    End Sub
+
+    <Fact>
     Public Sub AYearBefore2006IsRefused()
         mDb.Open()
         Dati.Anagrafiche()

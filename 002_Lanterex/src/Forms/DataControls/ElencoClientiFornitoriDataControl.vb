@@ -1067,8 +1067,8 @@ Public Class ElencoClientiFornitoriDataControl
             m_SW.Write(i.Anno)
             m_SW.Write("00000000")
             m_SW.Write(i.CodiceFiscaleIntermediario.PadRight(16))
-            ' Pads the CAF number with zeros on the right, so "12" becomes "12000".
-            m_SW.Write(i.Caf.PadRight(5, "0"c))
+            ' Pads the CAF number with zeros on the left, so "12" becomes "00012".
+            m_SW.Write(i.Caf.PadLeft(5, "0"c))
             m_SW.Write(i.Autore)
             ' DateTime.MinValue marks "no date" (see UpdateImpostazioni) and is written as eight
             ' zeros.
