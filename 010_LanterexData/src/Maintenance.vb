@@ -791,11 +791,12 @@ Public Class Maintenance
 
 			If Not String.IsNullOrEmpty(table) Then
 				' The new Id is the highest Id plus one in the first bracketed table. With a
-				' maximum of 41, every [NewRecord_Id] becomes 42.
+				' maximum of 41, every [NewRecord_Id] becomes 42; an empty table has no maximum
+				' and gives 1.
 				Dim recordCommandSqlText As String = "SELECT MAX(Id)+1 FROM [" + table + "]"
 				Dim recordCommand As New TurboDBCommand(recordCommandSqlText, connection)
 
-				Dim newRecordId As Integer = CInt(recordCommand.ExecuteScalar)
+				Dim newRecordId As Integer = CInt(If(recordCommand.ExecuteScalar, 1))
 				recordCommand.Dispose()
 
 				sqlStatement = sqlStatement.Replace("[NewRecord_Id]", newRecordId.ToString())

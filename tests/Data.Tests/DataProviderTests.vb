@@ -173,4 +173,24 @@ Public Class DataProviderTests
         RemoveFolder(folder)
     End Sub
 
+    <Fact>
+    Public Sub AMaintenanceInsertWithANewRecordIdIntoAnEmptyTableGetsId1()
+        Dim folder = NewDataFolder()
+        Dim maintenanceFile = Path.Combine(ProgramFolder, "maintenance.xml")
+        Dim latin1 = System.Text.Encoding.GetEncoding("iso-8859-1")
+        Dim original = File.ReadAllText(maintenanceFile, latin1)
+        ' Forms of a new Config database is empty.
+        File.WriteAllText(maintenanceFile, original.Replace("</maintenance>",
+            "<version major=""99"" minor=""0""><sqlStatement db=""Config"" statement=""INSERT INTO [Forms] ([Id], [FormName]) VALUES ([NewRecord_Id], 'Prova')"" /></version></maintenance>"), latin1)
+        Try
+            Maintain(folder)
+        Finally
+            File.WriteAllText(maintenanceFile, original, latin1)
+        End Try
+        Using dp As New DataProvider(folder)
+            Assert.Equal(1, CInt(dp.GetData(DataKeys.Forms)(0)("Id")))
+        End Using
+        RemoveFolder(folder)
+    End Sub
+
 End Class
