@@ -253,6 +253,27 @@ Public Class RegistrazioniTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub ACollectionLineWhoseCausaleIsTypedBeforeItsAccountTypeIsKept()
+        mDb.Fresh()
+        Dim idIncasso = Ledger.Add(DataKeys.CausaliContabili, "Codice", "IN", "Nome", "Incasso")
+        Dim preferenze = GenericTools.DataProvider.GetData(DataKeys.Preferenze)(0)
+        preferenze("IdCausaleIncasso") = idIncasso
+        preferenze.EndEdit()
+        GenericTools.DataProvider.UpdateCompany({DataKeys.Preferenze})
+        Dim ui As New UiDriver()
+        ui.WhileShowing(Of RegistrazioneContabileDataForm)(
+            Sub() Section(New FeaturesCollection(), ExtendedList.RegistrazioniContabili).Edit(Nothing, Lanterex.TemplateEditMode.Normal, True, True),
+            Sub(form)
+                Dim dc = form.Controls.OfType(Of Lanterex.Forms.DataControls.RegistrazioneContabileDataControl)().Single()
+                Dim righe = UiDriver.Ctl(Of GridEX)(UiDriver.Ctl(Of Object)(dc, "Dettagli"), "GridEX")
+                TypeLine(righe, "IdCausaleContabile", idIncasso, "TipoConto", 2, "Avere", 122.0)
+                Assert.Equal(2, CInt(CType(righe.DataSource, DataView)(0)("TipoConto")))
+                ui.Answer = Function(text) DialogResult.No
+                form.Close()
+            End Sub)
+    End Sub
+
     ''' <summary>Runs the VAT settlement section (Elabora) for this month and returns its result row.</summary>
     Private Shared Function SettleThisMonth(features As FeaturesCollection, ui As UiDriver) As DataRowView
         Dim chiusura = Section(features, ExtendedList.ChiusuraIVA)

@@ -602,10 +602,10 @@ Partial Public Class RegistrazioneContabileDataControl
 
 
                     ' For incasso or pagamento causali, customer and supplier rows get a plain
-                    ' drop-down. Other rows get the plain drop-down when no registry is selected
-                    ' and the multi-column one otherwise. Every other causale, or a null one, uses
-                    ' the multi-column drop-down.
-                    If sourceRow("TipoConto") = PianoDeiConti.TipoConto.Cliente Or sourceRow("TipoConto") = PianoDeiConti.TipoConto.Fornitore Then
+                    ' drop-down. Other rows, a row with no account type yet among them, get the
+                    ' plain drop-down when no registry is selected and the multi-column one
+                    ' otherwise. Every other causale, or a null one, uses the multi-column drop-down.
+                    If sourceRow("TipoConto") IsNot DBNull.Value AndAlso (sourceRow("TipoConto") = PianoDeiConti.TipoConto.Cliente Or sourceRow("TipoConto") = PianoDeiConti.TipoConto.Fornitore) Then
                         editType = EditType.DropDownList
                     Else
                         If Me.cboAnagrafica.BindableValue Is DBNull.Value Then
