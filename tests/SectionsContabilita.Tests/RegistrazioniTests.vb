@@ -192,10 +192,8 @@ Public Class RegistrazioniTests
         Dim idVerdi = Ledger.Add(DataKeys.Anagrafiche, "Codice", "C2", "RagioneSociale1", "Verdi Snc", "IsCliente", True, "IsFornitore", False, "IsAttivo", True)
         Ledger.Add(DataKeys.SchedeClienti, "IdAnagrafica", idVerdi, "Conto", "   12    2")
         Dim ui As New UiDriver()
-        ui.WhileShowing(Of RegistrazioneContabileDataForm)(
-            Sub() Section(New FeaturesCollection(), ExtendedList.RegistrazioniContabili).Edit(Nothing, Lanterex.TemplateEditMode.Normal, True, True),
-            Sub(form)
-                Dim dc = form.Controls.OfType(Of Lanterex.Forms.DataControls.RegistrazioneContabileDataControl)().Single()
+        TypeInANewEntry(ui,
+            Sub(dc)
                 UiDriver.Ctl(Of Object)(dc, "cboTipoRegistrazione").SelectedValue = CShort(2)
                 Dim anagrafica = UiDriver.Ctl(Of Object)(UiDriver.Ctl(Of Object)(dc, "cboAnagrafica"), "cboAnagrafica")
                 anagrafica.Value = ledger.IdCliente
@@ -207,8 +205,6 @@ Public Class RegistrazioniTests
                 Dim linee = CType(righe.DataSource, DataView).Cast(Of DataRowView)()
                 Assert.Equal("   12    2", CStr(linee.Single(Function(r) CInt(r("TipoConto")) = 2)("Conto")))
                 Assert.Equal(DBNull.Value, linee.Single(Function(r) CInt(r("TipoConto")) = 1)("CodiceConto"))
-                ui.Answer = Function(text) DialogResult.No
-                form.Close()
             End Sub)
     End Sub
 
@@ -226,10 +222,8 @@ Public Class RegistrazioniTests
         preferenze("IdCausaleIncasso") = idIncasso
         preferenze.EndEdit()
         GenericTools.DataProvider.UpdateCompany({DataKeys.Preferenze})
-        ui.WhileShowing(Of RegistrazioneContabileDataForm)(
-            Sub() Section(New FeaturesCollection(), ExtendedList.RegistrazioniContabili).Edit(Nothing, Lanterex.TemplateEditMode.Normal, True, True),
-            Sub(form)
-                Dim dc = form.Controls.OfType(Of Lanterex.Forms.DataControls.RegistrazioneContabileDataControl)().Single()
+        TypeInANewEntry(ui,
+            Sub(dc)
                 UiDriver.Ctl(Of Object)(dc, "cboTipoRegistrazione").SelectedValue = CShort(3)
                 Dim data = UiDriver.Ctl(Of Control)(dc, "cboDataDocumento")
                 Dim numero = UiDriver.Ctl(Of Control)(dc, "editNumDoc_Numero")
@@ -248,8 +242,6 @@ Public Class RegistrazioniTests
                 numero.Focus()
                 ' Worked out again: a line without an account refers to no invoice.
                 Assert.Equal(DBNull.Value, CType(righe.DataSource, DataView)(0)("IdEmissione"))
-                ui.Answer = Function(text) DialogResult.No
-                form.Close()
             End Sub)
     End Sub
 
@@ -262,13 +254,20 @@ Public Class RegistrazioniTests
         preferenze.EndEdit()
         GenericTools.DataProvider.UpdateCompany({DataKeys.Preferenze})
         Dim ui As New UiDriver()
-        ui.WhileShowing(Of RegistrazioneContabileDataForm)(
-            Sub() Section(New FeaturesCollection(), ExtendedList.RegistrazioniContabili).Edit(Nothing, Lanterex.TemplateEditMode.Normal, True, True),
-            Sub(form)
-                Dim dc = form.Controls.OfType(Of Lanterex.Forms.DataControls.RegistrazioneContabileDataControl)().Single()
+        TypeInANewEntry(ui,
+            Sub(dc)
                 Dim righe = UiDriver.Ctl(Of GridEX)(UiDriver.Ctl(Of Object)(dc, "Dettagli"), "GridEX")
                 TypeLine(righe, "IdCausaleContabile", idIncasso, "TipoConto", 2, "Avere", 122.0)
                 Assert.Equal(2, CInt(CType(righe.DataSource, DataView)(0)("TipoConto")))
+            End Sub)
+    End Sub
+
+    ''' <summary>Opens the entry editor on a new entry, lets act type in its control, and closes it without saving.</summary>
+    Private Shared Sub TypeInANewEntry(ui As UiDriver, act As Action(Of Control))
+        ui.WhileShowing(Of RegistrazioneContabileDataForm)(
+            Sub() Section(New FeaturesCollection(), ExtendedList.RegistrazioniContabili).Edit(Nothing, Lanterex.TemplateEditMode.Normal, True, True),
+            Sub(form)
+                act(form.Controls.OfType(Of Lanterex.Forms.DataControls.RegistrazioneContabileDataControl)().Single())
                 ui.Answer = Function(text) DialogResult.No
                 form.Close()
             End Sub)
